@@ -1,0 +1,6 @@
+''' <summary>
+''' Controls, anchoring and fonts are all set in InitializeComponent.
+''' </summary>
+Public Class ucDbMonth
+
+End Class

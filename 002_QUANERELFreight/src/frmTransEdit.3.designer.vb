@@ -1,0 +1,64 @@
+Partial Class frmTransEdit
+    Inherits TMS.GUI.Control.CBaseForm
+
+    Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LinkLabel16 As System.Windows.Forms.LinkLabel
+    Friend WithEvents grdCarZhuan As TMS.GUI.Control.CGridControl
+    Friend WithEvents grvCar2 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents edtDriver As TMS.GUI.Control.CTextEdit
+    Friend WithEvents LabelControl3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents flpLine As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents btnPol As TMS.GUI.Control.CButton
+    Friend WithEvents CButton1 As TMS.GUI.Control.CButton
+    Friend WithEvents btnInit As TMS.GUI.Control.CButton
+    Friend WithEvents btnDelSelect As TMS.GUI.Control.CButton
+    Friend WithEvents grdLine As TMS.GUI.Control.CGridControl
+    Friend WithEvents grvLine As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents grdOther As TMS.GUI.Control.CGridControl
+    Friend WithEvents GridView2 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents lblLine As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents AlertControl1 As DevExpress.XtraBars.Alerter.AlertControl
+    Friend WithEvents LabelControl8 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl7 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblNewZi7 As System.Windows.Forms.LinkLabel
+    Friend WithEvents CTextEdit3 As TMS.GUI.Control.CTextEdit
+    Friend WithEvents edtBaidu As TMS.GUI.Control.CButton
+    Friend WithEvents edtGROUP_NAME As TMS.GUI.Control.CComboBoxEdit
+    Friend WithEvents edtTRANS_DATE As TMS.GUI.Control.CDateTimeEdit
+    Friend WithEvents lkHEbing As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel19 As System.Windows.Forms.LinkLabel
+    Friend WithEvents lblImport As System.Windows.Forms.LinkLabel
+    Friend WithEvents edtTihuoRemark As TMS.GUI.Control.CMemoEdit
+    Friend WithEvents pageRemark As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents edtRemark As TMS.GUI.Control.CMemoEdit
+    Friend WithEvents GroupBox9 As System.Windows.Forms.GroupBox
+    Friend WithEvents pageSJJS As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents CTextEdit2 As TMS.GUI.Control.CTextEdit
+    Friend WithEvents LabelControl6 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents CTextEdit5 As TMS.GUI.Control.CTextEdit
+    Friend WithEvents LabelControl10 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents CTextEdit4 As TMS.GUI.Control.CTextEdit
+    Friend WithEvents LabelControl9 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents CSaveButton1 As TMS.GUI.Control.CSaveButton
+    Friend WithEvents btnPrint As TMS.GUI.Control.CPrintButton
+    Friend WithEvents CCloseButton1 As TMS.GUI.Control.CCloseButton
+    Friend WithEvents pageLine As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents btnAutoDel As TMS.GUI.Control.CButton
+    Friend WithEvents btnBaiduReloadLine As TMS.GUI.Control.CButton
+    Friend WithEvents CButton4 As TMS.GUI.Control.CButton
+    Friend WithEvents CButton5 As TMS.GUI.Control.CButton
+    Friend WithEvents LabelControl14 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl15 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl16 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents CTextEdit8 As TMS.GUI.Control.CTextEdit
+    Friend WithEvents LabelControl17 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl18 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents CTextEdit9 As TMS.GUI.Control.CTextEdit
+    Friend WithEvents LabelControl19 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents pageHui As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents CButton2 As TMS.GUI.Control.CButton
+    Friend WithEvents grdHui As TMS.GUI.Control.CGridControl
+    Friend WithEvents GridView3 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents lblDownload As System.Windows.Forms.LinkLabel
+
+End Class

@@ -1,0 +1,66 @@
+Partial Class ucContractDetail
+    Inherits TMS.GUI.Control.CUserControl
+
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents edtEndF As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents edtCustomer As TMS.GUI.Control.CComboBoxEdit
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents edtName As TMS.GUI.Control.CTextEdit
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents edtBeginF As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents edtno As TMS.GUI.Control.CTextEdit
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents RepositoryItemMemoEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemMemoEdit
+    Friend WithEvents CCloseButton1 As TMS.GUI.Control.CCloseButton
+    Friend WithEvents CSaveButton1 As TMS.GUI.Control.CSaveButton
+    Friend WithEvents edtCreateDate As TMS.GUI.Control.CTextEdit
+    Friend WithEvents edtCreateBy As TMS.GUI.Control.CTextEdit
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents CApproveButton1 As TMS.GUI.Control.CApproveButton
+    Friend WithEvents grdRule As TMS.GUI.Control.CGridControl
+    Friend WithEvents edtMultiDelete As TMS.GUI.Control.CButton
+    Friend WithEvents edtNew As TMS.GUI.Control.CButton
+    Friend WithEvents edtImport As TMS.GUI.Control.CButton
+    Friend WithEvents XtraTabControl1 As DevExpress.XtraTab.XtraTabControl
+    Friend WithEvents XtraTabPage1 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents XtraTabPage2 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents grdRule2 As TMS.GUI.Control.CGridControl
+    Friend WithEvents gvRule2 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GridColumn9 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn10 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn12 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn13 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents edt1 As TMS.GUI.Control.CButton
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents edt4 As TMS.GUI.Control.CButton
+    Friend WithEvents edt5 As TMS.GUI.Control.CButton
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents edt2 As TMS.GUI.Control.CButton
+    Friend WithEvents GridColumn14 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn15 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel3 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel2 As System.Windows.Forms.LinkLabel
+    Friend WithEvents GridColumn16 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemCheckEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
+    Friend WithEvents repPipei As DevExpress.XtraEditors.Repository.RepositoryItemComboBox
+    Friend WithEvents CButton9 As TMS.GUI.Control.CButton
+    Friend WithEvents edtStatus As TMS.GUI.Control.CTextEdit
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents MemoEdit1 As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents GridColumn19 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn18 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn17 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn22 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn21 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn20 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents repDistrict As DevExpress.XtraEditors.Repository.RepositoryItemComboBox
+    Friend WithEvents edt6 As TMS.GUI.Control.CButton
+    Friend WithEvents edt3 As TMS.GUI.Control.CButton
+
+End Class
