@@ -1,0 +1,2 @@
+Namespace TMS.Model
+End Namespace

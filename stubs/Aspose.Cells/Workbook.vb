@@ -1,0 +1,3 @@
+' Replacement for Aspose.Cells, handing on to NPOI.
+Namespace Aspose.Cells
+End Namespace

@@ -1,0 +1,3 @@
+' Stand-in for DevExpress WinForms: shared pieces.
+Namespace DevExpress.Utils
+End Namespace

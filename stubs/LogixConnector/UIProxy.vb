@@ -1,0 +1,3 @@
+' Replacement for the application server's client proxy.
+Namespace TMS.GUI.LogixConnector
+End Namespace
