@@ -832,7 +832,10 @@ Public Class CommonHelper
                 ss = "SAN_REMARK"
             Case GmConfig.OWNER
                 ss = "OWNER"
-
+            Case GmConfig.CP_SF
+                ss = "CP_SF"
+            Case Else
+                ss = con.ToString()
         End Select
         Dim val As String = UIProxy.GetSingleValBySQL("SELECT CONFIG_VALUE FROM GM_CONFIG WHERE CONFIG_TYPE ='" & ss & "'")
         Return val

@@ -124,9 +124,34 @@ Partial Public Class frmGridSetting
         End If
     End Sub
 
-    Private Sub CSearchButton8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CSearchButton8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CSearchButton8.Click
         dsAP = UIProxy.GetDataSet("GRID_AP", " and 1=1 order by seq ")
+        grdReport.DataSource = dsAP.Tables(0)
+    End Sub
 
+    Private Sub CAddButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CAddButton5.Click
+        If dsAP Is Nothing Then
+            Return
+        End If
+        Dim dr As DataRow = dsAP.Tables(0).NewRow
+        dr("INTER_ID") = UIProxy.GetPKID
+        dr("SEQ_NO") = dsAP.Tables(0).Rows.Count + 1
+        dsAP.Tables(0).Rows.Add(dr)
+    End Sub
+
+    Private Sub CDeleteButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CDeleteButton4.Click
+        Dim dr As DataRow = CommonHelper.GetSelectDataRow(grdReport)
+        If dr Is Nothing Then
+            Exit Sub
+        End If
+        dr.Delete()
+    End Sub
+
+    Private Sub CSaveButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CSaveButton6.Click
+        If dsAP IsNot Nothing AndAlso UIProxy.UpdateDataSet(dsAP) Then
+            dsAP.AcceptChanges()
+            AlertControl1.Show(Me, "", "已保存")
+        End If
     End Sub
 
     Private Sub CDeleteButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CDeleteButton5.Click
@@ -332,6 +357,201 @@ Partial Public Class frmGridSetting
         Dim sqlAll As String = "select t.*," + ap + arAll + profit + pftRate + " FROM (" + sql + " ) t"
         edtInitSql.Text = sqlAll
     End Sub
+
+    Private Sub edtInitSql_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles edtInitSql.EditValueChanged
+        lblLength.Text = "长度：" & edtInitSql.Text.Length
+    End Sub
+
+    ''' <summary>
+    ''' Writes what 运单结算初始化 generated into the grid settings of 派车单台账 (ucTransList): the SQL
+    ''' into GRID_BIZ_TYPE (BIZ_SQL, the part past 4000 characters into BIZ_SQL2) and carFieldList as
+    ''' its GRID_CAR columns in place of the old ones, with an unconditional GRID_COLOR row per coloured column.
+    ''' </summary>
+    Private Sub CButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CButton3.Click
+        Const bizType As String = "派车单台账"
+        If edtInitSql.Text = "" OrElse carFieldList Is Nothing Then
+            MessageBox.Show("请先运单结算初始化")
+            Return
+        End If
+        If MessageBox.Show("写入后将替换表格 " & bizType & " 的SQL和列设置，是否继续？", "提示", MessageBoxButtons.YesNo) <> DialogResult.Yes Then
+            Return
+        End If
+        Dim dsW As DataSet = UIProxy.GetDataSet("GRID_BIZ_TYPE", " AND BIZ_TYPE='" & bizType & "'")
+        dsW.Merge(UIProxy.GetDataSet("GRID_CAR", " AND BIZ_TYPE='" & bizType & "'"))
+        dsW.Merge(UIProxy.GetDataSet("GRID_COLOR", " AND COL_ID IN (SELECT INTER_ID FROM GRID_CAR WHERE BIZ_TYPE='" & bizType & "')"))
+        Dim biz As DataRow
+        If dsW.Tables("GRID_BIZ_TYPE").Rows.Count = 0 Then
+            biz = dsW.Tables("GRID_BIZ_TYPE").NewRow
+            biz("INTER_ID") = UIProxy.GetPKID
+            biz("BIZ_TYPE") = bizType
+            dsW.Tables("GRID_BIZ_TYPE").Rows.Add(biz)
+        Else
+            biz = dsW.Tables("GRID_BIZ_TYPE").Rows(0)
+        End If
+        Dim sql As String = edtInitSql.Text
+        biz("BIZ_SQL") = Left(sql, 4000)
+        biz("BIZ_SQL2") = If(sql.Length > 4000, CObj(sql.Substring(4000)), DBNull.Value)
+        For Each dr As DataRow In dsW.Tables("GRID_COLOR").Select()
+            dr.Delete()
+        Next
+        For Each dr As DataRow In dsW.Tables("GRID_CAR").Select()
+            dr.Delete()
+        Next
+        Dim seq As Integer = 0
+        For Each col As myCol In carFieldList
+            seq += 1
+            Dim dr As DataRow = dsW.Tables("GRID_CAR").NewRow
+            dr("INTER_ID") = UIProxy.GetPKID
+            dr("BIZ_TYPE") = bizType
+            dr("COL_SEQ") = seq
+            dr("COL_CAPTION") = col.caption
+            dr("COL_TABLE") = col.tableName
+            dr("COL_FIELD") = col.code
+            dr("COL_WIDTH") = 100
+            dr("DATA_TYPE") = If(col.isSum = 1, "小数", "文本")
+            If col.isSum = 1 Then dr("COL_FOOT") = "求和"
+            dsW.Tables("GRID_CAR").Rows.Add(dr)
+            If col.color <> myCol.myColor.white Then
+                Dim dc As DataRow = dsW.Tables("GRID_COLOR").NewRow
+                dc("INTER_ID") = UIProxy.GetPKID
+                dc("COL_ID") = dr("INTER_ID")
+                dc("SEQ") = 1
+                dc("STR1") = "无条件"
+                dc("BK_COLOR") = col.backColor.ToArgb().ToString()
+                dsW.Tables("GRID_COLOR").Rows.Add(dc)
+            End If
+        Next
+        If UIProxy.UpdateDataSet(dsW) Then
+            AlertControl1.Show(Me, "", "已写入")
+        End If
+    End Sub
+
+    ''' <summary>Charge types of the phone expense app that are switched on (B_SEL = 1): CHARGE_TYPE, MAIN_TYPE.</summary>
+    Private Function getExpenseChargeType() As DataTable
+        Dim dt As New DataTable
+        dt.Columns.Add("CHARGE_TYPE")
+        dt.Columns.Add("MAIN_TYPE")
+        Dim json As String = New WebClient With {.Encoding = Encoding.UTF8}.DownloadString("https://www.tms-service.example/tms/server/client/api.php?fun=getChargeTypeList&cgid=" + cgid)
+        Dim jsonO As JObject = JsonConvert.DeserializeObject(json)
+        If jsonO.GetValue("status").ToString() = "ok" Then
+            For Each ct As JObject In CType(jsonO.GetValue("chargeType"), JArray)
+                If ct.GetValue("B_SEL").ToString() = "1" Then
+                    dt.Rows.Add(ct.GetValue("CHARGE_TYPE").ToString(), ct.GetValue("MAIN_TYPE").ToString())
+                End If
+            Next
+        End If
+        Return dt
+    End Function
+
+    ''' <summary>Custom fields (GRID_NEW_FIELD) flagged 油: FIELD_TABLE and, as FIELD_NAME, the column code.</summary>
+    Private Function getOilField() As DataTable
+        Return CommonHelper.GetDataBySql("SELECT FIELD_TABLE, FIELD_CODE FIELD_NAME FROM GRID_NEW_FIELD WHERE B_OIL = 1", "t").Tables(0)
+    End Function
+
+    ''' <summary>Custom fields flagged 里程, in the same shape as getOilField.</summary>
+    Private Function getMetersField() As DataTable
+        Return CommonHelper.GetDataBySql("SELECT FIELD_TABLE, FIELD_CODE FIELD_NAME FROM GRID_NEW_FIELD WHERE B_METERS = 1", "t").Tables(0)
+    End Function
+
+    ''' <summary>Custom fields of the waybill tables flagged 成本 (cost).</summary>
+    Private Function getAPField() As DataTable
+        Return UIProxy.GetDataSet("GRID_NEW_FIELD", " AND B_AP = 1 AND FIELD_TABLE IN ('IFM_JOB_TRANS','IFM_PRE_LIST','IFM_TRANS_LINE')").Tables(0)
+    End Function
+
+    ''' <summary>Custom fields of the waybill tables flagged 收入 (revenue).</summary>
+    Private Function getARField() As DataTable
+        Return UIProxy.GetDataSet("GRID_NEW_FIELD", " AND B_AR = 1 AND FIELD_TABLE IN ('IFM_JOB_TRANS','IFM_PRE_LIST','IFM_TRANS_LINE')").Tables(0)
+    End Function
+
+    ''' <summary>Custom amount fields (成本, 收入, 油 or 里程) of one table, which the generated SQL carries.</summary>
+    Private Function getAmountFields(tableName As String) As DataTable
+        Return UIProxy.GetDataSet("GRID_NEW_FIELD", " AND FIELD_TABLE = '" & tableName & "' AND (B_AP = 1 OR B_AR = 1 OR B_OIL = 1 OR B_METERS = 1) ORDER BY FIELD_ID").Tables(0)
+    End Function
+
+    Private Function newFieldCol(dr As DataRow, tableName As String) As myCol
+        Return New myCol(dr("FIELD_CODE").ToString(), dr("FIELD_NAME").ToString(), tableName, 1, If(dr("B_AR").ToString() = "1", myCol.myColor.green, myCol.myColor.white))
+    End Function
+
+    ''' <summary>The waybill's own custom amount fields: adds each to carFieldList and returns "IFM_JOB_TRANS.code," for each.</summary>
+    Private Function getTransFieldSQL() As String
+        Dim s As String = ""
+        For Each dr As DataRow In getAmountFields("IFM_JOB_TRANS").Rows
+            carFieldList.Add(newFieldCol(dr, "IFM_JOB_TRANS"))
+            s += "IFM_JOB_TRANS." + dr("FIELD_CODE").ToString() + ","
+        Next
+        Return s
+    End Function
+
+    ''' <summary>Per-waybill sums of the cars' custom amount fields for subquery A, each ending with a comma; adds them to fields as A columns.</summary>
+    Private Function getCarListFieldSQL(fields As ArrayList) As String
+        Dim s As String = ""
+        For Each dr As DataRow In getAmountFields("IFM_PRE_LIST").Rows
+            fields.Add(newFieldCol(dr, "A"))
+            s += "SUM(IFM_PRE_LIST." + dr("FIELD_CODE").ToString() + ") " + dr("FIELD_CODE").ToString() + ","
+        Next
+        Return s
+    End Function
+
+    ''' <summary>Per-waybill sums of the lines' custom amount fields for subquery B, each ending with a comma; adds their codes to names and them to fields as B columns.</summary>
+    Private Function getLineFieldSQL(names As ArrayList, fields As ArrayList) As String
+        Dim s As String = ""
+        For Each dr As DataRow In getAmountFields("IFM_TRANS_LINE").Rows
+            names.Add(dr("FIELD_CODE").ToString())
+            fields.Add(newFieldCol(dr, "B"))
+            s += "SUM(IFM_TRANS_LINE." + dr("FIELD_CODE").ToString() + ") " + dr("FIELD_CODE").ToString() + ","
+        Next
+        Return s
+    End Function
+
+    ''' <summary>
+    ''' Per-waybill expense columns for subquery C, each ending with a comma: the amount of every charge
+    ''' type (added to fields as a C column), the loaded and empty meters of 里程类 types
+    ''' (expMeters&lt;type&gt;_重/_空) and the fuel of 燃油类 types (expOil&lt;type&gt;), which getMetersAP and getOilAP read.
+    ''' </summary>
+    Private Function getExpenseChargeSql(dtChargeType As DataTable, fields As ArrayList) As String
+        Dim s As String = ""
+        For Each dr As DataRow In dtChargeType.Rows
+            Dim t As String = dr("CHARGE_TYPE").ToString()
+            Dim cond As String = "SUM(CASE WHEN ACC_CHARGE.CHARGE_NAME = '" + t.Replace("'", "''") + "' THEN NVL(ACC_CHARGE."
+            s += cond + "AMOUNT, 0) ELSE 0 END) " + t + ","
+            fields.Add(New myCol(t, t, "C", 1, myCol.myColor.orange))
+            If dr("MAIN_TYPE").ToString() = "里程类" Then
+                s += cond + "METERS_Z, 0) ELSE 0 END) expMeters" + t + "_重," + cond + "METERS_K, 0) ELSE 0 END) expMeters" + t + "_空,"
+            ElseIf dr("MAIN_TYPE").ToString() = "燃油类" Then
+                s += cond + "OIL, 0) ELSE 0 END) expOil" + t + ","
+            End If
+        Next
+        Return s
+    End Function
+
+    ''' <summary>A column of the generated waybill grid: code, caption, the query part it comes from, 1 when it sums, and its colour.</summary>
+    Private Class myCol
+        Public Enum myColor
+            white
+            yellow
+            red
+            green
+            orange
+            waterBlue
+        End Enum
+        Public code, caption, tableName As String
+        Public isSum As Integer
+        Public color As myColor
+
+        Public Sub New(code As String, caption As String, tableName As String, isSum As Integer, color As myColor)
+            Me.code = code
+            Me.caption = caption
+            Me.tableName = tableName
+            Me.isSum = isSum
+            Me.color = color
+        End Sub
+
+        Public ReadOnly Property backColor As System.Drawing.Color
+            Get
+                Return {System.Drawing.Color.White, System.Drawing.Color.LightYellow, System.Drawing.Color.LightPink, System.Drawing.Color.LightGreen, System.Drawing.Color.Moccasin, System.Drawing.Color.LightCyan}(color)
+            End Get
+        End Property
+    End Class
     ''' <summary>
     ''' This returns an empty string when chkRaolu is unchecked. Each loaded and empty meters column
     ''' from C is multiplied by the trip's rate. Example: 50 × 2 + 30 × 1 = 130. Each term ends with

@@ -97,6 +97,16 @@ Namespace My.Resources
         End Property
         
         '''<summary>
+        '''  Looks up a localized resource of type System.Byte[].
+        '''</summary>
+        Friend ReadOnly Property 运费导入模板() As Byte()
+            Get
+                Dim obj As Object = ResourceManager.GetObject("运费导入模板", resourceCulture)
+                Return CType(obj,Byte())
+            End Get
+        End Property
+        
+        '''<summary>
         '''  Looks up a localized resource of type System.Drawing.Bitmap.
         '''</summary>
         Friend ReadOnly Property 空箭头下() As System.Drawing.Bitmap

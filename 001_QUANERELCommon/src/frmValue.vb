@@ -1,5 +1,5 @@
 ''' <summary>
-''' One-line text prompt; the entry stays in Friend edtValue for the caller.
+''' One-line text prompt; the entry stays in Public edtValue for the caller.
 ''' </summary>
 Public Class frmValue
 

@@ -68,7 +68,7 @@
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents edtValue As TMS.GUI.Control.CTextEdit
+    Public WithEvents edtValue As TMS.GUI.Control.CTextEdit
     Friend WithEvents CCancelButton1 As TMS.GUI.Control.CCancelButton
     Friend WithEvents CConfirmButton1 As TMS.GUI.Control.CConfirmButton
 End Class

@@ -1,0 +1,37 @@
+#!/usr/bin/env bash
+# ./run.sh test   installs what is missing, starts the database and the vendor-API replacement, builds, runs the tests
+# ./run.sh start  starts the database and the vendor-API replacement, builds and starts the program (Xvfb when there is no display)
+set -euo pipefail
+cd "$(dirname "$0")"
+export MONO_IOMAP=all DOTNET_CLI_TELEMETRY_OPTOUT=1 DOTNET_NOLOGO=1
+
+install() {
+  if ! command -v mono >/dev/null || ! command -v xvfb-run >/dev/null || ! command -v mariadbd >/dev/null; then
+    apt-get update -qq
+    DEBIAN_FRONTEND=noninteractive apt-get install -y -qq --no-install-recommends \
+      mono-complete xvfb xauth mariadb-server mariadb-client fonts-wqy-microhei >/dev/null
+  fi
+}
+
+vendorapi() {
+  if ! (exec 3<>/dev/tcp/127.0.0.1/8765) 2>/dev/null; then
+    mkdir -p var
+    (cd var && nohup mono ../stubs/VendorApi/bin/Debug/VendorApi.exe >vendorapi.log 2>&1 &)
+    sleep 2
+  fi
+}
+
+install
+db/start.sh
+dotnet build QUANEREL.sln -nologo -v q
+vendorapi
+case "${1:-test}" in
+  test)
+    dotnet build tests/QUANEREL.Tests.vbproj -nologo -v q
+    runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
+    xvfb-run -a mono "$runner" tests/bin/Debug/QUANEREL.Tests.dll -noshadow -parallel none ;;
+  start)
+    shift || true
+    if [ -n "${DISPLAY:-}" ]; then mono QUANEREL/bin/Debug/QUANEREL.exe "$@"
+    else xvfb-run -a mono QUANEREL/bin/Debug/QUANEREL.exe "$@"; fi ;;
+esac
