@@ -27,6 +27,8 @@ Namespace TMS.GUI.LogixConnector
             For i = 0 To If(values, {}).Length - 1
                 cmd.Parameters.AddWithValue("@p" & i.ToString(), DbValue(values(i)))
             Next
+            ' Bound on the server: the client's escaping would double backslashes under NO_BACKSLASH_ESCAPES.
+            If cmd.Parameters.Count > 0 Then cmd.Prepare()
             Return cmd
         End Function
 

@@ -3,7 +3,7 @@ Namespace TMS.GUI.LogixConnector.Server
     Friend NotInheritable Class TaxApply
         ''' <summary>Invoice applications (ACC_TAX_APPLY) matching where, with B_TAX 1 once an invoice was made for them.</summary>
         Public Shared Function GetListTMS(where As String) As DataSet
-            Return CommonBiz.Pack(Db.Keyed(Db.Query("SELECT ACC_TAX_APPLY.*, CASE WHEN TAX_INVOICE_ID IS NULL THEN 0 ELSE 1 END AS B_TAX FROM ACC_TAX_APPLY WHERE 1=1 " & where & " ORDER BY CREATE_DATE", "ACC_TAX_APPLY")))
+            Return CommonBiz.Pack(Db.Keyed(Db.Query("SELECT ACC_TAX_APPLY.*, CASE WHEN TAX_INVOICE_ID IS NULL THEN 0 ELSE 1 END AS B_TAX FROM ACC_TAX_APPLY WHERE 1=1 " & where, "ACC_TAX_APPLY")))
         End Function
     End Class
 
