@@ -86,14 +86,17 @@ Namespace DevExpress.XtraEditors
             End Get
         End Property
 
-        ''' <summary>The binding manager of this editor's first data binding.</summary>
+        ''' <summary>The binding manager of this editor's first data binding. Callers use it to commit the
+        ''' edit at once (EndCurrentEdit), so this editor's value is written to the data source first.</summary>
         <Browsable(False)>
         Public ReadOnly Property BindingManager As BindingManagerBase
             Get
+                Dim bm As BindingManagerBase = Nothing
                 For Each b As Binding In DataBindings
-                    Return b.BindingManagerBase
+                    If bm Is Nothing Then bm = b.BindingManagerBase
+                    If b.IsBinding AndAlso b.DataSourceUpdateMode <> DataSourceUpdateMode.Never Then b.WriteValue()
                 Next
-                Return Nothing
+                Return bm
             End Get
         End Property
 
@@ -469,7 +472,7 @@ Namespace DevExpress.XtraEditors
     ''' <summary>A text editor with buttons (Properties.Buttons); a click raises ButtonClick.</summary>
     Public Class ButtonEdit
         Inherits TextEdit
-        Private buttonControls As New List(Of EditorButtonControl)
+        Private buttonControls As List(Of EditorButtonControl)
         Public Event ButtonClick As ButtonPressedEventHandler
         Public Event ButtonPressed As ButtonPressedEventHandler
 
@@ -491,6 +494,7 @@ Namespace DevExpress.XtraEditors
         End Sub
 
         Private Sub RebuildButtons()
+            If buttonControls Is Nothing Then buttonControls = New List(Of EditorButtonControl)
             Dim wanted = Properties.Buttons.ToList()
             If wanted.Count = buttonControls.Count AndAlso wanted.Select(Function(b, i) buttonControls(i).Info Is b AndAlso buttonControls(i).Text = b.GlyphText() AndAlso buttonControls(i).Enabled = b.Enabled).All(Function(x) x) Then Return
             SuspendLayout()

@@ -236,9 +236,6 @@ Namespace DevExpress.XtraEditors.Controls
         Public Overloads Sub Add(description As String, value As Object, imageIndex As Integer)
             Add(New ImageComboBoxItem(description, value, imageIndex))
         End Sub
-        Public Overloads Sub AddRange(items As Object())
-            MyBase.AddRange(items.Cast(Of ImageComboBoxItem)())
-        End Sub
 
         ''' <summary>The item whose value equals the given one (numbers compare by value).</summary>
         Public Function GetItem(value As Object) As ImageComboBoxItem

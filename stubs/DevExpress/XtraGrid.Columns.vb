@@ -161,6 +161,7 @@ Namespace DevExpress.XtraGrid.Columns
                 _sortOrder = value
                 SortStamp = If(value = ColumnSortOrder.None, 0, NextStamp())
                 _view?.OnDataLayoutChanged()
+                Changed(False)
             End Set
         End Property
 
@@ -170,7 +171,7 @@ Namespace DevExpress.XtraGrid.Columns
             End Get
             Set(value As Integer)
                 _groupIndex = value
-                If value >= 0 AndAlso _sortOrder = ColumnSortOrder.None Then _sortOrder = ColumnSortOrder.Ascending
+                If value >= 0 AndAlso _sortOrder = ColumnSortOrder.None Then _sortOrder = ColumnSortOrder.Ascending : SortStamp = NextStamp()
                 _view?.OnDataLayoutChanged()
                 Changed(True)
             End Set

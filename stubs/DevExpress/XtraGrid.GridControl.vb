@@ -327,7 +327,7 @@ Namespace DevExpress.XtraGrid
         Private Shared Function ShownColumns(v As ColumnView) As List(Of GridColumn)
             Dim banded = TryCast(v, DevExpress.XtraGrid.Views.BandedGrid.BandedGridView)
             If banded IsNot Nothing Then Return banded.ShownColumns()
-            Return v.Columns.Where(Function(c) c.Visible).
+            Return v.Columns.Where(Function(c) c.Visible AndAlso c.GroupIndex < 0).
                 OrderBy(Function(c) If(c.Fixed = FixedStyle.Left, 0, If(c.Fixed = FixedStyle.Right, 2, 1))).
                 ThenBy(Function(c) c.VisibleIndex).ThenBy(Function(c) v.Columns.IndexOf(c)).ToList()
         End Function
@@ -366,7 +366,6 @@ Namespace DevExpress.XtraGrid
                     If c.AppearanceHeader.Options.UseTextOptions Then dc.HeaderCell.Style.Alignment = ToCellAlignment(c.AppearanceHeader.TextOptions.HAlignment)
                     If c.AppearanceHeader.Options.UseForeColor Then dc.HeaderCell.Style.ForeColor = c.AppearanceHeader.ForeColor
                     If c.AppearanceCell.Options.UseTextOptions Then dc.DefaultCellStyle.Alignment = ToCellAlignment(c.AppearanceCell.TextOptions.HAlignment)
-                    dc.HeaderCell.SortGlyphDirection = If(c.SortOrder = ColumnSortOrder.Ascending, SortOrder.Ascending, If(c.SortOrder = ColumnSortOrder.Descending, SortOrder.Descending, SortOrder.None))
                     Columns.Add(dc)
                 Next
                 RefreshColumnStates()
@@ -384,12 +383,14 @@ Namespace DevExpress.XtraGrid
             End Select
         End Function
 
-        ''' <summary>Read-only state of the shown columns (Editable, AllowEdit, ReadOnly).</summary>
+        ''' <summary>Read-only state (Editable, AllowEdit, ReadOnly) and sort glyphs of the shown columns.</summary>
         Friend Sub RefreshColumnStates()
             If view Is Nothing Then Return
             For Each dc As DataGridViewColumn In Columns
                 Dim c = TryCast(dc.Tag, GridColumn)
-                If c IsNot Nothing Then dc.ReadOnly = Not view.CanEdit(c)
+                If c Is Nothing Then Continue For
+                dc.ReadOnly = Not view.CanEdit(c)
+                dc.HeaderCell.SortGlyphDirection = If(c.SortOrder = ColumnSortOrder.Ascending, SortOrder.Ascending, If(c.SortOrder = ColumnSortOrder.Descending, SortOrder.Descending, SortOrder.None))
             Next
             Invalidate()
         End Sub
@@ -676,11 +677,6 @@ Namespace DevExpress.XtraGrid
                 Next
             End If
             col.SortOrder = order
-            For Each dc As DataGridViewColumn In Columns
-                Dim c = TryCast(dc.Tag, GridColumn)
-                If c Is Nothing Then Continue For
-                dc.HeaderCell.SortGlyphDirection = If(c.SortOrder = ColumnSortOrder.Ascending, SortOrder.Ascending, If(c.SortOrder = ColumnSortOrder.Descending, SortOrder.Descending, SortOrder.None))
-            Next
         End Sub
 
         Protected Overrides Sub OnColumnWidthChanged(e As DataGridViewColumnEventArgs)

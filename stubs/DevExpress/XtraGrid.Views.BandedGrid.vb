@@ -61,9 +61,9 @@ Namespace DevExpress.XtraGrid.Views.BandedGrid
         Friend Function ShownColumns() As List(Of GridColumn)
             Dim list As New List(Of GridColumn)
             For Each b In Bands.Where(Function(x) x.Visible)
-                list.AddRange(b.Columns.Where(Function(c) c.Visible AndAlso Columns.Contains(c)))
+                list.AddRange(b.Columns.Where(Function(c) c.Visible AndAlso c.GroupIndex < 0 AndAlso Columns.Contains(c)))
             Next
-            list.AddRange(Columns.Where(Function(c) c.Visible AndAlso Not list.Contains(c)).OrderBy(Function(c) c.VisibleIndex))
+            list.AddRange(Columns.Where(Function(c) c.Visible AndAlso c.GroupIndex < 0 AndAlso Not list.Contains(c)).OrderBy(Function(c) c.VisibleIndex))
             Return list
         End Function
     End Class

@@ -206,6 +206,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         Friend Table As DataTable
         Private ReadOnly rows As New List(Of Integer)             ' data row handle -> data-source index
         Private ReadOnly sourceToHandle As New Dictionary(Of Integer, Integer)
+        Private ReadOnly keyToHandle As New Dictionary(Of Object, Integer)
         Friend ReadOnly Groups As New List(Of GroupRow)            ' group handle h -> Groups(-h - 1)
         Friend ReadOnly Display As New List(Of Integer)            ' shown line -> row handle
         Private ReadOnly selected As New HashSet(Of Object)
@@ -314,7 +315,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             If IsInitializing AndAlso Not newSource Then Return
             Dim prevHandle = _focused
             Dim prevKey = If(newSource, Nothing, _focusedKey)
-            rows.Clear() : sourceToHandle.Clear() : Groups.Clear() : Display.Clear() : summaryCache.Clear()
+            rows.Clear() : sourceToHandle.Clear() : keyToHandle.Clear() : Groups.Clear() : Display.Clear() : summaryCache.Clear()
             Dim n As Integer = If(_list Is Nothing, 0, _list.Count)
             Dim idx As New List(Of Integer)
             For i = 0 To n - 1
@@ -335,6 +336,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             For Each i In idx
                 sourceToHandle(i) = rows.Count
                 rows.Add(i)
+                keyToHandle(KeyOf(rows.Count - 1)) = rows.Count - 1
             Next
             If groupCols.Count = 0 Then
                 For h = 0 To rows.Count - 1
@@ -563,19 +565,8 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Function
 
         Private Function HandleOfKey(key As Object) As Integer
-            If key Is Nothing OrElse _list Is Nothing Then Return GridControl.InvalidRowHandle
-            Dim dr = TryCast(key, DataRow)
-            Dim i As Integer = -1
-            If dr IsNot Nothing AndAlso TypeOf _list Is DataView Then
-                If dr.RowState = DataRowState.Deleted OrElse dr.RowState = DataRowState.Detached Then Return GridControl.InvalidRowHandle
-                For k = 0 To _list.Count - 1
-                    If DirectCast(_list(k), DataRowView).Row Is dr Then i = k : Exit For
-                Next
-            Else
-                i = _list.IndexOf(key)
-            End If
             Dim h As Integer
-            Return If(i >= 0 AndAlso sourceToHandle.TryGetValue(i, h), h, GridControl.InvalidRowHandle)
+            Return If(key IsNot Nothing AndAlso keyToHandle.TryGetValue(key, h), h, GridControl.InvalidRowHandle)
         End Function
 
         '--- rows --------------------------------------------------------------------------------------
