@@ -9,13 +9,15 @@ Namespace TMS.GUI.LogixConnector
 
         ''' <summary>SELECT * FROM tableName WHERE 1=1 where; the table is named tableName and keyed like the database table.</summary>
         Public Shared Function GetDataSet(tableName As String, where As String) As DataSet
-            Return GetDataSet(tableName, where, New Object() {})
+            Dim ds As New DataSet()
+            ds.Tables.Add(Db.TableData(tableName, where))
+            Return ds
         End Function
 
-        ''' <summary>The same, with the values of @p0, @p1 … in where as parameters.</summary>
-        Public Shared Function GetDataSet(tableName As String, where As String, ParamArray values() As Object) As DataSet
+        ''' <summary>The rows of a SELECT whose @p0, @p1 … are the values, as parameters.</summary>
+        Public Shared Function GetDataSetBySql(sql As String, ParamArray values() As Object) As DataSet
             Dim ds As New DataSet()
-            ds.Tables.Add(Db.TableData(tableName, where, values))
+            ds.Tables.Add(Db.Query(sql, "Table", values))
             Return ds
         End Function
 
