@@ -389,7 +389,7 @@ Partial Public Class frmGridSetting
             biz = dsW.Tables("GRID_BIZ_TYPE").Rows(0)
         End If
         Dim sql As String = edtInitSql.Text
-        biz("BIZ_SQL") = Left(sql, 4000)
+        biz("BIZ_SQL") = Strings.Left(sql, 4000)
         biz("BIZ_SQL2") = If(sql.Length > 4000, CObj(sql.Substring(4000)), DBNull.Value)
         For Each dr As DataRow In dsW.Tables("GRID_COLOR").Select()
             dr.Delete()

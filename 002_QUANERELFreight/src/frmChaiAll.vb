@@ -24,7 +24,7 @@ Public Class frmChaiAll
     Private Sub LinkLabel19_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel19.LinkClicked
         Dim selectDriver As New Common.frmSelectDriver
         If selectDriver.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            If selectDriver.selDriverType = selDriverType.sPartner Then
+            If selectDriver.selDriverType = Common.selDriverType.其他外协车辆 Then
 
                 edtdriver1.Text = selectDriver.selDriverName
                 edtTruck.Text = selectDriver.selTruckNo
@@ -37,7 +37,7 @@ Public Class frmChaiAll
                     APP_USER_ID = selectDriver.selAppUserId
                 End If
                 APP_WAIXIE_ID = ""
-            ElseIf selectDriver.selDriverType = selDriverType.sWX Then
+            ElseIf selectDriver.selDriverType = Common.selDriverType.轿行天下外协车队 Then
 
                 '外协
                 If APP_WAIXIE_ID = selectDriver.selWAIXIE_APP_ID _
@@ -76,7 +76,7 @@ Public Class frmChaiAll
                 edtTruckModel.Text = ""
                 APP_USER_ID = ""
 
-            ElseIf selectDriver.selDriverType = selDriverType.sDriver Then
+            ElseIf selectDriver.selDriverType = Common.selDriverType.自营车队 Then
                 '司机
                 edtdriver1.Text = selectDriver.selDriverName
                 edtTruck.Text = selectDriver.selTruckNo
@@ -88,7 +88,7 @@ Public Class frmChaiAll
                     APP_USER_ID = selectDriver.selAppUserId
                 End If
                 APP_WAIXIE_ID = ""
-            ElseIf selectDriver.selDriverType = selDriverType.sCom Then
+            ElseIf selectDriver.selDriverType = Common.selDriverType.外协车队 Then
                 '个人
                 APP_WAIXIE_ID = ""
                 APP_USER_ID = ""

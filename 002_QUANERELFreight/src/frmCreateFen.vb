@@ -25,7 +25,7 @@ Public Class frmCreateFen
     Private Sub LinkLabel19_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel19.LinkClicked
         Dim f As New QUANEREL.Common.frmSelectDriver
         If f.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            If f.selDriverType = Common.selDriverType.司机 Then
+            If f.selDriverType = Common.selDriverType.自营车队 Then
                 edtdriver1.Text = f.selDriverName
                 edtTruck.Text = f.selTruckNo
                 edtGroupName.Text = f.selGroupName
@@ -33,7 +33,7 @@ Public Class frmCreateFen
                 If f.selAppUserId <> "" Then APP_USER_ID = f.selAppUserId
                 APP_WAIXIE_ID = ""
 
-            ElseIf f.selDriverType = Common.selDriverType.外协司机 Then
+            ElseIf f.selDriverType = Common.selDriverType.轿行天下外协车队 Then
 
                 ' For an outsourced driver, an empty name from the picker keeps the current text
                 ' when the outsourcing id is unchanged or not yet set. Any other id overwrites the
@@ -58,7 +58,7 @@ Public Class frmCreateFen
                 ' branch clears the other.
                 APP_WAIXIE_ID = f.selWAIXIE_APP_ID
                 APP_USER_ID = ""
-            ElseIf f.selDriverType = Common.selDriverType.临时外协司机 Then   'TS_FLEET 应该是3 临时外协司机
+            ElseIf f.selDriverType = Common.selDriverType.其他外协车辆 Then   'TS_FLEET 应该是3 临时外协司机
 
                 edtdriver1.Text = f.selDriverName
                 edtTruck.Text = f.selTruckNo
@@ -67,7 +67,7 @@ Public Class frmCreateFen
                 If f.selAppUserId <> "" Then APP_USER_ID = f.selAppUserId
                 APP_WAIXIE_ID = ""
 
-            ElseIf f.selDriverType = Common.selDriverType.外部车辆 Then 'TS_FLEET 应该是2 自由承运人
+            ElseIf f.selDriverType = Common.selDriverType.外协车队 Then 'TS_FLEET 应该是2 自由承运人
                 APP_WAIXIE_ID = ""
                 APP_USER_ID = ""
                 edtdriver1.Text = f.selDriverName

@@ -471,4 +471,130 @@ Partial Public Class frmDamageEdit
         End If
 
     End Sub
+
+    ''' <summary>A new row of one of the claim's grids, owned by the current user (as 新增杂费 makes them).</summary>
+    Private Function AddClaimRow(ByVal table As String) As DataRow
+        Dim dr As DataRow = ds.Tables(table).NewRow
+        dr("INTER_ID") = UIProxy.GetPKID
+        dr("CREATE_BY") = UserInfo.userName
+        dr("DAMAGE_ID") = ds.Tables("IFM_DAMAGE").Rows(0).Item("DAMAGE_ID")
+        ds.Tables(table).Rows.Add(dr)
+        Return dr
+    End Function
+
+    ''' <summary>The owner rule of 删除杂费: the creator, a blank creator, or privilege 040302.</summary>
+    Private Function CanDeleteRow(ByVal dr As DataRow) As Boolean
+        If dr.Item("CREATE_BY").ToString = "" OrElse dr.Item("CREATE_BY").ToString = UserInfo.userName OrElse UserInfo.HasPrivilege("040302") Then Return True
+        MessageBox.Show("该记录只能本人删除")
+        Return False
+    End Function
+
+    Private Sub CButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CButton1.Click
+        AddClaimRow("IFM_DAMAGE_PAY")("CREATE_DATE") = UIProxy.GetAppServerDateTime
+    End Sub
+
+    Private Sub CButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CButton3.Click
+        Dim dr As DataRow = CommonHelper.GetSelectDataRow(grdHuikuan)
+        If dr Is Nothing OrElse Not CanDeleteRow(dr) Then Return
+        If dr.Item("B_PAY").ToString = "1" Then
+            MessageBox.Show("已确认汇款，请先撤销汇款")
+            Return
+        End If
+        dr.Delete()
+    End Sub
+
+    Private Sub btnAddHX_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddHX.Click
+        AddClaimRow("IFM_DAMAGE_HX")("IN_DATE") = Date.Today
+    End Sub
+
+    Private Sub btnDelHX_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelHX.Click
+        Dim dr As DataRow = CommonHelper.GetSelectDataRow(grdJZ)
+        If dr IsNot Nothing AndAlso CanDeleteRow(dr) Then dr.Delete()
+    End Sub
+
+    ''' <summary>查找车辆: fills the 质损商品车信息 fields from the chosen car.</summary>
+    Private Sub CButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CButton2.Click
+        Dim f As New frmSelectCar()
+        If f.ShowDialog() <> DialogResult.OK Then Return
+        Dim dr As DataRow = ds.Tables("IFM_DAMAGE").Rows(0)
+        For Each m As String() In {({"CAR_ID", "CAR_ID"}), ({"CAR_VIN", "VIN"}), ({"CAR_BRAND", "BRAND"}), ({"CAR_MODEL", "CAR_MODEL"}), ({"CAR_POL", "POL"}), ({"CAR_DEL", "DEL"}), ({"CAR_FROM_CITY", "FROM_CITY"}), ({"CAR_TO_CITY", "TO_CITY"}), ({"CAR_POD", "POD"}), ({"CAR_TRANS_NO", "TRANS_NO"}), ({"CAR_GROUP_NAME", "GROUP_NAME"}), ({"DRIVER", "DRIVER"}), ({"TRAILER_NO", "TRUCK_NO"})}
+            If f.SelRow.Table.Columns.Contains(m(1)) Then dr(m(0)) = f.SelRow(m(1))
+        Next
+    End Sub
+
+    ''' <summary>What 撤回 and 返回给经办人 check first: a stored claim with nothing pending.</summary>
+    Private Function Ready() As Boolean
+        If ds.Tables("IFM_DAMAGE").Rows(0).RowState = DataRowState.Added Then
+            MessageBox.Show("新建数据请先保存再操作")
+            Return False
+        End If
+        Return CheckSave()
+    End Function
+
+    ''' <summary>Saves one routing step with its line in the 操作日志.</summary>
+    Private Sub SaveStep(ByVal desc As String, ByVal done As String)
+        Dim r As DataRow = AddClaimRow("IFM_DAMAGE_LOG")
+        r("LOG_BY") = UserInfo.userName
+        r("LOG_DATE") = UIProxy.GetAppServerDateTime
+        r("LOG_DESC") = desc
+        If UIProxy.UpdateDataSet(ds) Then
+            ds.AcceptChanges()
+            AlertControl1.Show(Me, "", done)
+        Else
+            MessageBox.Show("操作失败，请检查网络情况，并退出重试")
+        End If
+    End Sub
+
+    ''' <summary>发送: the holder (or, before routing starts, the creator) passes the claim to 下一步处理人.</summary>
+    Private Sub CButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CButton4.Click
+        If Not Ready() Then Return
+        Dim dr As DataRow = ds.Tables("IFM_DAMAGE").Rows(0)
+        Dim holder As String = If(dr("CURR_USER").ToString = "", dr("CREATE_BY").ToString, dr("CURR_USER").ToString)
+        If holder <> UserInfo.userName AndAlso Not UserInfo.HasPrivilege("040302") Then
+            MessageBox.Show("非流转到本人，不可发送")
+            Return
+        End If
+        If edtNextUser.Text.Trim = "" Then
+            MessageBox.Show("请选择下一步处理人")
+            Return
+        End If
+        dr("CURR_USER") = edtNextUser.Text.Trim
+        dr("GET_FROM") = UserInfo.userName
+        dr("GET_DATE") = UIProxy.GetAppServerDateTime
+        SaveStep("发送给" & edtNextUser.Text.Trim, "已发送")
+    End Sub
+
+    ''' <summary>流转结束: the holder ends the routing; the sender can still take it back with 撤回.</summary>
+    Private Sub CButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CButton5.Click
+        If Not Ready() Then Return
+        Dim dr As DataRow = ds.Tables("IFM_DAMAGE").Rows(0)
+        If dr("CURR_USER").ToString <> UserInfo.userName Then
+            MessageBox.Show("非流转到本人，不可结束流转")
+            Return
+        End If
+        dr("CURR_USER") = ""
+        dr("GET_FROM") = UserInfo.userName
+        dr("GET_DATE") = UIProxy.GetAppServerDateTime
+        SaveStep("流转结束", "流转结束")
+    End Sub
+
+    ''' <summary>发表意见: adds the user's opinion, signed and dated like a sign-off, to 会签意见.</summary>
+    Private Sub CButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CButton6.Click
+        If Not Ready() Then Return
+        Dim idea As New frmIdea()
+        idea.Text = "发表意见"
+        idea.TextReadonly = False
+        If idea.ShowDialog() <> DialogResult.OK OrElse idea.ideaText = "" Then Return
+        Dim dr As DataRow = ds.Tables("IFM_DAMAGE").Rows(0)
+        dr("IDEA") = (dr("IDEA").ToString & vbCrLf & UserInfo.userName & "(" & Date.Now.ToString("yyyy-MM-dd HH:mm") & ")：" & idea.ideaText).Trim
+        SaveStep("发表意见：" & idea.ideaText, "意见已发表")
+    End Sub
+
+    Private Sub CMemoEdit1_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMemoEdit1.DoubleClick
+        Dim idea As New frmIdea()
+        idea.Text = "会签意见"
+        idea.ideaText = CMemoEdit1.Text
+        idea.TextReadonly = CMemoEdit1.Properties.ReadOnly
+        If idea.ShowDialog() = DialogResult.OK Then CMemoEdit1.EditValue = idea.ideaText
+    End Sub
 End Class

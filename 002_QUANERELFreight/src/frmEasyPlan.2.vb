@@ -11,7 +11,7 @@ Partial Public Class frmEasyPlan
     Inherits CBaseForm
 
 
-    Private Sub CCloseButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CCloseButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CButton2.Click
 
         Me.Close()
 
@@ -113,7 +113,7 @@ Partial Public Class frmEasyPlan
         Try
 
             Dim gmid = CommonHelper.GetGmConfig(GmConfig.gmid)
-            Dim uri As New Uri("https://gps.example/tms/server/app/gps.php?fun=getGroupCar2&gid=" & gmid)
+            Dim uri As New Uri(VendorApiBase() & "tms/server/app/gps.php?fun=getGroupCar2&gid=" & gmid)
             Dim req As HttpWebRequest = CType(WebRequest.CreateDefault(uri), HttpWebRequest)
             req.Method = "POST"
             Dim hwrs As HttpWebResponse = CType(req.GetResponse(), HttpWebResponse)
@@ -191,6 +191,151 @@ Partial Public Class frmEasyPlan
         End If
         edtDriver.EditValue = r("DRIVER_NAME").ToString
         edtTruck.EditValue = r("TRUCK_NO").ToString
+        edtTruckModel.EditValue = r("TRUCK_MODEL").ToString
+        ' The trip goes to this driver's app; an earlier pick's ids no longer apply.
+        APP_USER_ID = r("APP_USER_ID").ToString
+        APP_WAIXIE_ID = ""
 
     End Sub
+
+#Region "background GPS, pickers, reset, 创建指令"
+    ''' <summary>The vendor web API's base address (appSettings VendorApiBase), ending in "/".</summary>
+    Private Shared Function VendorApiBase() As String
+        Dim s As String = System.Configuration.ConfigurationManager.AppSettings("VendorApiBase")
+        If String.IsNullOrEmpty(s) Then s = "http://127.0.0.1:8765/"
+        Return If(s.EndsWith("/"), s, s & "/")
+    End Function
+
+    Private Sub BkWork_ToDo()
+        LoadCarGPS()
+    End Sub
+
+    Private Sub BkWork_Invoke()
+        grdData.RefreshDataSource()
+        BindTruck()
+    End Sub
+
+    '选择承运人
+    Private Sub CButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CButton1.Click
+        Dim f As New frmSelectDriver
+        If f.ShowDialog() <> Windows.Forms.DialogResult.OK Then Return
+        edtGROUP_NAME.EditValue = f.selGroupName
+        edtDriver.EditValue = f.selDriverName
+        edtTruck.EditValue = f.selTruckNo
+        edtTruckModel.EditValue = f.selTruckModel
+        ' A carrier on the outside platform gets the trip by APP_WAIXIE_ID, a driver by APP_USER_ID.
+        Dim waixie As Boolean = f.selDriverType = QUANEREL.Common.selDriverType.轿行天下外协车队
+        APP_USER_ID = If(waixie, "", f.selAppUserId)
+        APP_WAIXIE_ID = If(waixie, f.selWAIXIE_APP_ID, "")
+    End Sub
+
+    '重置
+    Private Sub CButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CButton3.Click
+        For Each edt As DevExpress.XtraEditors.BaseEdit In New DevExpress.XtraEditors.BaseEdit() {edtPol, edtDel, edtBrand, edtCarNum, edtPol1, edtDel1, edtBrand1, edtNum1, edtPol2, edtDel2, edtBrand2, edtNum2, edtPol3, edtDel3, edtBrand3, edtNum3, edtDriver, edtTruck, edtTruckModel, edtGROUP_NAME, edtMetersZ, edtMetersK}
+            edt.EditValue = Nothing
+        Next
+        For Each lb As Label In {lbCustomer, lbCustomer1, lbCustomer2, lbCustomer3}
+            lb.Text = ""
+        Next
+        APP_USER_ID = ""
+        APP_WAIXIE_ID = ""
+        chkToday.Checked = True
+        chkZheng.Checked = True
+        RefreshzhengPin()
+    End Sub
+
+    '客户名称 选择
+    Private Sub lkCustomer_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lkCustomer.LinkClicked, lkCustomer1.LinkClicked, lkCustomer2.LinkClicked, lkCustomer3.LinkClicked
+        Dim f As New frmSelectAccounts
+        f.Limit = slimitCustomer
+        If f.ShowDialog() = Windows.Forms.DialogResult.Yes Then
+            Dim lb As Label = If(sender Is lkCustomer1, lbCustomer1, If(sender Is lkCustomer2, lbCustomer2, If(sender Is lkCustomer3, lbCustomer3, lbCustomer)))
+            lb.Text = f.AccountsSName
+        End If
+    End Sub
+
+    '创建指令
+    Private Sub btnSend_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSend.Click
+        ' Each group: 装车地, 目的地, 车型品牌, 台数, 客户名称. 整板 has one; 拼板 up to three, unused ones left blank.
+        Dim groups As New List(Of String())
+        If chkZheng.Checked Then
+            groups.Add({edtPol.Text.Trim, edtDel.Text.Trim, edtBrand.Text.Trim, edtCarNum.Text, lbCustomer.Text})
+        Else
+            groups.Add({edtPol1.Text.Trim, edtDel1.Text.Trim, edtBrand1.Text.Trim, edtNum1.Text, lbCustomer1.Text})
+            groups.Add({edtPol2.Text.Trim, edtDel2.Text.Trim, edtBrand2.Text.Trim, edtNum2.Text, lbCustomer2.Text})
+            groups.Add({edtPol3.Text.Trim, edtDel3.Text.Trim, edtBrand3.Text.Trim, edtNum3.Text, lbCustomer3.Text})
+            groups.RemoveAll(Function(g) String.Join("", g).Trim = "")
+        End If
+        If edtGROUP_NAME.Text.Trim = "" Then
+            MessageBox.Show("请选择承运单位")
+            Return
+        End If
+        If groups.Count = 0 Then
+            MessageBox.Show("请填写拼板信息")
+            Return
+        End If
+        For Each g As String() In groups
+            If g(0) = "" OrElse Val(g(3)) <= 0 OrElse g(4) = "" Then
+                MessageBox.Show("请填写装车地、台数和客户名称")
+                Return
+            End If
+        Next
+        Dim day As Date = Date.Today
+        If chkYesterday.Checked Then day = day.AddDays(-1)
+        If chkTomorrow.Checked Then day = day.AddDays(1)
+        If chkDate.Checked Then
+            If edtDateSel.Text = "" Then
+                MessageBox.Show("请选择运输日期")
+                Return
+            End If
+            day = edtDateSel.DateTime.Date
+        End If
+
+        Dim dsNew As DataSet = UIProxy.ExecuteQuery("Trans", "getTransData", "-99", UserInfo.userCode)
+        Dim t As DataRow = dsNew.Tables("IFM_JOB_TRANS").NewRow
+        t("TRANS_ID") = UIProxy.GetPKID()
+        t("CREATE_DATE") = UIProxy.GetAppServerDateTime()
+        t("CREATE_BY") = UserInfo.userName
+        t("TRANS_DATE") = day.AddHours(12)
+        t("DRIVER") = edtDriver.Text.Trim
+        t("TRUCK_NO") = edtTruck.Text.Trim
+        t("TRUCK_MODEL") = edtTruckModel.Text.Trim
+        t("GROUP_NAME") = edtGROUP_NAME.Text.Trim
+        If APP_USER_ID <> "" Then t("APP_USER_ID") = APP_USER_ID
+        If APP_WAIXIE_ID <> "" Then t("APP_WAIXIE_ID") = APP_WAIXIE_ID
+        t("STATUS") = "未发送"
+        If Val(edtMetersZ.Text) > 0 Then t("METERS_Z") = Val(edtMetersZ.Text)
+        If Val(edtMetersK.Text) > 0 Then t("METERS_K") = Val(edtMetersK.Text)
+        t("POL") = String.Join(",", groups.Select(Function(g) g(0)).Distinct())
+        t("DEL") = String.Join(",", groups.Select(Function(g) g(1)).Where(Function(d) d <> "").Distinct())
+        t("CAR_NUM") = groups.Sum(Function(g) CInt(Val(g(3))))
+        dsNew.Tables("IFM_JOB_TRANS").Rows.Add(t)
+        For Each g As String() In groups
+            For i As Integer = 1 To CInt(Val(g(3)))
+                Dim c As DataRow = dsNew.Tables("IFM_PRE_LIST").NewRow
+                c("CAR_ID") = UIProxy.GetPKID()
+                c("TRANS_ID") = t("TRANS_ID")
+                c("POL") = g(0)
+                c("DEL") = g(1)
+                c("BRAND") = g(2)
+                c("CUSTOMER") = g(4)
+                c("B_CONFIRM") = -1
+                c("ORDER_DATE") = Date.Today
+                c("MANUAL_CREATE_DATE") = UIProxy.GetAppServerDateTime()
+                c("CREATE_BY") = UserInfo.userName
+                c("TRANS_BY") = UserInfo.userName
+                c("TRANS_BY_DATE") = UIProxy.GetAppServerDateTime()
+                dsNew.Tables("IFM_PRE_LIST").Rows.Add(c)
+            Next
+        Next
+        If Not UIProxy.UpdateDataSet(dsNew) Then
+            MessageBox.Show("保存失败，请检查下字段长度和网路情况。")
+            Return
+        End If
+        ' The sheet is completed (cars' VINs, route) and numbered when it is saved there.
+        Dim frm As New frmTransEdit(t("TRANS_ID").ToString())
+        frm.ShowDialog()
+        RefreshTruck()
+    End Sub
+#End Region
 End Class

@@ -1,3 +1,4 @@
+Imports QUANEREL.Common
 Imports System.Data
 Imports TMS.GUI.LogixConnector
 Imports System.Windows.Forms

@@ -260,7 +260,7 @@ Partial Public Class frmTransEdit
         If form.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Dim sql As String = ""
             Dim appUserId As String = ""
-            If form.selDriverType = QUANEREL.Common.selDriverType.选择集团内船员 Then
+            If form.selDriverType = QUANEREL.Common.selDriverType.自营车队 Then
                 Dim dt As DataTable = getGroupDriver()
                 ' This reads the app user of the current driver and truck before they are
                 ' overwritten below. InOutBaodao compares it with the new user.
@@ -280,7 +280,7 @@ Partial Public Class frmTransEdit
                             & "',TRUCK_SEQ='" & SqlLiteral(form.selTruckSeq) & "',TRUCK_MODEL='" & SqlLiteral(form.selTruckModel) _
                             & "',GROUP_NAME='" & SqlLiteral(form.selGroupName) & "',APP_USER_ID='" & SqlLiteral(form.selAppUserId) _
                             & "',APP_WAIXIE_ID=null where trans_id='" & SqlLiteral(row("TRANS_ID").ToString) & "'"
-            ElseIf form.selDriverType = QUANEREL.Common.selDriverType.选择辅助输入或者外协 Then
+            ElseIf form.selDriverType = QUANEREL.Common.selDriverType.轿行天下外协车队 Then
                 ' If the subcontractor is unchanged or was empty and no name was entered, the old
                 ' driver is kept. The form value is set as well so the SQL writes the kept name.
                 If (row("APP_WAIXIE_ID").ToString = form.selWAIXIE_APP_ID OrElse row("APP_WAIXIE_ID").ToString = "") AndAlso form.selDriverName = "" Then
@@ -301,7 +301,7 @@ Partial Public Class frmTransEdit
                 sql = "update ifm_job_trans set DRIVER='" & SqlLiteral(form.selDriverName) & "',TRUCK_NO='" & SqlLiteral(form.selTruckNo) _
                     & "',TRUCK_SEQ=null,TRUCK_MODEL=null,GROUP_NAME='" & SqlLiteral(form.selGroupName) & "',APP_USER_ID=null,APP_WAIXIE_ID='" & SqlLiteral(form.selWAIXIE_APP_ID) _
                     & "' where trans_id='" & SqlLiteral(row("TRANS_ID").ToString) & "'"
-            ElseIf form.selDriverType = QUANEREL.Common.selDriverType.选择ERP管理单元 Then
+            ElseIf form.selDriverType = QUANEREL.Common.selDriverType.其他外协车辆 Then
                 row("DRIVER") = form.selDriverName
                 row("TRUCK_NO") = form.selTruckNo
                 row("TRUCK_SEQ") = form.selTruckSeq
@@ -315,7 +315,7 @@ Partial Public Class frmTransEdit
                             & "',TRUCK_SEQ='" & SqlLiteral(form.selTruckSeq) & "',TRUCK_MODEL='" & SqlLiteral(form.selTruckModel) _
                             & "',GROUP_NAME='" & SqlLiteral(form.selGroupName) & "',APP_USER_ID='" & SqlLiteral(form.selAppUserId) _
                             & "',APP_WAIXIE_ID=null where trans_id='" & SqlLiteral(row("TRANS_ID").ToString) & "'"
-            ElseIf form.selDriverType = QUANEREL.Common.selDriverType.选择企业 Then
+            ElseIf form.selDriverType = QUANEREL.Common.selDriverType.外协车队 Then
                 row("APP_WAIXIE_ID") = DBNull.Value
                 row("APP_USER_ID") = DBNull.Value
                 row("TRUCK_NO") = form.selTruckNo
@@ -328,7 +328,7 @@ Partial Public Class frmTransEdit
             If row.RowState = DataRowState.Added Then
             Else
                 UIProxy.ExeSql(sql)
-                If form.selDriverType = QUANEREL.Common.selDriverType.选择集团内船员 AndAlso row("APP_USER_ID").ToString <> appUserId Then
+                If form.selDriverType = QUANEREL.Common.selDriverType.自营车队 AndAlso row("APP_USER_ID").ToString <> appUserId Then
                     BizHelper.InOutBaodao(row("APP_USER_ID").ToString, appUserId, row("TRANS_ID").ToString)
                 End If
                 ' The row now matches the database, so a later save does not write these fields

@@ -28,7 +28,7 @@ Partial Public Class frmTransEditNew
             Dim conStr As String = ""
             Dim strAppUserIdOfdirver As String = ""
             Dim dtCurWaixie As DataTable
-            If f.selDriverType = QUANEREL.Common.selDriverType.自有车或本部驾驶员 Then
+            If f.selDriverType = QUANEREL.Common.selDriverType.自营车队 Then
                 dtCurWaixie = getGroupDriver()
                 If dtCurWaixie.Select("NAME='" & r("DRIVER").ToString & "' AND TRUCK_NO='" & r("TRUCK_NO").ToString & "'").Length > 0 Then
                     strAppUserIdOfdirver = dtCurWaixie.Select("NAME='" & r("DRIVER").ToString & "' AND TRUCK_NO='" & r("TRUCK_NO").ToString & "'")(0)("ID")
@@ -43,7 +43,7 @@ Partial Public Class frmTransEditNew
                 End If
                 r("APP_WAIXIE_ID") = DBNull.Value
                 conStr = "update ifm_job_trans set DRIVER='" & Replace(f.selDriverName, "'", "''") & "',TRUCK_NO='" & Replace(f.selTruckNo, "'", "''") & "',TRUCK_SEQ='" & Replace(f.selTruckSeq, "'", "''") & "',TRUCK_MODEL='" & Replace(f.selTruckModel, "'", "''") & "',GROUP_NAME='" & Replace(f.selGroupName, "'", "''") & "',APP_USER_ID='" & Replace(f.selAppUserId, "'", "''") & "',APP_WAIXIE_ID=null where trans_id='" & r("TRANS_ID").ToString & "'"
-            ElseIf f.selDriverType = QUANEREL.Common.selDriverType.分公司或外协车 Then
+            ElseIf f.selDriverType = QUANEREL.Common.selDriverType.轿行天下外协车队 Then
                 If (r("APP_WAIXIE_ID").ToString = f.selWAIXIE_APP_ID OrElse r("APP_WAIXIE_ID").ToString = "") AndAlso f.selDriverName = "" Then
                     f.selDriverName = r("DRIVER").ToString
                 Else
@@ -60,7 +60,7 @@ Partial Public Class frmTransEditNew
                 r("TRUCK_MODEL") = DBNull.Value
                 r("APP_USER_ID") = DBNull.Value
                 conStr = "update ifm_job_trans set DRIVER='" & Replace(f.selDriverName, "'", "''") & "',TRUCK_NO='" & Replace(f.selTruckNo, "'", "''") & "',TRUCK_SEQ=null,TRUCK_MODEL=null,GROUP_NAME='" & Replace(f.selGroupName, "'", "''") & "',APP_USER_ID=null,APP_WAIXIE_ID='" & Replace(f.selWAIXIE_APP_ID, "'", "''") & "' where trans_id='" & r("TRANS_ID").ToString & "'"
-            ElseIf f.selDriverType = QUANEREL.Common.selDriverType.公司外请或承包车辆 Then
+            ElseIf f.selDriverType = QUANEREL.Common.selDriverType.其他外协车辆 Then
                 r("DRIVER") = f.selDriverName
                 r("TRUCK_NO") = f.selTruckNo
                 r("TRUCK_SEQ") = f.selTruckSeq
@@ -71,7 +71,7 @@ Partial Public Class frmTransEditNew
                 End If
                 r("APP_WAIXIE_ID") = DBNull.Value
                 conStr = "update ifm_job_trans set DRIVER='" & Replace(f.selDriverName, "'", "''") & "',TRUCK_NO='" & Replace(f.selTruckNo, "'", "''") & "',TRUCK_SEQ='" & Replace(f.selTruckSeq, "'", "''") & "',TRUCK_MODEL='" & Replace(f.selTruckModel, "'", "''") & "',GROUP_NAME='" & Replace(f.selGroupName, "'", "''") & "',APP_USER_ID='" & Replace(f.selAppUserId, "'", "''") & "',APP_WAIXIE_ID=null where trans_id='" & r("TRANS_ID").ToString & "'"
-            ElseIf f.selDriverType = QUANEREL.Common.selDriverType.分公司或部门 Then
+            ElseIf f.selDriverType = QUANEREL.Common.selDriverType.外协车队 Then
 
 
                 r("APP_WAIXIE_ID") = DBNull.Value
@@ -83,7 +83,7 @@ Partial Public Class frmTransEditNew
             If r.RowState <> DataRowState.Added Then
                 UIProxy.ExeSql(conStr)
 
-                If f.selDriverType = QUANEREL.Common.selDriverType.自有车或本部驾驶员 AndAlso r("APP_USER_ID").ToString <> strAppUserIdOfdirver Then
+                If f.selDriverType = QUANEREL.Common.selDriverType.自营车队 AndAlso r("APP_USER_ID").ToString <> strAppUserIdOfdirver Then
                     BizHelper.InOutBaodao(r("APP_USER_ID").ToString, strAppUserIdOfdirver, r("TRANS_ID").ToString)
 
                 End If

@@ -16,6 +16,12 @@ Public Class ucARManager
     Dim myname As String = CommonHelper.GetGmConfig(GmConfig.PROJECT_NAME)
     Dim gridColor As String = CommonHelper.GetGmConfig(GmConfig.GRID_COLOR)
     Dim czDate As Date
+
+    ''' <summary>czDate = the closing date GM_APPROVE.CZ_LAST_DATE (Date.MinValue when none is set).</summary>
+    Private Sub getCZdate()
+        Dim s As String = TMS.GUI.LogixConnector.UIProxy.GetSingleValBySQL("SELECT MAX(CZ_LAST_DATE) FROM GM_APPROVE")
+        czDate = If(IsDate(s), CDate(s), Date.MinValue)
+    End Sub
     Dim lastDate As Date
     Private Sub ucCarManager_Load(sender As Object, e As EventArgs) Handles Me.Load
         If gridColor.ToUpper = "OFF" Then

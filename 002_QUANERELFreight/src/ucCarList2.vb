@@ -23,6 +23,11 @@ Public Class ucCarList2
         AddHandler Me.Load, AddressOf ucCarManager_Load
     End Sub
 
+    Private Sub ucCarManager_Load(ByVal sender As Object, ByVal e As EventArgs)
+        CommonHelper.InitSearchPanel(grdTrans.BizType, FlowLayoutPanel1)
+        CommonHelper.InitComboBoxEdit(Me)
+    End Sub
+
     Private Sub RefreshData()
         ' Combines the search panel conditions with the data-role filter. The query is refused
         ' only when both are empty.

@@ -344,7 +344,7 @@ Partial Public Class ucCarManager
             Dim row As DataRow = GetSelectDataRow(grdTrans)
             If row Is Nothing Then Exit Sub
             Dim carId As String = row("CAR_ID").ToString()
-            Dim f As New frmEditCar()
+            Dim f As New frmCarEdit()
             f.carId = carId
             If f.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 ShowNormalMsg("修改成功")

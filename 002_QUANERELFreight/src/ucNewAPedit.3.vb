@@ -38,7 +38,7 @@ Partial Public Class ucNewAPedit
         Dim bk As New BkWorkerNoDlg(Me)
         Try
             AddHandler bk.BkWorkerToDo, AddressOf RunDataAP
-            AddHandler bk.BkWorkerInvoke, AddressOf EndRunDataAP
+            AddHandler bk.BkWorkerInvoke, AddressOf BindDataAP
 
 
             bk.Start()

@@ -1,3 +1,4 @@
+Imports QUANEREL.Common
 Imports TMS.GUI.Control
 Imports TMS.GUI.LogixConnector
 Imports DevExpress.Utils

@@ -45,6 +45,12 @@ Partial Public Class ucNewAPedit
 
     Private czDate As Date
 
+    ''' <summary>czDate = the closing date GM_APPROVE.CZ_LAST_DATE (Date.MinValue when none is set).</summary>
+    Private Sub getCZdate()
+        Dim s As String = TMS.GUI.LogixConnector.UIProxy.GetSingleValBySQL("SELECT MAX(CZ_LAST_DATE) FROM GM_APPROVE")
+        czDate = If(IsDate(s), CDate(s), Date.MinValue)
+    End Sub
+
     Private dt As DataTable
     Private selPrice As String           '選線路或中轉的價錢
 #Region "變量定義"
@@ -54,7 +60,7 @@ Partial Public Class ucNewAPedit
     ''' control instance, not once per button click.
     ''' </summary>
     Private frmResAR As New frmUnitRateResultNew
-    Private frmResAP As New frmUnitRateResultApNew
+    Private frmResAP As New frmUnitRateResultAp
 #End Region
 
     ''' <summary>

@@ -67,6 +67,30 @@ Public Class ucOrderSan
 
     End Sub
 
+    ''' <summary>
+    ''' Loads what the search panel, the creator (edtUser) and the state (edtFJZT 未完结/完结/全部)
+    ''' select: the loose cars (B_SAN = 1, with an empty segment table) into uc1 and the full loads
+    ''' into uc2, and refreshes both tabs' batch lists.
+    ''' </summary>
+    Private Sub LoadData()
+        Dim sLimit As String = CommonHelper.getSearchPnlSlimit(Me.FlowLayoutPanel1) & CommonHelper.GetDataRole("IFM_PRE_LIST")
+        If edtUser.Text.Trim <> "" Then sLimit &= " AND IFM_PRE_LIST.CREATE_BY = '" & edtUser.Text.Trim.Replace("'", "''") & "'"
+        If edtFJZT.Text = "完结" Then
+            sLimit &= " AND IFM_PRE_LIST.FJZT = '完结'"
+        ElseIf edtFJZT.Text = "未完结" Then
+            sLimit &= " AND NVL(IFM_PRE_LIST.FJZT,' ') <> '完结'"
+        End If
+        sLimit &= " AND IFM_PRE_LIST.PARENT_ID IS NULL"
+        uc1.ds = CommonHelper.getGridData(uc1.grdList.SQL, sLimit & " AND IFM_PRE_LIST.B_SAN = 1", "IFM_PRE_LIST")
+        uc1.ds2 = UIProxy.GetDataSet("IFM_PRE_LIST", " AND 1=0")
+        uc1.grdList.DataSource = uc1.ds.Tables(0)
+        uc1.groupBy = edtUser.Text.Trim
+        uc1.RefreshGroup()
+        uc2.ds2 = CommonHelper.getGridData(uc2.grdList.SQL, sLimit & " AND NVL(IFM_PRE_LIST.B_SAN,0) = 0", "IFM_PRE_LIST")
+        uc2.RefreshGroup()
+        uc2.LoadDetail()
+    End Sub
+
     Private Sub CSearchButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CSearchButton1.Click
         LoadData()
     End Sub

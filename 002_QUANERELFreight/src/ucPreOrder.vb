@@ -29,7 +29,7 @@ Partial Public Class ucPreOrder
     ''' VIN. Spreadsheet headers must match the captions users have set for the '订单导入' grid columns,
     ''' which GetZDYcaption resolves.
     ''' </summary>
-    Private Sub CButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CButton1.Click
         Dim vinCaption As String
         Dim constVinCaption, constDelCaption, constDatecaption As String
 		vinCaption = UIProxy.GetSingleValBySQL("select col_caption from  grid_car where biz_type ='订单导入' and col_field = '" & "CUSTOMER" & "'")
@@ -180,7 +180,7 @@ Partial Public Class ucPreOrder
     End Sub
 
 
-    Private Sub GridView3_RowCellStyle(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Grid.RowCellStyleEventArgs)
+    Private Sub GridView3_RowCellStyle(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Grid.RowCellStyleEventArgs) Handles GridView3.RowCellStyle
 
         Dim row As DataRow = Me.GridView3.GetDataRow(e.RowHandle)
         If row Is Nothing Then
@@ -229,7 +229,7 @@ Partial Public Class ucPreOrder
 
 
 
-    Private Sub btnMeters_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnMeters_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMeters.Click
         Dim rowCar As DataRow = CommonHelper.GetSelectDataRow(Me.grdList)
         If rowCar Is Nothing Then
             Return
@@ -251,7 +251,7 @@ Partial Public Class ucPreOrder
         ' The parameter is URL-encoded first, then Base64 over the UTF-8 bytes. For example,
         ' "&carId=123" becomes "%26carId%3d123" before encoding.
         Dim strUrlEnc As String = Web.HttpUtility.UrlEncode(strPara)
-        strBase64 = Convert.ToBase64String(Text.Encoding.UTF8.GetBytes(strUrlEnc))
+        strBase64 = Convert.ToBase64String(System.Text.Encoding.UTF8.GetBytes(strUrlEnc))
         strUrl = strUrl & "?para=" & strBase64
         '打开百度连接地址
         System.Diagnostics.Process.Start(strUrl)
@@ -321,7 +321,7 @@ Partial Public Class ucPreOrder
     ''' Copies the selected vehicle into a new row in the current batch. VIN is left empty, and
     ''' VIN_ID points to the new row's own CAR_ID.
     ''' </summary>
-    Private Sub CButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CButton5.Click
 		Dim rowHead As DataRow = CommonHelper.GetSelectDataRow(Me.grdHead)
         If rowHead Is Nothing Then
             Return
@@ -356,7 +356,29 @@ Partial Public Class ucPreOrder
         RefreshData(preid)
     End Sub
 
-    Private Sub CButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    ''' <summary>
+    ''' Loads the batches (IFM_PRE_HEAD, with DAORU = cars, FAYUN = cars on a trip) imported on
+    ''' txtCreateDate (up to edtDateTo when chkTo is on) by edtCreateBy, or only batch preid, and
+    ''' their cars (IFM_PRE_LIST).
+    ''' </summary>
+    Private Sub RefreshData(Optional ByVal preid As String = "")
+        Dim sqlArg As String
+        If preid <> "" Then
+            sqlArg = " AND PRE_ID = " & Val(preid).ToString()
+        Else
+            sqlArg = " AND TO_CHAR(CREATE_DATE,'yyyy-MM-dd')" & If(chkTo.Checked, ">=", "=") & "'" & txtCreateDate.Text.Replace("'", "''") & "'"
+            If chkTo.Checked AndAlso edtDateTo.Text <> "" Then sqlArg &= " AND TO_CHAR(CREATE_DATE,'yyyy-MM-dd')<='" & edtDateTo.Text.Replace("'", "''") & "'"
+            If edtCreateBy.Text.Trim <> "" Then sqlArg &= " AND CREATE_BY='" & edtCreateBy.Text.Trim.Replace("'", "''") & "'"
+        End If
+        ds = UIProxy.ExecuteQuery("CommonBiz", "GetDataBySql", "SELECT IFM_PRE_HEAD.*,(SELECT COUNT(*) FROM IFM_PRE_LIST WHERE IFM_PRE_LIST.PRE_ID=IFM_PRE_HEAD.PRE_ID) DAORU," &
+            "(SELECT COUNT(*) FROM IFM_PRE_LIST WHERE IFM_PRE_LIST.PRE_ID=IFM_PRE_HEAD.PRE_ID AND IFM_PRE_LIST.TRANS_ID IS NOT NULL) FAYUN FROM IFM_PRE_HEAD WHERE 1=1" & sqlArg)
+        ds.Tables(0).TableName = "IFM_PRE_HEAD"
+        ds.Merge(UIProxy.GetDataSet("IFM_PRE_LIST", " AND PRE_ID IN (SELECT PRE_ID FROM IFM_PRE_HEAD WHERE 1=1" & sqlArg & ")"))
+        grdHead.DataSource = ds.Tables("IFM_PRE_HEAD")
+        grdList.DataSource = ds.Tables("IFM_PRE_LIST")
+    End Sub
+
+    Private Sub CButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CButton6.Click
         ' UpdateDataSet saves the whole dataset, so pending edits would otherwise be saved along
         ' with the move.
         If ds.HasChanges() Then
@@ -425,7 +447,7 @@ Partial Public Class ucPreOrder
     End Sub
 
     ''指派给……
-    Private Sub CButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CButton4.Click
         Dim rows() As DataRow = CommonHelper.GetMultiSelectedDataRow(Me.grdList)
         If rows Is Nothing Then
 
@@ -466,7 +488,7 @@ Partial Public Class ucPreOrder
 
     End Sub
 
-    Private Sub CButton7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CButton7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CButton7.Click
         Dim rows() As DataRow = CommonHelper.GetMultiSelectedDataRow(Me.grdList)
         If rows Is Nothing Then
 
@@ -502,7 +524,7 @@ Partial Public Class ucPreOrder
 
     End Sub
 
-    Private Sub CButton8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CButton8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CButton8.Click
         Dim rowCar As DataRow = CommonHelper.GetSelectDataRow(Me.grdList)
         If rowCar Is Nothing Then
             Return
@@ -523,7 +545,7 @@ Partial Public Class ucPreOrder
 
     End Sub
 
-    Private Sub grdList_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub grdList_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles grdList.DoubleClick
 
         Dim row As DataRow = CommonHelper.GetSelectDataRow(Me.grdList)
         If row Is Nothing Then
@@ -534,7 +556,7 @@ Partial Public Class ucPreOrder
 
 
 
-    Private Sub CButton9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CButton9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CButton9.Click
         Dim frm As New frmEDI
         frm.ShowDialog()
     End Sub
