@@ -35,9 +35,10 @@ Namespace TMS.GUI.Control
         End Sub
 
         ''' <summary>B_AUTO_MATH / B_AUTO_SQL columns follow edits of their trigger fields (AUTO_FIELD, else the
-        ''' fields they name); DROP_SQL dropdowns follow their AUTO_FIELD.</summary>
+        ''' fields they name); DROP_SQL dropdowns follow their AUTO_FIELD; the focused row turns read-only once locked.</summary>
         Private Sub Table_ColumnChanged(sender As Object, e As DataColumnChangeEventArgs)
             If Same(e.Column.ColumnName, RowStyleField) Then _bandRows.Clear()
+            If b_ZD AndAlso _view IsNot Nothing AndAlso e.Row Is _view.GetDataRow(_view.FocusedRowHandle) Then _view.OptionsBehavior.Editable = Not IsRowReadOnly(e.Row)
             If _calculating Then Return
             Dim changed As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase) From {e.Column.ColumnName}
             _calculating = True

@@ -75,6 +75,10 @@ Namespace TMS.GUI.LogixConnector
         Friend Function Keyed(t As DataTable) As DataTable
             Dim keys = PrimaryKey(t.TableName)
             If keys.Length > 0 AndAlso keys.All(Function(k) t.Columns.Contains(k)) Then t.PrimaryKey = keys.Select(Function(k) t.Columns(k)).ToArray()
+            ' As the server's data sets: a row may wait without its key (ucGridSetting's blank lookup row); the database refuses it on save.
+            For Each c In t.PrimaryKey
+                c.AllowDBNull = True
+            Next
             Return t
         End Function
 
