@@ -14,9 +14,17 @@ install() {
 }
 
 vendorapi() {
+  # $1 test: the service takes --test, so a test's own call may turn a feature switch on; start: without it.
+  # A service this function started (var/vendorapi.pid) of the other mode or of an older build is stopped first.
+  local flag="" exe=stubs/VendorApi/bin/Debug/VendorApi.exe; [ "$1" = test ] && flag=--test
+  if (exec 3<>/dev/tcp/127.0.0.1/8765) 2>/dev/null && [ -f var/vendorapi.pid ] &&
+     { [ "$(cat var/vendorapi.mode 2>/dev/null)" != "$flag" ] || [ $exe -nt var/vendorapi.pid ]; }; then
+    kill "$(cat var/vendorapi.pid)" 2>/dev/null || true; sleep 1
+  fi
   if ! (exec 3<>/dev/tcp/127.0.0.1/8765) 2>/dev/null; then
     mkdir -p var
-    (cd var && nohup mono ../stubs/VendorApi/bin/Debug/VendorApi.exe >vendorapi.log 2>&1 &)
+    (cd var && { nohup mono ../$exe $flag >vendorapi.log 2>&1 & echo $! >vendorapi.pid; })
+    echo "$flag" >var/vendorapi.mode
     sleep 2
   fi
 }
@@ -24,7 +32,7 @@ vendorapi() {
 install
 db/start.sh
 dotnet build QUANEREL.sln -nologo -v q
-vendorapi
+vendorapi "${1:-test}"
 case "${1:-test}" in
   test)
     dotnet build tests/QUANEREL.Tests.vbproj -nologo -v q

@@ -870,4 +870,15 @@ Public Class CommonHelper
         End If
         Return sWhere & sWhere1
     End Function
+
+    ''' <summary>A URL of the vendor's web API as the code names it, pointed at appSettings VendorApiBase (default http://127.0.0.1:8765/): scheme and host are replaced, path and query kept.</summary>
+    Public Shared Function VendorUrl(ByVal url As String) As String
+        Dim base As String = System.Configuration.ConfigurationManager.AppSettings("VendorApiBase")
+        If String.IsNullOrEmpty(base) Then base = "http://127.0.0.1:8765/"
+        ' Mono keeps a connection slot for each response the callers leave open (2 per host by default), so the third call would wait forever.
+        System.Net.ServicePointManager.FindServicePoint(New Uri(base)).ConnectionLimit = Integer.MaxValue
+        Dim rest As String = If(url.Contains("://"), url.Substring(url.IndexOf("://") + 3), url)
+        Dim slash As Integer = rest.IndexOf("/"c)
+        Return base.TrimEnd("/"c) & If(slash < 0, "/", rest.Substring(slash))
+    End Function
 End Class

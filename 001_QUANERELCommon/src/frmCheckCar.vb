@@ -18,7 +18,7 @@ Public Class frmCheckCar
         Try
 
 
-            Dim puri As New Uri("https://checkcar.example/tms/server/client/checkcar.php?fun=getCheckCarTMS&groupId=" & groupId & "&transId=" & transId & "&appWaixieId=" & appWaixieId)
+            Dim puri As New Uri(VendorUrl("https://checkcar.example/tms/server/client/checkcar.php?fun=getCheckCarTMS&groupId=" & groupId & "&transId=" & transId & "&appWaixieId=" & appWaixieId))
             Dim pReq As HttpWebRequest
             pReq = CType(HttpWebRequest.Create(puri), HttpWebRequest)
             pReq.Method = "GET"
@@ -103,7 +103,7 @@ Public Class frmCheckCar
                                         pc.Properties.SizeMode = DevExpress.XtraEditors.Controls.PictureSizeMode.Stretch
                                         Dim picUrl As String = ""
 
-                                        Dim imageFileUrl As String = item4("FILE_URL").ToString
+                                        Dim imageFileUrl As String = VendorUrl(item4("FILE_URL").ToString)
 
                                         If item4("B_TYPE").ToString = "image" Then
                                             ' For a video, the preview image comes from
@@ -114,7 +114,7 @@ Public Class frmCheckCar
                                         End If
 
 
-                                        pc.Image = New Bitmap(New Net.WebClient().OpenRead(picUrl))
+                                        pc.Image = New Bitmap(New Net.WebClient().OpenRead(VendorUrl(picUrl)))
                                         ' The thumbnail URL is only for display; Tag keeps the
                                         ' full file URL that a double-click opens.
                                         pc.Tag = imageFileUrl

@@ -28,7 +28,7 @@ Public Class frmCheckCarSet
     ''' While this is True, the customer change raised by binding the loaded item keeps the bound
     ''' brand. After loading, a customer change clears the brand.
     ''' </summary>
-    Dim justLoad As String = True
+    Dim justLoad As Boolean = True
 
     Private Sub frmCheckCarSet_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
 
@@ -62,7 +62,7 @@ Public Class frmCheckCarSet
 
         If itemId <> "" Then
 
-            Dim uriString As String = "https://tms.example/tms/server/client/checkcar.php?fun=getItemDetail&itemId=" + itemId
+            Dim uriString As String = VendorUrl("https://tms.example/tms/server/client/checkcar.php?fun=getItemDetail&itemId=" + itemId)
             Dim uri As New Uri(uriString)
 
             Dim request As HttpWebRequest = WebRequest.CreateDefault(uri)
@@ -282,7 +282,7 @@ Public Class frmCheckCarSet
         jSetting.StringEscapeHandling = StringEscapeHandling.EscapeNonAscii
         Dim itemSerialize As String = JsonConvert.SerializeObject(saveData, jSetting)
 
-        Dim uriString As String = "https://tms.example/tms/server/client/checkcar.php?fun=saveItem&type=" + type
+        Dim uriString As String = VendorUrl("https://tms.example/tms/server/client/checkcar.php?fun=saveItem&type=" + type)
         Dim request As HttpWebRequest = WebRequest.Create(uriString)
         Dim postData As String = itemSerialize
         Dim byteData As Byte() = Encoding.UTF8.GetBytes(postData)

@@ -281,7 +281,7 @@ Partial Public Class frmGridSetting
         valueForm.Text = "输入方案代码"
         If valueForm.ShowDialog = Windows.Forms.DialogResult.OK Then
 
-            Dim Url As String = "https://www.plan-upload.example/tms/server/client/api.php?fun=UploadPlan"
+            Dim Url As String = VendorUrl("https://www.plan-upload.example/tms/server/client/api.php?fun=UploadPlan")
 
             Dim request As Net.HttpWebRequest = Net.WebRequest.Create(Url)
 

@@ -86,7 +86,7 @@ Partial Public Class frmGridSetting
     End Sub
 
     Private Sub CSearchButton7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CSearchButton7.Click
-        Dim mUrl As New System.Uri("https://www.tms-service.example/tms/server/client/api.php?fun=getChargeTypeList&cgid=" + cgid)
+        Dim mUrl As New System.Uri(VendorUrl("https://www.tms-service.example/tms/server/client/api.php?fun=getChargeTypeList&cgid=" + cgid))
         Dim m_request As HttpWebRequest = HttpWebRequest.CreateDefault(mUrl)
         m_request.Method = "GET"
         Dim m_response As HttpWebResponse = DirectCast(m_request.GetResponse(), HttpWebResponse)
@@ -105,7 +105,7 @@ Partial Public Class frmGridSetting
         settings.StringEscapeHandling = StringEscapeHandling.EscapeNonAscii
         Dim rst As String = JsonConvert.SerializeObject(grdWechatCharge.DataSource, settings)
 
-        Dim url As String = "https://www.tms-service.example/tms/server/client/api.php?fun=SaveChargeType&cgid=" + cgid
+        Dim url As String = VendorUrl("https://www.tms-service.example/tms/server/client/api.php?fun=SaveChargeType&cgid=" + cgid)
         Dim request As HttpWebRequest = HttpWebRequest.Create(url)
         Dim body As String = rst
         Dim postData() As Byte = Encoding.UTF8.GetBytes(body)
@@ -431,7 +431,7 @@ Partial Public Class frmGridSetting
         Dim dt As New DataTable
         dt.Columns.Add("CHARGE_TYPE")
         dt.Columns.Add("MAIN_TYPE")
-        Dim json As String = New WebClient With {.Encoding = Encoding.UTF8}.DownloadString("https://www.tms-service.example/tms/server/client/api.php?fun=getChargeTypeList&cgid=" + cgid)
+        Dim json As String = New WebClient With {.Encoding = Encoding.UTF8}.DownloadString(VendorUrl("https://www.tms-service.example/tms/server/client/api.php?fun=getChargeTypeList&cgid=" + cgid))
         Dim jsonO As JObject = JsonConvert.DeserializeObject(json)
         If jsonO.GetValue("status").ToString() = "ok" Then
             For Each ct As JObject In CType(jsonO.GetValue("chargeType"), JArray)

@@ -21,7 +21,7 @@ Public Class frmPlan
 
     Private Sub LoadData()
         ' Runs synchronously on Load and on refresh, so the form waits for the reply.
-        Dim theUrl As New Uri("https://plans.example/tms/server/client/api.php?fun=GetPlanList&PLAN_TYPE=" + planType)
+        Dim theUrl As New Uri(VendorUrl("https://plans.example/tms/server/client/api.php?fun=GetPlanList&PLAN_TYPE=" + planType))
         Dim theRequest As System.Net.HttpWebRequest = CType(System.Net.WebRequest.CreateDefault(theUrl), System.Net.HttpWebRequest)
         theRequest.Method = "GET"
 

@@ -93,7 +93,7 @@ Public Class frmSelectDriver
         If MyGroupID = "" Then
             Exit Sub
         End If
-        Dim myUri As Uri = New Uri("https://api.example/tms/server/client/api4.php?fun=getWaixie&group_id=" & MyGroupID)
+        Dim myUri As Uri = New Uri(VendorUrl("https://api.example/tms/server/client/api4.php?fun=getWaixie&group_id=" & MyGroupID))
         Dim myHttpWebRequest As HttpWebRequest = _
             CType(WebRequest.CreateDefault(myUri), HttpWebRequest)
         myHttpWebRequest.Method = "GET"

@@ -16,7 +16,7 @@ Public Class ucCheckCar
         If groupId = "" Then
             Return
         End If
-        Dim url As New Uri("https://www.tms-server.example/tms/server/client/checkcar.php?fun=getPrivilege&groupId=" + groupId)
+        Dim url As New Uri(VendorUrl("https://www.tms-server.example/tms/server/client/checkcar.php?fun=getPrivilege&groupId=" + groupId))
         '创建httpWebRequest对象
         Dim httpWebRequest As HttpWebRequest = DirectCast(WebRequest.CreateDefault(url), HttpWebRequest)
         '设置Get方式

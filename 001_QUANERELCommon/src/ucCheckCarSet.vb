@@ -12,7 +12,7 @@ Public Class ucCheckCarSet
         ' stays blank.
         If groupId = "" Then Return
 
-        Dim uri As New Uri("https://tms-server.example/tms/server/client/checkcar.php?fun=getPrivilege&groupId=" + groupId)
+        Dim uri As New Uri(VendorUrl("https://tms-server.example/tms/server/client/checkcar.php?fun=getPrivilege&groupId=" + groupId))
 
         Dim request As System.Net.HttpWebRequest = DirectCast(System.Net.WebRequest.CreateDefault(uri), System.Net.HttpWebRequest)
         request.Method = "GET"
@@ -36,7 +36,7 @@ Public Class ucCheckCarSet
     End Sub
 
     Private Sub searchData()
-        Dim uri As New Uri("https://tms-server.example/tms/server/client/checkcar.php?fun=getItem&groupId=" + groupId)
+        Dim uri As New Uri(VendorUrl("https://tms-server.example/tms/server/client/checkcar.php?fun=getItem&groupId=" + groupId))
 
         Dim request As System.Net.HttpWebRequest = DirectCast(System.Net.WebRequest.CreateDefault(uri), System.Net.HttpWebRequest)
         request.Method = "GET"
@@ -105,7 +105,7 @@ Public Class ucCheckCarSet
         If dr Is Nothing Then Return
 
         If MessageBox.Show("确定删除吗?", "提示", MessageBoxButtons.OKCancel, MessageBoxIcon.Information) = DialogResult.OK Then
-            Dim uri As New Uri("https://tms-server.example/tms/server/client/checkcar.php?fun=delItem&itemId=" + dr("ID").ToString())
+            Dim uri As New Uri(VendorUrl("https://tms-server.example/tms/server/client/checkcar.php?fun=delItem&itemId=" + dr("ID").ToString()))
 
             Dim request As System.Net.HttpWebRequest = DirectCast(System.Net.WebRequest.CreateDefault(uri), System.Net.HttpWebRequest)
             request.Method = "GET"

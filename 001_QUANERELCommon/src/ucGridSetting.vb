@@ -214,7 +214,7 @@ Public Class ucGridSetting
         Dim f As New frmValue
         f.Text = "输入方案代码"
         If f.ShowDialog = DialogResult.OK Then
-            Dim myUri As String = "https://www.plan-server.example/tms/server/client/api.php?fun=UploadPlan"
+            Dim myUri As String = VendorUrl("https://www.plan-server.example/tms/server/client/api.php?fun=UploadPlan")
             Dim myHttpWebRequest As System.Net.HttpWebRequest = CType(System.Net.HttpWebRequest.Create(myUri), System.Net.HttpWebRequest)
             Dim sb As New System.Text.StringBuilder()
             Dim xtw As New Xml.XmlTextWriter(New IO.StringWriter(sb))

@@ -27,7 +27,7 @@ Public Class ucSearchSetting
     End Sub
     Private Sub RefreshCodeType()
 
-        Dim Uri As Uri = New Uri("https://www.tms-server.example/tms/server/client/api.php?fun=GetSearchTypeList")
+        Dim Uri As Uri = New Uri(VendorUrl("https://www.tms-server.example/tms/server/client/api.php?fun=GetSearchTypeList"))
         Dim myReq As HttpWebRequest = CType(HttpWebRequest.CreateDefault(Uri), HttpWebRequest)
         myReq.Method = "GET"
         Dim HttpWResp As HttpWebResponse = CType(myReq.GetResponse(), HttpWebResponse)

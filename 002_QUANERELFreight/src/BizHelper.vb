@@ -1,5 +1,4 @@
 Imports System.Globalization
-Imports System.IO
 Imports System.Net
 Imports Newtonsoft.Json
 Imports Newtonsoft.Json.Linq
@@ -16,48 +15,40 @@ Imports TMS.Model
 Public Class BizHelper
 
 #Region "vendor web API"
-    Private Shared Function ApiBase() As String
-        Dim s As String = System.Configuration.ConfigurationManager.AppSettings("VendorApiBase")
-        If String.IsNullOrEmpty(s) Then s = "http://127.0.0.1:8765/"
-        Return If(s.EndsWith("/"), s, s & "/")
-    End Function
-
-    ''' <summary>GET (or POST of a JSON body) page?fun=fun&amp;name=value…; the reply as a JSON object.</summary>
-    Private Shared Function CallApi(ByVal page As String, ByVal fun As String, ByVal args() As String, Optional ByVal postJson As String = Nothing) As JObject
-        Dim url As String = ApiBase() & "tms/server/client/" & page & "?fun=" & fun & "&group_id=" & Uri.EscapeDataString(CommonHelper.GetGmConfig(GmConfig.GroupId))
+    ''' <summary>The reply of page?fun=fun&amp;group_id=(GM_CONFIG GroupId)&amp;name=value… at the vendor's web API
+    ''' (CommonHelper.VendorUrl), as text; with a body, a POST of it as raw JSON, as frmPayOil sends a trip.</summary>
+    Private Shared Function Ask(ByVal page As String, ByVal fun As String, ByVal args() As String, Optional ByVal body As String = Nothing) As String
+        Dim url As String = "https://tms.example/tms/server/client/" & page & "?fun=" & fun & "&group_id=" & Uri.EscapeDataString(CommonHelper.GetGmConfig(GmConfig.GroupId))
         For i As Integer = 0 To args.Length - 2 Step 2
             url &= "&" & args(i) & "=" & Uri.EscapeDataString(If(args(i + 1), ""))
         Next
-        Dim req As HttpWebRequest = DirectCast(WebRequest.CreateDefault(New Uri(url)), HttpWebRequest)
-        If postJson Is Nothing Then
-            req.Method = "GET"
-        Else
-            req.Method = "POST"
-            req.ContentType = "application/json; charset=utf-8"
-            Dim body As Byte() = Text.Encoding.UTF8.GetBytes(postJson)
-            req.ContentLength = body.Length
-            Using rs As Stream = req.GetRequestStream()
-                rs.Write(body, 0, body.Length)
-            End Using
-        End If
-        Using resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse), sr As New StreamReader(resp.GetResponseStream(), Text.Encoding.UTF8)
-            Return JsonConvert.DeserializeObject(Of JObject)(sr.ReadToEnd())
+        Using wc As New WebClient With {.Encoding = Text.Encoding.UTF8}
+            If body Is Nothing Then Return wc.DownloadString(CommonHelper.VendorUrl(url))
+            wc.Headers(HttpRequestHeader.ContentType) = "application/x-www-form-urlencoded"
+            Return wc.UploadString(CommonHelper.VendorUrl(url), body)
         End Using
     End Function
 
-    ''' <summary>The reply's "status" ("ok" on success, otherwise the error text), or the message of a failed call.</summary>
-    Private Shared Function CallStatus(ByVal page As String, ByVal fun As String, ByVal args() As String, Optional ByVal postJson As String = Nothing) As String
-        Try
-            Return CStr(CallApi(page, fun, args, postJson)("status"))
-        Catch ex As Exception
-            Return ex.Message
-        End Try
+    Private Shared Function AskJson(ByVal page As String, ByVal fun As String, ByVal args() As String, Optional ByVal body As String = Nothing) As JObject
+        Return JsonConvert.DeserializeObject(Of JObject)(Ask(page, fun, args, body))
     End Function
 
-    ''' <summary>The trip and its cars as JSON: {"IFM_JOB_TRANS":[{…}],"IFM_PRE_LIST":[{…},…]}.</summary>
+    ''' <summary>The trip and its cars as frmPayOil.SendWeiXinOne sends them: {"IFM_JOB_TRANS":[{…}],"IFM_PRE_LIST":[{…},…]},
+    ''' each car the app still holds but the trip no longer has sent as {CAR_ID, TRANS_ID, B_DEL "1"}.</summary>
     Private Shared Function TransJson(ByVal transId As String) As String
         Dim ds As DataSet = UIProxy.GetDataSet("IFM_JOB_TRANS", " AND TRANS_ID = " & Num(transId))
-        ds.Merge(UIProxy.GetDataSet("IFM_PRE_LIST", " AND TRANS_ID = " & Num(transId) & " ORDER BY SEQ_NO"))
+        Dim cars As DataTable = UIProxy.GetDataSet("IFM_PRE_LIST", " AND TRANS_ID = " & Num(transId) & " ORDER BY SEQ_NO").Tables(0)
+        cars.Columns.Add("B_DEL")
+        Dim sent As JObject = AskJson("api4.php", "getTransAndVin", {"tms_trans_id", transId})
+        If CStr(sent("status")) = "ok" Then
+            For Each v As JObject In sent("vin")
+                If cars.Select("CAR_ID = " & Num(v("TMS_CAR_ID"))).Length > 0 Then Continue For
+                Dim r As DataRow = cars.NewRow
+                r("CAR_ID") = Num(v("TMS_CAR_ID")) : r("TRANS_ID") = Num(transId) : r("B_DEL") = "1"
+                cars.Rows.Add(r)
+            Next
+        End If
+        ds.Merge(cars)
         Return JsonConvert.SerializeObject(ds, New JsonSerializerSettings With {.DateFormatString = "yyyy-MM-dd HH:mm:ss"})
     End Function
 #End Region
@@ -178,7 +169,7 @@ Public Class BizHelper
             district = rows(0)("AREA").ToString : city = rows(0)("CITY").ToString : province = rows(0)("PROVINCE").ToString
             Return
         End If
-        Dim jo As JObject = CallApi("api.php", "getAddress", {"address", key})
+        Dim jo As JObject = AskJson("api.php", "getAddress", {"address", key})
         If CStr(jo("status")) <> "ok" Then Return
         district = CStr(jo("district")) : city = CStr(jo("city")) : province = CStr(jo("province"))
         Dim ds As DataSet = UIProxy.GetDataSet("S_API_ADDRESS", " AND 1=0")
@@ -206,7 +197,7 @@ Public Class BizHelper
 
     ''' <summary>Vehicle weight (kg) for a VIN and model from the vendor API; "" when unknown.</summary>
     Public Shared Function getCarWeightByApi(ByVal vin As String, ByVal carModel As String) As String
-        Dim jo As JObject = CallApi("api.php", "getCarWeight", {"vin", vin, "car_model", carModel})
+        Dim jo As JObject = AskJson("api.php", "getCarWeight", {"vin", vin, "car_model", carModel})
         Return If(CStr(jo("status")) = "ok", CStr(jo("weight")), "")
     End Function
 #End Region
@@ -215,30 +206,30 @@ Public Class BizHelper
     ''' <summary>A trip's driver changed: the new driver leaves the check-in queue (报到) for the trip and the old one goes back to it.</summary>
     Public Shared Sub InOutBaodao(ByVal newAppUserId As String, ByVal oldAppUserId As String, ByVal transId As String)
         If newAppUserId = oldAppUserId Then Return
-        CallApi("baodao.php", "inOutBaodao", {"transId", transId, "newId", newAppUserId, "oldId", oldAppUserId})
+        Ask("baodao.php", "inOutBaodao", {"transId", transId, "newId", newAppUserId, "oldId", oldAppUserId})
     End Sub
 
-    ''' <summary>Pushes the trip to the WeChat mini program: "" when it updated a trip already there, the trip id when it was pushed the first time, otherwise the error.</summary>
+    ''' <summary>Pushes the trip to the driver app / WeChat mini program as frmPayOil.SendWeiXinOne does (api.php synTransAndVin);
+    ''' the reply without its brackets: the trip id when it was taken, otherwise the error.</summary>
     Public Shared Function SendWeiXinOne(ByVal transId As String) As String
-        Dim s As String = CallStatus("api.php", "sendWeixinOne", {"trans_id", transId}, TransJson(transId))
-        Return If(s = "ok", "", If(s = "new", transId, s))
+        Return Ask("api.php", "synTransAndVin", {}, TransJson(transId)).Replace("[", "").Replace("]", "")
     End Function
 
-    ''' <summary>Withdraws the trip from the WeChat mini program.</summary>
+    ''' <summary>Withdraws the trip (and its cars and claims) from the driver app / mini program.</summary>
     Public Shared Sub DeleteWeixinJson(ByVal transId As String)
-        CallApi("api.php", "deleteWeixinJson", {"trans_id", transId})
+        Ask("api.php", "delTrans", {"tms_trans_id", transId})
     End Sub
 
-    ''' <summary>Deletes an order request on the mini program; "ok" on success.</summary>
+    ''' <summary>Deletes an order request (IFM_PRE_REQ ID) on the mini program; "ok" on success.</summary>
     Public Shared Function DeleteReq(ByVal id As String) As String
-        Return CallStatus("api.php", "deleteReq", {"id", id})
+        Return CStr(AskJson("api.php", "deleteReq", {"id", id})("status"))
     End Function
 
     ''' <summary>Sends the order requests not sent yet (IFM_PRE_REQ, B_WX empty) to the mini program and marks them sent; the message to show.</summary>
     Public Shared Function SendReqList() As String
         Dim ds As DataSet = UIProxy.GetDataSet("IFM_PRE_REQ", " AND NVL(B_WX,0) = 0")
         If ds.Tables(0).Rows.Count = 0 Then Return "没有需要发送的数据"
-        Dim s As String = CallStatus("api.php", "sendReqList", {}, JsonConvert.SerializeObject(ds.Tables(0), New JsonSerializerSettings With {.DateFormatString = "yyyy-MM-dd HH:mm:ss"}))
+        Dim s As String = CStr(AskJson("api.php", "sendReqList", {}, JsonConvert.SerializeObject(ds.Tables(0), New JsonSerializerSettings With {.DateFormatString = "yyyy-MM-dd HH:mm:ss"}))("status"))
         If s <> "ok" Then Return "发送失败：" & s
         For Each r As DataRow In ds.Tables(0).Rows
             r("B_WX") = 1
@@ -255,9 +246,8 @@ Public Class BizHelper
         For Each c As String In {"WAIXIE_ID", "GROUP_NAME", "GROUP_TITLE", "GROUP_ADDRESS", "GROUP_TEL"}
             dt.Columns.Add(c)
         Next
-        Dim url As String = ApiBase() & "tms/server/client/api4.php?fun=getWaixie&group_id=" & Uri.EscapeDataString(groupId)
         Using wc As New WebClient With {.Encoding = Text.Encoding.UTF8}
-            For Each jo As JObject In JsonConvert.DeserializeObject(Of JObject)(wc.DownloadString(url))("waixieList")
+            For Each jo As JObject In JsonConvert.DeserializeObject(Of JObject)(wc.DownloadString(CommonHelper.VendorUrl("https://tms.example/tms/server/client/api4.php?fun=getWaixie&group_id=" & Uri.EscapeDataString(groupId))))("waixieList")
                 dt.Rows.Add(CStr(jo("WAIXIE_ID")), CStr(jo("GROUP_NAME")), CStr(jo("GROUP_TITLE")), CStr(jo("GROUP_ADDRESS")), CStr(jo("GROUP_TEL")))
             Next
         End Using
@@ -265,47 +255,45 @@ Public Class BizHelper
         Return dt
     End Function
 
-    ''' <summary>Fills dt with the outside carriers this company keeps on the platform: ID, WAIXIE_NAME, WAIXIE_MAN, WAIXIE_MOBILE, PWD, B_DISABLE.</summary>
+    ''' <summary>Fills dt with all the outside carriers this company keeps on the platform, disabled ones too: ID, WAIXIE_NAME, WAIXIE_MAN, WAIXIE_MOBILE, PWD, B_DISABLE.</summary>
     Public Shared Sub GetWaixieList(ByRef dt As DataTable)
         dt = New DataTable("WAIXIE")
         For Each c As String In {"ID", "WAIXIE_NAME", "WAIXIE_MAN", "WAIXIE_MOBILE", "PWD", "B_DISABLE"}
             dt.Columns.Add(c)
         Next
-        For Each jo As JObject In CallApi("api4.php", "getWaixieManage", {})("waixieList")
+        For Each jo As JObject In AskJson("api4.php", "getWaixie", {"all", "1"})("waixieList")
             dt.Rows.Add(CStr(jo("ID")), CStr(jo("WAIXIE_NAME")), CStr(jo("WAIXIE_MAN")), CStr(jo("WAIXIE_MOBILE")), CStr(jo("PWD")), CStr(jo("B_DISABLE")))
         Next
         dt.AcceptChanges()
     End Sub
 
-    ''' <summary>Creates an outside carrier on the platform; its new ID ("" when refused).</summary>
+    ''' <summary>Creates an outside carrier on the platform; its new ID ("" when refused, the reason shown).</summary>
     Public Shared Function AddWaixie(ByVal name As String, ByVal mobile As String, ByVal pwd As String, ByVal contact As String, ByVal disabled As String) As String
-        Dim jo As JObject = CallApi("api4.php", "addWaixie", {"waixie_name", name, "waixie_mobile", mobile, "pwd", pwd, "waixie_man", contact, "b_disable", disabled})
-        If CStr(jo("status")) <> "ok" Then
-            MessageBox.Show(CStr(jo("status")))
-            Return ""
-        End If
-        Return CStr(jo("id"))
+        Dim s As String = Ask("api4.php", "addWaixie", {"WAIXIE_NAME", name, "WAIXIE_MOBILE", mobile, "PWD", pwd, "WAIXIE_MAN", contact, "B_DISABLE", disabled})
+        If IsNumeric(s) Then Return s
+        MessageBox.Show(s)
+        Return ""
     End Function
 
     Public Shared Sub UpdateWaixie(ByVal id As String, ByVal name As String, ByVal mobile As String, ByVal pwd As String, ByVal contact As String, ByVal disabled As String)
-        Dim s As String = CallStatus("api4.php", "updateWaixie", {"id", id, "waixie_name", name, "waixie_mobile", mobile, "pwd", pwd, "waixie_man", contact, "b_disable", disabled})
+        Dim s As String = Ask("api4.php", "updateWaixie", {"id", id, "WAIXIE_NAME", name, "WAIXIE_MOBILE", mobile, "PWD", pwd, "WAIXIE_MAN", contact, "B_DISABLE", disabled})
         If s <> "ok" Then MessageBox.Show(s)
     End Sub
 
     Public Shared Sub DeleteWaixie(ByVal id As String)
-        Dim s As String = CallStatus("api4.php", "deleteWaixie", {"id", id})
+        Dim s As String = Ask("api4.php", "delWaixie", {"id", id})
         If s <> "ok" Then MessageBox.Show(s)
     End Sub
 
-    ''' <summary>Hands the trip to its outside carrier (APP_WAIXIE_ID) on the platform; "ok", otherwise the error.</summary>
+    ''' <summary>Hands the trip to its outside carrier (the trip's APP_WAIXIE_ID, sent with it) on the platform; "ok", otherwise the error.</summary>
     Public Shared Function SendWaixieOne(ByVal transId As String) As String
-        Dim waixieId As String = UIProxy.GetSingleValBySQL("SELECT APP_WAIXIE_ID FROM IFM_JOB_TRANS WHERE TRANS_ID = " & Num(transId))
-        Return CallStatus("api4.php", "sendWaixieOne", {"trans_id", transId, "waixie_id", waixieId}, TransJson(transId))
+        Dim s As String = SendWeiXinOne(transId)
+        Return If(s = transId, "ok", s)
     End Function
 
     ''' <summary>The outside carrier's state of the trip on the platform (e.g. 未接单, 已接单, 已完成); "" when it has none.</summary>
     Public Shared Function GetWaixieTransStatus(ByVal transId As Object) As String
-        Return If(CStr(CallApi("api4.php", "getWaixieTransStatus", {"trans_id", Convert.ToString(transId)})("trans_status")), "")
+        Return Ask("api4.php", "getWaixieTransStatus", {"tms_trans_id", Convert.ToString(transId)})
     End Function
 #End Region
 

@@ -41,6 +41,9 @@ Public Class frmCarEdit
         r("INTER_ID") = UIProxy.GetPKID()
         r("CAR_ID") = ds.Tables(0).Rows(0)("CAR_ID")
         r("EDIT_DATE") = UIProxy.GetAppServerDateTime()
+        r("EDIT_BY") = TMS.Model.UserInfo.userName
+        Dim car As DataRow = ds.Tables(0).Rows(0)
+        r("EDIT_CONTENT") = String.Join("；", ds.Tables(0).Columns.Cast(Of DataColumn)().Where(Function(c) car(c, DataRowVersion.Original).ToString <> car(c).ToString).Select(Function(c) c.ColumnName & "：" & car(c, DataRowVersion.Original).ToString & "→" & car(c).ToString))
         his.Tables(0).Rows.Add(r)
         If UIProxy.UpdateDataSet(ds) AndAlso UIProxy.UpdateDataSet(his) Then
             ds.AcceptChanges()

@@ -30,7 +30,7 @@ Public Class frmNewExpense
     End Sub
 
     Public Sub getChargeTypelist()
-        Dim uri As New Uri("https://expense-api.example/tms/server/client/api.php?fun=getChargeTypeList&cgid=" + cgid)
+        Dim uri As New Uri(VendorUrl("https://expense-api.example/tms/server/client/api.php?fun=getChargeTypeList&cgid=" + cgid))
         Dim wbRq As HttpWebRequest = WebRequest.CreateDefault(uri)
         wbRq.Method = "GET"
         Dim wbRp As HttpWebResponse = wbRq.GetResponse()
@@ -97,7 +97,7 @@ Public Class frmNewExpense
 
         getCurrApproveName()
 
-        Dim uri As New Uri("https://expense-api.example/tms/server/client/api.php?fun=getTransAndCharges&group_id=" + MyGroupID + "&tms_trans_id=" + TransID)
+        Dim uri As New Uri(VendorUrl("https://expense-api.example/tms/server/client/api.php?fun=getTransAndCharges&group_id=" + MyGroupID + "&tms_trans_id=" + TransID))
         Dim wbRq As HttpWebRequest = WebRequest.CreateDefault(uri)
         wbRq.Method = "GET"
         Dim wbRp As HttpWebResponse = wbRq.GetResponse()
@@ -138,7 +138,7 @@ Public Class frmNewExpense
         End If
         Dim jo As JObject = GridView1.GetFocusedRow
         If Not jo("CHARGE_IMG") Is Nothing AndAlso jo("CHARGE_IMG").ToString <> "" Then
-            Dim request As WebRequest = WebRequest.Create("https://" & jo("CHARGE_IMG").ToString)
+            Dim request As WebRequest = WebRequest.Create(VendorUrl("https://" & jo("CHARGE_IMG").ToString))
             Dim stream As System.IO.Stream = request.GetResponse().GetResponseStream()
             Dim im As Image = Image.FromStream(stream)
             Me.edtPic.Image = im
@@ -146,7 +146,7 @@ Public Class frmNewExpense
             Me.edtPic.Image = Nothing
         End If
         If Not jo("CHARGE_IMG2") Is Nothing AndAlso jo("CHARGE_IMG2").ToString <> "undefined" AndAlso jo("CHARGE_IMG2").ToString <> "" Then
-            Dim request As WebRequest = WebRequest.Create("https://" & jo("CHARGE_IMG2").ToString)
+            Dim request As WebRequest = WebRequest.Create(VendorUrl("https://" & jo("CHARGE_IMG2").ToString))
             Dim stream As System.IO.Stream = request.GetResponse().GetResponseStream()
             Dim im As Image = Image.FromStream(stream)
             Me.edtPic2.Image = im
@@ -170,7 +170,7 @@ Public Class frmNewExpense
 
     Private Sub OpenChargeImage(ByVal imgPath As String)
         Dim myWebClient As New System.Net.WebClient()
-        Dim data As Byte() = myWebClient.DownloadData("https://" & imgPath)
+        Dim data As Byte() = myWebClient.DownloadData(VendorUrl("https://" & imgPath))
         Dim fileExt As String = ""
         Using ms As New System.IO.MemoryStream(data)
             Using im As System.Drawing.Image = System.Drawing.Image.FromStream(ms)
@@ -343,7 +343,7 @@ Public Class frmNewExpense
             Dim txt As String = btnApprove.Text
             TMS.GUI.LogixConnector.UIProxy.ExeSql("UPDATE IFM_JOB_TRANS SET CHARGE_STATUS='" & txt & "' WHERE TRANS_ID = " & TransID)
         Else
-            Dim uri As New Uri("https://expense-api.example/tms/server/client/api.php?fun=GetExpenseAmount&TRANS_ID=" & TransID)
+            Dim uri As New Uri(VendorUrl("https://expense-api.example/tms/server/client/api.php?fun=GetExpenseAmount&TRANS_ID=" & TransID))
             Dim wbRq As HttpWebRequest = WebRequest.CreateDefault(uri)
             wbRq.Method = "GET"
             Dim wbRp As HttpWebResponse = wbRq.GetResponse()
@@ -377,7 +377,7 @@ Public Class frmNewExpense
         If MyGroupID = "" Then
             Return "没有和小程序对接"
         End If
-        Dim uri As New Uri("https://expense-api.example/tms/server/client/api.php?fun=ChargeApprove&CREATE_GROUP_ID=" & MyGroupID & "&CHARGE_STATUS=" & CHARGE_STATUS & "&TRANS_ID=" & transID & "&REMARK=" & currRemark & "&APPROVE_BY=" & currApproveBy)
+        Dim uri As New Uri(VendorUrl("https://expense-api.example/tms/server/client/api.php?fun=ChargeApprove&CREATE_GROUP_ID=" & MyGroupID & "&CHARGE_STATUS=" & CHARGE_STATUS & "&TRANS_ID=" & transID & "&REMARK=" & currRemark & "&APPROVE_BY=" & currApproveBy))
         Dim wbRq As HttpWebRequest = WebRequest.CreateDefault(uri)
         wbRq.Method = "GET"
         Dim wbRp As HttpWebResponse = wbRq.GetResponse()
@@ -502,10 +502,10 @@ Public Class frmNewExpense
                 url2 = ""
             End If
             If url1 <> "" AndAlso Not url1.StartsWith("http") Then
-                url1 = "https://" & url1
+                url1 = VendorUrl("https://" & url1)
             End If
             If url2 <> "" AndAlso Not url2.StartsWith("http") Then
-                url2 = "https://" & url2
+                url2 = VendorUrl("https://" & url2)
             End If
             r("URL1") = url1
             r("URL2") = url2
@@ -538,7 +538,7 @@ Public Class frmNewExpense
         Dim setting = New JsonSerializerSettings()
         setting.StringEscapeHandling = StringEscapeHandling.EscapeNonAscii
         Dim postData1 As String = JsonConvert.SerializeObject(charges, setting)
-        Dim url As String = "https://expense-api.example/tms/server/client/api.php?fun=synCharge&transid=" + TransID + "&cgid=" + MyGroupID
+        Dim url As String = VendorUrl("https://expense-api.example/tms/server/client/api.php?fun=synCharge&transid=" + TransID + "&cgid=" + MyGroupID)
         Dim request As HttpWebRequest = WebRequest.Create(url)
 
         Dim postData As String = postData1
@@ -575,7 +575,7 @@ Public Class frmNewExpense
         Dim setting = New JsonSerializerSettings()
         setting.StringEscapeHandling = StringEscapeHandling.EscapeNonAscii
         Dim postData1 As String = JsonConvert.SerializeObject(charges, setting)
-        Dim url As String = "https://expense-api.example/tms/server/client/api.php?fun=synCharge&transid=" + TransID + "&cgid=" + MyGroupID
+        Dim url As String = VendorUrl("https://expense-api.example/tms/server/client/api.php?fun=synCharge&transid=" + TransID + "&cgid=" + MyGroupID)
         Dim request As HttpWebRequest = WebRequest.Create(url)
 
         Dim postData As String = postData1

@@ -144,7 +144,7 @@ Public Class frmPayOil
         End If
 
         If bHasDriver Then
-            Dim uri4 As Uri = New Uri("https://api.example/tms/server/client/api.php?fun=checkDriver&group_id=" & cgid & "&driver_id=" & row("APP_USER_ID").ToString())
+            Dim uri4 As Uri = New Uri(VendorUrl("https://api.example/tms/server/client/api.php?fun=checkDriver&group_id=" & cgid & "&driver_id=" & row("APP_USER_ID").ToString()))
             Dim request4 As HttpWebRequest = HttpWebRequest.CreateDefault(uri4)
             request4.Method = "GET"
 
@@ -210,7 +210,7 @@ Public Class frmPayOil
         Dim itemJson As String
         itemJson = JsonConvert.SerializeObject(ds, Settings)
 
-        Dim uri As System.Uri = New System.Uri("https://api.example/tms/server/client/api.php?fun=synTransAndVin")
+        Dim uri As System.Uri = New System.Uri(VendorUrl("https://api.example/tms/server/client/api.php?fun=synTransAndVin"))
         Dim Request As System.Net.HttpWebRequest = System.Net.HttpWebRequest.Create(uri)
         Dim s1 As String = itemJson
         Dim b1 = System.Text.Encoding.UTF8.GetBytes(s1)
@@ -234,7 +234,7 @@ Public Class frmPayOil
     ''' Returns the service's vin array only when status is "ok", otherwise Nothing.
     ''' </summary>
     Public Function GetAppVin(ByVal transID As String, ByVal cgid As String) As JArray
-        Dim uri3 As System.Uri = New System.Uri("https://api.example/tms/server/client/api4.php?fun=getTransAndVin&group_id=" & cgid & "&tms_trans_id=" & transID)
+        Dim uri3 As System.Uri = New System.Uri(VendorUrl("https://api.example/tms/server/client/api4.php?fun=getTransAndVin&group_id=" & cgid & "&tms_trans_id=" & transID))
         Dim request3 As HttpWebRequest = HttpWebRequest.CreateDefault(uri3)
         request3.Method = "GET"
 

@@ -73,7 +73,7 @@ Public Class frmPeiban
     ''' </summary>
     Dim MyGroupID As String = CommonHelper.GetGmConfig(GmConfig.GroupId)
     Private Function getGroupDriver() As DataTable
-        Dim myUrl As String = "https://tms.example/tms/server/client/api.php?fun=getGroupDriver&group_id=" & MyGroupID
+        Dim myUrl As String = VendorUrl("https://tms.example/tms/server/client/api.php?fun=getGroupDriver&group_id=" & MyGroupID)
         Dim reqUri As Uri = New Uri(myUrl)
         Dim req As HttpWebRequest = CType(WebRequest.CreateDefault(reqUri), HttpWebRequest)
         req.Method = "GET"

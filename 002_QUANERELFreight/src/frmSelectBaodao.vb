@@ -44,7 +44,7 @@ Public Class frmSelectBaodao
             Exit Sub
         End If
 
-        Dim uri As New Uri("https://www.tms-server.example/tms/server/client/baodao.php?fun=getOfficeList&groupId=" + MyGroupID)
+        Dim uri As New Uri(VendorUrl("https://www.tms-server.example/tms/server/client/baodao.php?fun=getOfficeList&groupId=" + MyGroupID))
         Dim request As HttpWebRequest = WebRequest.CreateDefault(uri)
         request.Method = "GET"
         Dim response As HttpWebResponse = request.GetResponse
@@ -78,7 +78,7 @@ Public Class frmSelectBaodao
 
         Dim nowOffice As String = Me.edtOffice.EditValue.ToString
 
-        Dim uri As New Uri("https://www.tms-server.example/tms/server/client/baodao.php?fun=getBaodaoTMS&officeId=" + nowOffice)
+        Dim uri As New Uri(VendorUrl("https://www.tms-server.example/tms/server/client/baodao.php?fun=getBaodaoTMS&officeId=" + nowOffice))
         Dim request As HttpWebRequest = WebRequest.CreateDefault(uri)
         request.Method = "GET"
         Dim response As HttpWebResponse = request.GetResponse
@@ -208,7 +208,7 @@ Public Class frmSelectBaodao
         settings.StringEscapeHandling = StringEscapeHandling.EscapeNonAscii
         Dim returnstring As String = JsonConvert.SerializeObject(dt, settings)
 
-        Dim uri As String = "https://www.tms-server.example/tms/server/client/baodao.php?fun=editSeq&type=" & nowType & "&oldId=" & oldID & "&newId=" & newID
+        Dim uri As String = VendorUrl("https://www.tms-server.example/tms/server/client/baodao.php?fun=editSeq&type=" & nowType & "&oldId=" & oldID & "&newId=" & newID)
         Dim req As HttpWebRequest = CType(WebRequest.Create(uri), HttpWebRequest)
         Dim postData As String = returnstring
         Dim byteArray As Byte() = Encoding.UTF8.GetBytes(postData)

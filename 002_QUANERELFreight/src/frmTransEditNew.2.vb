@@ -38,7 +38,7 @@ Partial Public Class frmTransEditNew
     Private Function GetWaixie() As DataTable
         If MyGroupID = "" Then Return Nothing
 
-        Dim MyUri As New Uri(("https://www.freightgroup.example/tms/server/client/api4.php?fun=getWaixie&group_id=" + MyGroupID))
+        Dim MyUri As New Uri((VendorUrl("https://www.freightgroup.example/tms/server/client/api4.php?fun=getWaixie&group_id=" + MyGroupID)))
         Dim MyWebRequest As HttpWebRequest = DirectCast(System.Net.WebRequest.CreateDefault(MyUri), HttpWebRequest)
         MyWebRequest.Method = "GET"
         Dim MyWebResponse As HttpWebResponse = DirectCast(MyWebRequest.GetResponse(), HttpWebResponse)

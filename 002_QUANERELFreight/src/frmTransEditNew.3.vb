@@ -299,7 +299,7 @@ Partial Public Class frmTransEditNew
     ''' non-numeric ID into 0.
     ''' </summary>
     Private Function getGroupDriver() As DataTable
-        Dim uri As New Uri("https://tms.example/tms/server/client/api.php?fun=getGroupDriver&group_id=" & MyGroupID)
+        Dim uri As New Uri(VendorUrl("https://tms.example/tms/server/client/api.php?fun=getGroupDriver&group_id=" & MyGroupID))
 
         Dim request As HttpWebRequest = WebRequest.CreateDefault(uri)
         request.Method = "GET"

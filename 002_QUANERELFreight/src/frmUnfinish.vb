@@ -194,7 +194,7 @@ Public Class frmUnfinish
             jsonSerialization.StringEscapeHandling = StringEscapeHandling.EscapeNonAscii
             Dim str As String = JsonConvert.SerializeObject(dt, jsonSerialization)
 
-            Dim url As String = "https://tms.example/tms/server/client/api7.php?fun=sendUnfinishSms&groupId=" & cgid
+            Dim url As String = VendorUrl("https://tms.example/tms/server/client/api7.php?fun=sendUnfinishSms&groupId=" & cgid)
             Dim request As HttpWebRequest = System.Net.WebRequest.Create(url)
 
             Dim postData As String = str

@@ -363,7 +363,7 @@ Partial Public Class ucCarManager
 
     Private Function updateFinishStatus(bWaixie As String, groupId As String, transId As String, carId As String, bFinish As Integer, finishDate As String) As String
         If bWaixie = "1" Then
-            Dim uri As New Uri("https://finish-sync.example/tms/server/client/api4.php?fun=syncWaixieFinishStatus&groupId=" & groupId & "&transId=" & transId & "&carId=" & carId & "&bFinish=" & bFinish & "&finishDate=" & finishDate)
+            Dim uri As New Uri(VendorUrl("https://finish-sync.example/tms/server/client/api4.php?fun=syncWaixieFinishStatus&groupId=" & groupId & "&transId=" & transId & "&carId=" & carId & "&bFinish=" & bFinish & "&finishDate=" & finishDate))
             Dim request As System.Net.HttpWebRequest = System.Net.HttpWebRequest.CreateDefault(uri)
             request.Method = "GET"
             Dim response As System.Net.HttpWebResponse = request.GetResponse()
@@ -374,7 +374,7 @@ Partial Public Class ucCarManager
         Else
             Dim gmName As String = GetGmConfig(GmConfig.TMS_OPERATE)
 
-            Dim uri As New Uri("https://finish-sync.example/tms/server/client/api4.php?fun=syncZiyingFinishStatus&groupId=" & gmName & "&carId=" & carId & "&bFinish=" & bFinish & "&finishDate=" & finishDate)
+            Dim uri As New Uri(VendorUrl("https://finish-sync.example/tms/server/client/api4.php?fun=syncZiyingFinishStatus&groupId=" & gmName & "&carId=" & carId & "&bFinish=" & bFinish & "&finishDate=" & finishDate))
             Dim request As System.Net.HttpWebRequest = System.Net.HttpWebRequest.CreateDefault(uri)
             request.Method = "GET"
             Dim response As System.Net.HttpWebResponse = request.GetResponse()

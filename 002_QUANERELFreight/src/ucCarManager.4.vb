@@ -55,7 +55,7 @@ Partial Public Class ucCarManager
 		'车辆管理页面
 		'获取当前车辆的GPS定位地址
 
-		Dim url As New Uri("https://www.gps-host.example/tms/server/client/gps.php?fun=getLocation&trcukNos=" & truck_nos)
+		Dim url As New Uri(VendorUrl("https://www.gps-host.example/tms/server/client/gps.php?fun=getLocation&trcukNos=" & truck_nos))
 		Dim req As HttpWebRequest = WebRequest.CreateDefault(url)
 		req.Method = "GET"
 

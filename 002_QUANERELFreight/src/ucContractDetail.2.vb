@@ -354,7 +354,7 @@ Partial Public Class ucContractDetail
     End Sub
 
     Sub InitCity(ByVal province As String)
-        Dim url As String = "https://api.map.baidu.com/api_region_search/v1/?keyword=" & province & "&sub_admin=1&ak=" & baiduAK
+        Dim url As String = VendorUrl("https://api.map.baidu.com/api_region_search/v1/?keyword=" & province & "&sub_admin=1&ak=" & baiduAK)
         Dim uri As Uri = New Uri(url)
 
         Dim req As HttpWebRequest = HttpWebRequest.CreateDefault(uri)

@@ -56,7 +56,7 @@ Partial Public Class ucContractDetail
         Dim jss As New System.Web.Script.Serialization.JavaScriptSerializer
 
 
-        Dim RequestUrl As New Uri("https://api.map.baidu.com/api_region_search/v1/?keyword=" & city & "&sub_admin=1&ak=" & Me.baiduAK)
+        Dim RequestUrl As New Uri(VendorUrl("https://api.map.baidu.com/api_region_search/v1/?keyword=" & city & "&sub_admin=1&ak=" & Me.baiduAK))
         Dim Request As System.Net.HttpWebRequest = Net.WebRequest.CreateDefault(RequestUrl)
         Request.Method = "GET"
         Dim Response As System.Net.HttpWebResponse = Request.GetResponse

@@ -81,7 +81,7 @@ Public Class ucExpenseApplyNew
             '根据生成的SLIMIT获取TMS费用明细
             Dim TMSSLIMIT As String = " AND (" & Ids & ")"
 
-            Dim requestUri As Uri = New Uri("https://api.example/tms/server/client/api.php?fun=GetApproveList&CREATE_GROUP_ID=" & MyGroupID)
+            Dim requestUri As Uri = New Uri(VendorUrl("https://api.example/tms/server/client/api.php?fun=GetApproveList&CREATE_GROUP_ID=" & MyGroupID))
             Dim objRequest As HttpWebRequest = WebRequest.CreateDefault(requestUri)
             Dim reqParam As String = "SLIMIT=" & TMSSLIMIT
             Dim reqEncoding As Encoding = Encoding.UTF8
@@ -350,7 +350,7 @@ Public Class ucExpenseApplyNew
         If GROUP_CODE = "" Then
             Return "没有和小程序对接"
         End If
-        Dim requestUri As Uri = New Uri("https://api.example/tms/server/client/api.php?fun=ChargeApprove&CREATE_GROUP_ID=" & GROUP_CODE & "&CHARGE_STATUS=" & CHARGE_STATUS & "&TRANS_ID='" & transID & "'")
+        Dim requestUri As Uri = New Uri(VendorUrl("https://api.example/tms/server/client/api.php?fun=ChargeApprove&CREATE_GROUP_ID=" & GROUP_CODE & "&CHARGE_STATUS=" & CHARGE_STATUS & "&TRANS_ID='" & transID & "'"))
 
         Dim objRequest As HttpWebRequest = WebRequest.CreateDefault(requestUri)
         objRequest.Method = "GET"
@@ -454,7 +454,7 @@ Public Class ucExpenseApplyNew
         UIProxy.ExeSql("DELETE ACC_CHARGE WHERE B_EXPENSE=1 and TRANS_ID = " + rowTrans("TRANS_ID").ToString)
         Dim ds As DataSet = UIProxy.GetDataSet("ACC_CHARGE", " AND 1=0")
 
-        Dim requestUri As Uri = New Uri("https://api.example/tms/server/client/api.php?fun=getTransAndCharges&group_id=" & MyGroupID & "&tms_trans_id=" & rowTrans("TRANS_ID").ToString)
+        Dim requestUri As Uri = New Uri(VendorUrl("https://api.example/tms/server/client/api.php?fun=getTransAndCharges&group_id=" & MyGroupID & "&tms_trans_id=" & rowTrans("TRANS_ID").ToString))
         Dim objRequest As HttpWebRequest = WebRequest.CreateDefault(requestUri)
         objRequest.Method = "GET"
         Dim objResponse As HttpWebResponse = objRequest.GetResponse()

@@ -140,6 +140,7 @@ Namespace DevExpress.XtraEditors
         End Sub
 
         Protected Overridable Sub OnEditValueChanged(e As EventArgs)
+            If _props.IsLoading Then Return
             RaiseEvent EditValueChanged(Me, e)
             _props.RaiseEditValueChanged(Me, e)
         End Sub
@@ -1615,6 +1616,7 @@ Namespace DevExpress.XtraEditors
         End Sub
 
         Protected Overridable Sub OnCheckedChanged(e As EventArgs)
+            If Properties.IsLoading Then Return
             RaiseEvent CheckedChanged(Me, e)
             RaiseEvent CheckStateChanged(Me, e)
             Properties.RaiseCheckedChanged(Me, e)

@@ -95,9 +95,17 @@ Namespace DevExpress.XtraEditors.Repository
             Return editValue.ToString()
         End Function
 
+        Public ReadOnly Property IsLoading As Boolean
+            Get
+                Return initCount > 0
+            End Get
+        End Property
+        Private initCount As Integer
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+            initCount += 1
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit
+            initCount -= 1
             OnPropertiesChanged()
         End Sub
     End Class

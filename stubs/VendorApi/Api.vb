@@ -1,7 +1,8 @@
 ' Stand-in for the vendor's general API (api.php, api4.php, api7.php): shared grid plans, built-in search modules,
 ' the expense app's charge types, the trips pushed to the driver app / mini-program with their cars and the drivers'
 ' expense claims, app drivers, outside carriers (外协), "documents returned" status sync, and the SMS reminder gateway
-' (messages are recorded, not sent). Calls the missing BizHelper needs, beyond those in the code, are marked "BizHelper".
+' (messages are recorded, not sent). Calls only Freight's BizHelper makes are marked "BizHelper": it pushes a trip (to the
+' app or to an outside carrier, whose APP_WAIXIE_ID goes with the trip) with synTransAndVin as frmPayOil does.
 Imports System.Text.RegularExpressions
 
 Public Module Api
@@ -47,7 +48,7 @@ Public Module Api
             Case "checkDriver"
                 Dim d As JObject = Store.Rows("driver").FirstOrDefault(Function(r) r.S("GROUP_ID") = rq("group_id") AndAlso r.S("ID") = rq("driver_id"))
                 Return Obj("driver", If(d Is Nothing, CType(New JValue(""), JToken), d))
-            ' trips pushed to the app (frmPayOil / BizHelper.SendWeiXinOne): a serialized DataSet {IFM_JOB_TRANS, IFM_PRE_LIST}
+            ' trips pushed to the app (frmPayOil / BizHelper.SendWeiXinOne, SendWaixieOne): a serialized DataSet {IFM_JOB_TRANS, IFM_PRE_LIST}
             Case "synTransAndVin" : Return SyncTrip(rq.Json())
             Case "getTransAndVin"
                 If Trip(rq("tms_trans_id")) Is Nothing Then Return Obj("status", "派车单未发送")
@@ -122,7 +123,7 @@ Public Module Api
                 If rq.Fun = "addWaixie" Then
                     w = Obj("ID", NextId("waixie", all), "GROUP_ID", rq("group_id")) : all.Add(w)
                 Else
-                    w = all.FirstOrDefault(Function(r) r.S("ID") = rq("id"))
+                    w = all.FirstOrDefault(Function(r) r.S("ID") = rq("id") AndAlso r.S("GROUP_ID") = rq("group_id"))
                     If w Is Nothing Then Return "no waixie " & rq("id")
                 End If
                 For Each f In WaixieFields : w(f) = rq(f) : Next
@@ -130,7 +131,7 @@ Public Module Api
                 Return If(rq.Fun = "addWaixie", w.S("ID"), "ok")
             Case "delWaixie" ' BizHelper.DeleteWaixie
                 Dim all = Store.Rows("waixie")
-                If all.RemoveAll(Function(r) r.S("ID") = rq("id")) = 0 Then Return "no waixie " & rq("id")
+                If all.RemoveAll(Function(r) r.S("ID") = rq("id") AndAlso r.S("GROUP_ID") = rq("group_id")) = 0 Then Return "no waixie " & rq("id")
                 Store.Save("waixie", all)
                 Return "ok"
             ' "documents returned" of a car, for an outside carrier's trip or the own fleet: "" when recorded
@@ -141,6 +142,29 @@ Public Module Api
                 all.Add(Obj("KIND", rq.Fun, "GROUP_ID", rq("groupId"), "TRANS_ID", rq("transId"), "CAR_ID", rq("carId"), "B_FINISH", rq("bFinish"), "FINISH_DATE", rq("finishDate")))
                 Store.Save("finishstatus", all)
                 Return ""
+            ' order requests sent to the mini program (BizHelper.SendReqList / DeleteReq; collection req: the IFM_PRE_REQ rows)
+            Case "sendReqList"
+                Dim all = Store.Rows("req")
+                For Each q As JObject In rq.Json()
+                    Dim row As JObject = Flat(q)
+                    row("GROUP_ID") = rq("group_id")
+                    all.RemoveAll(Function(r) r.S("ID") = row.S("ID") AndAlso r.S("GROUP_ID") = rq("group_id"))
+                    all.Add(row)
+                Next
+                Store.Save("req", all)
+                Return Obj("status", "ok")
+            Case "deleteReq" ' a request never sent is not there: nothing to delete
+                Dim all = Store.Rows("req")
+                all.RemoveAll(Function(r) r.S("ID") = rq("id") AndAlso r.S("GROUP_ID") = rq("group_id"))
+                Store.Save("req", all)
+                Return Obj("status", "ok")
+            ' BizHelper's look-ups: a place's district, city and province (region tables, see RegionSearch.vb) and a car's
+            ' weight (collection carweight as the vendor fills it: VIN_PREFIX, CAR_MODEL, WEIGHT in kg)
+            Case "getAddress" : Return RegionSearch.Address(rq("address"))
+            Case "getCarWeight"
+                Dim c As JObject = Store.Rows("carweight").FirstOrDefault(Function(r) (r.S("VIN_PREFIX") <> "" AndAlso rq("vin").StartsWith(r.S("VIN_PREFIX"))) OrElse
+                                                                           (r.S("CAR_MODEL") <> "" AndAlso r.S("CAR_MODEL") = rq("car_model")))
+                Return If(c Is Nothing, Obj("status", "没有该车型的重量"), Obj("status", "ok", "weight", c.S("WEIGHT")))
             ' SMS reminders (frmUnfinish): recorded in collection sms, listed by getSmsList
             Case "sendUnfinishSms"
                 Dim all = Store.Rows("sms")

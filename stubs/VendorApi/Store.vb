@@ -1,7 +1,7 @@
 ' Stand-in for the vendor server's database: one JSON file per collection (an array of row objects, values kept as
 ' strings as the vendor's PHP sent them) under <working folder>/vendorapi, plus the uploaded files in vendorapi/files.
 ' Collections the driver app, the GPS provider or the vendor fill (driver, checkcar_car, checkcar_result, appcharge,
-' baodao_office, baodao, gps, region, searchtype, chargetype rows with CGID "") are read from these files as they are.
+' baodao_office, baodao, gps, region, carweight, searchtype, chargetype rows with CGID "") are read from these files as they are.
 Imports System.Runtime.CompilerServices
 
 Public Module Store
