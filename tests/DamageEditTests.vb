@@ -147,7 +147,7 @@ Public Class DamageEditTests
         Dim carId = UIProxy.GetPKID(), id = UIProxy.GetPKID()
         Dim pre = UIProxy.GetDataSet("IFM_PRE_LIST", " AND 1=0")
         Dim car = pre.Tables(0).NewRow
-        car("CAR_ID") = carId : car("VIN") = "LDMG" & carId : car("B_DMG") = 1
+        car("CAR_ID") = carId : car("VIN") = "LDMG" & carId : car("B_DMG") = 1 : car("CREATE_DATE") = Now
         pre.Tables(0).Rows.Add(car)
         Dim dmg = UIProxy.GetDataSet("IFM_DAMAGE", " AND 1=0")
         Dim d = dmg.Tables(0).NewRow

@@ -81,6 +81,8 @@ Public Class FreightTests
                                  Return Enumerable.Range(0, v.RowCount).Select(Function(i) v.GetDataRow(i)("VIN").ToString()).Where(Function(x) x.StartsWith("LOS")).ToArray()
                              End Function
                 Assert.Equal({"LOSO" & open}, listed("XtraTabPage1"))
+                Dim heads = Ui.View(Ui.Ctl(uc, "XtraTabPage2").Controls(0), "grdHead")
+                heads.FocusedRowHandle = Enumerable.Range(0, heads.RowCount).First(Function(i) heads.GetDataRow(i)("CUSTOMER").ToString() = "整板客")
                 Assert.Equal({"LOSF" & full}, listed("XtraTabPage2"))
                 DirectCast(Ui.Ctl(uc, "edtFJZT"), DevExpress.XtraEditors.BaseEdit).EditValue = "完结"
                 Ui.Click(uc, "CSearchButton1")

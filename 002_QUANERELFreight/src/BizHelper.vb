@@ -110,7 +110,7 @@ Public Class BizHelper
 
     ''' <summary>An order car can be deleted while it is on no trip and not settled.</summary>
     Public Shared Function canDeleteCar(ByVal carId As String) As String
-        Dim t As DataTable = UIProxy.GetDataSet("IFM_PRE_LIST", " AND CAR_ID = " & Num(carId)).Tables(0)
+        Dim t As DataTable = UIProxy.GetDataSet("ACC_SHORT_ORDER", " AND CAR_ID = " & Num(carId)).Tables(0)
         If t.Rows.Count = 0 Then Return ""
         Dim r As DataRow = t.Rows(0)
         If r("TRANS_ID").ToString <> "" Then Return "车架号[" & r("VIN").ToString & "]已派车，不能删除"

@@ -390,6 +390,7 @@ Partial Public Class frmTransEdit
         Dim ReceiveStream As IO.Stream = myWebResponse.GetResponseStream()
         Dim sr As New IO.StreamReader(ReceiveStream) '读取请求资源返回的数据流
         Dim PrivilegeValue As String = sr.ReadToEnd() '这个就是资源返回的数据
+        myWebResponse.Close() ' frees the connection (two per host) for the next sheet opened
         Return PrivilegeValue
     End Function
 
