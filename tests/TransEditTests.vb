@@ -24,28 +24,37 @@ Public Class TransEditTests
 
 #Region "driving the forms"
     ''' <summary>Answers the modal forms the program opens: on a timer inside their loops, the top form runs the first
-    ''' step waiting for its type. What a step or the UI throws, or a form nobody answers in time, fails the test.</summary>
+    ''' step waiting for its type. Mono does not tick a timer again while its own Tick runs, so each step runs with a
+    ''' fresh timer armed for the forms it opens. What a step or the UI throws, or a form nobody answers in time, fails the test.</summary>
     Private NotInheritable Class Script
         Implements IDisposable
         Private ReadOnly steps As New List(Of KeyValuePair(Of String, Action(Of Form)))
         Private ReadOnly errors As New List(Of String)
         Private ReadOnly deadline As Date = Date.Now.AddSeconds(90)
-        Private WithEvents timer As New Timer With {.Interval = 50}
+        Private ReadOnly timers As New List(Of Timer)
 
         Public Sub New()
             AddHandler Application.ThreadException, AddressOf OnThreadException
-            timer.Start()
+            Arm()
         End Sub
 
         Public Sub [On](ByVal formType As String, ByVal act As Action(Of Form))
             steps.Add(New KeyValuePair(Of String, Action(Of Form))(formType, act))
         End Sub
 
+        Private Function Arm() As Timer
+            Dim t As New Timer With {.Interval = 50}
+            AddHandler t.Tick, AddressOf OnTick
+            timers.Add(t)
+            t.Start()
+            Return t
+        End Function
+
         Private Sub OnThreadException(ByVal sender As Object, ByVal e As Threading.ThreadExceptionEventArgs)
             errors.Add(e.Exception.ToString())
         End Sub
 
-        Private Sub timer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles timer.Tick
+        Private Sub OnTick(ByVal sender As Object, ByVal e As EventArgs)
             Dim top As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Visible AndAlso f.Modal)
             If top Is Nothing Then Return
             If Date.Now > deadline Then
@@ -57,23 +66,33 @@ Public Class TransEditTests
             If i < 0 Then Return
             Dim st = steps(i)
             steps.RemoveAt(i)
+            Dim nested As Timer = Arm()
             Try
                 st.Value.Invoke(top)
             Catch ex As Exception
                 errors.Add(top.GetType().Name & ": " & If(ex.InnerException, ex).ToString())
                 top.Hide()
+            Finally
+                nested.Dispose()
+                timers.Remove(nested)
+                ' Mono's modal loop sees a form closed or hidden from a timer only when a message arrives.
+                If top.IsHandleCreated Then top.BeginInvoke(New MethodInvoker(AddressOf Wake))
             End Try
+        End Sub
+
+        Private Shared Sub Wake()
         End Sub
 
         ''' <summary>Fails on any error, or on a step no form asked for.</summary>
         Public Sub Done()
-            timer.Stop()
             Assert.True(errors.Count = 0, String.Join(vbLf, errors))
             Assert.True(steps.Count = 0, "not opened: " & String.Join(", ", steps.Select(Function(s) s.Key)))
         End Sub
 
         Public Sub Dispose() Implements IDisposable.Dispose
-            timer.Dispose()
+            For Each t As Timer In timers
+                t.Dispose()
+            Next
             RemoveHandler Application.ThreadException, AddressOf OnThreadException
         End Sub
     End Class
@@ -145,8 +164,8 @@ Public Class TransEditTests
             s.On("frmEasyPlan", Sub(f)
                                     plan(s, f)
                                     Click(f, "btnSend")
-                                    Click(f, "CButton2")
                                 End Sub)
+            s.On("frmEasyPlan", Sub(f) Click(f, "CButton2")) ' 关闭, once the sheet it showed is closed
             s.On("frmTransEdit", Sub(f)
                                      id = CType(f, frmTransEdit).transID
                                      sheet(s, CType(f, frmTransEdit))

@@ -24,7 +24,12 @@ Module Program
         listener.Start()
         Console.WriteLine("VendorApi on http://127.0.0.1:" & port & "/, store " & Store.Folder & If(TestMode, " (test mode)", ""))
         Do
-            Serve(listener.GetContext())
+            Dim ctx = listener.GetContext()
+            Try
+                Serve(ctx)
+            Catch ex As Exception ' a client that went away does not stop the service
+                Console.WriteLine(ctx.Request.RawUrl & " -> " & ex.Message)
+            End Try
         Loop
     End Sub
 
