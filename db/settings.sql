@@ -180,6 +180,7 @@ INSERT INTO S_SYS_CODE (TYPE_CODE, CODE_VALUE, SEQ_NO) VALUES ('20004', '转运'
 INSERT INTO S_REPORT_SOURCE (SOURCE_NAME) VALUES ('派车单');
 INSERT INTO S_REPORT_SOURCE (SOURCE_NAME) VALUES ('报销单');
 INSERT INTO S_REPORT_SOURCE (SOURCE_NAME) VALUES ('司机结算单');
+INSERT INTO S_REPORT_SOURCE (SOURCE_NAME) VALUES ('质损单');
 
 -- Grids: GRID_BIZ_TYPE.BIZ_SQL per BizType (CommonHelper.getGridData appends the search condition to the WHERE),
 -- GRID_CAR the shown columns, GRID_ORI the catalogue of fields the grid settings screen offers.

@@ -19,6 +19,8 @@ Namespace TMS.GUI.LogixConnector
             If Regex.IsMatch(s, "^\s*COMMENT\s+ON\b", IC) Then Return Nothing
             s = Regex.Replace(s, "^(\s*DELETE\s+)(?!FROM\b)", "$1FROM ", IC)
             s = Regex.Replace(s, "\bwm_concat\s*\(", "GROUP_CONCAT(", IC)
+            ' Oracle adds days to a date with a number: create_date+30, date_to+1.
+            s = Regex.Replace(s, "\b((?:\w+\.)?(?:sysdate|\w*_date|date_\w+))\s*([-+])\s*(\d+)\b", "$1 $2 INTERVAL $3 DAY", IC)
             If Regex.IsMatch(s, "\(\s*\+\s*\)") Then s = Level(Regex.Replace(s, "\(\s*\+\s*\)", Plus))
             Return Regex.Replace(s, Lit & "(\d+)" & Lit, Function(m) lits(CInt(m.Groups(1).Value)))
         End Function

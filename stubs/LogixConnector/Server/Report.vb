@@ -14,6 +14,8 @@ Namespace TMS.GUI.LogixConnector.Server
                 tables = {({"IFM_JOB_TRANS", "TRANS_ID"}), ({"IFM_PRE_LIST", "TRANS_ID"}), ({"IFM_TRANS_LINE", "TRANS_ID"}), ({"ACC_CHARGE", "TRANS_ID"})}
             ElseIf sourceName = "报销单" Then
                 tables = {({"IFM_JOB_TRANS", "TRANS_ID"}), ({"ACC_EXPENSE", "EXPENSE_ID"}), ({"ACC_CHARGE", "TRANS_ID", "EXPENSE_ID"})}
+            ElseIf sourceName = "质损单" Then
+                tables = {({"IFM_DAMAGE", "DAMAGE_ID"}), ({"IFM_DAMAGE_HX", "DAMAGE_ID"}), ({"IFM_DAMAGE_PAY", "DAMAGE_ID"}), ({"IFM_DAMAGE_PAY2", "DAMAGE_ID"}), ({"IFM_DAMAGE_CAR", "DAMAGE_ID"}), ({"IFM_DAMAGE_LOG", "DAMAGE_ID"})}
             ElseIf sourceName = "司机结算单" Then
                 tables = {({"IFM_JS", "JS_ID"}), ({"IFM_JS_INFO", "JS_ID"})}
             ElseIf If(sourceName, "").StartsWith("自定义报销-") Then
