@@ -108,7 +108,8 @@ Namespace TMS.GUI.Control
                 If car("CALC_MATH").ToString.Trim <> "" Then
                     v = EvalFormula(car("CALC_MATH").ToString, row)
                 Else
-                    v = UIProxy.GetSingleValBySQL(FillRow(car("CALC_SQL").ToString, row))
+                    Dim t = QueryRow(car("CALC_SQL").ToString, row).Tables(0)
+                    v = If(t.Rows.Count = 0 OrElse t.Columns.Count = 0, "", Convert.ToString(t.Rows(0)(0)))
                 End If
                 v = ToColumnType(v, row.Table.Columns(f).DataType)
             Catch ex As Exception When TypeOf ex Is ArithmeticException OrElse TypeOf ex Is InvalidCastException OrElse TypeOf ex Is FormatException
@@ -123,14 +124,29 @@ Namespace TMS.GUI.Control
             Return Convert.ChangeType(v, type, CultureInfo.InvariantCulture)
         End Function
 
-        ''' <summary>A script with each [FIELD] (or [caption]) replaced by the row's value as text.</summary>
-        Private Function FillRow(sql As String, row As DataRow) As String
-            Return Regex.Replace(sql, "\[([^\]]+)\]", Function(m)
-                                                            Dim f = ResolveField(m.Groups(1).Value, row.Table)
-                                                            If f Is Nothing Then Return m.Value
-                                                            Dim v = row(f)
-                                                            Return If(TypeOf v Is Date, CDate(v).ToString("yyyy-MM-dd HH:mm:ss"), v.ToString).Replace("'", "''")
-                                                        End Function)
+        ''' <summary>Runs a script whose [FIELD] (or [caption]) placeholders take the row's values as parameters: a bare
+        ''' one the value, one inside a quoted text its text ('a[F]b' runs as ('a' || @p0 || 'b')).</summary>
+        Private Function QueryRow(sql As String, row As DataRow) As DataSet
+            Dim values As New List(Of Object)
+            Dim param = Function(m As Match, asText As Boolean) As String
+                            Dim f = ResolveField(m.Groups(1).Value, row.Table)
+                            If f Is Nothing Then Return m.Value
+                            Dim v = row(f)
+                            values.Add(If(Not asText, v, If(TypeOf v Is Date, CDate(v).ToString("yyyy-MM-dd HH:mm:ss"), v.ToString)))
+                            Return "@p" & (values.Count - 1).ToString()
+                        End Function
+            sql = Regex.Replace(sql, "'(?:[^']|'')*'|\[([^\]]+)\]",
+                Function(m)
+                    If m.Groups(1).Success Then Return param(m, False)
+                    Dim parts = Regex.Split(m.Value.Substring(1, m.Length - 2), "(\[[^\]]+\])").Where(Function(x) x <> "").
+                        Select(Function(x)
+                                   Dim p = If(x.StartsWith("["), param(Regex.Match(x, "\[([^\]]+)\]"), True), x)
+                                   Return If(p <> x, p, "'" & x & "'")
+                               End Function).ToList()
+                    If Not parts.Any(Function(x) x.StartsWith("@")) Then Return m.Value
+                    Return If(parts.Count = 1, parts(0), "(" & String.Join(" || ", parts) & ")")
+                End Function)
+            Return Query(sql, values.ToArray())
         End Function
 
         ''' <summary>A column of the table named by field or by its GRID_CAR caption.</summary>

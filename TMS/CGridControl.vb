@@ -539,7 +539,7 @@ Namespace TMS.GUI.Control
                 Dim cb = TryCast(col?.ColumnEdit, RepositoryItemComboBox)
                 If cb Is Nothing Then Continue For
                 cb.Items.Clear()
-                cb.Items.AddRange(ColumnValues(Query(FillRow(car("DROP_SQL").ToString, row))).ToArray())
+                cb.Items.AddRange(ColumnValues(QueryRow(car("DROP_SQL").ToString, row)).ToArray())
             Next
         End Sub
 

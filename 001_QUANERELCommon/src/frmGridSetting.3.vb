@@ -376,9 +376,9 @@ Partial Public Class frmGridSetting
         If MessageBox.Show("写入后将替换表格 " & bizType & " 的SQL和列设置，是否继续？", "提示", MessageBoxButtons.YesNo) <> DialogResult.Yes Then
             Return
         End If
-        Dim dsW As DataSet = UIProxy.GetDataSet("GRID_BIZ_TYPE", " AND BIZ_TYPE='" & bizType & "'")
-        dsW.Merge(UIProxy.GetDataSet("GRID_CAR", " AND BIZ_TYPE='" & bizType & "'"))
-        dsW.Merge(UIProxy.GetDataSet("GRID_COLOR", " AND COL_ID IN (SELECT INTER_ID FROM GRID_CAR WHERE BIZ_TYPE='" & bizType & "')"))
+        Dim dsW As DataSet = UIProxy.GetDataSet("GRID_BIZ_TYPE", " AND BIZ_TYPE=@p0", bizType)
+        dsW.Merge(UIProxy.GetDataSet("GRID_CAR", " AND BIZ_TYPE=@p0", bizType))
+        dsW.Merge(UIProxy.GetDataSet("GRID_COLOR", " AND COL_ID IN (SELECT INTER_ID FROM GRID_CAR WHERE BIZ_TYPE=@p0)", bizType))
         Dim biz As DataRow
         If dsW.Tables("GRID_BIZ_TYPE").Rows.Count = 0 Then
             biz = dsW.Tables("GRID_BIZ_TYPE").NewRow
@@ -465,7 +465,7 @@ Partial Public Class frmGridSetting
 
     ''' <summary>Custom amount fields (成本, 收入, 油 or 里程) of one table, which the generated SQL carries.</summary>
     Private Function getAmountFields(tableName As String) As DataTable
-        Return UIProxy.GetDataSet("GRID_NEW_FIELD", " AND FIELD_TABLE = '" & tableName & "' AND (B_AP = 1 OR B_AR = 1 OR B_OIL = 1 OR B_METERS = 1) ORDER BY FIELD_ID").Tables(0)
+        Return UIProxy.GetDataSet("GRID_NEW_FIELD", " AND FIELD_TABLE = @p0 AND (B_AP = 1 OR B_AR = 1 OR B_OIL = 1 OR B_METERS = 1) ORDER BY FIELD_ID", tableName).Tables(0)
     End Function
 
     Private Function newFieldCol(dr As DataRow, tableName As String) As myCol

@@ -36,8 +36,8 @@ Public Class BizHelper
     ''' <summary>The trip and its cars as frmPayOil.SendWeiXinOne sends them: {"IFM_JOB_TRANS":[{…}],"IFM_PRE_LIST":[{…},…]},
     ''' each car the app still holds but the trip no longer has sent as {CAR_ID, TRANS_ID, B_DEL "1"}.</summary>
     Private Shared Function TransJson(ByVal transId As String) As String
-        Dim ds As DataSet = UIProxy.GetDataSet("IFM_JOB_TRANS", " AND TRANS_ID = " & Num(transId))
-        Dim cars As DataTable = UIProxy.GetDataSet("IFM_PRE_LIST", " AND TRANS_ID = " & Num(transId) & " ORDER BY SEQ_NO").Tables(0)
+        Dim ds As DataSet = UIProxy.GetDataSet("IFM_JOB_TRANS", " AND TRANS_ID = @p0", Num(transId))
+        Dim cars As DataTable = UIProxy.GetDataSet("IFM_PRE_LIST", " AND TRANS_ID = @p0 ORDER BY SEQ_NO", Num(transId)).Tables(0)
         cars.Columns.Add("B_DEL")
         Dim sent As JObject = AskJson("api4.php", "getTransAndVin", {"tms_trans_id", transId})
         If CStr(sent("status")) = "ok" Then
@@ -54,27 +54,27 @@ Public Class BizHelper
 #End Region
 
 #Region "database helpers"
-    ''' <summary>A key as an SQL number literal ("0" when it is not one).</summary>
-    Private Shared Function Num(ByVal v As Object) As String
+    ''' <summary>A key as a number (0 when it is not one).</summary>
+    Private Shared Function Num(ByVal v As Object) As Decimal
         Dim d As Decimal
-        If Decimal.TryParse(Convert.ToString(v).Trim, NumberStyles.Integer, CultureInfo.InvariantCulture, d) Then Return d.ToString(CultureInfo.InvariantCulture)
-        Return "0"
+        If Decimal.TryParse(Convert.ToString(v).Trim, NumberStyles.Integer, CultureInfo.InvariantCulture, d) Then Return d
+        Return 0
     End Function
 
     Private Shared Function Lit(ByVal v As String) As String
         Return "'" & If(v, "").Replace("'", "''") & "'"
     End Function
 
-    Private Shared Function Count(ByVal sql As String) As Integer
-        Return CInt(Val(UIProxy.GetSingleValBySQL(sql)))
+    ''' <summary>The count a SELECT COUNT(*) gives, its @p0 being value.</summary>
+    Private Shared Function Count(ByVal sql As String, ByVal value As Object) As Integer
+        Return CInt(UIProxy.GetDataSetBySql(sql, value).Tables(0).Rows(0)(0))
     End Function
 
     ''' <summary>"" unless a car of the trip is settled with the carrier or the customer or sits on a driver settlement.</summary>
     Private Shared Function Settled(ByVal transId As String, ByVal action As String) As String
-        Dim cars As String = "SELECT CAR_ID FROM IFM_PRE_LIST WHERE TRANS_ID = " & Num(transId)
-        If Count("SELECT COUNT(*) FROM IFM_PRE_LIST WHERE TRANS_ID = " & Num(transId) & " AND AP_ID IS NOT NULL") > 0 Then Return "已和承运商结算，不能" & action
-        If Count("SELECT COUNT(*) FROM IFM_PRE_LIST WHERE TRANS_ID = " & Num(transId) & " AND TAX_ID IS NOT NULL") > 0 Then Return "已和客户结算，不能" & action
-        If Count("SELECT COUNT(*) FROM IFM_JS_INFO WHERE CAR_ID IN (" & cars & ")") > 0 Then Return "已生成司机结算单，不能" & action
+        If Count("SELECT COUNT(*) FROM IFM_PRE_LIST WHERE TRANS_ID = @p0 AND AP_ID IS NOT NULL", Num(transId)) > 0 Then Return "已和承运商结算，不能" & action
+        If Count("SELECT COUNT(*) FROM IFM_PRE_LIST WHERE TRANS_ID = @p0 AND TAX_ID IS NOT NULL", Num(transId)) > 0 Then Return "已和客户结算，不能" & action
+        If Count("SELECT COUNT(*) FROM IFM_JS_INFO WHERE CAR_ID IN (SELECT CAR_ID FROM IFM_PRE_LIST WHERE TRANS_ID = @p0)", Num(transId)) > 0 Then Return "已生成司机结算单，不能" & action
         Return ""
     End Function
 #End Region
@@ -84,7 +84,7 @@ Public Class BizHelper
     Public Shared Function CanEditSupplier(ByVal transId As String) As String
         Dim s As String = Settled(transId, "修改承运人")
         If s <> "" Then Return s
-        If Count("SELECT COUNT(*) FROM ACC_DRIVER_PAY WHERE TRANS_ID = " & Num(transId)) > 0 Then Return "已给司机打款，不能修改承运人"
+        If Count("SELECT COUNT(*) FROM ACC_DRIVER_PAY WHERE TRANS_ID = @p0", Num(transId)) > 0 Then Return "已给司机打款，不能修改承运人"
         Return ""
     End Function
 
@@ -92,14 +92,14 @@ Public Class BizHelper
     Public Shared Function CanDeleteTrans(ByVal transId As String) As String
         Dim s As String = Settled(transId, "删除")
         If s <> "" Then Return s
-        If Count("SELECT COUNT(*) FROM ACC_DRIVER_PAY WHERE TRANS_ID = " & Num(transId)) > 0 Then Return "已给司机打款，不能删除"
-        If Count("SELECT COUNT(*) FROM ACC_CHARGE WHERE TRANS_ID = " & Num(transId) & " AND (B_EXPENSE = 1 OR EXPENSE_ID IS NOT NULL)") > 0 Then Return "已有费用报销，不能删除"
+        If Count("SELECT COUNT(*) FROM ACC_DRIVER_PAY WHERE TRANS_ID = @p0", Num(transId)) > 0 Then Return "已给司机打款，不能删除"
+        If Count("SELECT COUNT(*) FROM ACC_CHARGE WHERE TRANS_ID = @p0 AND (B_EXPENSE = 1 OR EXPENSE_ID IS NOT NULL)", Num(transId)) > 0 Then Return "已有费用报销，不能删除"
         Return ""
     End Function
 
     ''' <summary>Another trip can be merged into this one while it exists and is not settled.</summary>
     Public Shared Function canBeCombine(ByVal transId As String) As String
-        If Count("SELECT COUNT(*) FROM IFM_JOB_TRANS WHERE TRANS_ID = " & Num(transId)) = 0 Then Return "派车单不存在或未保存"
+        If Count("SELECT COUNT(*) FROM IFM_JOB_TRANS WHERE TRANS_ID = @p0", Num(transId)) = 0 Then Return "派车单不存在或未保存"
         Return Settled(transId, "合并")
     End Function
 
@@ -110,7 +110,7 @@ Public Class BizHelper
 
     ''' <summary>An order car can be deleted while it is on no trip and not settled.</summary>
     Public Shared Function canDeleteCar(ByVal carId As String) As String
-        Dim t As DataTable = UIProxy.GetDataSet("ACC_SHORT_ORDER", " AND CAR_ID = " & Num(carId)).Tables(0)
+        Dim t As DataTable = UIProxy.GetDataSet("ACC_SHORT_ORDER", " AND CAR_ID = @p0", Num(carId)).Tables(0)
         If t.Rows.Count = 0 Then Return ""
         Dim r As DataRow = t.Rows(0)
         If r("TRANS_ID").ToString <> "" Then Return "车架号[" & r("VIN").ToString & "]已派车，不能删除"
@@ -121,7 +121,7 @@ Public Class BizHelper
     ''' <summary>A plate registered with drivers (IFM_TRUCK_DRIVER) must go with its carrier; the own fleet's carrier is GM_CONFIG GROUP_NAME.</summary>
     Public Shared Function checkTruckNo(ByVal truckNo As String, ByVal groupName As String) As String
         Dim own As String = CommonHelper.GetGmConfig(GmConfig.GROUP_NAME)
-        Dim t As DataTable = CommonHelper.GetDataBySql("SELECT DISTINCT NVL(SUPPLIER_NAME, " & Lit(own) & ") SUPPLIER_NAME FROM IFM_TRUCK_DRIVER WHERE TRUCK_NO = " & Lit(truckNo.Trim), "T").Tables(0)
+        Dim t As DataTable = UIProxy.GetDataSetBySql("SELECT DISTINCT NVL(SUPPLIER_NAME, @p0) SUPPLIER_NAME FROM IFM_TRUCK_DRIVER WHERE TRUCK_NO = @p1", own, truckNo.Trim).Tables(0)
         If t.Rows.Count = 0 OrElse t.Select("SUPPLIER_NAME = " & Lit(groupName)).Length > 0 Then Return ""
         Return "车牌号[" & truckNo & "]登记的承运单位是[" & t.Rows(0)("SUPPLIER_NAME").ToString & "]，与承运单位[" & groupName & "]不符"
     End Function
@@ -131,7 +131,7 @@ Public Class BizHelper
         Dim no As String = "[" & transRow("TRANS_NO").ToString & "]"
         Dim lastStatus As String = UIProxy.GetSingleValBySQL("SELECT STATUS_NAME FROM S_APPROVE_CONFIG WHERE STATUS_CODE = (SELECT MAX(STATUS_CODE) FROM S_APPROVE_CONFIG)")
         If lastStatus <> "" AndAlso transRow("APPROVE_STATUS").ToString = lastStatus Then Return no & "已" & lastStatus & "，不能再审批"
-        If Count("SELECT COUNT(*) FROM IFM_JS_INFO WHERE CAR_ID IN (SELECT CAR_ID FROM IFM_PRE_LIST WHERE TRANS_ID = " & Num(transRow("TRANS_ID")) & ")") > 0 Then Return no & "已生成司机结算单，不能审批报销"
+        If Count("SELECT COUNT(*) FROM IFM_JS_INFO WHERE CAR_ID IN (SELECT CAR_ID FROM IFM_PRE_LIST WHERE TRANS_ID = @p0)", Num(transRow("TRANS_ID"))) > 0 Then Return no & "已生成司机结算单，不能审批报销"
         Return ""
     End Function
 #End Region
@@ -164,7 +164,7 @@ Public Class BizHelper
         district = "" : city = "" : province = ""
         If place Is Nothing OrElse place.Trim = "" Then Return
         Dim key As String = place.Trim
-        Dim rows() As DataRow = If(cache Is Nothing, UIProxy.GetDataSet("S_API_ADDRESS", " AND ADDRESS = " & Lit(key)).Tables(0).Select(), cache.Select("ADDRESS = " & Lit(key)))
+        Dim rows() As DataRow = If(cache Is Nothing, UIProxy.GetDataSet("S_API_ADDRESS", " AND ADDRESS = @p0", key).Tables(0).Select(), cache.Select("ADDRESS = " & Lit(key)))
         If rows.Length > 0 Then
             district = rows(0)("AREA").ToString : city = rows(0)("CITY").ToString : province = rows(0)("PROVINCE").ToString
             Return

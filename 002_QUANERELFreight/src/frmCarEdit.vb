@@ -20,7 +20,7 @@ Public Class frmCarEdit
         CommonHelper.InitTScomboBoxEdit(CComboBoxEdit1, "TS_CUSTOMER")
         CommonHelper.InitTScomboBoxEdit(CComboBoxEdit3, "TS_BRAND")
         Dim id As String = Val(carId).ToString()
-        ds = UIProxy.GetDataSet("IFM_PRE_LIST", " AND CAR_ID = " & id)
+        ds = UIProxy.GetDataSet("IFM_PRE_LIST", " AND CAR_ID = @p0", id)
         BindFields(Me, ds)
         CSaveButton1.Enabled = ds.Tables(0).Rows.Count > 0
         Dim fields() As String = {"SEQ_NO", "POL", "DEL", "TRANS_BY", "GROUP_NAME", "DRIVER", "TRUCK_NO", "TRANS_NO", "REMARK"}
@@ -28,7 +28,7 @@ Public Class frmCarEdit
         For i As Integer = 0 To fields.Length - 1
             cols(i).FieldName = fields(i)
         Next
-        grdList.DataSource = CommonHelper.GetDataBySql("SELECT IFM_PRE_LIST.SEQ_NO,IFM_PRE_LIST.POL,NVL(IFM_PRE_LIST.POD,IFM_PRE_LIST.DEL) DEL,IFM_PRE_LIST.TRANS_BY,IFM_JOB_TRANS.GROUP_NAME,IFM_JOB_TRANS.DRIVER,IFM_JOB_TRANS.TRUCK_NO,IFM_JOB_TRANS.TRANS_NO,IFM_JOB_TRANS.REMARK FROM IFM_PRE_LIST,IFM_JOB_TRANS WHERE IFM_PRE_LIST.TRANS_ID = IFM_JOB_TRANS.TRANS_ID AND (IFM_PRE_LIST.CAR_ID = " & id & " OR IFM_PRE_LIST.VIN_ID = " & id & ") ORDER BY IFM_PRE_LIST.SEQ_NO", "IFM_PRE_LIST").Tables(0)
+        grdList.DataSource = UIProxy.GetDataSetBySql("SELECT IFM_PRE_LIST.SEQ_NO,IFM_PRE_LIST.POL,NVL(IFM_PRE_LIST.POD,IFM_PRE_LIST.DEL) DEL,IFM_PRE_LIST.TRANS_BY,IFM_JOB_TRANS.GROUP_NAME,IFM_JOB_TRANS.DRIVER,IFM_JOB_TRANS.TRUCK_NO,IFM_JOB_TRANS.TRANS_NO,IFM_JOB_TRANS.REMARK FROM IFM_PRE_LIST,IFM_JOB_TRANS WHERE IFM_PRE_LIST.TRANS_ID = IFM_JOB_TRANS.TRANS_ID AND (IFM_PRE_LIST.CAR_ID = @p0 OR IFM_PRE_LIST.VIN_ID = @p1) ORDER BY IFM_PRE_LIST.SEQ_NO", id, id).Tables(0)
     End Sub
 
     Private Sub CSaveButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CSaveButton1.Click

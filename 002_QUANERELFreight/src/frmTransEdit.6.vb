@@ -142,7 +142,7 @@ Partial Public Class frmTransEdit
             If dt.Select("GROUP_NAME='" & r("GROUP_NAME").ToString.Replace("'", "''") & "'").Length > 0 Then
                 Dim dr As DataRow = dt.Select("GROUP_NAME='" & r("GROUP_NAME").ToString.Replace("'", "''") & "'")(0)
                 r("APP_WAIXIE_ID") = dr("WAIXIE_ID")
-                UIProxy.ExeSql("UPDATE IFM_JOB_TRANS SET  APP_WAIXIE_ID=" & r("APP_WAIXIE_ID").ToString & " where trans_id =" & r("TRANS_ID").ToString)
+                UIProxy.ExeSql("UPDATE IFM_JOB_TRANS SET  APP_WAIXIE_ID=@p0 where trans_id =@p1", r("APP_WAIXIE_ID"), r("TRANS_ID"))
                 r.AcceptChanges()
             End If
         End If
@@ -150,7 +150,7 @@ Partial Public Class frmTransEdit
             Dim strErr As String = BizHelper.SendWaixieOne(r("TRANS_ID").ToString)
             If strErr = "ok" Then
                 '外协不会同步小程序
-                If UIProxy.ExeSql("UPDATE IFM_JOB_TRANS SET STATUS = '已发送',B_WAIXIE=1,B_APP = NULL  where trans_id =" & r("TRANS_ID").ToString) Then
+                If UIProxy.ExeSql("UPDATE IFM_JOB_TRANS SET STATUS = '已发送',B_WAIXIE=1,B_APP = NULL  where trans_id =@p0", r("TRANS_ID")) Then
                     r("STATUS") = "已发送"
                     r("B_WAIXIE") = 1
                     r("B_APP") = DBNull.Value
@@ -170,7 +170,7 @@ Partial Public Class frmTransEdit
                 r("B_APP") = 1
                 r("B_WAIXIE") = DBNull.Value
                 r.AcceptChanges()
-                UIProxy.ExeSql("UPDATE IFM_JOB_TRANS SET B_APP =1,B_WAIXIE = NULL, APP_USER_ID = " & r("APP_USER_ID").ToString & " WHERE TRANS_ID =" & r("TRANS_ID").ToString)
+                UIProxy.ExeSql("UPDATE IFM_JOB_TRANS SET B_APP =1,B_WAIXIE = NULL, APP_USER_ID = @p0 WHERE TRANS_ID =@p1", r("APP_USER_ID"), r("TRANS_ID"))
             End If
         End If
         Dim sErr As String = BizHelper.SendWeiXinOne(r("TRANS_ID").ToString)
@@ -179,7 +179,7 @@ Partial Public Class frmTransEdit
         ElseIf sErr = r("TRANS_ID").ToString Or (sErr = "" AndAlso r("APP_USER_ID").ToString = "" AndAlso r("GROUP_NAME").ToString <> groupName) Then
             ' The first send also moves 未发送 to 已发送.
             Dim setStatus As String = If(r("STATUS").ToString = "未发送", "STATUS = '已发送',", "")
-            If UIProxy.ExeSql("UPDATE IFM_JOB_TRANS SET " & setStatus & "B_APP=1,B_WAIXIE = NULL  where trans_id =" & r("TRANS_ID").ToString) Then
+            If UIProxy.ExeSql("UPDATE IFM_JOB_TRANS SET " & setStatus & "B_APP=1,B_WAIXIE = NULL  where trans_id =@p0", r("TRANS_ID")) Then
                 If setStatus <> "" Then r("STATUS") = "已发送"
                 r("B_APP") = 1
                 r("B_WAIXIE") = DBNull.Value
@@ -385,7 +385,7 @@ Partial Public Class frmTransEdit
         If f.ShowDialog() <> Windows.Forms.DialogResult.OK OrElse f.SelRows Is Nothing Then Return
         For Each row As DataRow In f.SelRows
             ' As BindData's addRows: only a car still in the pool is claimed (CAR_ID is a number).
-            Dim dt As DataTable = UIProxy.GetDataSet("IFM_PRE_LIST", " AND TRANS_ID IS NULL AND CAR_ID = " & CLng(row("CAR_ID")).ToString()).Tables(0)
+            Dim dt As DataTable = UIProxy.GetDataSet("IFM_PRE_LIST", " AND TRANS_ID IS NULL AND CAR_ID = @p0", CLng(row("CAR_ID"))).Tables(0)
             If dt.Rows.Count > 0 Then
                 dt.Rows(0)("TRANS_ID") = id
                 ds.Tables("IFM_PRE_LIST").Merge(dt)

@@ -47,14 +47,14 @@ Partial Public Class ucContractDetailAp
 
     Sub EditData()
         '第一个表数据是合同信息，仅有1行记录，第二个表数据为合同详细信息
-        Dim sql As String = "SELECT A.*,(SELECT CONTRACT_NO FROM S_CONTRACT WHERE CONTRACT_ID=A.PARENT_ID AND ROWNUM=1) AS PARENT_CONTRACT_NO FROM S_CONTRACT A WHERE A.CONTRACT_ID='" & Replace(Me.ID, "'", "''") & "' "
-        ds = UIProxy.ExecuteQuery("CommonBiz", "GetDataBySql", sql)
+        Dim sql As String = "SELECT A.*,(SELECT CONTRACT_NO FROM S_CONTRACT WHERE CONTRACT_ID=A.PARENT_ID AND ROWNUM=1) AS PARENT_CONTRACT_NO FROM S_CONTRACT A WHERE A.CONTRACT_ID=@p0 "
+        ds = UIProxy.GetDataSetBySql(sql, Me.ID)
         ds.Tables(0).TableName = "S_CONTRACT"
         ds.Tables(0).Columns.Add("DAY_LEFT")
         If ds.Tables(0).Rows(0).Item("END_DATE").ToString <> "" Then
             ds.Tables(0).Rows(0).Item("DAY_LEFT") = DateDiff(DateInterval.Day, Date.Now, CDate(ds.Tables(0).Rows(0).Item("END_DATE")))
         End If
-        ds.Merge(UIProxy.ExecuteQuery("CommonBiz", "GetDataBySql", "SELECT 0 AS B_SEL, S_CONTRACT_RULE.* FROM S_CONTRACT_RULE WHERE  CONTRACT_ID='" & Replace(Me.ID, "'", "''") & "' ").Tables(0))
+        ds.Merge(UIProxy.GetDataSetBySql("SELECT 0 AS B_SEL, S_CONTRACT_RULE.* FROM S_CONTRACT_RULE WHERE  CONTRACT_ID=@p0 ", Me.ID).Tables(0))
         ds.Tables(1).TableName = "S_CONTRACT_RULE"
         ds.AcceptChanges()
     End Sub
@@ -97,7 +97,7 @@ Partial Public Class ucContractDetailAp
         '检查合同号
         Dim ContractNo As String = ds.Tables("S_CONTRACT").Rows(0).Item("CONTRACT_NO").ToString
         Dim contractId As String = ds.Tables("S_CONTRACT").Rows(0).Item("CONTRACT_ID").ToString
-        Dim cmdText As String = UIProxy.GetSingleValBySQL("SELECT COUNT(*) FROM S_CONTRACT WHERE CONTRACT_NO = '" & Replace(ContractNo, "'", "''") & "' AND CONTRACT_ID<>'" & Replace(contractId, "'", "''") & "'")
+        Dim cmdText As String = UIProxy.GetDataSetBySql("SELECT COUNT(*) FROM S_CONTRACT WHERE CONTRACT_NO = @p0 AND CONTRACT_ID<>@p1", ContractNo, contractId).Tables(0).Rows(0)(0).ToString
         If cmdText <> "0" Then ShowAlertMsg("合同号存在重复") : Exit Sub
         '检查主合同号（本界面没有主合同号的输入框，仍按载入的值检查）
         Dim parentContractNo As String = ds.Tables("S_CONTRACT").Rows(0).Item("PARENT_CONTRACT_NO").ToString
@@ -108,7 +108,8 @@ Partial Public Class ucContractDetailAp
                 ShowAlertMsg("主合同号不能和本合同号相同")
                 Exit Sub
             End If
-            Dim parentId As String = UIProxy.GetSingleValBySQL("SELECT CONTRACT_ID FROM S_CONTRACT WHERE CONTRACT_NO = '" & Replace(parentContractNo, "'", "''") & "'")
+            Dim parents As DataTable = UIProxy.GetDataSetBySql("SELECT CONTRACT_ID FROM S_CONTRACT WHERE CONTRACT_NO = @p0", parentContractNo).Tables(0)
+            Dim parentId As String = If(parents.Rows.Count = 0, "", parents.Rows(0)(0).ToString)
             If parentId = "" Then
                 ShowAlertMsg("主合同号不存在，请检查")
                 Exit Sub
@@ -119,10 +120,10 @@ Partial Public Class ucContractDetailAp
         '先保存数据
         If UIProxy.UpdateDataSet(ds) AndAlso UIProxy.UpdateDataSet(dsAtt) Then
             '给合同重新赋值品牌
-            Dim sql As String = "SELECT replace(WM_CONCAT(DISTINCT BRAND),',','/') BRAND FROM S_CONTRACT_RULE WHERE CONTRACT_ID = '" & Replace(Me.ID, "'", "''") & "'"
-            Dim strBrand As String = UIProxy.GetSingleValBySQL(sql)
+            Dim sql As String = "SELECT replace(WM_CONCAT(DISTINCT BRAND),',','/') BRAND FROM S_CONTRACT_RULE WHERE CONTRACT_ID = @p0"
+            Dim strBrand As String = UIProxy.GetDataSetBySql(sql, Me.ID).Tables(0).Rows(0)(0).ToString
             ds.Tables("S_CONTRACT").Rows(0).Item("BRAND") = strBrand
-            UIProxy.ExeSql("UPDATE S_CONTRACT SET BRAND = '" & Replace(strBrand, "'", "''") & "' WHERE CONTRACT_ID = '" & Replace(Me.ID, "'", "''") & "'")
+            UIProxy.ExeSql("UPDATE S_CONTRACT SET BRAND = @p0 WHERE CONTRACT_ID = @p1", strBrand, Me.ID)
             ds.AcceptChanges()
             ShowNormalMsg("保存成功")
             Me.RefreshName()

@@ -107,7 +107,7 @@ Partial Public Class ucContractDetailAp
 #Region "附件"
 
     Private Sub getAtt()
-        dsAtt = UIProxy.GetDataSet("IFM_TRUCK_DRIVER_ATTACHMENT", " AND ITEM_ID='" & Replace(ID, "'", "''") & "' order by seq_no ")
+        dsAtt = UIProxy.GetDataSet("IFM_TRUCK_DRIVER_ATTACHMENT", " AND ITEM_ID=@p0 order by seq_no ", ID)
         CGridControl1.DataSource = dsAtt.Tables(0)
     End Sub
 
@@ -123,13 +123,8 @@ Partial Public Class ucContractDetailAp
             Dim shortAttName As String = attName.Substring(0, attName.LastIndexOf("."))
             Dim postFix As String = attName.Substring(attName.LastIndexOf(".") + 1)
             If Not (UIProxy.UploadFile(fname, "\Attachment\" & attID & "." & postFix) AndAlso
-                    UIProxy.ExecuteNonQuerySQL("CommonBiz", "ExeSql", New Object() {
-                        "insert into IFM_TRUCK_DRIVER_ATTACHMENT (ATTACHMENT_ID,ITEM_ID,NAME,POSTFIX) values(" _
-                        & "'" & Replace(attID, "'", "''") & "'" _
-                        & ",'" & Replace(ID, "'", "''") & "'" _
-                        & ",'" & Replace(shortAttName, "'", "''") & "'" _
-                        & ",'" & Replace(postFix, "'", "''") & "'" _
-                        & ")"})) Then re = False
+                    UIProxy.ExeSql("insert into IFM_TRUCK_DRIVER_ATTACHMENT (ATTACHMENT_ID,ITEM_ID,NAME,POSTFIX) values(@p0,@p1,@p2,@p3)",
+                                   attID, ID, shortAttName, postFix)) Then re = False
         Next
         If re Then
             MessageBox.Show("上传完成", "提示", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -149,9 +144,7 @@ Partial Public Class ucContractDetailAp
         Dim postFix As String = attName.Substring(attName.LastIndexOf(".") + 1)
         ' The replacement keeps the ATTACHMENT_ID; only the stored extension changes.
         If UIProxy.UploadFile(dlg.FileName, "\Attachment\" & attID & "." & postFix) AndAlso
-           UIProxy.ExecuteNonQuerySQL("CommonBiz", "ExeSql", New Object() {
-               "update IFM_TRUCK_DRIVER_ATTACHMENT set postfix='" & Replace(postFix, "'", "''") & "'" _
-               & " where attachment_id='" & Replace(attID, "'", "''") & "'"}) Then
+           UIProxy.ExeSql("update IFM_TRUCK_DRIVER_ATTACHMENT set postfix=@p0 where attachment_id=@p1", postFix, attID) Then
             ' Drop the cached local copy, which a failed download on double-click would otherwise open.
             Dim tempFile As String = Application.StartupPath & "\Temp\" & attID & "." & postFix
             If IO.File.Exists(tempFile) Then IO.File.Delete(tempFile)
@@ -167,7 +160,7 @@ Partial Public Class ucContractDetailAp
         If dr Is Nothing Then Return
         If MessageBox.Show("确定要删除这个文件吗", "提示", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
             Dim fileName As String = dr("ATTACHMENT_ID") & "." & dr("POSTFIX")
-            If UIProxy.ExeSql("delete from IFM_TRUCK_DRIVER_ATTACHMENT where attachment_id='" & Replace(dr("ATTACHMENT_ID").ToString(), "'", "''") & "'") Then
+            If UIProxy.ExeSql("delete from IFM_TRUCK_DRIVER_ATTACHMENT where attachment_id=@p0", dr("ATTACHMENT_ID")) Then
                 dr.Delete()
                 dsAtt.AcceptChanges()
                 UIProxy.DeleteServerFile("\Attachment\" & fileName)

@@ -363,17 +363,18 @@ Partial Public Class ucPreOrder
     ''' </summary>
     Private Sub RefreshData(Optional ByVal preid As String = "")
         Dim sqlArg As String
+        Dim args As New List(Of Object)
         If preid <> "" Then
-            sqlArg = " AND PRE_ID = " & Val(preid).ToString()
+            sqlArg = " AND PRE_ID = @p0" : args.Add(Val(preid))
         Else
-            sqlArg = " AND TO_CHAR(CREATE_DATE,'yyyy-MM-dd')" & If(chkTo.Checked, ">=", "=") & "'" & txtCreateDate.Text.Replace("'", "''") & "'"
-            If chkTo.Checked AndAlso edtDateTo.Text <> "" Then sqlArg &= " AND TO_CHAR(CREATE_DATE,'yyyy-MM-dd')<='" & edtDateTo.Text.Replace("'", "''") & "'"
-            If edtCreateBy.Text.Trim <> "" Then sqlArg &= " AND CREATE_BY='" & edtCreateBy.Text.Trim.Replace("'", "''") & "'"
+            sqlArg = " AND TO_CHAR(CREATE_DATE,'yyyy-MM-dd')" & If(chkTo.Checked, ">=", "=") & "@p0" : args.Add(txtCreateDate.Text)
+            If chkTo.Checked AndAlso edtDateTo.Text <> "" Then sqlArg &= " AND TO_CHAR(CREATE_DATE,'yyyy-MM-dd')<=@p" & args.Count : args.Add(edtDateTo.Text)
+            If edtCreateBy.Text.Trim <> "" Then sqlArg &= " AND CREATE_BY=@p" & args.Count : args.Add(edtCreateBy.Text.Trim)
         End If
-        ds = UIProxy.ExecuteQuery("CommonBiz", "GetDataBySql", "SELECT IFM_PRE_HEAD.*,(SELECT COUNT(*) FROM IFM_PRE_LIST WHERE IFM_PRE_LIST.PRE_ID=IFM_PRE_HEAD.PRE_ID) DAORU," &
-            "(SELECT COUNT(*) FROM IFM_PRE_LIST WHERE IFM_PRE_LIST.PRE_ID=IFM_PRE_HEAD.PRE_ID AND IFM_PRE_LIST.TRANS_ID IS NOT NULL) FAYUN FROM IFM_PRE_HEAD WHERE 1=1" & sqlArg)
+        ds = UIProxy.GetDataSetBySql("SELECT IFM_PRE_HEAD.*,(SELECT COUNT(*) FROM IFM_PRE_LIST WHERE IFM_PRE_LIST.PRE_ID=IFM_PRE_HEAD.PRE_ID) DAORU," &
+            "(SELECT COUNT(*) FROM IFM_PRE_LIST WHERE IFM_PRE_LIST.PRE_ID=IFM_PRE_HEAD.PRE_ID AND IFM_PRE_LIST.TRANS_ID IS NOT NULL) FAYUN FROM IFM_PRE_HEAD WHERE 1=1" & sqlArg, args.ToArray())
         ds.Tables(0).TableName = "IFM_PRE_HEAD"
-        ds.Merge(UIProxy.GetDataSet("IFM_PRE_LIST", " AND PRE_ID IN (SELECT PRE_ID FROM IFM_PRE_HEAD WHERE 1=1" & sqlArg & ")"))
+        ds.Merge(UIProxy.GetDataSet("IFM_PRE_LIST", " AND PRE_ID IN (SELECT PRE_ID FROM IFM_PRE_HEAD WHERE 1=1" & sqlArg & ")", args.ToArray()))
         grdHead.DataSource = ds.Tables("IFM_PRE_HEAD")
         grdList.DataSource = ds.Tables("IFM_PRE_LIST")
     End Sub

@@ -9,8 +9,13 @@ Namespace TMS.GUI.LogixConnector
 
         ''' <summary>SELECT * FROM tableName WHERE 1=1 where; the table is named tableName and keyed like the database table.</summary>
         Public Shared Function GetDataSet(tableName As String, where As String) As DataSet
+            Return GetDataSet(tableName, where, New Object() {})
+        End Function
+
+        ''' <summary>As GetDataSet(tableName, where), the @p0, @p1 … in where being the values, as parameters.</summary>
+        Public Shared Function GetDataSet(tableName As String, where As String, ParamArray values() As Object) As DataSet
             Dim ds As New DataSet()
-            ds.Tables.Add(Db.TableData(tableName, where))
+            ds.Tables.Add(Db.TableData(tableName, where, values))
             Return ds
         End Function
 
@@ -26,8 +31,9 @@ Namespace TMS.GUI.LogixConnector
             Return Db.Save(ds)
         End Function
 
-        Public Shared Function ExeSql(sql As String) As Boolean
-            Return Db.Exec(sql)
+        ''' <summary>Runs one statement whose @p0, @p1 … are the values, as parameters.</summary>
+        Public Shared Function ExeSql(sql As String, ParamArray values() As Object) As Boolean
+            Return Db.Exec(sql, values)
         End Function
 
         ''' <summary>The first column of the first row as text, "" when there is no row.</summary>
