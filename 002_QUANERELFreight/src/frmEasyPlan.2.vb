@@ -113,7 +113,7 @@ Partial Public Class frmEasyPlan
         Try
 
             Dim gmid = CommonHelper.GetGmConfig(GmConfig.gmid)
-            Dim uri As New Uri(VendorApiBase() & "tms/server/app/gps.php?fun=getGroupCar2&gid=" & gmid)
+            Dim uri As New Uri(CommonHelper.VendorUrl("https://gps.example/tms/server/app/gps.php?fun=getGroupCar2&gid=" & gmid))
             Dim req As HttpWebRequest = CType(WebRequest.CreateDefault(uri), HttpWebRequest)
             req.Method = "POST"
             Dim hwrs As HttpWebResponse = CType(req.GetResponse(), HttpWebResponse)
@@ -199,13 +199,6 @@ Partial Public Class frmEasyPlan
     End Sub
 
 #Region "background GPS, pickers, reset, 创建指令"
-    ''' <summary>The vendor web API's base address (appSettings VendorApiBase), ending in "/".</summary>
-    Private Shared Function VendorApiBase() As String
-        Dim s As String = System.Configuration.ConfigurationManager.AppSettings("VendorApiBase")
-        If String.IsNullOrEmpty(s) Then s = "http://127.0.0.1:8765/"
-        Return If(s.EndsWith("/"), s, s & "/")
-    End Function
-
     Private Sub BkWork_ToDo()
         LoadCarGPS()
     End Sub

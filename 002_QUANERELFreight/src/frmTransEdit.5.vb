@@ -382,7 +382,7 @@ Partial Public Class frmTransEdit
     End Sub
 
     Public Function getGPSTrackPrivilege() As String
-        Dim strURL As String = VendorApiBase() & "tms/server/client/SendGPSTrack/GPSTrackAct.php?fun=getPrivilege&groupId=" & MyGroupID
+        Dim strURL As String = CommonHelper.VendorUrl("https://www.gpstrack.example/tms/server/client/SendGPSTrack/GPSTrackAct.php?fun=getPrivilege&groupId=" & MyGroupID)
         Dim myUri As New Uri(strURL)
         Dim myWebRequest As System.Net.HttpWebRequest = CType(System.Net.WebRequest.CreateDefault(myUri), System.Net.HttpWebRequest) '创建HttpWebRequest对象
         myWebRequest.Method = "GET"
@@ -390,7 +390,6 @@ Partial Public Class frmTransEdit
         Dim ReceiveStream As IO.Stream = myWebResponse.GetResponseStream()
         Dim sr As New IO.StreamReader(ReceiveStream) '读取请求资源返回的数据流
         Dim PrivilegeValue As String = sr.ReadToEnd() '这个就是资源返回的数据
-        myWebResponse.Close() ' frees the connection (two per host) for the next sheet opened
         Return PrivilegeValue
     End Function
 
@@ -406,7 +405,7 @@ Partial Public Class frmTransEdit
 
         Dim sBuf = System.Web.HttpUtility.UrlEncode(MyTrans) 'url编码，因为url不能出现中文
         sBuf = System.Convert.ToBase64String(System.Text.Encoding.UTF8.GetBytes(sBuf)) 'Base64编码，避免url变形
-        Dim strURL As String = VendorApiBase() & "tms/server/client/SendGPSTrack/GPSTrack.php?para=" & sBuf
+        Dim strURL As String = CommonHelper.VendorUrl("https://www.gpstrack.example/tms/server/client/SendGPSTrack/GPSTrack.php?para=" & sBuf)
         System.Diagnostics.Process.Start(strURL)
 
     End Sub

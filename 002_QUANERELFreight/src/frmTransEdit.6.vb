@@ -95,13 +95,6 @@ Partial Public Class frmTransEdit
     ' Below: the members the other pieces call and no piece had (ported from frmTransEditNew for the
     ' one trip this form holds, Rows(0) of IFM_JOB_TRANS), and the route, car and transfer links.
 #Region "trip, driver, app"
-    ''' <summary>The vendor web API's base address (appSettings VendorApiBase), ending in "/".</summary>
-    Private Shared Function VendorApiBase() As String
-        Dim s As String = System.Configuration.ConfigurationManager.AppSettings("VendorApiBase")
-        If String.IsNullOrEmpty(s) Then s = "http://127.0.0.1:8765/"
-        Return If(s.EndsWith("/"), s, s & "/")
-    End Function
-
     ''' <summary>The TRANS_ID of the trip, "" when there is none.</summary>
     Private Function getCurrentTransID() As String
         If ds Is Nothing OrElse ds.Tables("IFM_JOB_TRANS").Rows.Count = 0 Then Return ""
@@ -117,7 +110,7 @@ Partial Public Class frmTransEdit
 
     ''' <summary>The company's app drivers (ID, NAME, TRUCK_NO) from the vendor web API.</summary>
     Private Function getGroupDriver() As DataTable
-        Dim request As HttpWebRequest = WebRequest.CreateDefault(New Uri(VendorApiBase() & "tms/server/client/api.php?fun=getGroupDriver&group_id=" & Uri.EscapeDataString(MyGroupID)))
+        Dim request As HttpWebRequest = WebRequest.CreateDefault(New Uri(CommonHelper.VendorUrl("https://tms.example/tms/server/client/api.php?fun=getGroupDriver&group_id=" & Uri.EscapeDataString(MyGroupID))))
         request.Method = "GET"
         Dim json As String
         Using response As HttpWebResponse = request.GetResponse(), reader As New StreamReader(response.GetResponseStream())
