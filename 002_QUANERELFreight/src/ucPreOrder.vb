@@ -379,6 +379,10 @@ Partial Public Class ucPreOrder
         grdList.DataSource = ds.Tables("IFM_PRE_LIST")
     End Sub
 
+    Private Sub btnRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRefresh.Click
+        RefreshData()
+    End Sub
+
     Private Sub CButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CButton6.Click
         ' UpdateDataSet saves the whole dataset, so pending edits would otherwise be saved along
         ' with the move.
