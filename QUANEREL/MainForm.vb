@@ -10,7 +10,7 @@ Public Class MainForm
     Public ReadOnly MenuTree As New TreeView With {.Dock = DockStyle.Left, .Width = 220}
     Public ReadOnly Pages As New TabControl With {.Dock = DockStyle.Fill}
     ''' <summary>An ID here opens a record screen (contracts, price projects) on that record; empty opens it on a new one.</summary>
-    Public ReadOnly RecordID As New ToolStripTextBox With {.ToolTipText = "记录ID（留空为新建）"}
+    Public ReadOnly RecordID As New ToolStripTextBox With {.ToolTipText = "记录ID（留空为新建）", .AutoSize = False, .Width = 120}
     ' The command name with which each record screen starts a new record.
     Private Shared ReadOnly NewCommand As New Dictionary(Of String, String) From {{"ucContractDetail", "add"}, {"ucContractDetailAp", "add"}, {"ucNewAPedit", "new"}}
 
