@@ -53,19 +53,21 @@ Namespace TMS.GUI.LogixConnector
         End Function
 
         ''' <summary>The next document number of that kind and seed: the seed's text after its apostrophe, then the part
-        ''' before it, then a three-digit count kept per kind and seed in S_DOC_NO ("20240105'ZS" → "ZS20240105001").</summary>
+        ''' before it, then a three-digit count kept in S_DOC_NO per prefix so made, whatever the kind: kinds that format alike
+        ''' share the count, so no number repeats ("20240105'ZS" → "ZS20240105001").</summary>
         Public Shared Function GetNo(kind As NumberType, seed As String) As String
+            Dim parts = If(seed, "").Split("'"c)
+            Dim prefix = If(parts.Length > 1, parts(1), "") & parts(0)
             Dim no As Object = Nothing
             If Not Db.InTransaction(Function(cn, tx)
-                                        Using up = Db.Command(cn, tx, "INSERT INTO S_DOC_NO (NO_KIND, NO_SEED, CUR_NO) VALUES (@p0, @p1, 1) ON DUPLICATE KEY UPDATE CUR_NO = CUR_NO + 1", kind.ToString(), seed),
-                                              sel = Db.Command(cn, tx, "SELECT CUR_NO FROM S_DOC_NO WHERE NO_KIND = @p0 AND NO_SEED = @p1", kind.ToString(), seed)
+                                        Using up = Db.Command(cn, tx, "INSERT INTO S_DOC_NO (NO_KIND, NO_SEED, CUR_NO) VALUES ('PREFIX', @p0, 1) ON DUPLICATE KEY UPDATE CUR_NO = CUR_NO + 1", prefix),
+                                              sel = Db.Command(cn, tx, "SELECT CUR_NO FROM S_DOC_NO WHERE NO_KIND = 'PREFIX' AND NO_SEED = @p0", prefix)
                                             up.ExecuteNonQuery()
                                             no = sel.ExecuteScalar()
                                         End Using
                                         Return True
                                     End Function) Then Throw New DataException("GetNo " & kind.ToString() & " " & seed)
-            Dim parts = If(seed, "").Split("'"c)
-            Return If(parts.Length > 1, parts(1), "") & parts(0) & CLng(no).ToString("000")
+            Return prefix & CLng(no).ToString("000")
         End Function
 
         ''' <summary>Calls a business object of the server; its result as a DataSet.</summary>
