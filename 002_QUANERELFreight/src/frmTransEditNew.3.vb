@@ -142,6 +142,8 @@ Partial Public Class frmTransEditNew
         ' then the driver's JOB_NO when TRUCK_SEQ matches an INTER_NO, else the Chinese spelling
         ' of TRUCK_SEQ.
         For Each r As DataRow In ds.Tables("IFM_JOB_TRANS").Rows
+            ' A plan that 合并 merged away is deleted: it gets no number and no DEL.
+            If r.RowState = DataRowState.Deleted Then Continue For
             If r.RowState <> DataRowState.Deleted AndAlso r.Item("TRANS_NO").ToString() = "" Then
                 Dim JobNo As String = ""
                 If dtDriverList.Select("INTER_NO='" & r.Item("TRUCK_SEQ").ToString() & "'").Length > 0 Then

@@ -278,7 +278,7 @@ Partial Public Class frmTransEditNew
                 rowTrans("STATUS") = "未发送"
                 rowTrans("DRIVER") = f.edtdriver1.Text.Trim
                 rowTrans("TRUCK_NO") = f.edtTruck.Text.Trim
-                rowTrans("TRUCK_SEQ") = f.edtTruck_seq.Text.Trim
+                rowTrans("TRUCK_SEQ") = IIf(f.edtTruck_seq.Text.Trim = "", DBNull.Value, f.edtTruck_seq.Text.Trim)
                 rowTrans("TRUCK_MODEL") = f.edtTruckModel.Text
                 rowTrans("GROUP_NAME") = f.edtGroupName.Text.Trim
                 rowTrans("PARENT_ID") = r.Item("TRANS_ID")
