@@ -116,6 +116,7 @@ Partial Public Class frmEasyPlan
             Dim uri As New Uri(CommonHelper.VendorUrl("https://gps.example/tms/server/app/gps.php?fun=getGroupCar2&gid=" & gmid))
             Dim req As HttpWebRequest = CType(WebRequest.CreateDefault(uri), HttpWebRequest)
             req.Method = "POST"
+            req.ContentLength = 0
             Dim hwrs As HttpWebResponse = CType(req.GetResponse(), HttpWebResponse)
             Dim strm As Stream = hwrs.GetResponseStream()
             Dim read As StreamReader = New StreamReader(strm)
