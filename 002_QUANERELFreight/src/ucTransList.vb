@@ -35,6 +35,19 @@ Public Class ucTransList
         Call QUANEREL.Common.CommonHelper.resetSearchPnl(FlowLayoutPanel1)
     End Sub
 
+    '双击打开派车单: frmEdit gets the grid and the row, so its 上一张 / 下一张 walk the listed sheets
+    Private Sub grdTrans_DoubleClick(sender As Object, e As System.EventArgs) Handles grdTrans.DoubleClick
+        Dim r As DataRow = QUANEREL.Common.CommonHelper.GetSelectDataRow(grdTrans)
+        If r Is Nothing Then Exit Sub
+        frmEdit.grv = grvTrans
+        frmEdit.iRow = grvTrans.GetDataSourceRowIndex(grvTrans.FocusedRowHandle)
+        frmEdit.transID = r("TRANS_ID").ToString
+        ' Shown before, the form loads no more on Show: it binds the sheet here.
+        If frmEdit.IsHandleCreated Then frmEdit.BindData()
+        frmEdit.Show()
+        frmEdit.Activate()
+    End Sub
+
     Private Sub grvTrans_RowStyle(sender As Object, e As DevExpress.XtraGrid.Views.Grid.RowStyleEventArgs) Handles grvTrans.RowStyle
         If e.RowHandle < 0 Then Exit Sub
     End Sub
