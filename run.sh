@@ -1,6 +1,7 @@
 #!/usr/bin/env bash
 # ./run.sh test   installs what is missing, starts the database and the vendor-API replacement, builds, runs the tests
 # ./run.sh start  starts the database and the vendor-API replacement, builds and starts the program (Xvfb when there is no display)
+# The program and the tests run in the zh-CN culture of its users (LC_ALL for Mono), so dates print as they do for them.
 set -euo pipefail
 cd "$(dirname "$0")"
 export MONO_IOMAP=all DOTNET_CLI_TELEMETRY_OPTOUT=1 DOTNET_NOLOGO=1
@@ -37,9 +38,9 @@ case "${1:-test}" in
   test)
     dotnet build tests/QUANEREL.Tests.vbproj -nologo -v q
     runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
-    xvfb-run -a mono "$runner" tests/bin/Debug/QUANEREL.Tests.dll -noshadow -parallel none ;;
+    LC_ALL=zh_CN.UTF-8 xvfb-run -a mono "$runner" tests/bin/Debug/QUANEREL.Tests.dll -noshadow -parallel none ;;
   start)
     shift || true
-    if [ -n "${DISPLAY:-}" ]; then mono QUANEREL/bin/Debug/QUANEREL.exe "$@"
-    else xvfb-run -a mono QUANEREL/bin/Debug/QUANEREL.exe "$@"; fi ;;
+    if [ -n "${DISPLAY:-}" ]; then LC_ALL=zh_CN.UTF-8 mono QUANEREL/bin/Debug/QUANEREL.exe "$@"
+    else LC_ALL=zh_CN.UTF-8 xvfb-run -a mono QUANEREL/bin/Debug/QUANEREL.exe "$@"; fi ;;
 esac
