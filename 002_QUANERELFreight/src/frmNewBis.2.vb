@@ -58,6 +58,7 @@ Partial Public Class frmNewBis
             "from ifm_pre_list,ifm_job_trans where ifm_pre_list.trans_id = ifm_job_trans.trans_id(+) " & _
             "AND ifm_pre_list.vin_id = " + dr("VIN_ID").ToString
         ds.Merge(QUANEREL.Common.CommonHelper.GetDataBySql(sql, "IFM_PRE_LIST"))
+        ds.Merge(UIProxy.GetDataSet("D_VIN_CHARGE", " and 1=0"))
     End Sub
     Public Sub BindData()
 
@@ -70,8 +71,7 @@ Partial Public Class frmNewBis
     End Sub
 
     Private Sub RefreshHuizong()
-        ' This needs a D_VIN_CHARGE table in ds, and only EditData loads one. With no charge rows,
-        ' SUM gives DBNull and the second amount shows as empty text.
+        ' With no charge rows, SUM gives DBNull and the second amount shows as empty text.
         lblRes.Text = "应收运费：" & ds.Tables("D_VIN").Rows(0).Item("AMOUNT").ToString & "元，其他应收费用：" & ds.Tables("D_VIN_CHARGE").Compute("SUM(AMOUNT)", "1=1").ToString
 
     End Sub

@@ -356,12 +356,12 @@ Public Class ucZhen
     Private Sub CAddButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CAddButton2.Click
         Dim row1 As DataRow = CommonHelper.GetSelectDataRow(grdHead)
         ' The new row belongs to the customer currently typed in the filter box. AddGroup then
-        ' gives it a batch entry.
+        ' gives it a batch entry, keyed on today's date, so the row is dated today without a time.
         Dim row As DataRow = ds2.Tables("IFM_PRE_LIST").NewRow
         row("CAR_ID") = UIProxy.GetPKID
         row("VIN_ID") = row("CAR_ID")
         row("CREATE_BY") = UserInfo.userName
-        row("CREATE_DATE") = UIProxy.GetAppServerDateTime
+        row("CREATE_DATE") = DateTime.Today
         row("CUSTOMER") = edtCustomer.Text.Trim
         row("B_CONFIRM") = 1
         row("B_SAN") = 0

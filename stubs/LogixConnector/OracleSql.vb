@@ -17,7 +17,7 @@ Namespace TMS.GUI.LogixConnector
                                                              Return Lit & (lits.Count - 1).ToString() & Lit
                                                          End Function)
             If Regex.IsMatch(s, "^\s*COMMENT\s+ON\b", IC) Then Return Nothing
-            s = Regex.Replace(s, "^(\s*DELETE\s+)(?!FROM\b)", "$1FROM ", IC)
+            s = Regex.Replace(s, "^(\s*DELETE\s+)(?!\s*FROM\b)", "$1FROM ", IC)
             s = Regex.Replace(s, "\bwm_concat\s*\(", "GROUP_CONCAT(", IC)
             ' Oracle adds days to a date with a number: create_date+30, date_to+1.
             s = Regex.Replace(s, "\b((?:\w+\.)?(?:sysdate|\w*_date|date_\w+))\s*([-+])\s*(\d+)\b", "$1 $2 INTERVAL $3 DAY", IC)

@@ -13,11 +13,11 @@ Namespace TMS.GUI.LogixConnector.Server
                                   Db.TableData("ACC_CHARGE", " AND TRANS_ID = @p0", transId))
         End Function
 
-        ''' <summary>Deletes a dispatch sheet with its route and charges. Its cars without a pre-order or without a VIN are
-        ''' deleted, the others go back to the pool of cars not yet dispatched.</summary>
+        ''' <summary>Deletes a dispatch sheet with its route and charges. Its cars without a VIN are deleted, the others go
+        ''' back to the pool of cars not yet dispatched.</summary>
         Public Shared Function DelTrans(transId As String) As Boolean
             Return Db.InTransaction(Function(cn, tx)
-                                        Db.Run(cn, tx, "DELETE FROM IFM_PRE_LIST WHERE TRANS_ID = @p0 AND (PRE_ID IS NULL OR VIN IS NULL)", transId)
+                                        Db.Run(cn, tx, "DELETE FROM IFM_PRE_LIST WHERE TRANS_ID = @p0 AND VIN IS NULL", transId)
                                         Db.Run(cn, tx, "UPDATE IFM_PRE_LIST SET TRANS_ID = NULL WHERE TRANS_ID = @p0", transId)
                                         Db.Run(cn, tx, "DELETE FROM IFM_TRANS_LINE WHERE TRANS_ID = @p0", transId)
                                         Db.Run(cn, tx, "DELETE FROM ACC_CHARGE WHERE TRANS_ID = @p0", transId)
