@@ -11,7 +11,7 @@ Public Class OrdersTests
         Return screen.Controls.Find(page, True).Single().Controls(0)
     End Function
 
-    ''' <summary>整板 新增 twice under 按创建日期分组: one batch of today holds both new rows; 保存 stores the one filled in.</summary>
+    ''' <summary>整板 新增 twice under 按创建日期分组: one batch of today, chosen, shows both new rows; 保存 stores the one filled in.</summary>
     <Fact>
     Public Sub ZhenNewRowShowsUnderTodaysBatchAndSaves()
         Dim vin = "LORZ" & UIProxy.GetPKID()
@@ -21,7 +21,7 @@ Public Class OrdersTests
                 Ui.Click(uc, "CAddButton2")
                 Ui.Click(uc, "CAddButton2")
                 Dim head = Ui.View(uc, "grdHead"), list = Ui.View(uc, "grdList")
-                head.FocusedRowHandle = Enumerable.Range(0, head.RowCount).Single(Function(i) CDate(head.GetDataRow(i)("CREATE_DATE")) = Today)
+                Assert.Equal(head.FocusedRowHandle, Enumerable.Range(0, head.RowCount).Single(Function(i) CDate(head.GetDataRow(i)("CREATE_DATE")) = Today))
                 Assert.Equal(2, list.RowCount)
                 list.GetDataRow(0)("VIN") = vin
                 list.GetDataRow(1).Delete()

@@ -329,6 +329,8 @@ Public Class ucZhen
             r("CREATE_BY") = UserInfo.userName
             resultTable.Rows.Add(r)
         End If
+        ' The new batch is chosen at once, so its rows show and the next 新增 finds it selected.
+        GridView1.FocusedRowHandle = GridView1.GetRowHandle(resultTable.Rows.Count - 1)
     End Sub
 
 
