@@ -29,7 +29,7 @@ Partial Public Class ucARManager2
     Dim dtExcel As DataTable
 
 
-    Dim b_fen As String
+    Dim b_fen As String = CommonHelper.GetGmConfig(GmConfig.启用分段指令)
     Private Sub BarButtonItem4_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem4.ItemClick
         For Each dr As DataRow In ds.Tables(0).Rows
             dr("COMPARE_FREIGHT_AP") = DBNull.Value

@@ -379,6 +379,7 @@ Public Class ucCarList2
 
                     If MessageBox.Show("将当前界面所有小车生成下游结算发票，是否继续？", "提示", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
                         Dim frmAP = New frmApEdit
+                        frmAP.b_db = True
                         frmAP.dsRow = ds
 
                         frmAP.ShowDialog()

@@ -1,0 +1,155 @@
+Imports DevExpress.XtraEditors
+Imports QUANEREL.Freight
+Imports TMS.GUI.LogixConnector
+Imports Xunit
+
+''' <summary>Revenue and carrier invoices through the start: 车辆收入表(指令)'s segment instructions (frmFenTrans) and
+''' 车辆收入表-短驳's carrier invoices (frmApEdit), also filled from 承运商结算管理.</summary>
+Public Class RevenueTests
+
+    ''' <summary>Types value into the search panel's box titled title, then clicks the screen's search button.</summary>
+    Private Shared Sub Search(ByVal screen As Control, ByVal title As String, ByVal value As String, ByVal button As String)
+        Dim box = Ui.Ctl(screen, "FlowLayoutPanel1").Controls.Cast(Of Control)().First(Function(c) c.Controls.OfType(Of Label)().Any(Function(l) l.Text = title))
+        Ui.Ctl(box, "edtValue").Text = value
+        Ui.Click(screen, button)
+    End Sub
+
+    Private Shared Function RowOf(ByVal v As DevExpress.XtraGrid.Views.Grid.GridView, ByVal column As String, ByVal value As String) As Integer
+        Return Enumerable.Range(0, v.RowCount).First(Function(i) v.GetDataRow(i)(column).ToString() = value)
+    End Function
+
+    ''' <summary>Short-haul orders of one carrier on loading place pol, with their payable amounts.</summary>
+    Private Shared Function ShortOrders(ByVal pol As String, ParamArray amounts() As Integer) As String()
+        Return amounts.Select(Function(a)
+                                  Dim id = UIProxy.GetPKID()
+                                  UIProxy.ExeSql("INSERT INTO ACC_SHORT_ORDER (CAR_ID, VIN, POL, DEL, CUSTOMER, PRE_GROUP_NAME, UNIT_RATE, UNIT_RATE_AP, CREATE_DATE) VALUES (@p0, @p1, @p2, '北京RV', '测试客户RV', '测试承运商RV', 500, @p3, SYSDATE)", id, "LRVSH" & id, pol, a)
+                                  Return id
+                              End Function).ToArray()
+    End Function
+
+    ''' <summary>The carrier invoice the orders are linked to (AP_ID): each order is on it and its AMOUNT is their sum.</summary>
+    Private Shared Sub AssertOnOneInvoice(ByVal ids() As String, ByVal amount As Decimal)
+        Dim apId = Assert.Single(TestHost.Db("SELECT DISTINCT AP_ID FROM ACC_SHORT_ORDER WHERE CAR_ID IN (" & String.Join(",", ids) & ")"))("AP_ID")
+        Assert.False(IsDBNull(apId), "no order linked")
+        Assert.Equal(amount, CDec(UIProxy.GetSingleValBySQL("SELECT AMOUNT FROM ACC_AP_INVOICE WHERE AP_INVOICE_ID = " & apId.ToString())))
+    End Sub
+
+    Private Shared Sub DropOrders(ByVal pol As String)
+        UIProxy.ExeSql("DELETE FROM ACC_AP_INVOICE WHERE AP_INVOICE_ID IN (SELECT AP_ID FROM ACC_SHORT_ORDER WHERE POL = @p0)", pol)
+        UIProxy.ExeSql("DELETE FROM ACC_SHORT_ORDER WHERE POL = @p0", pol)
+    End Sub
+
+    ''' <summary>车辆收入表(指令): with 启用分段指令 OFF a double click on a car does nothing; ON it opens the car's 全程指令
+    ''' (frmFenTrans), where a segment is added and its carrier changed by 修改承运人.</summary>
+    <Fact>
+    Public Sub DoubleClickOpensTheSegmentsWhoseCarrierCanBeChanged()
+        Dim car = UIProxy.GetPKID(), pol = "上海RV" & car
+        Using main = TestHost.NewMain()
+            UIProxy.ExeSql("INSERT INTO IFM_PRE_LIST (CAR_ID, VIN, POL, DEL, BRAND, CAR_MODEL, CUSTOMER, CREATE_DATE) VALUES (@p0, @p1, @p2, '北京RV', '品牌RV', '车型RV', '测试客户RV', SYSDATE)", car, "LRVFEN" & car, pol)
+            Try
+                For Each fen In {"OFF", "ON"}
+                    UIProxy.ExeSql("UPDATE GM_CONFIG SET CONFIG_VALUE = @p0 WHERE CONFIG_TYPE = 'FEN_ORDER'", fen)
+                    Dim uc = TestHost.OpenMenu(main, "车辆收入表(指令)")
+                    Search(uc, "装车地", pol, "btnRefresh")
+                    Ui.View(uc, "grdTrans").FocusedRowHandle = 0
+                    Using ui As New Ui
+                        Ui.Raise(Ui.Ctl(uc, "grdTrans"), "OnDoubleClick")
+                        ui.Done(fen)
+                    End Using
+                    Assert.Equal(fen = "ON", Application.OpenForms.OfType(Of frmFenTrans)().Any())
+                Next
+                Using fm = Application.OpenForms.OfType(Of frmFenTrans)().Single(), ui As New Ui
+                    ui.On("frmCreateFen", Sub(f)
+                                              Ui.Ctl(f, "edtGroupName").Text = "承运商甲RV"
+                                              Ui.Ctl(f, "edtPol").Text = "南京RV"
+                                              Ui.Ctl(f, "edtdel").Text = "北京RV"
+                                              Ui.Click(f, "CButton2")
+                                          End Sub)
+                    Ui.Click(fm, "CAddButton1")
+                    ui.On("frmValue", Sub(f)
+                                          DirectCast(Ui.Ctl(f, "edtValue"), BaseEdit).EditValue = "承运商乙RV"
+                                          Ui.Click(f, "CConfirmButton1")
+                                      End Sub)
+                    Dim grid = Ui.View(fm, "grdData")
+                    grid.FocusedRowHandle = RowOf(grid, "PARENT_ID", car)
+                    Ui.Click(fm, "CButton2")
+                    ui.Done()
+                    Assert.Equal({"已添加指令"}, ui.Messages)
+                End Using
+                Assert.Equal("承运商乙RV", UIProxy.GetSingleValBySQL("SELECT T.GROUP_NAME FROM IFM_JOB_TRANS T, IFM_PRE_LIST L WHERE T.TRANS_ID = L.TRANS_ID AND L.PARENT_ID = " & car))
+            Finally
+                UIProxy.ExeSql("UPDATE GM_CONFIG SET CONFIG_VALUE = 'OFF' WHERE CONFIG_TYPE = 'FEN_ORDER'")
+                UIProxy.ExeSql("DELETE FROM IFM_JOB_TRANS WHERE TRANS_ID IN (SELECT TRANS_ID FROM IFM_PRE_LIST WHERE PARENT_ID = @p0)", car)
+                UIProxy.ExeSql("DELETE FROM IFM_PRE_LIST WHERE CAR_ID = @p0 OR PARENT_ID = @p0", car)
+            End Try
+        End Using
+    End Sub
+
+    ''' <summary>车辆收入表-短驳 生成下游结算发票 for 全部行: the invoice carries the listed orders' amounts and links them.</summary>
+    <Fact>
+    Public Sub AllRowsCarrierInvoiceCarriesTheShortHaulOrders()
+        Dim pol = "短驳全部RV" & UIProxy.GetPKID()
+        Using main = TestHost.NewMain()
+            Dim ids = ShortOrders(pol, 120, 80)
+            Try
+                Dim uc = TestHost.OpenMenu(main, "车辆收入表-短驳")
+                Search(uc, "装车地", pol, "btnRefresh")
+                Using ui As New Ui
+                    ui.On("frmSelectOrAll", Sub(f) Ui.Click(f, "Button1"))
+                    ui.On("MessageBoxForm", Sub(m) m.DialogResult = DialogResult.Yes)
+                    ui.On("frmApEdit", Sub(f) Ui.Click(f, "CCloseButton1"))
+                    Ui.Click(uc, "CButton4")
+                    ui.Done()
+                End Using
+                AssertOnOneInvoice(ids, 200D)
+            Finally
+                DropOrders(pol)
+            End Try
+        End Using
+    End Sub
+
+    ''' <summary>Short-haul orders go on a carrier invoice: 车辆收入表-短驳 生成下游结算发票 for 选中行, and 承运商结算管理's new
+    ''' invoice, saved, then 短驳订单 新增明细 (frmTaxAdd2Daoku); each invoice's AMOUNT sums the orders' UNIT_RATE_AP.</summary>
+    <Fact>
+    Public Sub ShortHaulOrdersGoOnACarrierInvoice()
+        Dim pol = "短驳选中RV" & UIProxy.GetPKID(), pol2 = "短驳新增RV" & UIProxy.GetPKID()
+        Using main = TestHost.NewMain()
+            Dim ids = ShortOrders(pol, 120, 80, 999), ids2 = ShortOrders(pol2, 30, 45)
+            Try
+                Dim uc = TestHost.OpenMenu(main, "车辆收入表-短驳")
+                Search(uc, "装车地", pol, "btnRefresh")
+                Dim v = Ui.View(uc, "grdTrans")
+                v.ClearSelection()
+                For Each id In ids.Take(2)
+                    v.SelectRow(RowOf(v, "CAR_ID", id))
+                Next
+                Using ui As New Ui
+                    ui.On("frmSelectOrAll", Sub(f) Ui.Click(f, "Button2"))
+                    ui.On("MessageBoxForm", Sub(m) m.DialogResult = DialogResult.Yes)
+                    ui.On("frmApEdit", Sub(f) Ui.Click(f, "CCloseButton1"))
+                    Ui.Click(uc, "CButton4")
+                    ui.Done()
+                End Using
+                AssertOnOneInvoice(ids.Take(2).ToArray(), 200D)
+                Assert.Equal(DBNull.Value, TestHost.Db("SELECT AP_ID FROM ACC_SHORT_ORDER WHERE CAR_ID = @p0", ids(2))(0)("AP_ID"))
+
+                Dim ap = TestHost.OpenMenu(main, "承运商结算管理")
+                Ui.Click(ap, "btnTax")
+                Using fm = Application.OpenForms.OfType(Of frmApEdit)().Single(Function(f) f.Visible), ui As New Ui
+                    Ui.Click(fm, "CSaveButton1")
+                    ui.On("frmTaxAdd2Daoku", Sub(f)
+                                                 Search(f, "装车地", pol2, "CSearchButton1")
+                                                 Ui.Click(f, "CButton1")
+                                                 Ui.Click(f, "CConfirmButton1")
+                                             End Sub)
+                    Ui.Click(fm, "CButton3")
+                    ui.Done()
+                End Using
+                AssertOnOneInvoice(ids2, 75D)
+            Finally
+                DropOrders(pol)
+                DropOrders(pol2)
+            End Try
+        End Using
+    End Sub
+End Class
