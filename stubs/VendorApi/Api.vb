@@ -11,6 +11,9 @@ Public Module Api
         {"XLF", "修理费"}, {"ZD_XLF", "修理费"}, {"BAF", "保安费"}, {"RAOLU", "绕路里程"}, {"ZSF", "质损费"}, {"LH_ZSF", "质损费"},
         {"FK", "罚款"}, {"ZD_FK", "罚款"}, {"ZHONGTAO", "大车费用"}, {"ZD_FDZ", "罚款带路装车备品"}}
     Private ReadOnly WaixieFields As String() = {"WAIXIE_NAME", "WAIXIE_MOBILE", "PWD", "WAIXIE_MAN", "B_DISABLE"}
+    ''' <summary>The fields of a claim record (collection appcharge): synCharge stores each claim with all of them.</summary>
+    Private ReadOnly ChargeFields As String() = {"ID", "TRANS_ID", "MAIN_TYPE", "CHARGE_NAME", "AMOUNT", "DEL", "METERS_Z", "METERS_K", "OIL", "DM_DAY",
+        "REMARK", "CHARGE_IMG", "CHARGE_IMG2", "B_DEL", "CREATE_DATE"}
 
     Public Function Handle(rq As Req) As Object
         Select Case rq.Fun
@@ -92,6 +95,7 @@ Public Module Api
                     Dim row As JObject = Flat(c)
                     row("TRANS_ID") = rq("transid")
                     If row.S("ID") = "" Then row("ID") = NextId("appcharge", all)
+                    For Each f In ChargeFields.Where(Function(x) row(x) Is Nothing) : row(f) = "" : Next
                     all.Add(row)
                 Next
                 Store.Save("appcharge", all)
