@@ -143,8 +143,6 @@ Friend NotInheritable Class Ui
     Implements IDisposable
     Private ReadOnly steps As New List(Of KeyValuePair(Of String, Action(Of Form)))
     Private ReadOnly errors As New List(Of String)
-    ''' <summary>The modal forms answered; disposed at the end, so no finalizer disposes a form off the UI thread.</summary>
-    Private ReadOnly answered As New List(Of Form)
     Private ReadOnly before As List(Of Form) = Application.OpenForms.Cast(Of Form)().ToList()
     Private WithEvents timer As New Timer With {.Interval = 50}
     ''' <summary>The messages of the message boxes and toasts seen, in order.</summary>
@@ -174,7 +172,6 @@ Friend NotInheritable Class Ui
         Dim msg = top.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
         Dim i As Integer = steps.FindIndex(Function(s) s.Key = top.GetType().Name)
         If msg IsNot Nothing Then Messages.Add(CStr(msg.GetValue(top)))
-        If Not answered.Contains(top) Then answered.Add(top)
         If i < 0 Then
             If msg Is Nothing Then errors.Add("unexpected " & top.GetType().Name & " " & top.Text)
             top.DialogResult = DialogResult.OK
@@ -203,8 +200,6 @@ Friend NotInheritable Class Ui
     Public Sub Dispose() Implements IDisposable.Dispose
         timer.Dispose()
         RemoveHandler Application.ThreadException, AddressOf OnThreadException
-        Application.DoEvents()
-        answered.Where(Function(f) Not f.IsDisposed AndAlso Not f.Visible).ToList().ForEach(Sub(f) f.Dispose())
     End Sub
 
     ''' <summary>Answers an open or save file dialog (Mono's DialogForm) with a path.</summary>

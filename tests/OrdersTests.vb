@@ -64,9 +64,14 @@ Public Class OrdersTests
                                         Ui.PickFile(f, IO.Path.GetDirectoryName(path))
                                         Ui.PickFile(f, path)
                                     End Sub)
-                ui.On("frmImportSan", Sub(f) Ui.Click(f, "btnOk"))
+                Dim preview As Form = Nothing
+                ui.On("frmImportSan", Sub(f)
+                                          preview = f
+                                          Ui.Click(f, "btnOk")
+                                      End Sub)
                 Ui.Click(uc, "btnImp")
                 ui.Done()
+                preview.Dispose() ' the screen leaves it to the finalizer, which must not dispose a form off the UI thread
             End Using
             Dim r = TestHost.Db("SELECT CUSTOMER, BRAND, POL, FROM_CITY, DEL FROM IFM_PRE_LIST WHERE VIN IN (@p0, @p1)", vins(0), vins(1))
             Assert.Equal(2, r.Length)
