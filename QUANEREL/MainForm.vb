@@ -17,9 +17,14 @@ Public Class MainForm
     Public Sub New()
         Text = "QUANEREL - " & UserInfo.userName
         Size = New Size(1280, 800)
+        WindowState = FormWindowState.Maximized
         Dim bar As New ToolStrip
         bar.Items.Add("快捷派单", Nothing, Sub() QUANEREL.Freight.TmsHelper.quickNewTrans())
-        bar.Items.Add("刷新菜单", Nothing, Sub() BuildMenu())
+        ' The settings screens add privileges after sign-in: re-read the staff's before building the menu.
+        bar.Items.Add("刷新菜单", Nothing, Sub()
+                                           SignIn.Login(UserInfo.userCode)
+                                           BuildMenu()
+                                       End Sub)
         bar.Items.Add(New ToolStripLabel("记录ID"))
         bar.Items.Add(RecordID)
         Controls.Add(Pages)
@@ -61,6 +66,8 @@ Public Class MainForm
         If uc IsNot Nothing Then
             If NewCommand.ContainsKey(screenType.Name) Then uc.LoadByJump(New JumpToModel With {.CommandName = If(recordID = "", NewCommand(screenType.Name), "edit"), .ID = recordID})
             AddHandler uc.PageCloseRequested, Sub(s, refresh)
+                                                  ' Focus leaves the page first: Mono's TabControl would hand it on to itself while its selected index is past the end.
+                                                  Pages.Focus()
                                                   Pages.TabPages.Remove(page)
                                                   page.Dispose()
                                               End Sub

@@ -214,7 +214,7 @@ Public Class ContractDetailApTests
 
     ''' <summary>A carrier contract of the signed-in user, with a rule for each brand given.</summary>
     Private Shared Function NewContract(ParamArray brands() As String) As String
-        Assert.True(SignIn.Login("admin"))
+        Assert.True(SignIn.Login("ADMIN"))
         Dim id = UIProxy.GetPKID()
         Dim ds = UIProxy.GetDataSet("S_CONTRACT", " AND 1=0")
         ds.Tables(0).Rows.Add(ds.Tables(0).NewRow())

@@ -143,7 +143,7 @@ Public Class DamageEditTests
 
     ''' <summary>A claim of a new car, created by the signed-in user.</summary>
     Private Shared Function NewClaim() As String
-        Assert.True(SignIn.Login("admin"))
+        Assert.True(SignIn.Login("ADMIN"))
         Dim carId = UIProxy.GetPKID(), id = UIProxy.GetPKID()
         Dim pre = UIProxy.GetDataSet("IFM_PRE_LIST", " AND 1=0")
         Dim car = pre.Tables(0).NewRow

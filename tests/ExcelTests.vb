@@ -49,7 +49,7 @@ Public Class ExcelTests
 
     <Fact>
     Public Sub ApStatementExportsItsMergedStyledSheet()
-        Assert.True(SignIn.Login("admin"))
+        Assert.True(SignIn.Login("ADMIN"))
         Dim id = UIProxy.GetPKID(), carId = UIProxy.GetPKID()
         UIProxy.ExeSql("INSERT INTO ACC_AP_INVOICE (AP_INVOICE_ID, AP_INVOICE_NO, TAX_NAME, CUSTOMER_NAME, AMOUNT, AMOUNT_ORI, INVOICE_DATE) VALUES (" & id & ", 'APX" & id & "', '运费', '测试承运商X', 300, 300, '2024-03-05')")
         UIProxy.ExeSql("INSERT INTO IFM_PRE_LIST (CAR_ID, VIN, AP_ID, UNIT_RATE_AP) VALUES (" & carId & ", 'LAPX" & carId & "', " & id & ", 300)")
@@ -86,7 +86,7 @@ Public Class ExcelTests
 
     <Fact>
     Public Sub TheDownloadedCustomerTemplateFilledInIsCheckedAgainstTheCars()
-        Assert.True(SignIn.Login("admin"))
+        Assert.True(SignIn.Login("ADMIN"))
         Dim carId = UIProxy.GetPKID()
         UIProxy.ExeSql("INSERT INTO IFM_PRE_LIST (CAR_ID, VIN, CUSTOMER, WORK_NO, UNIT_RATE) VALUES (" & carId & ", 'LTPL" & carId & "', '模板客户', 'W" & carId & "', 500)")
         Dim path = Temp("客户对账模板.xlsx")

@@ -15,7 +15,7 @@ Public Class FreightJobsTests
     ''' (二级 → AP2); a car dispatched before the closing date (getCZdate) keeps its estimate.</summary>
     <Fact>
     Public Sub CarrierPriceMatchingPricesTheProjectsCars()
-        Assert.True(SignIn.Login("admin"))
+        Assert.True(SignIn.Login("ADMIN"))
         Dim project = UIProxy.GetPKID(), detail = UIProxy.GetPKID(), supplier = UIProxy.GetPKID(), closing = UIProxy.GetPKID()
         Dim trips = {UIProxy.GetPKID(), UIProxy.GetPKID()}, cars = {UIProxy.GetPKID(), UIProxy.GetPKID()}
         Const cus = "测试客户FJ", brand = "测试品牌FJ", pol = "上海FJ", del = "北京FJ", carrier = "测试承运商FJ"
@@ -63,7 +63,7 @@ Public Class FreightJobsTests
     ''' and 转至其他批次 moves the chosen car into the batch number typed.</summary>
     <Fact>
     Public Sub PreOrderListsTheDaysBatchesAndMovesACar()
-        Assert.True(SignIn.Login("admin"))
+        Assert.True(SignIn.Login("ADMIN"))
         Dim src = UIProxy.GetPKID(), dst = UIProxy.GetPKID(), car = UIProxy.GetPKID()
         For Each id In {src, dst}
             UIProxy.ExeSql("INSERT INTO IFM_PRE_HEAD (PRE_ID, CREATE_BY, CREATE_DATE) VALUES (@p0, @p1, SYSDATE)", id, TMS.Model.UserInfo.userName)
@@ -106,7 +106,7 @@ Public Class FreightJobsTests
     ''' car; saved there with a truck it gets its number and 刷新 lists it on the order.</summary>
     <Fact>
     Public Sub OrderCreatesATripSavedInTheDispatchSheet()
-        Assert.True(SignIn.Login("admin"))
+        Assert.True(SignIn.Login("ADMIN"))
         Dim vinId = UIProxy.GetPKID(), vin = "LFJBIS" & vinId
         UIProxy.ExeSql("INSERT INTO D_VIN (VIN_ID, VIN, CUSTOMER, BRAND, POL, DEL, POL_CITY, DEL_CITY, AMOUNT, ORDER_DATE, CREATE_BY, CREATE_DATE) VALUES (@p0, @p1, '测试客户FJ', '测试品牌FJ', '上海', '北京', '上海市', '北京市', 1500, SYSDATE, @p2, SYSDATE)", vinId, vin, TMS.Model.UserInfo.userName)
         Try

@@ -7,7 +7,7 @@ Public Class FreightTests
 
     <Fact>
     Public Sub EveryFreightScreenOfTheMenuOpens()
-        Assert.True(SignIn.Login("admin"))
+        Assert.True(SignIn.Login("ADMIN"))
         Using main As New QUANEREL.MainForm()
             main.Show()
             Dim failed As New List(Of String)
@@ -31,7 +31,7 @@ Public Class FreightTests
     ''' <summary>订单导入-短驳's 删除行 asks BizHelper.canDeleteCar: a car on a trip or settled stays, a free one goes.</summary>
     <Fact>
     Public Sub ShortHaulCarsOnATripOrSettledAreNotDeleted()
-        Assert.True(SignIn.Login("admin"))
+        Assert.True(SignIn.Login("ADMIN"))
         Dim preId = UIProxy.GetPKID(), free = UIProxy.GetPKID(), settled = UIProxy.GetPKID(), onTrip = UIProxy.GetPKID()
         UIProxy.ExeSql("INSERT INTO IFM_PRE_HEAD2 (PRE_ID, TEMP_ID, CREATE_BY, CREATE_DATE) VALUES (" & preId & ", 0, '" & TMS.Model.UserInfo.userName & "', SYSDATE)")
         UIProxy.ExeSql("INSERT INTO ACC_SHORT_ORDER (CAR_ID, PRE_ID, VIN) VALUES (" & free & ", " & preId & ", 'LSHF" & free & "')")
@@ -65,7 +65,7 @@ Public Class FreightTests
     ''' <summary>散车订单管理 loads (LoadData) the signed-in user's loose cars by state into 散车 and the full loads into 整板.</summary>
     <Fact>
     Public Sub OrderScreenLoadsLooseCarsByStateAndFullLoads()
-        Assert.True(SignIn.Login("admin"))
+        Assert.True(SignIn.Login("ADMIN"))
         Dim open = UIProxy.GetPKID(), done = UIProxy.GetPKID(), full = UIProxy.GetPKID()
         Dim cols = "INSERT INTO IFM_PRE_LIST (CAR_ID, VIN, B_SAN, FJZT, CUSTOMER, CREATE_BY, CREATE_DATE) VALUES ("
         UIProxy.ExeSql(cols & open & ", 'LOSO" & open & "', 1, NULL, '散客', '" & TMS.Model.UserInfo.userName & "', SYSDATE)")
@@ -96,7 +96,7 @@ Public Class FreightTests
     ''' <summary>单证回收's 修改商品车信息 (frmCarEdit) saves the car and records the edit in HIS_EDIT_CAR, listed by 修改记录.</summary>
     <Fact>
     Public Sub EditingACarIsSavedAndListedInTheEditRecord()
-        Assert.True(SignIn.Login("admin"))
+        Assert.True(SignIn.Login("ADMIN"))
         Dim carId = UIProxy.GetPKID()
         UIProxy.ExeSql("INSERT INTO IFM_PRE_LIST (CAR_ID, VIN, BRAND, CAR_MODEL) VALUES (" & carId & ", 'LHIS" & carId & "', 'BRHIS" & carId & "', '旧车型')")
         Try

@@ -5,9 +5,9 @@ Imports Xunit
 Public Class StartTests
     <Fact>
     Public Sub MainWindowListsTheHeldScreensAndHostsOneUnderItsMenuName()
-        Assert.True(SignIn.Login("admin"))
+        Assert.True(SignIn.Login("ADMIN"))
         Assert.False(SignIn.Login("nobody-here"))
-        Assert.True(SignIn.Login("admin"))
+        Assert.True(SignIn.Login("ADMIN"))
         Using main As New QUANEREL.MainForm()
             main.Show()
             Dim screens = UIProxy.GetDataSet("S_PRIVILEGE", " and DLL_NAME is not null").Tables(0).Rows.Cast(Of DataRow)().ToList()

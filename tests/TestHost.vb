@@ -9,7 +9,7 @@ Friend Module TestHost
 
     ''' <summary>A main window for the signed-in admin; the caller disposes it.</summary>
     Friend Function NewMain() As QUANEREL.MainForm
-        Assert.True(SignIn.Login("admin"))
+        Assert.True(SignIn.Login("ADMIN"))
         Dim main As New QUANEREL.MainForm()
         main.Show()
         Return main
@@ -105,7 +105,7 @@ Friend Module TestHost
             Assert.True(UIProxy.ExeSql(q), q)
         Next
         Dim t = UIProxy.GetDataSet("ZD_TCOM", " AND 1=0")
-        Dim me0 = Db("SELECT STAFF_NAME FROM S_STAFF WHERE STAFF_CODE = 'admin'")(0)(0)
+        Dim me0 = Db("SELECT STAFF_NAME FROM S_STAFF WHERE STAFF_CODE = 'ADMIN'")(0)(0)
         t.Tables(0).Rows.Add(-1, "TCVIN1", 2, 30, DBNull.Value, me0, Today)
         t.Tables(0).Rows.Add(-2, "TCVIN2", 5, 40, DBNull.Value, "其他人", Today.AddDays(-10))
         t.Tables(0).Rows.Add(-3, "TCVIN3", 1, 1, DBNull.Value, me0, Today, me0)

@@ -14,7 +14,7 @@ Public Class TransEditTests
     Private Const Customer As String = "测试客户TE", Carrier As String = "测试承运商TE", Truck As String = "沪TE0001", Driver As String = "测试司机TE", PoolVin As String = "TEPOOL000000001"
 
     Public Sub New()
-        Assert.True(SignIn.Login("admin"))
+        Assert.True(SignIn.Login("ADMIN"))
         UIProxy.ExeSql("DELETE FROM S_ACCOUNTS WHERE ACCOUNTS_ID IN (-9301, -9302)")
         UIProxy.ExeSql("INSERT INTO S_ACCOUNTS (ACCOUNTS_ID, ACCOUNTS_CODE, ACCOUNTS_CNAME, ACCOUNTS_SNAME, CUSTOMER) VALUES (-9301, 'TE_CUS', '" & Customer & "', '" & Customer & "', 1)")
         UIProxy.ExeSql("INSERT INTO S_ACCOUNTS (ACCOUNTS_ID, ACCOUNTS_CODE, ACCOUNTS_CNAME, ACCOUNTS_SNAME, VEHICLE) VALUES (-9302, 'TE_CAR', '" & Carrier & "', '" & Carrier & "', 1)")

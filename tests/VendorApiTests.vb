@@ -17,7 +17,7 @@ Public Class VendorApiTests
     Private ReadOnly group As String = "T" & Date.Now.Ticks, oldGroup As String
 
     Public Sub New()
-        Assert.True(SignIn.Login("admin"))
+        Assert.True(SignIn.Login("ADMIN"))
         oldGroup = UIProxy.GetSingleValBySQL("SELECT CONFIG_VALUE FROM GM_CONFIG WHERE CONFIG_TYPE='CREATE_GROUP_ID'")
         UIProxy.ExeSql("UPDATE GM_CONFIG SET CONFIG_VALUE='" & group & "' WHERE CONFIG_TYPE='CREATE_GROUP_ID'")
     End Sub
