@@ -16,7 +16,9 @@ Public Class MainForm
 
     Public Sub New()
         Text = "QUANEREL - " & UserInfo.userName
-        Size = New Size(1280, 800)
+        ' Maximized; where no window manager maximizes it (Xvfb), it takes the screen's working area itself.
+        StartPosition = FormStartPosition.Manual
+        Bounds = Screen.PrimaryScreen.WorkingArea
         WindowState = FormWindowState.Maximized
         Dim bar As New ToolStrip
         bar.Items.Add("快捷派单", Nothing, Sub() QUANEREL.Freight.TmsHelper.quickNewTrans())
