@@ -291,7 +291,7 @@ Partial Public Class ucNewAPedit
             ' All four DEL fields are overwritten from the lookup result, even fields that already
             ' had values.
             geo = BizHelper.getGeoResult(dr("DEL").ToString, Me)
-            dr("DEL_LEVEL") = geo.level
+            dr("DEL_LEVEL") = If(geo.level = "市", "城市", If(geo.level = "省", "省份", geo.level)) ' the levels as the matching spells them
             dr("DEL_PROVINCE") = geo.province
             dr("DEL_CITY") = geo.city
             dr("DEL_AREA") = geo.district
@@ -310,7 +310,7 @@ Partial Public Class ucNewAPedit
         Dim geo As geo
         For Each dr As DataRow In drs
             geo = BizHelper.getGeoResult(dr("POL").ToString, Me)
-            dr("POL_LEVEL") = geo.level
+            dr("POL_LEVEL") = If(geo.level = "市", "城市", If(geo.level = "省", "省份", geo.level)) ' the levels as the matching spells them
             dr("POL_PROVINCE") = geo.province
             dr("POL_CITY") = geo.city
             dr("POL_AREA") = geo.district

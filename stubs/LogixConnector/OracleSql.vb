@@ -4,7 +4,7 @@ Imports System.Text.RegularExpressions
 
 Namespace TMS.GUI.LogixConnector
     ''' <summary>Rewrites what MariaDB in ORACLE mode does not take as written: (+) outer joins, DELETE without FROM,
-    ''' wm_concat and COMMENT ON (Nothing: nothing to run). String literals are left untouched.</summary>
+    ''' wm_concat and COMMENT ON (MariaDB's table and column comments). String literals are left untouched.</summary>
     Friend Module OracleSql
         Private Const Lit As Char = ChrW(1), Plus As Char = ChrW(2), Grp As Char = ChrW(3)
         Private Const IC As RegexOptions = RegexOptions.IgnoreCase
@@ -16,7 +16,14 @@ Namespace TMS.GUI.LogixConnector
                                                              lits.Add(m.Value)
                                                              Return Lit & (lits.Count - 1).ToString() & Lit
                                                          End Function)
-            If Regex.IsMatch(s, "^\s*COMMENT\s+ON\b", IC) Then Return Nothing
+            ' COMMENT ON TABLE t IS '…' / COMMENT ON COLUMN t.c IS '…': the column keeps its definition as it stands.
+            Dim cm = Regex.Match(s, "^\s*COMMENT\s+ON\s+(?:TABLE\s+([\w$#]+)|COLUMN\s+([\w$#]+)\s*\.\s*([\w$#]+))\s+IS\s+(" & Lit & "\d+" & Lit & ")\s*$", IC)
+            If cm.Success AndAlso cm.Groups(1).Success Then s = "ALTER TABLE " & cm.Groups(1).Value & " COMMENT = " & cm.Groups(4).Value
+            If cm.Success AndAlso cm.Groups(2).Success Then
+                Dim col = Db.Query("SELECT COLUMN_TYPE, IS_NULLABLE, COLUMN_DEFAULT FROM information_schema.COLUMNS WHERE TABLE_SCHEMA = DATABASE() AND TABLE_NAME = @p0 AND COLUMN_NAME = @p1", "c", cm.Groups(2).Value, cm.Groups(3).Value)
+                If col.Rows.Count = 1 Then s = "ALTER TABLE " & cm.Groups(2).Value & " MODIFY COLUMN " & cm.Groups(3).Value & " " & col.Rows(0)("COLUMN_TYPE").ToString() &
+                    If(col.Rows(0)("IS_NULLABLE").ToString() = "NO", " NOT NULL", "") & If(IsDBNull(col.Rows(0)("COLUMN_DEFAULT")), "", " DEFAULT " & col.Rows(0)("COLUMN_DEFAULT").ToString()) & " COMMENT " & cm.Groups(4).Value
+            End If
             s = Regex.Replace(s, "^(\s*DELETE\s+)(?!FROM\b)", "$1FROM ", IC)
             s = Regex.Replace(s, "\bwm_concat\s*\(", "GROUP_CONCAT(", IC)
             ' Oracle adds days to a date with a number: create_date+30, date_to+1.

@@ -2,6 +2,8 @@
 ' strings as the vendor's PHP sent them) under <working folder>/vendorapi, plus the uploaded files in vendorapi/files.
 ' Collections the driver app, the GPS provider or the vendor fill (driver, checkcar_car, checkcar_result, appcharge,
 ' baodao_office, baodao, gps, region, carweight, searchtype, chargetype rows with CGID "") are read from these files as they are.
+' A collection with no file yet is read from the seed the service ships (seed/<name>.json beside VendorApi.exe): searchtype,
+' the vendor's list of the program's built-in search panels.
 Imports System.Runtime.CompilerServices
 
 Public Module Store
@@ -11,9 +13,10 @@ Public Module Store
         Return JsonConvert.DeserializeObject(Of JToken)(text, New JsonSerializerSettings With {.DateParseHandling = DateParseHandling.None})
     End Function
 
-    ''' <summary>The rows of a collection, read from its file (none when there is no file yet).</summary>
+    ''' <summary>The rows of a collection, read from its file, else from its seed (none when there is neither).</summary>
     Public Function Rows(name As String) As List(Of JObject)
         Dim file As String = IO.Path.Combine(Folder, name & ".json")
+        If Not IO.File.Exists(file) Then file = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "seed", name & ".json")
         If Not IO.File.Exists(file) Then Return New List(Of JObject)
         Return Parse(IO.File.ReadAllText(file)).Cast(Of JObject).ToList()
     End Function
