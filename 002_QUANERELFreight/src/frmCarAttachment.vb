@@ -119,7 +119,7 @@ Public Class frmCarAttachment
         End Try
         ' The backup folder sits beside the watched folder, so C:\Scan\Car backs up to
         ' C:\Scan\Car_备份.
-        Dim appBakDirectory As String = appDirectory.FullName.Substring(0, appDirectory.FullName.LastIndexOf("\")) & "\" & appDirectory.Name & "_备份"
+        Dim appBakDirectory As String = Path.Combine(appDirectory.Parent.FullName, appDirectory.Name & "_备份")
         Directory.CreateDirectory(appBakDirectory)
         Dim Files As FileInfo()
         Try
@@ -137,7 +137,7 @@ Public Class frmCarAttachment
             ' The server file is named from the new key plus the extension, such as "<pkid>.pdf".
             ' Open and delete rebuild this path from ATTACHMENT_ID and POSTFIX, so the naming must
             ' stay in step with them.
-            If UIProxy.UploadFile(SystemSetting.carAttachmentPath & "\" & fileInfo.Name, "\Attachment\" & pkid & "." & postFix) Then
+            If UIProxy.UploadFile(fileInfo.FullName, "\Attachment\" & pkid & "." & postFix) Then
                 ' This is set as soon as an upload succeeds, even if the insert afterwards fails.
                 hasNew = True
                 Dim biz As String = "CommonBiz"
@@ -147,7 +147,7 @@ Public Class frmCarAttachment
                 ' The local file moves to the backup folder only after both the upload and the
                 ' insert succeed. Otherwise it stays and is tried again on the next tick. A backup
                 ' with the same name is overwritten.
-                If UIProxy.ExecuteNonQuerySQL(biz, method, paramValue) Then fileInfo.CopyTo(appBakDirectory & "\" & fileInfo.Name, True) : fileInfo.Delete()
+                If UIProxy.ExecuteNonQuerySQL(biz, method, paramValue) Then fileInfo.CopyTo(Path.Combine(appBakDirectory, fileInfo.Name), True) : fileInfo.Delete()
             End If
         Next
 

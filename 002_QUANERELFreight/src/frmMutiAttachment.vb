@@ -69,7 +69,7 @@ Public Class frmMutiAttachment
             ' 递归处理子目录
             For Each d As String In Directory.GetDirectories(folderPath)
                 ' 排除名为"备份"的文件夹
-                If d.EndsWith("\备份") Then
+                If Path.GetFileName(d) = "备份" Then
                     Continue For
                 End If
                 GetAllFilesRecursive(d, dt)
@@ -90,7 +90,7 @@ Public Class frmMutiAttachment
         End If
         ' Uploading runs only when the backup option is checked; otherwise the click does nothing.
         If chkBackup.Checked Then
-            Dim backupDir As String = edtFile.Text & "\备份"
+            Dim backupDir As String = Path.Combine(edtFile.Text, "备份")
             If Not Directory.Exists(backupDir) Then
                 Directory.CreateDirectory(backupDir)
             End If

@@ -240,7 +240,7 @@ Partial Public Class ucCarManager
         If f.hasNew Then
             ' The count is refetched only when the dialog reports a new file, which avoids a query
             ' on every close.
-            dr("ATT_NUM") = UIProxy.GetSingleValBySQL("SELECT COUNT(*) FROM ifm_car_attachment WHERE CAR_ID = " & SqlLiteral(itemId))
+            dr("ATT_NUM") = UIProxy.GetSingleValBySQL("SELECT COUNT(*) FROM ifm_car_attachment WHERE ITEM_ID = " & SqlLiteral(itemId))
             dr.AcceptChanges()
         End If
     End Sub
@@ -263,26 +263,27 @@ Partial Public Class ucCarManager
             Dim uploadSuccessNum As Integer = 0
             Dim uploadFaildNum As Integer = 0
             For Each tFileName As String In ofd.FileNames
-                ' One key per file. Every selected vehicle gets a row pointing to the same
-                ' uploaded copy, and the success count is per file, not per vehicle.
-                Dim code As String = UIProxy.GetPKID()
                 ' The name stops at the last dot and the suffix follows it, e.g. report.v2.pdf
                 ' gives the name report.v2 and the suffix pdf.
                 Dim attName As String = IO.Path.GetFileName(tFileName).Substring(0, IO.Path.GetFileName(tFileName).LastIndexOf("."))
                 Dim suf As String = tFileName.Substring(tFileName.LastIndexOf(".") + 1)
-                If UIProxy.UploadFile(tFileName, "\Attachment\" & code & "." & suf) Then
-                    For Each dr As DataRow In drs
+                ' Each selected vehicle gets its own key and its own uploaded copy; the success
+                ' count is per file, not per vehicle.
+                Dim uploaded As Boolean = True
+                For Each dr As DataRow In drs
+                    Dim code As String = UIProxy.GetPKID()
+                    If UIProxy.UploadFile(tFileName, "\Attachment\" & code & "." & suf) Then
                         Dim itemID As String = dr("CAR_ID").ToString()
                         Dim ok As Boolean = UIProxy.ExecuteNonQuerySQL("CommonBiz", "ExeSql", New Object() {"insert into ifm_car_attachment values(" & SqlLiteral(code) & "," & SqlLiteral(itemID) & "," & SqlLiteral(attName) & "," & SqlLiteral(suf) & ")"})
                         If ok Then
                             dr("ATT_NUM") = UIProxy.GetSingleValBySQL("SELECT COUNT(*) FROM ifm_car_attachment WHERE ITEM_ID = " & SqlLiteral(itemID))
                             dr.AcceptChanges()
                         End If
-                    Next
-                    uploadSuccessNum += 1
-                Else
-                    uploadFaildNum += 1
-                End If
+                    Else
+                        uploaded = False
+                    End If
+                Next
+                If uploaded Then uploadSuccessNum += 1 Else uploadFaildNum += 1
             Next
             MessageBox.Show("上传成功" + uploadSuccessNum.ToString() & "个附件")
             If uploadFaildNum > 0 Then

@@ -1,6 +1,8 @@
 ' Stand-in for the vendor's GPS service (gps.php, app/gps.php, SendGPSTrack/GPSTrackAct.php and the GPSTrack.php page):
 ' the last position of each truck as the GPS provider reports it (collection gps: GID, TRUCK_NO, ADDRESS, SPEED,
-' PROVINCE, CITY, GPS_TIME), and the GPS-track feature switch (see Program.vb).
+' PROVINCE, CITY, GPS_TIME), and the GPS-track feature switch (see Program.vb). A truck's GPS box (or the provider on its
+' behalf) reports a position with gps.php?fun=setLocation&gid=..&truckNo=..&address=..[&speed=&province=&city=&gpsTime=],
+' which replaces that truck's last position.
 Public Module Gps
     Public Function Handle(rq As Req) As Object
         Select Case rq.Fun
@@ -12,6 +14,13 @@ Public Module Gps
                     data.Add(Obj("carno", r.S("TRUCK_NO"), "address", r.S("ADDRESS"), "speed", r.S("SPEED"), "province", r.S("PROVINCE"), "city", r.S("CITY")))
                 Next
                 Return Obj("code", "1", "data", data)
+            Case "setLocation"
+                If rq("truckNo") = "" Then Return Obj("code", "0", "msg", "truckNo")
+                Dim rows = Store.Rows("gps").Where(Function(r) Not (r.S("GID") = rq("gid") AndAlso r.S("TRUCK_NO") = rq("truckNo"))).ToList()
+                rows.Add(Obj("GID", rq("gid"), "TRUCK_NO", rq("truckNo"), "ADDRESS", rq("address"), "SPEED", rq("speed"), "PROVINCE", rq("province"), "CITY", rq("city"),
+                             "GPS_TIME", If(rq("gpsTime") <> "", rq("gpsTime"), Date.Now.ToString("yyyy-MM-dd HH:mm:ss"))))
+                Store.Save("gps", rows)
+                Return Obj("code", "1")
             Case "getLocation" ' trcukNos='A1','B2'
                 Dim trucks = rq("trcukNos").Split(","c).Select(Function(t) t.Trim().Trim("'"c)).ToList()
                 Return New JArray(Store.Rows("gps").Where(Function(r) trucks.Contains(r.S("TRUCK_NO"))).Select(Function(r) Obj("TRUCK_NO", r.S("TRUCK_NO"), "ADDRESS", r.S("ADDRESS"))))
