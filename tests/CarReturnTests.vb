@@ -123,6 +123,9 @@ Public Class CarReturnTests
                 Assert.Equal("scan" & car, TestHost.Db("SELECT NAME FROM IFM_CAR_ATTACHMENT WHERE ITEM_ID = @p0", car).Single()(0))
             Next
         Finally
+            For Each car In cars
+                IO.File.Delete(IO.Path.Combine(folder.Parent.FullName, folder.Name & "_备份", "scan" & car & ".txt"))
+            Next
             DropCars(cars)
         End Try
     End Sub
