@@ -124,6 +124,7 @@ Public Class CarReturnTests
             Next
         Finally
             For Each car In cars
+                IO.File.Delete(IO.Path.Combine(folder.FullName, "scan" & car & ".txt"))
                 IO.File.Delete(IO.Path.Combine(folder.Parent.FullName, folder.Name & "_备份", "scan" & car & ".txt"))
             Next
             DropCars(cars)
