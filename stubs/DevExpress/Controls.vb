@@ -46,6 +46,42 @@ Namespace DevExpress.XtraEditors
             AddHandler Appearance.Changed, AddressOf ApplyAppearance
         End Sub
 
+        ' While the base paints the face, border and image, Text reads empty: the caption is drawn by OnPaint
+        ' with DevExpress's small padding and without clipping, so it shows in buttons 21-25 px high too,
+        ' which Mono's 4 px padding and whole-line clipping leave blank. A button with an image keeps Mono's layout.
+        Private paintingFace As Boolean
+
+        Public Overrides Property Text As String
+            Get
+                Return If(paintingFace, "", MyBase.Text)
+            End Get
+            Set(value As String)
+                MyBase.Text = value
+            End Set
+        End Property
+
+        ''' <summary>Where the caption is centred: the client area less a 2 px margin.</summary>
+        Protected Overridable ReadOnly Property CaptionBounds As Rectangle
+            Get
+                Return Rectangle.Inflate(ClientRectangle, -2, -1)
+            End Get
+        End Property
+
+        Protected Overrides Sub OnPaint(pevent As PaintEventArgs)
+            paintingFace = Image Is Nothing
+            Try
+                MyBase.OnPaint(pevent)
+            Finally
+                paintingFace = False
+            End Try
+            If Image IsNot Nothing OrElse Text = "" Then Return
+            Dim flags = TextFormatFlags.SingleLine Or TextFormatFlags.NoClipping Or TextFormatFlags.VerticalCenter Or
+                If(TextAlign = ContentAlignment.MiddleLeft OrElse TextAlign = ContentAlignment.TopLeft OrElse TextAlign = ContentAlignment.BottomLeft, TextFormatFlags.Left,
+                   If(TextAlign = ContentAlignment.MiddleRight OrElse TextAlign = ContentAlignment.TopRight OrElse TextAlign = ContentAlignment.BottomRight, TextFormatFlags.Right, TextFormatFlags.HorizontalCenter))
+            If Not UseMnemonic Then flags = flags Or TextFormatFlags.NoPrefix
+            TextRenderer.DrawText(pevent.Graphics, Text, Font, CaptionBounds, If(Enabled, ForeColor, SystemColors.GrayText), flags)
+        End Sub
+
         Protected Overridable Sub ApplyAppearance(sender As Object, e As EventArgs)
             If Not Appearance.BackColor.IsEmpty Then
                 BackColor = Appearance.BackColor
@@ -132,6 +168,13 @@ Namespace DevExpress.XtraEditors
             MyBase.OnClick(e)
             If ActAsDropDown AndAlso DropDownControl IsNot Nothing Then ShowDropDown()
         End Sub
+
+        Protected Overrides ReadOnly Property CaptionBounds As Rectangle
+            Get
+                Dim r = MyBase.CaptionBounds
+                Return New Rectangle(r.X, r.Y, Math.Max(0, r.Width - ArrowWidth), r.Height)
+            End Get
+        End Property
 
         Protected Overrides Sub OnPaint(pevent As PaintEventArgs)
             MyBase.OnPaint(pevent)

@@ -158,6 +158,9 @@ Namespace DevExpress.XtraGrid
             If v IsNot Nothing Then captionLabel.Text = v.ViewCaption
             Dim gv = TryCast(_view, GridView)
             If gv IsNot Nothing Then gv.Appearance.ViewCaption.ApplyTo(captionLabel)
+            ' The caption band and the footer are as compact as the real control's: their text height and a small margin.
+            captionLabel.Height = If(gv IsNot Nothing AndAlso gv.ViewCaptionHeight > 0, gv.ViewCaptionHeight, captionLabel.Font.Height + 4)
+            footer.Height = Font.Height + 8
             findPanel.Visible = v IsNot Nothing AndAlso v.OptionsFind.AlwaysVisible
             footer.Visible = v IsNot Nothing AndAlso v.ShowFooter
             Surface.Build(v)
@@ -340,13 +343,16 @@ Namespace DevExpress.XtraGrid
                 Rows.Clear()
                 Columns.Clear()
                 If v Is Nothing Then Return
-                RowTemplate.Height = If(v.RowLineHeight > 0, v.RowLineHeight, 22)
                 RowHeadersVisible = v.ShowIndicator
                 If v.IndicatorLineWidth > 0 Then RowHeadersWidth = Math.Max(4, v.IndicatorLineWidth)
                 ColumnHeadersVisible = v.ShowHeaders
                 Dim gv = TryCast(v, GridView)
                 If gv IsNot Nothing AndAlso gv.Appearance.HeaderPanel.Options.UseFont Then ColumnHeadersDefaultCellStyle.Font = gv.Appearance.HeaderPanel.Font
                 If gv IsNot Nothing AndAlso gv.Appearance.Row.Options.UseFont Then DefaultCellStyle.Font = gv.Appearance.Row.Font
+                ' Row and header heights are the view's when set, else the real control's compact defaults: text height and a small margin.
+                RowTemplate.Height = If(v.RowLineHeight > 0, v.RowLineHeight, If(DefaultCellStyle.Font, Font).Height + 5)
+                ColumnHeadersHeight = If(gv IsNot Nothing AndAlso gv.ColumnPanelRowHeight > 0, gv.ColumnPanelRowHeight, If(ColumnHeadersDefaultCellStyle.Font, Font).Height + 4)
+                ScrollBars = ShownScrollBars(v)
                 AutoSizeColumnsMode = If(v.AutoWidth, DataGridViewAutoSizeColumnsMode.Fill, DataGridViewAutoSizeColumnsMode.None)
                 For Each c In ShownColumns(v)
                     Dim dc As DataGridViewColumn
@@ -374,6 +380,14 @@ Namespace DevExpress.XtraGrid
             End Try
             SyncRows()
         End Sub
+
+        ''' <summary>A scroll bar the view's HorzScrollVisibility / VertScrollVisibility set to Never is not shown; otherwise
+        ''' it shows only when the columns are wider (the rows taller) than the grid.</summary>
+        Private Shared Function ShownScrollBars(v As ColumnView) As System.Windows.Forms.ScrollBars
+            Dim horz = v.HorzScrollVisibility <> ScrollVisibility.Never, vert = v.VertScrollVisibility <> ScrollVisibility.Never
+            Return If(horz, If(vert, System.Windows.Forms.ScrollBars.Both, System.Windows.Forms.ScrollBars.Horizontal),
+                      If(vert, System.Windows.Forms.ScrollBars.Vertical, System.Windows.Forms.ScrollBars.None))
+        End Function
 
         Private Shared Function ToCellAlignment(h As DevExpress.Utils.HorzAlignment) As DataGridViewContentAlignment
             Select Case h
