@@ -439,6 +439,9 @@ Namespace DevExpress.XtraEditors
             MaskBox.AcceptsReturn = True
             MaskBox.ScrollBars = ScrollBars.Vertical
             MaskBox.WordWrap = True
+            ' Mono's text box takes back the one-line height it was first given when its handle is created, and
+            ' nothing lays it out again: the memo lays it out to fill itself whenever its height strays.
+            AddHandler MaskBox.SizeChanged, Sub() If MaskBox.Dock = DockStyle.Fill AndAlso MaskBox.Height <> DisplayRectangle.Height Then PerformLayout()
         End Sub
 
         Protected Overrides ReadOnly Property DefaultSize As Size
