@@ -42,5 +42,5 @@ case "${1:-test}" in
   start)
     shift || true
     if [ -n "${DISPLAY:-}" ]; then LC_ALL=zh_CN.UTF-8 mono QUANEREL/bin/Debug/QUANEREL.exe "$@"
-    else LC_ALL=zh_CN.UTF-8 xvfb-run -a mono QUANEREL/bin/Debug/QUANEREL.exe "$@"; fi ;;
+    else LC_ALL=zh_CN.UTF-8 xvfb-run -a -s "-screen 0 1920x1080x24" mono QUANEREL/bin/Debug/QUANEREL.exe "$@"; fi ;;
 esac
