@@ -60,7 +60,7 @@ Public Class CarReturnTests
     ''' vendor; 取消回收 clears the return in both; 查看质损 opens the car's claim in frmDamageEdit.</summary>
     <Fact>
     Public Sub ReturnIsPushedCancelledAndTheClaimOpens()
-        Assert.True(SignIn.Login("admin"))
+        Assert.True(SignIn.Login("ADMIN"))
         Dim cars = NewCars()
         UIProxy.ExeSql("UPDATE GM_CONFIG SET CONFIG_VALUE = 'ON' WHERE CONFIG_TYPE = 'b_uploadHuidan'")
         Try
@@ -95,7 +95,7 @@ Public Class CarReturnTests
     ''' it to the folder beside it (…_备份) and counts the car's one attachment in the grid.</summary>
     <Fact>
     Public Sub AutoUploadStoresOneAttachmentPerCar()
-        Assert.True(SignIn.Login("admin"))
+        Assert.True(SignIn.Login("ADMIN"))
         Dim cars = NewCars()
         Dim folder = New IO.DirectoryInfo(TMS.Model.SystemSetting.carAttachmentPath)
         Try
@@ -134,7 +134,7 @@ Public Class CarReturnTests
     ''' <summary>手动上传 of one file for two selected cars stores an attachment of its own for each car.</summary>
     <Fact>
     Public Sub ManualUploadForTwoCarsStoresOneAttachmentEach()
-        Assert.True(SignIn.Login("admin"))
+        Assert.True(SignIn.Login("ADMIN"))
         Dim cars = NewCars()
         Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "manual" & cars(0) & ".txt")
         IO.File.WriteAllText(file, "x")

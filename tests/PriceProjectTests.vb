@@ -12,7 +12,7 @@ Public Class PriceProjectTests
     ''' district, city and provinces of their places), and the car on no route is in 查看上游未匹配清单.</summary>
     <Fact>
     Public Sub RegionLevelRoutesMatchTheirCars()
-        Assert.True(SignIn.Login("admin"))
+        Assert.True(SignIn.Login("ADMIN"))
         ' place → district, city, province (the cached answers of the address lookup)
         Dim places = {({"浦东PP", "浦东PP", "上海PP", "上海省PP"}), ({"杭州PP", "", "杭州PP", "浙江PP"}), ({"江苏PP", "", "", "江苏PP"}), ({"安徽PP", "", "", "安徽PP"}),
                       ({"张江PP", "浦东PP", "上海PP", "上海省PP"}), ({"西湖PP", "西湖区PP", "杭州PP", "浙江PP"}), ({"南京PP", "", "南京PP", "江苏PP"}), ({"合肥PP", "", "合肥PP", "安徽PP"})}
