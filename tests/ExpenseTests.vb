@@ -125,7 +125,7 @@ Public Class ExpenseTests
                                                       Assert.Equal("司机结算单", list.GetDataRow(0)("REPORT_NAME"))
                                                       list.FocusedRowHandle = 0
                                                       TestHost.Answering(Sub(p)
-                                                                             previewed = DirectCast(p, PrintPreviewDialog).Document.DocumentName
+                                                                             previewed = p.Text
                                                                              p.Close()
                                                                          End Sub, Sub() Ui.Click(r, "CButton1"))
                                                       data = DirectCast(r.GetType().GetField("dsSource", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(r), DataSet)

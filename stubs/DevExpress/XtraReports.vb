@@ -120,8 +120,15 @@ Namespace DevExpress.XtraReports.UI
             Return doc
         End Function
 
+        ''' <summary>The pages as CreatePages draws them, in a window titled with the report's name (Mono's print preview
+        ''' refuses to open where no printer is installed).</summary>
         Public Sub ShowPreviewDialog()
-            Using dlg As New PrintPreviewDialog With {.Document = CreatePrintDocument(), .Width = 900, .Height = 700}
+            Using dlg As New Form With {.Text = If(Name <> "", Name, "Report"), .Width = 900, .Height = 700, .StartPosition = FormStartPosition.CenterParent}
+                Dim flow As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .AutoScroll = True, .FlowDirection = FlowDirection.TopDown, .WrapContents = False}
+                For Each page In CreatePages()
+                    flow.Controls.Add(New PictureBox With {.Image = page, .SizeMode = PictureBoxSizeMode.AutoSize})
+                Next
+                dlg.Controls.Add(flow)
                 dlg.ShowDialog()
             End Using
         End Sub
