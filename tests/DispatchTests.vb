@@ -35,111 +35,9 @@ Public Class DispatchTests
     End Sub
 
 #Region "driving the forms"
-    ''' <summary>Answers the modal forms the program opens, as TransEditTests does: on a timer inside their loops, the top
-    ''' form runs the first step waiting for its type, each step with a fresh timer armed for the forms it opens.</summary>
-    Private NotInheritable Class Script
-        Implements IDisposable
-        Private ReadOnly steps As New List(Of KeyValuePair(Of String, Action(Of Form)))
-        Private ReadOnly errors As New List(Of String)
-        Private ReadOnly deadline As Date = Date.Now.AddSeconds(90)
-        Private ReadOnly timers As New List(Of Timer)
-
-        Public Sub New()
-            AddHandler Application.ThreadException, AddressOf OnThreadException
-            Arm()
-        End Sub
-
-        Public Sub [On](ByVal formType As String, ByVal act As Action(Of Form))
-            steps.Add(New KeyValuePair(Of String, Action(Of Form))(formType, act))
-        End Sub
-
-        Private Function Arm() As Timer
-            Dim t As New Timer With {.Interval = 50}
-            AddHandler t.Tick, AddressOf OnTick
-            timers.Add(t)
-            t.Start()
-            Return t
-        End Function
-
-        Private Sub OnThreadException(ByVal sender As Object, ByVal e As Threading.ThreadExceptionEventArgs)
-            errors.Add(e.Exception.ToString())
-        End Sub
-
-        Private Sub OnTick(ByVal sender As Object, ByVal e As EventArgs)
-            Dim top As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Visible AndAlso f.Modal)
-            If top Is Nothing Then Return
-            If Date.Now > deadline Then
-                errors.Add("no answer for " & top.GetType().Name & " " & top.Text)
-                top.Hide()
-                Return
-            End If
-            Dim i As Integer = steps.FindIndex(Function(s) s.Key = top.GetType().Name)
-            If i < 0 Then Return
-            Dim st = steps(i)
-            steps.RemoveAt(i)
-            Dim nested As Timer = Arm()
-            Try
-                st.Value.Invoke(top)
-            Catch ex As Exception
-                errors.Add(top.GetType().Name & ": " & If(ex.InnerException, ex).ToString())
-                top.Hide()
-            Finally
-                nested.Dispose()
-                timers.Remove(nested)
-                If top.IsHandleCreated Then top.BeginInvoke(New MethodInvoker(AddressOf Wake))
-            End Try
-        End Sub
-
-        Private Shared Sub Wake()
-        End Sub
-
-        Public Sub Done()
-            Assert.True(errors.Count = 0, String.Join(vbLf, errors))
-            Assert.True(steps.Count = 0, "not opened: " & String.Join(", ", steps.Select(Function(s) s.Key)))
-        End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            For Each t As Timer In timers
-                t.Dispose()
-            Next
-            RemoveHandler Application.ThreadException, AddressOf OnThreadException
-        End Sub
-    End Class
-
-    Private Shared Function Ctl(Of T As Control)(ByVal f As Control, ByVal name As String) As T
-        Dim found() As Control = f.Controls.Find(name, True)
-        Assert.True(found.Length > 0, name & " not on " & f.Name)
-        Return CType(found(0), T)
-    End Function
-
-    Private Shared Sub Raise(ByVal c As Object, ByVal method As String, ByVal e As EventArgs)
-        Try
-            c.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
-        Catch ex As TargetInvocationException
-            Throw ex.InnerException
-        End Try
-    End Sub
-
-    Private Shared Sub Click(ByVal f As Control, ByVal name As String)
-        Raise(Ctl(Of Control)(f, name), "OnClick", EventArgs.Empty)
-    End Sub
-
-    Private Shared Sub Link(ByVal f As Control, ByVal name As String)
-        Dim l As LinkLabel = Ctl(Of LinkLabel)(f, name)
-        Raise(l, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(If(l.Links.Count > 0, l.Links(0), Nothing)))
-    End Sub
-
-    Private Shared Sub SetEdit(ByVal f As Control, ByVal name As String, ByVal value As Object)
-        Ctl(Of BaseEdit)(f, name).EditValue = value
-    End Sub
-
-    Private Shared Function View(ByVal f As Control, ByVal grid As String) As GridView
-        Return CType(Ctl(Of DevExpress.XtraGrid.GridControl)(f, grid).MainView, GridView)
-    End Function
-
     ''' <summary>The row handle of the first row of a grid whose column has the value.</summary>
     Private Shared Function Find(ByVal f As Control, ByVal grid As String, ByVal column As String, ByVal value As String) As Integer
-        Dim v As GridView = View(f, grid)
+        Dim v As GridView = TransEditTests.View(f, grid)
         For h As Integer = 0 To v.RowCount - 1
             If v.GetDataRow(h) IsNot Nothing AndAlso v.GetDataRow(h)(column).ToString() = value Then Return h
         Next
@@ -147,16 +45,12 @@ Public Class DispatchTests
         Return -1
     End Function
 
-    Private Shared Sub Pick(ByVal f As Control, ByVal grid As String, ByVal column As String, ByVal value As String)
-        View(f, grid).FocusedRowHandle = Find(f, grid, column, value)
-    End Sub
-
     ''' <summary>快捷派单 with the kind of plan picked on frmSelectNewPlan (its check box); the dialogs steps answers.</summary>
-    Private Shared Sub QuickNew(ByVal kind As String, ByVal steps As Action(Of Script))
-        Using s As New Script()
+    Private Shared Sub QuickNew(ByVal kind As String, ByVal steps As Action(Of TransEditTests.Script))
+        Using s As New TransEditTests.Script()
             s.On("frmSelectNewPlan", Sub(f)
-                                         Ctl(Of CheckEdit)(f, kind).Checked = True
-                                         Click(f, "CButton1")
+                                         TransEditTests.Ctl(Of CheckEdit)(f, kind).Checked = True
+                                         TransEditTests.Click(f, "CButton1")
                                      End Sub)
             steps(s)
             TmsHelper.quickNewTrans()
@@ -166,25 +60,25 @@ Public Class DispatchTests
 
     ''' <summary>快捷派单 → 快捷发运 (pol → del, one car of the test customer, the listed truck) → 创建指令, then sheet works in the sheet the
     ''' program opens on the new trip. The trip's TRANS_ID.</summary>
-    Private Shared Function EasyPlan(ByVal pol As String, ByVal del As String, ByVal sheet As Action(Of Script, frmTransEdit)) As String
+    Private Shared Function EasyPlan(ByVal pol As String, ByVal del As String, ByVal sheet As Action(Of TransEditTests.Script, frmTransEdit)) As String
         Dim id As String = ""
         QuickNew("chkQuick", Sub(s)
                                  s.On("frmEasyPlan", Sub(f)
-                                                         SetEdit(f, "edtPol", pol)
-                                                         SetEdit(f, "edtDel", del)
-                                                         SetEdit(f, "edtBrand", "测试")
-                                                         SetEdit(f, "edtCarNum", "1")
-                                                         Ctl(Of Label)(f, "lbCustomer").Text = Customer
-                                                         SetEdit(f, "edtGROUP_NAME", Carrier)
-                                                         SetEdit(f, "edtTruck", Truck)
-                                                         SetEdit(f, "edtDriver", Driver)
-                                                         Click(f, "btnSend")
+                                                         TransEditTests.SetEdit(f, "edtPol", pol)
+                                                         TransEditTests.SetEdit(f, "edtDel", del)
+                                                         TransEditTests.SetEdit(f, "edtBrand", "测试")
+                                                         TransEditTests.SetEdit(f, "edtCarNum", "1")
+                                                         TransEditTests.Ctl(Of Label)(f, "lbCustomer").Text = Customer
+                                                         TransEditTests.SetEdit(f, "edtGROUP_NAME", Carrier)
+                                                         TransEditTests.SetEdit(f, "edtTruck", Truck)
+                                                         TransEditTests.SetEdit(f, "edtDriver", Driver)
+                                                         TransEditTests.Click(f, "btnSend")
                                                      End Sub)
-                                 s.On("frmEasyPlan", Sub(f) Click(f, "CButton2"))
+                                 s.On("frmEasyPlan", Sub(f) TransEditTests.Click(f, "CButton2"))
                                  s.On("frmTransEdit", Sub(f)
                                                           id = CType(f, frmTransEdit).transID
                                                           sheet(s, CType(f, frmTransEdit))
-                                                          Click(f, "CCloseButton1")
+                                                          TransEditTests.Click(f, "CCloseButton1")
                                                       End Sub)
                              End Sub)
         Assert.NotEqual("", id)
@@ -213,15 +107,15 @@ Public Class DispatchTests
         Dim id As String = "", no As String = ""
         QuickNew("chkEmpty", Sub(s) s.On("frmTransEdit", Sub(f)
                                                                  s.On("frmSelectDriver", Sub(d)
-                                                                                             Ctl(Of CheckEdit)(d, "rdOther").Checked = True
-                                                                                             Pick(d, "grd3", "TRUCK_NO", Truck)
-                                                                                             Click(d, "CButton2")
+                                                                                             TransEditTests.Ctl(Of CheckEdit)(d, "rdOther").Checked = True
+                                                                                             TransEditTests.Pick(d, "grd3", "TRUCK_NO", Truck)
+                                                                                             TransEditTests.Click(d, "CButton2")
                                                                                          End Sub)
-                                                                 Link(f, "LinkLabel19") ' 选择承运人
-                                                                 Click(f, "CSaveButton1")
+                                                                 TransEditTests.Link(f, "LinkLabel19") ' 选择承运人
+                                                                 TransEditTests.Click(f, "CSaveButton1")
                                                                  id = CType(f, frmTransEdit).transID
-                                                                 no = Ctl(Of BaseEdit)(f, "edtNo").Text
-                                                                 Click(f, "CCloseButton1")
+                                                                 no = TransEditTests.Ctl(Of BaseEdit)(f, "edtNo").Text
+                                                                 TransEditTests.Click(f, "CCloseButton1")
                                                              End Sub))
         Dim t As DataRow = Trip(id)
         Assert.NotNull(t)
@@ -237,24 +131,24 @@ Public Class DispatchTests
         Dim other As String = "沪DP0002"
         Dim noEdit As String = ""
         QuickNew("chkEmpty", Sub(s) s.On("frmTransEdit", Sub(f)
-                                                                 SetEdit(f, "edtTRANS_DATE", day.AddHours(12))
-                                                                 SetEdit(f, "edtTruck", other)
-                                                                 Click(f, "CSaveButton1")
-                                                                 noEdit = Ctl(Of BaseEdit)(f, "edtNo").Text
-                                                                 Click(f, "CCloseButton1")
+                                                                 TransEditTests.SetEdit(f, "edtTRANS_DATE", day.AddHours(12))
+                                                                 TransEditTests.SetEdit(f, "edtTruck", other)
+                                                                 TransEditTests.Click(f, "CSaveButton1")
+                                                                 noEdit = TransEditTests.Ctl(Of BaseEdit)(f, "edtNo").Text
+                                                                 TransEditTests.Click(f, "CCloseButton1")
                                                              End Sub))
         QuickNew("chkDb1", Sub(s) s.On("frmZi", Sub(f)
-                                                    SetEdit(f, "edtTransDate", day)
-                                                    SetEdit(f, "edtCustomer", Customer)
-                                                    SetEdit(f, "edtNum", "1")
-                                                    Click(f, "btnAddCar")
-                                                    SetEdit(f, "edtTruck", other)
-                                                    SetEdit(f, "edtGroupName", Carrier)
-                                                    SetEdit(f, "edtMuti", "1")
-                                                    Click(f, "CConfirmButton1")
+                                                    TransEditTests.SetEdit(f, "edtTransDate", day)
+                                                    TransEditTests.SetEdit(f, "edtCustomer", Customer)
+                                                    TransEditTests.SetEdit(f, "edtNum", "1")
+                                                    TransEditTests.Click(f, "btnAddCar")
+                                                    TransEditTests.SetEdit(f, "edtTruck", other)
+                                                    TransEditTests.SetEdit(f, "edtGroupName", Carrier)
+                                                    TransEditTests.SetEdit(f, "edtMuti", "1")
+                                                    TransEditTests.Click(f, "CConfirmButton1")
                                                 End Sub))
         Dim plan As frmTransEditNew = Plans()
-        Click(plan, "CSaveButton1")
+        TransEditTests.Click(plan, "CSaveButton1")
         Dim noZi As String = plan.ds.Tables("IFM_JOB_TRANS").Rows(0)("TRANS_NO").ToString()
         UIProxy.ExeSql("DELETE FROM IFM_PRE_LIST WHERE TRANS_ID IN (SELECT TRANS_ID FROM IFM_JOB_TRANS WHERE TRUCK_NO = @p0)", other)
         UIProxy.ExeSql("DELETE FROM IFM_JOB_TRANS WHERE TRUCK_NO = @p0", other)
@@ -268,41 +162,41 @@ Public Class DispatchTests
     <Fact>
     Public Sub MergedPlansAndAWholeLoadTransferSave()
         QuickNew("chkDbMuti", Sub(s) s.On("frmZi2", Sub(f)
-                                                        Dim r As DataRow = View(f, "grdData").GetDataRow(Find(f, "grdData", "INTER_ID", "-3600"))
+                                                        Dim r As DataRow = TransEditTests.View(f, "grdData").GetDataRow(Find(f, "grdData", "INTER_ID", "-3600"))
                                                         r("B_SEL") = 1
                                                         r("BAN_NUM") = 2
                                                         r("CAR_NUM") = 1
-                                                        SetEdit(f, "edtTransDate", Today)
-                                                        SetEdit(f, "edtOrderDate", Today)
-                                                        Click(f, "CButton6")
+                                                        TransEditTests.SetEdit(f, "edtTransDate", Today)
+                                                        TransEditTests.SetEdit(f, "edtOrderDate", Today)
+                                                        TransEditTests.Click(f, "CButton6")
                                                     End Sub))
         Dim plan As frmTransEditNew = Plans()
-        Click(plan, "CSaveButton1")
+        TransEditTests.Click(plan, "CSaveButton1")
         Dim trips() As DataRow = TestHost.Db("SELECT * FROM IFM_JOB_TRANS WHERE TRUCK_NO = @p0 ORDER BY TRANS_ID", Truck)
         Assert.Equal(2, trips.Length)
         Assert.All(trips, Sub(t) Assert.StartsWith(JobNo & Today.ToString("yyyyMMdd"), t("TRANS_NO").ToString()))
-        Dim v As GridView = View(plan, "grdTrans")
+        Dim v As GridView = TransEditTests.View(plan, "grdTrans")
         v.SelectRow(0)
         v.SelectRow(1)
-        Click(plan, "CButton3") ' 合并
-        Click(plan, "CSaveButton1")
+        TransEditTests.Click(plan, "CButton3") ' 合并
+        TransEditTests.Click(plan, "CSaveButton1")
         trips = TestHost.Db("SELECT * FROM IFM_JOB_TRANS WHERE TRUCK_NO = @p0", Truck)
         Assert.Single(trips)
         Dim id As String = trips(0)("TRANS_ID").ToString()
         Assert.Equal(2, TestHost.Db("SELECT CAR_ID FROM IFM_PRE_LIST WHERE TRANS_ID = @p0", id).Length)
         v.FocusedRowHandle = 0
-        Using s As New Script()
+        Using s As New TransEditTests.Script()
             s.On("frmChaiAll", Sub(z)
-                                   SetEdit(z, "edtPod", "南京")
-                                   SetEdit(z, "edtGroupName", Carrier)
-                                   SetEdit(z, "edtTruck", Truck)
-                                   SetEdit(z, "edtdriver1", Driver)
-                                   Click(z, "CButton2") ' 生成派车单
+                                   TransEditTests.SetEdit(z, "edtPod", "南京")
+                                   TransEditTests.SetEdit(z, "edtGroupName", Carrier)
+                                   TransEditTests.SetEdit(z, "edtTruck", Truck)
+                                   TransEditTests.SetEdit(z, "edtdriver1", Driver)
+                                   TransEditTests.Click(z, "CButton2") ' 生成派车单
                                End Sub)
-            Link(plan, "LinkLabel6") ' 整板转运
+            TransEditTests.Link(plan, "LinkLabel6") ' 整板转运
             s.Done()
         End Using
-        Click(plan, "CSaveButton1")
+        TransEditTests.Click(plan, "CSaveButton1")
         Dim onward() As DataRow = TestHost.Db("SELECT * FROM IFM_JOB_TRANS WHERE PARENT_ID = @p0", id)
         Assert.Single(onward)
         Assert.Equal("转运", onward(0)("TRANS_TYPE").ToString())
@@ -316,18 +210,18 @@ Public Class DispatchTests
             UIProxy.ExeSql("INSERT INTO IFM_JOB_TRANS (TRANS_ID, TRANS_NO, TRANS_DATE, TRUCK_NO, DRIVER, GROUP_NAME, STATUS, CREATE_BY) SELECT SEQ_PKID.nextval, @p0, SYSDATE, @p1, @p2, @p3, '未发送', 'DP' FROM dual", "DPLIST" & i, Truck, Driver, Carrier)
         Next
         Dim uc As Control = TestHost.OpenMenu(main, "派车单台账")
-        Click(uc, "btnRefresh")
-        Dim v As GridView = View(uc, "grdTrans")
+        TransEditTests.Click(uc, "btnRefresh")
+        Dim v As GridView = TransEditTests.View(uc, "grdTrans")
         Dim h As Integer = Find(uc, "grdTrans", "TRANS_NO", "DPLIST1")
         v.FocusedRowHandle = h
-        Raise(Ctl(Of Control)(uc, "grdTrans"), "OnDoubleClick", EventArgs.Empty)
+        TransEditTests.Raise(TransEditTests.Ctl(Of Control)(uc, "grdTrans"), "OnDoubleClick", EventArgs.Empty)
         Application.DoEvents()
         Dim f As frmTransEdit = Application.OpenForms.OfType(Of frmTransEdit)().Single(Function(x) x.Visible)
-        Assert.Equal("DPLIST1", Ctl(Of BaseEdit)(f, "edtNo").Text)
-        Click(f, "btnNext") ' 下一张
+        Assert.Equal("DPLIST1", TransEditTests.Ctl(Of BaseEdit)(f, "edtNo").Text)
+        TransEditTests.Click(f, "btnNext") ' 下一张
         Assert.Equal(h + 1, v.FocusedRowHandle)
         Assert.Equal(v.GetDataRow(h + 1)("TRANS_ID").ToString(), f.transID)
-        Assert.Equal(v.GetDataRow(h + 1)("TRANS_NO").ToString(), Ctl(Of BaseEdit)(f, "edtNo").Text)
+        Assert.Equal(v.GetDataRow(h + 1)("TRANS_NO").ToString(), TransEditTests.Ctl(Of BaseEdit)(f, "edtNo").Text)
         f.Hide()
     End Sub
 
@@ -339,13 +233,13 @@ Public Class DispatchTests
         UIProxy.ExeSql("INSERT INTO IFM_JOB_TRANS (TRANS_ID, TRANS_NO, TRANS_DATE, TRUCK_NO, DRIVER, GROUP_NAME, STATUS) VALUES (@p0, 'DPONLINE', SYSDATE, @p1, @p2, @p3, '未发送')", id, Truck, Driver, Carrier)
         UIProxy.ExeSql("INSERT INTO IFM_PRE_LIST (CAR_ID, VIN, BRAND, TRANS_ID) SELECT SEQ_PKID.nextval, 'DPVIN0001', 'DP品牌', @p0 FROM dual", id)
         Dim uc As Control = TestHost.OpenMenu(main, "在途管理")
-        Dim brand = Ctl(Of Control)(uc, "FlowLayoutPanel1").Controls.Cast(Of Control)().First(Function(c) c.Controls.OfType(Of Label)().Any(Function(l) l.Text = "品牌"))
-        Ctl(Of Control)(brand, "edtValue").Text = "DP品牌"
-        Click(uc, "btnRefresh")
-        Dim tree As TreeView = Ctl(Of TreeView)(uc, "tvLeft")
+        Dim brand = TransEditTests.Ctl(Of Control)(uc, "FlowLayoutPanel1").Controls.Cast(Of Control)().First(Function(c) c.Controls.OfType(Of Label)().Any(Function(l) l.Text = "品牌"))
+        TransEditTests.Ctl(Of Control)(brand, "edtValue").Text = "DP品牌"
+        TransEditTests.Click(uc, "btnRefresh")
+        Dim tree As TreeView = TransEditTests.Ctl(Of TreeView)(uc, "tvLeft")
         Dim node As TreeNode = tree.Nodes(Carrier)
-        Raise(tree, "OnNodeMouseClick", New TreeNodeMouseClickEventArgs(node, MouseButtons.Left, 1, 0, 0))
-        Dim v As GridView = View(uc, "grdCar")
+        TransEditTests.Raise(tree, "OnNodeMouseClick", New TreeNodeMouseClickEventArgs(node, MouseButtons.Left, 1, 0, 0))
+        Dim v As GridView = TransEditTests.View(uc, "grdCar")
         Assert.Equal(1, v.RowCount)
         Assert.Equal("DPVIN0001", v.GetDataRow(0)("VIN").ToString())
         Dim shown = v.Columns.Cast(Of DevExpress.XtraGrid.Columns.GridColumn)().Where(Function(c) c.Visible).ToList()
@@ -360,10 +254,10 @@ Public Class DispatchTests
         UIProxy.ExeSql("DELETE FROM S_METERS WHERE INTER_ID = -3600")
         UIProxy.ExeSql("INSERT INTO S_METERS (INTER_ID, POL, DEL, METERS) VALUES (-3600, '上海', 'DP终点', 321)")
         Dim id As String = EasyPlan("上海", "DP终点", Sub(s, f)
-                                                      Click(f, "btnInit") ' 初始化轨迹
-                                                      View(f, "grdLine").GetDataRow(0)("METERS") = DBNull.Value
-                                                      Click(f, "CButton4") ' 从里程表刷新线路里程
-                                                      Click(f, "CSaveButton1")
+                                                      TransEditTests.Click(f, "btnInit") ' 初始化轨迹
+                                                      TransEditTests.View(f, "grdLine").GetDataRow(0)("METERS") = DBNull.Value
+                                                      TransEditTests.Click(f, "CButton4") ' 从里程表刷新线路里程
+                                                      TransEditTests.Click(f, "CSaveButton1")
                                                   End Sub)
         Assert.Equal("321", TestHost.Db("SELECT METERS FROM IFM_TRANS_LINE WHERE TRANS_ID = @p0", id).Single()(0).ToString())
     End Sub
@@ -376,9 +270,9 @@ Public Class DispatchTests
         UIProxy.ExeSql("INSERT INTO IFM_JOB_TRANS (TRANS_ID, TRANS_DATE, TRUCK_NO, DRIVER, STATUS) VALUES (@p0, @p1, @p2, @p3, '未发送')", prev, Today.AddHours(11), Truck, Driver)
         UIProxy.ExeSql("INSERT INTO IFM_TRANS_LINE (INTER_ID, TRANS_ID, LINE_SEQ, POL, DEL, KZ) SELECT SEQ_PKID.nextval, @p0, 1, '北京', 'DP前站', '重' FROM dual", prev)
         Dim id As String = EasyPlan("上海", "北京", Sub(s, f)
-                                                    Click(f, "btnInit") ' 初始化轨迹
-                                                    Click(f, "btnAutoDel") ' 自动录入前段空放
-                                                    Click(f, "CSaveButton1")
+                                                    TransEditTests.Click(f, "btnInit") ' 初始化轨迹
+                                                    TransEditTests.Click(f, "btnAutoDel") ' 自动录入前段空放
+                                                    TransEditTests.Click(f, "CSaveButton1")
                                                 End Sub)
         Assert.Equal({"DP前站|上海|空", "上海|北京|重"}, Legs(id))
     End Sub

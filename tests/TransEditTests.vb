@@ -26,7 +26,7 @@ Public Class TransEditTests
     ''' <summary>Answers the modal forms the program opens: on a timer inside their loops, the top form runs the first
     ''' step waiting for its type. Mono does not tick a timer again while its own Tick runs, so each step runs with a
     ''' fresh timer armed for the forms it opens. What a step or the UI throws, or a form nobody answers in time, fails the test.</summary>
-    Private NotInheritable Class Script
+    Friend NotInheritable Class Script
         Implements IDisposable
         Private ReadOnly steps As New List(Of KeyValuePair(Of String, Action(Of Form)))
         Private ReadOnly errors As New List(Of String)
@@ -97,13 +97,13 @@ Public Class TransEditTests
         End Sub
     End Class
 
-    Private Shared Function Ctl(Of T As Control)(ByVal f As Control, ByVal name As String) As T
+    Friend Shared Function Ctl(Of T As Control)(ByVal f As Control, ByVal name As String) As T
         Dim found() As Control = f.Controls.Find(name, True)
         Assert.True(found.Length > 0, name & " not on " & f.Name)
         Return CType(found(0), T)
     End Function
 
-    Private Shared Sub Raise(ByVal c As Control, ByVal method As String, ByVal e As EventArgs)
+    Friend Shared Sub Raise(ByVal c As Control, ByVal method As String, ByVal e As EventArgs)
         Try
             c.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
         Catch ex As TargetInvocationException
@@ -112,27 +112,27 @@ Public Class TransEditTests
     End Sub
 
     ''' <summary>Clicks a button (or any control) by name.</summary>
-    Private Shared Sub Click(ByVal f As Control, ByVal name As String)
+    Friend Shared Sub Click(ByVal f As Control, ByVal name As String)
         Raise(Ctl(Of Control)(f, name), "OnClick", EventArgs.Empty)
     End Sub
 
     ''' <summary>Clicks a link by name.</summary>
-    Private Shared Sub Link(ByVal f As Control, ByVal name As String)
+    Friend Shared Sub Link(ByVal f As Control, ByVal name As String)
         Dim l As LinkLabel = Ctl(Of LinkLabel)(f, name)
         Raise(l, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(If(l.Links.Count > 0, l.Links(0), Nothing)))
     End Sub
 
-    Private Shared Sub SetEdit(ByVal f As Control, ByVal name As String, ByVal value As Object)
+    Friend Shared Sub SetEdit(ByVal f As Control, ByVal name As String, ByVal value As Object)
         Ctl(Of BaseEdit)(f, name).EditValue = value
     End Sub
 
     ''' <summary>The view of a grid by the grid's name.</summary>
-    Private Shared Function View(ByVal f As Control, ByVal grid As String) As GridView
+    Friend Shared Function View(ByVal f As Control, ByVal grid As String) As GridView
         Return CType(Ctl(Of DevExpress.XtraGrid.GridControl)(f, grid).MainView, GridView)
     End Function
 
     ''' <summary>Focuses (and so selects) the first row of a grid whose column has the value.</summary>
-    Private Shared Sub Pick(ByVal f As Control, ByVal grid As String, ByVal column As String, ByVal value As String)
+    Friend Shared Sub Pick(ByVal f As Control, ByVal grid As String, ByVal column As String, ByVal value As String)
         Dim v As GridView = View(f, grid)
         For h As Integer = 0 To v.RowCount - 1
             If v.GetDataRow(h) IsNot Nothing AndAlso v.GetDataRow(h)(column).ToString() = value Then
