@@ -11,7 +11,7 @@
 CREATE SEQUENCE SEQ_PKID START WITH 100001 INCREMENT BY 2 NOCACHE;
 CREATE SEQUENCE PK_ID START WITH 100002 INCREMENT BY 2 NOCACHE;
 
--- Document numbers for UIProxy.GetNo: one counter per kind and seed (e.g. date or prefix).
+-- Document numbers for UIProxy.GetNo: one counter per number prefix, whatever the kind (NO_KIND 'PREFIX', NO_SEED e.g. WW20261214).
 CREATE TABLE S_DOC_NO (
   NO_KIND VARCHAR(100) NOT NULL,
   NO_SEED VARCHAR(100) NOT NULL,
