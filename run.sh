@@ -12,6 +12,11 @@ install() {
     DEBIAN_FRONTEND=noninteractive apt-get install -y -qq --no-install-recommends \
       mono-complete xvfb xauth mariadb-server mariadb-client fonts-wqy-microhei >/dev/null
   fi
+  # the zh_CN.UTF-8 locale of LC_ALL below: without it X falls back to the C locale and typed Chinese is garbled
+  if ! locale -a 2>/dev/null | grep -qix 'zh_CN\.utf-\?8'; then
+    [ -f /usr/share/i18n/locales/zh_CN ] || { apt-get update -qq; DEBIAN_FRONTEND=noninteractive apt-get install -y -qq --no-install-recommends locales >/dev/null; }
+    localedef -i zh_CN -f UTF-8 zh_CN.UTF-8
+  fi
 }
 
 vendorapi() {
