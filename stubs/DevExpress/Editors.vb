@@ -481,8 +481,8 @@ Namespace DevExpress.XtraEditors
         Public Event ButtonPressed As ButtonPressedEventHandler
 
         Protected Overrides Function CreateRepositoryItem() As RepositoryItem
-            Dim r = New RepositoryItemButtonEdit
-            r.Buttons.Add(New EditorButton)
+            Dim r = New RepositoryItemButtonEdit With {.defaultButton = New EditorButton}
+            r.Buttons.Add(r.defaultButton)
             Return r
         End Function
 
@@ -676,9 +676,9 @@ Namespace DevExpress.XtraEditors
             End If
         End Sub
 
-        ''' <summary>The first Combo/DropDown button opens the drop-down; other buttons raise ButtonClick.</summary>
+        ''' <summary>The first button (whatever its kind, as the real control's ActionButtonIndex 0) opens the drop-down; other buttons raise ButtonClick.</summary>
         Protected Overrides Sub OnClickButton(button As EditorButton)
-            If (button.Kind = ButtonPredefines.Combo OrElse button.Kind = ButtonPredefines.DropDown) AndAlso Properties.Buttons.IndexOf(button) = 0 Then
+            If Properties.Buttons.IndexOf(button) = 0 Then
                 TogglePopup()
                 Return
             End If

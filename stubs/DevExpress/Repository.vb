@@ -168,9 +168,11 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property ButtonsStyle As BorderStyles = BorderStyles.Default
         Public Event ButtonClick As ButtonPressedEventHandler
         Public Event ButtonPressed As ButtonPressedEventHandler
+        Friend defaultButton As EditorButton
 
         Public Sub New()
-            AddHandler Buttons.CollectionChanged, Sub() OnPropertiesChanged()
+            ' The buttons a designer lists while loading replace the default one the item was made with.
+            AddHandler Buttons.CollectionChanged, Sub() If Not (IsLoading AndAlso Buttons.Count > 1 AndAlso Buttons.Remove(defaultButton)) Then OnPropertiesChanged()
         End Sub
 
         Public Property TextEditStyle As TextEditStyles
@@ -255,7 +257,8 @@ Namespace DevExpress.XtraEditors.Repository
         Public Event CloseUp As CloseUpEventHandler
 
         Public Sub New()
-            Buttons.Add(New EditorButton(ButtonPredefines.Combo))
+            defaultButton = New EditorButton(ButtonPredefines.Combo)
+            Buttons.Add(defaultButton)
         End Sub
 
         Friend Sub RaisePopup(sender As Object)

@@ -69,7 +69,27 @@ Namespace DevExpress.XtraTab
 
         Public Sub New()
             DrawMode = TabDrawMode.OwnerDrawFixed
-            AddHandler AppearancePage.Header.Changed, Sub() Invalidate()
+            AddHandler AppearancePage.Header.Changed, Sub() FitHeaders()
+        End Sub
+
+        Protected Overrides Sub OnControlAdded(e As ControlEventArgs)
+            MyBase.OnControlAdded(e)
+            AddHandler e.Control.TextChanged, Sub() FitHeaders()
+            If TypeOf e.Control Is XtraTabPage Then AddHandler DirectCast(e.Control, XtraTabPage).Appearance.Header.Changed, Sub() FitHeaders()
+            FitHeaders()
+        End Sub
+
+        ''' <summary>The real control makes a header as wide as its caption in the header font plus padding; the plain
+        ''' TabControl measures the caption in the page's font, so the padding takes up the widest difference.</summary>
+        Private Sub FitHeaders()
+            Dim extra = 0
+            For Each p As TabPage In TabPages
+                Dim xp = TryCast(p, XtraTabPage)
+                Dim f = If(If(xp?.Appearance.Header.Font, AppearancePage.Header.Font), Font)
+                extra = Math.Max(extra, TextRenderer.MeasureText(p.Text, f).Width - TextRenderer.MeasureText(p.Text, p.Font).Width)
+            Next
+            Padding = New Point(6 + (extra + 1) \ 2, Padding.Y)
+            Invalidate()
         End Sub
 
         <Browsable(False)>
