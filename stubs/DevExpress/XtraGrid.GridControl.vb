@@ -135,6 +135,16 @@ Namespace DevExpress.XtraGrid
             SyncNow()
         End Sub
 
+        ''' <summary>The form's auto-scaling scales the views' set row and column header heights too, as the real control's do.</summary>
+        Protected Overrides Sub ScaleControl(factor As SizeF, specified As BoundsSpecified)
+            MyBase.ScaleControl(factor, specified)
+            If (specified And BoundsSpecified.Height) = 0 Then Return
+            For Each gv In ViewCollection.OfType(Of GridView)()
+                If gv.RowHeight > 0 Then gv.RowHeight = CInt(gv.RowHeight * factor.Height)
+                If gv.ColumnPanelRowHeight > 0 Then gv.ColumnPanelRowHeight = CInt(gv.ColumnPanelRowHeight * factor.Height)
+            Next
+        End Sub
+
         '--- view -> screen ----------------------------------------------------------------------------
 
         ''' <summary>The view's columns or options changed: the shown grid is rebuilt (once, when the UI is idle).</summary>
@@ -425,6 +435,21 @@ Namespace DevExpress.XtraGrid
             Invalidate()
         End Sub
 
+        ''' <summary>With the view's ShowPreview a data row is taller by its preview, the PreviewFieldName text under its cells:
+        ''' one line, or with AutoCalcPreviewLineCount the lines the text takes across the row.</summary>
+        Private Function PreviewHeight(line As Integer) As Integer
+            Dim gv = TryCast(view, GridView), h = HandleAt(line)
+            If gv Is Nothing OrElse Not gv.OptionsView.ShowPreview OrElse Not view.IsDataRow(h) Then Return 0
+            Dim f = If(DefaultCellStyle.Font, Font)
+            If Not gv.OptionsView.AutoCalcPreviewLineCount Then Return f.Height + 4
+            Return TextRenderer.MeasureText(Convert.ToString(view.GetRowCellValue(h, gv.PreviewFieldName)), f, New Size(PreviewWidth(gv), 0), TextFormatFlags.WordBreak).Height + 4
+        End Function
+
+        ''' <summary>The preview text's width: the shown columns' (Mono's Columns.GetColumnsWidth answers 0) less the indent.</summary>
+        Private Function PreviewWidth(gv As GridView) As Integer
+            Return Math.Max(1, Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).Sum(Function(c) c.Width) - Math.Max(0, gv.PreviewIndent) - 6)
+        End Function
+
         ''' <summary>Puts the current cell on the view's focused row and column.</summary>
         Friend Sub SyncCurrent()
             If view Is Nothing OrElse userMoving OrElse ColumnCount = 0 Then Return
@@ -522,6 +547,8 @@ Namespace DevExpress.XtraGrid
             End If
             Dim col = ColumnAt(e.ColumnIndex)
             If col Is Nothing OrElse Not view.IsDataRow(h) Then Return
+            Dim p = PreviewHeight(e.RowIndex)
+            Dim top As New Rectangle(e.CellBounds.X, e.CellBounds.Y, e.CellBounds.Width, e.CellBounds.Height - p)
             If TypeOf col.ColumnEdit Is RepositoryItemColorEdit Then
                 e.Paint(e.CellBounds, DataGridViewPaintParts.All)
                 Dim c = RepositoryItemColorEdit.ToColor(view.GetRowCellValue(h, col))
@@ -535,9 +562,18 @@ Namespace DevExpress.XtraGrid
                 e.Paint(e.CellBounds, DataGridViewPaintParts.All And Not DataGridViewPaintParts.ContentForeground)
                 Dim link = CType(col.ColumnEdit, RepositoryItemHyperLinkEdit)
                 Using f As New Font(e.CellStyle.Font, FontStyle.Underline)
-                    TextRenderer.DrawText(e.Graphics, CStr(e.FormattedValue), f, Rectangle.Inflate(e.CellBounds, -3, 0), link.LinkColor,
+                    TextRenderer.DrawText(e.Graphics, CStr(e.FormattedValue), f, Rectangle.Inflate(top, -3, 0), link.LinkColor,
                                           TextFormatFlags.VerticalCenter Or TextFormatFlags.EndEllipsis)
                 End Using
+                e.Handled = True
+            ElseIf p > 0 AndAlso TypeOf Columns(e.ColumnIndex) Is DataGridViewTextBoxColumn Then
+                ' a row with a preview: the cell's text in the row's line above it
+                e.Paint(e.CellBounds, DataGridViewPaintParts.All And Not DataGridViewPaintParts.ContentForeground)
+                Dim align = If(e.CellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter, TextFormatFlags.HorizontalCenter,
+                               If(e.CellStyle.Alignment = DataGridViewContentAlignment.MiddleRight, TextFormatFlags.Right, TextFormatFlags.Left))
+                TextRenderer.DrawText(e.Graphics, CStr(e.FormattedValue), e.CellStyle.Font, Rectangle.Inflate(top, -2, 0),
+                                      If((e.State And DataGridViewElementStates.Selected) <> 0, e.CellStyle.SelectionForeColor, e.CellStyle.ForeColor),
+                                      align Or TextFormatFlags.VerticalCenter Or TextFormatFlags.EndEllipsis)
                 e.Handled = True
             End If
             If HasButton(col) AndAlso e.RowIndex = CurrentCellAddress.Y AndAlso view.CanEdit(col) Then
@@ -545,6 +581,33 @@ Namespace DevExpress.XtraGrid
                 Dim br = ButtonRect(e.CellBounds)
                 ButtonRenderer.DrawButton(e.Graphics, br, "…", Font, False, VisualStyles.PushButtonState.Normal)
             End If
+        End Sub
+
+        ''' <summary>A row takes its height with its preview as it is drawn, so it follows its text and the columns' width.</summary>
+        Protected Overrides Sub OnRowPrePaint(e As DataGridViewRowPrePaintEventArgs)
+            MyBase.OnRowPrePaint(e)
+            Dim p = PreviewHeight(e.RowIndex)
+            If p > 0 AndAlso Rows(e.RowIndex).Height <> RowTemplate.Height + p Then Rows(e.RowIndex).Height = RowTemplate.Height + p
+        End Sub
+
+        ''' <summary>A row's preview: its text across the shown columns in the lower part of the row, over the cells' lines.</summary>
+        Protected Overrides Sub OnRowPostPaint(e As DataGridViewRowPostPaintEventArgs)
+            MyBase.OnRowPostPaint(e)
+            Dim p = PreviewHeight(e.RowIndex)
+            If p = 0 Then Return
+            Dim gv = DirectCast(view, GridView), h = HandleAt(e.RowIndex)
+            Dim style = DefaultCellStyle.Clone()
+            view.StyleCell(h, Nothing, style, e.RowIndex)
+            If style.Font Is Nothing Then style.Font = Font
+            Dim sel = (e.State And DataGridViewElementStates.Selected) <> 0
+            Dim band As New Rectangle(If(RowHeadersVisible, RowHeadersWidth, 0) - HorizontalScrollingOffset, e.RowBounds.Bottom - p - 1,
+                                      PreviewWidth(gv) + Math.Max(0, gv.PreviewIndent) + 5, p)
+            Using b As New SolidBrush(If(sel, style.SelectionBackColor, style.BackColor))
+                e.Graphics.FillRectangle(b, band)
+            End Using
+            band = New Rectangle(band.X + Math.Max(0, gv.PreviewIndent) + 3, band.Y + 1, PreviewWidth(gv), p - 2)
+            TextRenderer.DrawText(e.Graphics, Convert.ToString(view.GetRowCellValue(h, gv.PreviewFieldName)), style.Font, band,
+                                  If(sel, style.SelectionForeColor, style.ForeColor), TextFormatFlags.WordBreak Or TextFormatFlags.EndEllipsis)
         End Sub
 
         Private Function FirstShownColumn() As Integer
@@ -575,8 +638,9 @@ Namespace DevExpress.XtraGrid
             Dim h = HandleAt(line)
             userMoving = True
             Try
-                If h <> GridControl.InvalidRowHandle AndAlso h <> view.FocusedRowHandle Then
-                    view.UserSelect(h, False, (ModifierKeys And Keys.Shift) = Keys.Shift AndAlso Not mouseSelecting)
+                ' A click selects in OnCellMouseDown, which Mono calls after moving the current cell (.NET before)
+                If h <> GridControl.InvalidRowHandle AndAlso h <> view.FocusedRowHandle AndAlso (MouseButtons And MouseButtons.Left) = MouseButtons.None Then
+                    view.UserSelect(h, False, (ModifierKeys And Keys.Shift) = Keys.Shift)
                 End If
                 Dim col = ColumnAt(CurrentCellAddress.X)
                 If col IsNot Nothing Then view.FocusedColumn = col
@@ -586,25 +650,24 @@ Namespace DevExpress.XtraGrid
             Invalidate()
         End Sub
 
-        Private mouseSelecting As Boolean
+        Private cellPressed As Boolean
 
         Protected Overrides Sub OnCellMouseDown(e As DataGridViewCellMouseEventArgs)
-            If view IsNot Nothing AndAlso e.RowIndex >= 0 AndAlso e.Button = MouseButtons.Left Then
-                Dim h = HandleAt(e.RowIndex)
-                userMoving = True
-                Try
-                    view.UserSelect(h, (ModifierKeys And Keys.Control) = Keys.Control, (ModifierKeys And Keys.Shift) = Keys.Shift)
-                Finally
-                    userMoving = False
-                End Try
-                mouseSelecting = True
-                Invalidate()
-            End If
+            cellPressed = True
+            If e.Button = MouseButtons.Left Then PressRow(e.RowIndex)
+            MyBase.OnCellMouseDown(e)
+        End Sub
+
+        ''' <summary>A click on a row selects it in the view: Ctrl toggles it, Shift selects from the focused row.</summary>
+        Private Sub PressRow(line As Integer)
+            If view Is Nothing OrElse line < 0 Then Return
+            userMoving = True
             Try
-                MyBase.OnCellMouseDown(e)
+                view.UserSelect(HandleAt(line), (ModifierKeys And Keys.Control) = Keys.Control, (ModifierKeys And Keys.Shift) = Keys.Shift)
             Finally
-                mouseSelecting = False
+                userMoving = False
             End Try
+            Invalidate()
         End Sub
 
         Protected Overrides Sub OnCellMouseClick(e As DataGridViewCellMouseEventArgs)
@@ -715,7 +778,14 @@ Namespace DevExpress.XtraGrid
         End Sub
 
         Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
+            cellPressed = False
             MyBase.OnMouseDown(e)
+            ' Mono raises no CellMouseDown for a row indicator and leaves the current cell: the row is pressed as its cells are
+            Dim hit = HitTest(e.X, e.Y)
+            If Not cellPressed AndAlso hit.Type = DataGridViewHitTestType.RowHeader AndAlso e.Button = MouseButtons.Left Then
+                PressRow(hit.RowIndex)
+                SyncCurrent()
+            End If
             grid.RaiseMouse(0, e)
         End Sub
 
