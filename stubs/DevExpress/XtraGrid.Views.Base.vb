@@ -290,6 +290,11 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Function
 
         Private Sub OnListChanged(sender As Object, e As ListChangedEventArgs)
+            ' a change made on a worker thread (frmEasyPlan's GPS lookup) is taken up on the grid's thread
+            If GridControl IsNot Nothing AndAlso GridControl.IsHandleCreated AndAlso GridControl.InvokeRequired Then
+                GridControl.BeginInvoke(New MethodInvoker(Sub() OnListChanged(sender, e)))
+                Return
+            End If
             If e.ListChangedType = ListChangedType.ItemChanged Then
                 summaryCache.Clear()
                 GridControl?.InvalidateView(Me)
