@@ -9,7 +9,7 @@ Namespace DevExpress.XtraReports.UI
 
     Public Class XtraReport
         Inherits Component
-        Private Const PageW As Integer = 794, PageH As Integer = 1123, Margin As Integer = 40, RowH As Integer = 20
+        Private Const PageW As Integer = 794, PageH As Integer = 1123, Margin As Integer = 40, RowH As Integer = 20, PageColumns As Integer = 8
         Public Property DataSource As Object
         Public Property DataMember As String = ""
         Public Property Name As String = ""
@@ -62,16 +62,20 @@ Namespace DevExpress.XtraReports.UI
             Return res
         End Function
 
-        ''' <summary>Lines of cells to print: a title, then each table's header and rows.</summary>
+        ''' <summary>Lines of cells to print: a title, then each table's header and rows, in blocks of at most
+        ''' PageColumns columns so that a wide table stays readable on the page.</summary>
         Private Function Lines() As List(Of String())
             Dim res As New List(Of String())
             If Name <> "" Then res.Add({Name})
             For Each t In Tables()
                 res.Add({"[" & t.TableName & "]"})
-                res.Add(t.Columns.Cast(Of DataColumn).Select(Function(c) c.ColumnName).ToArray())
-                For Each r As DataRow In t.Rows
-                    If r.RowState = DataRowState.Deleted Then Continue For
-                    res.Add(r.ItemArray.Select(Function(v) If(TypeOf v Is Date, CDate(v).ToString("yyyy-MM-dd HH:mm"), Convert.ToString(v))).ToArray())
+                For first = 0 To t.Columns.Count - 1 Step PageColumns
+                    Dim cols = t.Columns.Cast(Of DataColumn).Skip(first).Take(PageColumns).ToList()
+                    res.Add(cols.Select(Function(c) c.ColumnName).ToArray())
+                    For Each r As DataRow In t.Rows
+                        If r.RowState = DataRowState.Deleted Then Continue For
+                        res.Add(cols.Select(Function(c) If(TypeOf r(c) Is Date, CDate(r(c)).ToString("yyyy-MM-dd HH:mm"), Convert.ToString(r(c)))).ToArray())
+                    Next
                 Next
                 res.Add({""})
             Next
