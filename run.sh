@@ -43,6 +43,8 @@ case "${1:-test}" in
   test)
     dotnet build tests/QUANEREL.Tests.vbproj -nologo -v q
     runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
+    # Mono's file dialogs open their last folder, else the Desktop: without one they stop on a message box
+    mkdir -p "$HOME/Desktop"
     LC_ALL=zh_CN.UTF-8 xvfb-run -a mono "$runner" tests/bin/Debug/QUANEREL.Tests.dll -noshadow -parallel none ;;
   start)
     shift || true
