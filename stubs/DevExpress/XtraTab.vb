@@ -84,13 +84,17 @@ Namespace DevExpress.XtraTab
         Private Sub FitHeaders()
             Dim extra = 0
             For Each p As TabPage In TabPages
-                Dim xp = TryCast(p, XtraTabPage)
-                Dim f = If(If(xp?.Appearance.Header.Font, AppearancePage.Header.Font), Font)
-                extra = Math.Max(extra, TextRenderer.MeasureText(p.Text, f).Width - TextRenderer.MeasureText(p.Text, p.Font).Width)
+                extra = Math.Max(extra, TextRenderer.MeasureText(p.Text, HeaderFont(p)).Width - TextRenderer.MeasureText(p.Text, p.Font).Width)
             Next
             Padding = New Point(6 + (extra + 1) \ 2, Padding.Y)
             Invalidate()
         End Sub
+
+        ''' <summary>A page's header font: its own header appearance's, else the pages' header appearance's, else the control's.</summary>
+        Private Function HeaderFont(page As TabPage) As Font
+            Dim xp = TryCast(page, XtraTabPage)
+            Return If(If(xp?.Appearance.Header.Font, AppearancePage.Header.Font), Font)
+        End Function
 
         <Browsable(False)>
         Public Property SelectedTabPage As XtraTabPage
@@ -143,12 +147,11 @@ Namespace DevExpress.XtraTab
             MyBase.OnDrawItem(e)
             If e.Index < 0 OrElse e.Index >= TabPages.Count OrElse _showHeader = DefaultBoolean.False Then Return
             Dim page = TabPages(e.Index)
-            Dim fore = ForeColor, font = Me.Font
+            Dim fore = ForeColor, font = HeaderFont(page)
             Dim xp = TryCast(page, XtraTabPage)
             For Each a In {AppearancePage.Header, If(xp Is Nothing, Nothing, xp.Appearance.Header)}
                 If a Is Nothing Then Continue For
                 If Not a.ForeColor.IsEmpty Then fore = a.ForeColor
-                If a.Font IsNot Nothing Then font = a.Font
             Next
             If xp IsNot Nothing AndAlso Not xp.Appearance.Header.BackColor.IsEmpty Then
                 Using b As New SolidBrush(xp.Appearance.Header.BackColor)
