@@ -45,7 +45,11 @@ case "${1:-test}" in
     runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
     # Mono's file dialogs open their last folder, else the Desktop: without one they stop on a message box
     mkdir -p "$HOME/Desktop"
-    LC_ALL=zh_CN.UTF-8 xvfb-run -a mono "$runner" tests/bin/Debug/QUANEREL.Tests.dll -noshadow -parallel none ;;
+    # the suite takes a minute: a run still going after 20 has hung, so mono prints every thread's stack (SIGQUIT) and is stopped
+    setsid sh -c 'sleep 1200; pkill -QUIT -f xunit.console.exe && sleep 10 && pkill -f xunit.console.exe' >/dev/null 2>&1 & watchdog=$!
+    rc=0; LC_ALL=zh_CN.UTF-8 xvfb-run -a mono "$runner" tests/bin/Debug/QUANEREL.Tests.dll -noshadow -parallel none || rc=$?
+    kill -- -$watchdog 2>/dev/null || true
+    exit $rc ;;
   start)
     shift || true
     if [ -n "${DISPLAY:-}" ]; then LC_ALL=zh_CN.UTF-8 mono QUANEREL/bin/Debug/QUANEREL.exe "$@"

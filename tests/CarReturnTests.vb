@@ -136,7 +136,8 @@ Public Class CarReturnTests
     Public Sub ManualUploadForTwoCarsStoresOneAttachmentEach()
         Assert.True(SignIn.Login("ADMIN"))
         Dim cars = NewCars()
-        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "manual" & cars(0) & ".txt")
+        ' the dialog opens in the attachment folder the setting names, as it does on a user's machine
+        Dim file = IO.Path.Combine(IO.Directory.CreateDirectory(TMS.Model.SystemSetting.carAttachmentPath).FullName, "manual" & cars(0) & ".txt")
         IO.File.WriteAllText(file, "x")
         Try
             Using main = TestHost.NewMain(), ui As New Ui
