@@ -47,7 +47,8 @@ case "${1:-test}" in
     mkdir -p "$HOME/Desktop"
     # the suite takes a minute: a run still going after 20 has hung, so mono prints every thread's stack (SIGQUIT) and is stopped
     setsid sh -c 'sleep 1200; pkill -QUIT -f xunit.console.exe && sleep 10 && pkill -f xunit.console.exe' >/dev/null 2>&1 & watchdog=$!
-    rc=0; LC_ALL=zh_CN.UTF-8 xvfb-run -a mono "$runner" tests/bin/Debug/QUANEREL.Tests.dll -noshadow -parallel none || rc=$?
+    # the tests type no keys, so Mono's X input method is off for them: its set-up under Xvfb varies from run to run
+    rc=0; LC_ALL=zh_CN.UTF-8 MONO_WINFORMS_XIM_STYLE=disabled xvfb-run -a mono "$runner" tests/bin/Debug/QUANEREL.Tests.dll -noshadow -parallel none || rc=$?
     kill -- -$watchdog 2>/dev/null || true
     exit $rc ;;
   start)
