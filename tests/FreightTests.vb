@@ -203,25 +203,19 @@ Friend NotInheritable Class Ui
     End Sub
 
     ''' <summary>Answers an open or save file dialog (Mono's DialogForm) with a path. A message box the dialog opens on the
-    ''' click (a folder that is gone, a file to overwrite) is closed by a timer of its own, since the Ui timer waits for this
-    ''' step, and fails the step with its text.</summary>
+    ''' click (a folder that is gone, a file to overwrite) is closed as TestHost.Answering hands it on, since the Ui timer waits
+    ''' for this step, and fails the step with its text.</summary>
     Public Shared Sub PickFile(ByVal dialogForm As Form, ByVal path As String)
         Dim dlg = dialogForm.GetType().GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialogForm)
         Dim field = Function(name As String) DirectCast(GetType(FileDialog).GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dlg), Control)
-        Dim open = Application.OpenForms.Cast(Of Form)().ToList(), boxes As New List(Of String)
-        Using watch As New Timer With {.Interval = 50}
-            AddHandler watch.Tick, Sub()
-                                       For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) Not open.Contains(f) AndAlso f.Visible AndAlso f.Modal).ToList()
-                                           Dim text = box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                                           boxes.Add(If(text Is Nothing, box.Text, CStr(text.GetValue(box))))
-                                           box.DialogResult = DialogResult.Cancel
-                                           box.Hide()
-                                       Next
-                                   End Sub
-            watch.Start()
-            field("fileNameComboBox").Text = path
-            DirectCast(field("openSaveButton"), Button).PerformClick()
-        End Using
+        Dim boxes As New List(Of String)
+        field("fileNameComboBox").Text = path
+        TestHost.Answering(Sub(box)
+                               Dim text = box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                               boxes.Add(If(text Is Nothing, box.Text, CStr(text.GetValue(box))))
+                               box.DialogResult = DialogResult.Cancel
+                               box.Hide()
+                           End Sub, Sub() DirectCast(field("openSaveButton"), Button).PerformClick())
         If boxes.Count > 0 Then Throw New InvalidOperationException("the file dialog said: " & String.Join(" / ", boxes))
     End Sub
 
