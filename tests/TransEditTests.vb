@@ -337,4 +337,32 @@ Public Class TransEditTests
         Assert.Null(Trip(id))
         Assert.Empty(Cars("TRANS_ID = " & id))
     End Sub
+
+    <Fact>
+    Public Sub ASortedListStepsToAndDeletesTheListedSheet()
+        UIProxy.ExeSql("DELETE FROM IFM_PRE_LIST WHERE VIN LIKE 'TELIST%'")
+        UIProxy.ExeSql("DELETE FROM IFM_JOB_TRANS WHERE TRANS_NO LIKE 'TELIST%'")
+        For i As Integer = 1 To 4
+            UIProxy.ExeSql("INSERT INTO IFM_JOB_TRANS (TRANS_ID, TRANS_NO, TRANS_DATE, TRUCK_NO, DRIVER, GROUP_NAME, STATUS) SELECT SEQ_PKID.nextval, @p0, SYSDATE, @p1, @p2, @p3, '未发送' FROM dual", "TELIST" & i, Truck, Driver, Carrier)
+            UIProxy.ExeSql("INSERT INTO IFM_PRE_LIST (CAR_ID, VIN, TRANS_ID) SELECT SEQ_PKID.nextval, TRANS_NO, TRANS_ID FROM IFM_JOB_TRANS WHERE TRANS_NO = @p0", "TELIST" & i)
+        Next
+        Using main = TestHost.NewMain()
+            Dim uc As Control = TestHost.OpenMenu(main, "派车单台账")
+            Click(uc, "btnRefresh")
+            View(uc, "grdTrans").Columns("TRANS_NO").SortOrder = DevExpress.Data.ColumnSortOrder.Descending ' as two clicks on 派车单号
+            Pick(uc, "grdTrans", "TRANS_NO", "TELIST3")
+            Raise(Ctl(Of Control)(uc, "grdTrans"), "OnDoubleClick", EventArgs.Empty)
+            Dim f As frmTransEdit = Application.OpenForms.OfType(Of frmTransEdit)().Single(Function(x) x.Visible)
+            Click(f, "btnNext") ' 下一张
+            Assert.Equal("TELIST2", Ctl(Of BaseEdit)(f, "edtNo").Text)
+            Click(f, "btnPre") ' 上一张
+            Raise(Ctl(Of Control)(uc, "grdTrans"), "OnDoubleClick", EventArgs.Empty)
+            Assert.Equal("TELIST3", Ctl(Of BaseEdit)(f, "edtNo").Text)
+            TestHost.Answering(Sub(m) m.DialogResult = DialogResult.Yes, Sub() Click(f, "btnDel")) ' 删除派车单
+            Click(uc, "CSaveButton1") ' the list's 保存
+            Assert.Contains("已保存", TestHost.TakeAlerts())
+            f.Dispose()
+        End Using
+        Assert.Equal({"TELIST1", "TELIST2", "TELIST4"}, TestHost.Db("SELECT TRANS_NO FROM IFM_JOB_TRANS WHERE TRANS_NO LIKE 'TELIST%' ORDER BY TRANS_NO").Select(Function(r) r(0).ToString()))
+    End Sub
 End Class

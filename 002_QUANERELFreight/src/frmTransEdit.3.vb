@@ -251,10 +251,9 @@ Partial Public Class frmTransEdit
 
         grv.MovePrev()
 
-        ' The focused handle is turned into a data-source index, and the order is reloaded from
-        ' that row's TRANS_ID. At the first or last row the move does nothing, so the same order
-        ' is loaded again.
-        Me.iRow = Me.grv.GetDataSourceRowIndex(Me.grv.FocusedRowHandle)
+        ' The order is reloaded from the focused row's TRANS_ID. At the first or last row the move
+        ' does nothing, so the same order is loaded again.
+        Me.iRow = Me.grv.FocusedRowHandle
         Me.transID = Me.grv.GetDataRow(iRow)("TRANS_ID")
 
         Me.BindData(Nothing)
@@ -267,7 +266,7 @@ Partial Public Class frmTransEdit
 
         grv.MoveNext()
 
-        Me.iRow = Me.grv.GetDataSourceRowIndex(Me.grv.FocusedRowHandle)
+        Me.iRow = Me.grv.FocusedRowHandle
         Me.transID = Me.grv.GetDataRow(iRow)("TRANS_ID")
 
         Me.BindData(Nothing)

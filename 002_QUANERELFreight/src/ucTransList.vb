@@ -40,7 +40,7 @@ Public Class ucTransList
         Dim r As DataRow = QUANEREL.Common.CommonHelper.GetSelectDataRow(grdTrans)
         If r Is Nothing Then Exit Sub
         frmEdit.grv = grvTrans
-        frmEdit.iRow = grvTrans.GetDataSourceRowIndex(grvTrans.FocusedRowHandle)
+        frmEdit.iRow = grvTrans.FocusedRowHandle
         frmEdit.transID = r("TRANS_ID").ToString
         ' Shown before, the form loads no more on Show: it binds the sheet here.
         If frmEdit.IsHandleCreated Then frmEdit.BindData()
