@@ -140,7 +140,30 @@ Public Class ExpenseTests
         End Using
     End Sub
 
+    ''' <summary>司机报销 → 设置 (frmApproveConfig): a saved step's 权限点 changed and saved takes its holders along, so after
+    ''' 刷新菜单 the admin holds the new code and not the old one.</summary>
+    <Fact>
+    Public Sub AStepsChangedPrivilegeIsHeldByItsHolders()
+        UIProxy.ExeSql("INSERT INTO S_APPROVE_CONFIG (INTER_ID, STATUS_CODE, STATUS_NAME, PRIVILEGE_ID, BK_COLOR) VALUES (@p0, '21', '测试步骤EX', 'EX1', @p1)", Key(), Color.Gold.ToArgb())
+        UIProxy.ExeSql("insert into s_privilege values('0320EX1','司机费用结算-测试步骤EX','0320',null,null,null,null)")
+        Using main = TestHost.NewMain(), ui As New Ui
+            ui.On("frmApproveConfig", Sub(f)
+                                          Dim v = Ui.View(f, "grdData")
+                                          v.SetRowCellValue(RowOf(v, "PRIVILEGE_ID", "EX1"), "PRIVILEGE_ID", "EX2")
+                                          TestHost.Answering(Sub(m) m.DialogResult = DialogResult.OK, Sub() Ui.Click(f, "CSaveButton1"))
+                                          f.Close()
+                                      End Sub)
+            Ui.Click(TestHost.OpenMenu(main, "司机报销"), "btnConfig")
+            ui.Done()
+            main.Controls.OfType(Of ToolStrip)().Single().Items.Cast(Of ToolStripItem)().Single(Function(i) i.Text = "刷新菜单").PerformClick()
+        End Using
+        Assert.True(TMS.Model.UserInfo.HasPrivilege("0320EX2"))
+        Assert.False(TMS.Model.UserInfo.HasPrivilege("0320EX1"))
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
+        UIProxy.ExeSql("DELETE FROM S_STAFF_PRIVILEGE WHERE PRIVILEGE_ID IN ('0320EX1', '0320EX2')")
+        UIProxy.ExeSql("DELETE FROM S_PRIVILEGE WHERE PRIVILEGE_ID IN ('0320EX1', '0320EX2')")
         For Each t In trips
             BizHelper.DeleteWeixinJson(t)
             For Each q In {"DELETE FROM ACC_CHARGE WHERE TRANS_ID = @p0", "DELETE FROM S_APPROVE_HISTORY WHERE TRANS_ID = @p0", "DELETE FROM IFM_TRANS_LINE WHERE TRANS_ID = @p0",
