@@ -1,6 +1,7 @@
 ' Stand-in for DevExpress.XtraGrid.GridControl (DevExpress WinForms), on plain Windows Forms: the main view's
-' rows are drawn by a virtual-mode DataGridView, with a find box, a caption and a summary footer; cells are edited
-' by the DataGridView's text box and check box, or by the column's repository item's own editor.
+' rows are drawn by a virtual-mode DataGridView (a card view's by a CardSurface), with a find box, a caption and a
+' summary footer; cells are edited by the DataGridView's text box and check box, or by the column's repository
+' item's own editor.
 Imports System.ComponentModel
 Imports DevExpress.Data
 Imports DevExpress.LookAndFeel
@@ -50,6 +51,7 @@ Namespace DevExpress.XtraGrid
         Private initCount As Integer
         Private syncPending As Boolean
         Friend ReadOnly Surface As GridSurface
+        Private ReadOnly cards As Views.Card.CardSurface
         Private ReadOnly footer As FooterBar
         Private ReadOnly captionLabel As Label
         Private ReadOnly findPanel As Panel
@@ -63,6 +65,7 @@ Namespace DevExpress.XtraGrid
 
         Public Sub New()
             Surface = New GridSurface(Me) With {.Dock = DockStyle.Fill}
+            cards = New Views.Card.CardSurface(Me) With {.Dock = DockStyle.Fill, .Visible = False}
             footer = New FooterBar(Me) With {.Dock = DockStyle.Bottom, .Height = 24, .Visible = False}
             captionLabel = New Label With {.Dock = DockStyle.Top, .Height = 24, .Visible = False, .TextAlign = ContentAlignment.MiddleCenter, .BackColor = SystemColors.Control}
             findBox = New TextBox With {.Location = New Point(44, 4), .Width = 220}
@@ -71,6 +74,7 @@ Namespace DevExpress.XtraGrid
             findPanel.Controls.Add(findBox)
             AddHandler findBox.TextChanged, Sub() If TypeOf _view Is ColumnView Then DirectCast(_view, ColumnView).FindFilterText = findBox.Text
             Controls.Add(Surface)
+            Controls.Add(cards)
             Controls.Add(footer)
             Controls.Add(findPanel)
             Controls.Add(captionLabel)
@@ -173,13 +177,17 @@ Namespace DevExpress.XtraGrid
             footer.Height = Font.Height + 8
             findPanel.Visible = v IsNot Nothing AndAlso v.OptionsFind.AlwaysVisible
             footer.Visible = v IsNot Nothing AndAlso v.ShowFooter
-            Surface.Build(v)
+            Dim card = TryCast(_view, Views.Card.CardView)
+            Surface.Visible = card Is Nothing
+            Surface.Build(If(card Is Nothing, v, Nothing))
+            cards.Build(card)
             footer.Invalidate()
         End Sub
 
         Friend Sub RowsChanged(view As ColumnView)
             If view IsNot _view OrElse syncPending OrElse initCount > 0 Then Return
             Surface.SyncRows()
+            cards.SyncRows()
             footer.Invalidate()
         End Sub
 
@@ -187,11 +195,13 @@ Namespace DevExpress.XtraGrid
             If view IsNot _view OrElse syncPending Then Return
             Surface.SyncCurrent()
             Surface.Invalidate()
+            cards.Invalidate()
         End Sub
 
         Friend Sub InvalidateView(view As ColumnView)
             If view IsNot _view Then Return
             Surface.Invalidate()
+            cards.Invalidate()
             footer.Invalidate()
         End Sub
 

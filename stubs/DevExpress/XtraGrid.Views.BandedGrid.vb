@@ -1,5 +1,5 @@
 ' Stand-in for DevExpress.XtraGrid.Views.BandedGrid and .Views.Card (DevExpress WinForms), on plain Windows Forms:
-' a banded view shows its bands' columns in band order; a card view shows its rows as a table.
+' a banded view shows its bands' columns in band order; a card view shows each row as a card of its fields.
 Imports DevExpress.Utils
 Imports DevExpress.XtraGrid.Columns
 Imports DevExpress.XtraGrid.Views.Base
@@ -89,7 +89,7 @@ Namespace DevExpress.XtraGrid.Views.Card
         Public Property ShowViewCaption As Boolean
     End Class
 
-    ''' <summary>A card view; this stand-in shows its rows as a table.</summary>
+    ''' <summary>A card view, drawn by CardSurface.</summary>
     Public Class CardView
         Inherits ColumnView
         Public ReadOnly Property Appearance As New CardViewAppearances
@@ -101,6 +101,86 @@ Namespace DevExpress.XtraGrid.Views.Card
                 Return OptionsView.ShowViewCaption
             End Get
         End Property
+    End Class
+
+    ''' <summary>Draws a card view: one card per row, stacked top to bottom and scrolled vertically, each shown
+    ''' column's caption and value on a line of its own.</summary>
+    Friend Class CardSurface
+        Inherits ScrollableControl
+        Private ReadOnly grid As GridControl
+        Private view As CardView
+
+        Public Sub New(grid As GridControl)
+            Me.grid = grid
+            DoubleBuffered = True
+            AutoScroll = True
+            BackColor = SystemColors.Window
+        End Sub
+
+        Private Function Fields() As List(Of GridColumn)
+            Return view.Columns.Where(Function(c) c.Visible).OrderBy(Function(c) c.VisibleIndex).ToList()
+        End Function
+
+        Private Function CardHeight() As Integer
+            Return Fields().Count * (Font.Height + 2) + 12
+        End Function
+
+        Friend Sub Build(v As CardView)
+            view = v
+            Visible = v IsNot Nothing
+            SyncRows()
+        End Sub
+
+        Friend Sub SyncRows()
+            If view Is Nothing Then Return
+            AutoScrollMinSize = New Size(0, view.Display.Count * CardHeight())
+            Invalidate()
+        End Sub
+
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            If view Is Nothing Then Return
+            Dim fields = Me.Fields(), lh = Font.Height + 2, ch = CardHeight()
+            For i = 0 To view.Display.Count - 1
+                Dim h = view.Display(i)
+                Dim card As New Rectangle(4, AutoScrollPosition.Y + i * ch + 4, ClientSize.Width - 9, ch - 8)
+                If card.Bottom < 0 OrElse card.Top > ClientSize.Height Then Continue For
+                e.Graphics.DrawRectangle(If(h = view.FocusedRowHandle, SystemPens.Highlight, SystemPens.ControlDark), card)
+                For k = 0 To fields.Count - 1
+                    TextRenderer.DrawText(e.Graphics, fields(k).Caption & ": " & view.DisplayText(fields(k), view.GetRowCellValue(h, fields(k))), Font,
+                                          New Rectangle(card.X + 4, card.Y + 2 + k * lh, card.Width - 8, lh), ForeColor, TextFormatFlags.VerticalCenter Or TextFormatFlags.EndEllipsis)
+                Next
+            Next
+        End Sub
+
+        Protected Overrides Sub OnScroll(se As ScrollEventArgs)
+            MyBase.OnScroll(se)
+            Invalidate()
+        End Sub
+
+        ''' <summary>A press focuses the card under the mouse.</summary>
+        Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
+            MyBase.OnMouseDown(e)
+            Focus()
+            Dim i = (e.Y - AutoScrollPosition.Y) \ CardHeight()
+            If view IsNot Nothing AndAlso e.Button = MouseButtons.Left AndAlso i < view.Display.Count Then view.UserSelect(view.Display(i), False, False)
+            grid.RaiseMouse(0, e)
+        End Sub
+
+        Protected Overrides Sub OnMouseUp(e As MouseEventArgs)
+            MyBase.OnMouseUp(e)
+            grid.RaiseMouse(1, e)
+        End Sub
+
+        Protected Overrides Sub OnClick(e As EventArgs)
+            MyBase.OnClick(e)
+            grid.RaiseClick(e)
+        End Sub
+
+        Protected Overrides Sub OnDoubleClick(e As EventArgs)
+            MyBase.OnDoubleClick(e)
+            grid.RaiseDoubleClick(e)
+        End Sub
     End Class
 
 End Namespace
