@@ -152,4 +152,58 @@ Public Class RevenueTests
             End Try
         End Using
     End Sub
+
+    ''' <summary>Legs added in frmFenTrans on two carriers (written on the legs' trips) list them; in 车辆收入表(指令)
+    ''' 生成下游结算发票 refuses the two legs together and saves one leg's invoice with its carrier as 结算单位.</summary>
+    <Fact>
+    Public Sub LegCarriersReachTheListAndTheCarrierInvoice()
+        Dim car = UIProxy.GetPKID(), pol = "上海RV" & car, leg = "南京RV" & car
+        Using main = TestHost.NewMain()
+            UIProxy.ExeSql("INSERT INTO IFM_PRE_LIST (CAR_ID, VIN, POL, DEL, BRAND, CAR_MODEL, CUSTOMER, CREATE_DATE) VALUES (@p0, @p1, @p2, '北京RV', '品牌RV', '车型RV', '测试客户RV', SYSDATE)", car, "LRVSEG" & car, pol)
+            UIProxy.ExeSql("INSERT INTO S_ACCOUNTS (ACCOUNTS_ID, ACCOUNTS_CODE, ACCOUNTS_CNAME, ACCOUNTS_SNAME, VEHICLE) VALUES (@p0, 'RVX', 'X运输公司RV', '承运商XRV', 1)", car)
+            UIProxy.ExeSql("UPDATE GM_CONFIG SET CONFIG_VALUE = 'ON' WHERE CONFIG_TYPE = 'FEN_ORDER'")
+            Try
+                Dim uc = TestHost.OpenMenu(main, "车辆收入表(指令)")
+                Search(uc, "装车地", pol, "btnRefresh")
+                Ui.View(uc, "grdTrans").FocusedRowHandle = 0
+                Ui.Raise(Ui.Ctl(uc, "grdTrans"), "OnDoubleClick")
+                Using fm = Application.OpenForms.OfType(Of frmFenTrans)().Single(), ui As New Ui
+                    For Each g In {"承运商XRV", "承运商YRV"}
+                        ui.On("frmCreateFen", Sub(f)
+                                                  Ui.Ctl(f, "edtGroupName").Text = g
+                                                  Ui.Ctl(f, "edtPol").Text = leg
+                                                  Ui.Ctl(f, "edtdel").Text = "北京RV"
+                                                  Ui.Ctl(f, "edtAmount").Text = "100"
+                                                  Ui.Click(f, "CButton2")
+                                              End Sub)
+                        Ui.Click(fm, "CAddButton1")
+                    Next
+                    ui.Done()
+                    Dim v = Ui.View(fm, "grdData")
+                    Assert.Equal({"承运商XRV", "承运商YRV"}, Enumerable.Range(0, v.RowCount).Where(Function(i) v.GetDataRow(i)("PARENT_ID").ToString() = car).Select(Function(i) v.GetDataRow(i)("GROUP_NAME").ToString()).OrderBy(Function(g) g))
+                End Using
+                Search(uc, "装车地", leg, "btnRefresh")
+                Dim legs = Ui.View(uc, "grdTrans")
+                For Each both In {True, False}
+                    legs.ClearSelection()
+                    legs.SelectRow(RowOf(legs, "GROUP_NAME", "承运商XRV"))
+                    If both Then legs.SelectRow(RowOf(legs, "GROUP_NAME", "承运商YRV"))
+                    Using ui As New Ui
+                        If Not both Then ui.On("MessageBoxForm", Sub(m) m.DialogResult = DialogResult.Yes)
+                        If Not both Then ui.On("frmApEdit", Sub(f) Ui.Click(f, "CCloseButton1"))
+                        Ui.Click(uc, "btnAccAp")
+                        ui.Done()
+                        If both Then Assert.StartsWith("承运人不相同", ui.Messages.Single())
+                    End Using
+                Next
+                Assert.Equal({"RVX", "X运输公司RV", "X运输公司RV"}, TestHost.Db("SELECT CUSTOMER_CODE, CUSTOMER_NAME, TITLE FROM ACC_AP_INVOICE WHERE AP_INVOICE_ID IN (SELECT AP_ID FROM IFM_PRE_LIST WHERE PARENT_ID = @p0)", car).Single().ItemArray)
+            Finally
+                UIProxy.ExeSql("UPDATE GM_CONFIG SET CONFIG_VALUE = 'OFF' WHERE CONFIG_TYPE = 'FEN_ORDER'")
+                UIProxy.ExeSql("DELETE FROM ACC_AP_INVOICE WHERE AP_INVOICE_ID IN (SELECT AP_ID FROM IFM_PRE_LIST WHERE PARENT_ID = @p0)", car)
+                UIProxy.ExeSql("DELETE FROM IFM_JOB_TRANS WHERE TRANS_ID IN (SELECT TRANS_ID FROM IFM_PRE_LIST WHERE PARENT_ID = @p0)", car)
+                UIProxy.ExeSql("DELETE FROM IFM_PRE_LIST WHERE CAR_ID = @p0 OR PARENT_ID = @p0", car)
+                UIProxy.ExeSql("DELETE FROM S_ACCOUNTS WHERE ACCOUNTS_ID = @p0", car)
+            End Try
+        End Using
+    End Sub
 End Class
