@@ -87,6 +87,7 @@ Public Class DamageEditTests
         a("ATTACHMENT_ID") = attId : a("ITEM_ID") = id : a("NAME") = "现场照片" : a("POSTFIX") = "png"
         att.Tables(0).Rows.Add(a)
         Assert.True(UIProxy.UploadFile(png, "\Attachment\" & attId & ".png"))
+        IO.File.Delete(png) ' no picture is left where a test's file dialog may open
         Assert.True(UIProxy.UpdateDataSet(att))
         Using f = Open(id)
             Dim pic1 = DirectCast(Ctl(f, "pic1"), PictureEdit)
