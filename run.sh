@@ -43,14 +43,15 @@ case "${1:-test}" in
   test)
     dotnet build tests/QUANEREL.Tests.vbproj -nologo -v q
     runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
-    # the tests run with a home and a temp folder of their own: Mono's file dialogs open the last folder a test picked
-    # from, else the Desktop (without one they stop on a message box), and one showing a folder with pictures in it
-    # can hang when Open is clicked while it is still making their thumbnails
-    export HOME="$PWD/var/testhome" TMPDIR="$PWD/var/tmp"; mkdir -p "$HOME/Desktop" "$TMPDIR"
+    # Mono's file dialogs open the last folder a test picked from, else the Desktop (without one they stop on a message
+    # box); one showing pictures can hang when Open is clicked while it still makes their thumbnails, so the tests'
+    # files go to a temp folder of their own
+    export TMPDIR="$PWD/var/tmp"; mkdir -p "$HOME/Desktop" "$TMPDIR"
     # the suite takes a minute: a run still going after 20 has hung, so mono prints every thread's stack (SIGQUIT) and is stopped
     setsid sh -c 'sleep 1200; pkill -QUIT -f xunit.console.exe && sleep 10 && pkill -f xunit.console.exe' >/dev/null 2>&1 & watchdog=$!
-    # the tests type no keys, so Mono's X input method is off for them: its set-up under Xvfb varies from run to run
-    rc=0; LC_ALL=zh_CN.UTF-8 MONO_WINFORMS_XIM_STYLE=disabled xvfb-run -a mono "$runner" tests/bin/Debug/QUANEREL.Tests.dll -noshadow -parallel none || rc=$?
+    # the tests type no keys, so Mono's X input method is off for them: its set-up under Xvfb varies from run to run;
+    # a native crash ends the runner at once instead of hanging in Mono's crash reporter
+    rc=0; LC_ALL=zh_CN.UTF-8 MONO_WINFORMS_XIM_STYLE=disabled MONO_DEBUG=no-gdb-backtrace xvfb-run -a mono "$runner" tests/bin/Debug/QUANEREL.Tests.dll -noshadow -parallel none || rc=$?
     kill -- -$watchdog 2>/dev/null || true
     exit $rc ;;
   start)
