@@ -51,7 +51,7 @@ Namespace DevExpress.XtraGrid
         Private initCount As Integer
         Private syncPending As Boolean
         Friend ReadOnly Surface As GridSurface
-        Private ReadOnly cards As Views.Card.CardSurface
+        Private cards As Views.Card.CardSurface
         Private ReadOnly footer As FooterBar
         Private ReadOnly captionLabel As Label
         Private ReadOnly findPanel As Panel
@@ -65,7 +65,6 @@ Namespace DevExpress.XtraGrid
 
         Public Sub New()
             Surface = New GridSurface(Me) With {.Dock = DockStyle.Fill}
-            cards = New Views.Card.CardSurface(Me) With {.Dock = DockStyle.Fill, .Visible = False}
             footer = New FooterBar(Me) With {.Dock = DockStyle.Bottom, .Height = 24, .Visible = False}
             captionLabel = New Label With {.Dock = DockStyle.Top, .Height = 24, .Visible = False, .TextAlign = ContentAlignment.MiddleCenter, .BackColor = SystemColors.Control}
             findBox = New TextBox With {.Location = New Point(44, 4), .Width = 220}
@@ -74,7 +73,6 @@ Namespace DevExpress.XtraGrid
             findPanel.Controls.Add(findBox)
             AddHandler findBox.TextChanged, Sub() If TypeOf _view Is ColumnView Then DirectCast(_view, ColumnView).FindFilterText = findBox.Text
             Controls.Add(Surface)
-            Controls.Add(cards)
             Controls.Add(footer)
             Controls.Add(findPanel)
             Controls.Add(captionLabel)
@@ -180,14 +178,20 @@ Namespace DevExpress.XtraGrid
             Dim card = TryCast(_view, Views.Card.CardView)
             Surface.Visible = card Is Nothing
             Surface.Build(If(card Is Nothing, v, Nothing))
-            cards.Build(card)
+            If card IsNot Nothing AndAlso cards Is Nothing Then
+                ' made for a card view only, in the table's place in the docking order
+                cards = New Views.Card.CardSurface(Me) With {.Dock = DockStyle.Fill}
+                Controls.Add(cards)
+                Controls.SetChildIndex(cards, Controls.GetChildIndex(Surface))
+            End If
+            cards?.Build(card)
             footer.Invalidate()
         End Sub
 
         Friend Sub RowsChanged(view As ColumnView)
             If view IsNot _view OrElse syncPending OrElse initCount > 0 Then Return
             Surface.SyncRows()
-            cards.SyncRows()
+            cards?.SyncRows()
             footer.Invalidate()
         End Sub
 
@@ -195,13 +199,13 @@ Namespace DevExpress.XtraGrid
             If view IsNot _view OrElse syncPending Then Return
             Surface.SyncCurrent()
             Surface.Invalidate()
-            cards.Invalidate()
+            cards?.Invalidate()
         End Sub
 
         Friend Sub InvalidateView(view As ColumnView)
             If view IsNot _view Then Return
             Surface.Invalidate()
-            cards.Invalidate()
+            cards?.Invalidate()
             footer.Invalidate()
         End Sub
 
