@@ -50,8 +50,9 @@ case "${1:-test}" in
     # the suite takes a minute: a run still going after 20 has hung, so mono prints every thread's stack (SIGQUIT) and is stopped
     setsid sh -c 'sleep 1200; pkill -QUIT -f xunit.console.exe && sleep 10 && pkill -f xunit.console.exe' >/dev/null 2>&1 & watchdog=$!
     # the tests type no keys, so Mono's X input method is off for them: its set-up under Xvfb varies from run to run;
-    # a native crash ends the runner at once instead of hanging in Mono's crash reporter
-    rc=0; LC_ALL=zh_CN.UTF-8 MONO_WINFORMS_XIM_STYLE=disabled MONO_DEBUG=no-gdb-backtrace xvfb-run -a mono "$runner" tests/bin/Debug/QUANEREL.Tests.dll -noshadow -parallel none || rc=$?
+    # a native crash ends the runner at once instead of hanging in Mono's crash reporter; the runner keeps to one core, since
+    # Mono's drawing library (libgdiplus) now and then corrupted its heap when the finalizer thread freed fonts on another
+    rc=0; LC_ALL=zh_CN.UTF-8 MONO_WINFORMS_XIM_STYLE=disabled MONO_DEBUG=no-gdb-backtrace xvfb-run -a taskset -c 0 mono "$runner" tests/bin/Debug/QUANEREL.Tests.dll -noshadow -parallel none || rc=$?
     kill -- -$watchdog 2>/dev/null || true
     exit $rc ;;
   start)
