@@ -18,6 +18,17 @@ Public Class RevenueTests
         Return Enumerable.Range(0, v.RowCount).First(Function(i) v.GetDataRow(i)(column).ToString() = value)
     End Function
 
+    ''' <summary>A user's left click on the focused row's cell in column field of grid.</summary>
+    Private Shared Sub ClickCell(ByVal grid As Control, ByVal field As String)
+        Dim surface = grid.Controls.OfType(Of DataGridView)().Single()
+        Dim ci = surface.Columns.Cast(Of DataGridViewColumn)().Single(Function(c) DirectCast(c.Tag, DevExpress.XtraGrid.Columns.GridColumn).FieldName = field).Index
+        Dim cell = surface.GetCellDisplayRectangle(ci, surface.CurrentCellAddress.Y, False)
+        For Each m In {"OnMouseDown", "OnMouseUp", "OnMouseClick"}
+            TransEditTests.Raise(surface, m, New MouseEventArgs(MouseButtons.Left, 1, cell.X + 5, cell.Y + 5, 0))
+        Next
+        Application.DoEvents()
+    End Sub
+
     ''' <summary>Short-haul orders of one carrier on loading place pol, with their payable amounts.</summary>
     Private Shared Function ShortOrders(ByVal pol As String, ParamArray amounts() As Integer) As String()
         Return amounts.Select(Function(a)
@@ -72,6 +83,11 @@ Public Class RevenueTests
                                       End Sub)
                     Dim grid = Ui.View(fm, "grdData")
                     grid.FocusedRowHandle = RowOf(grid, "PARENT_ID", car)
+                    ' clicks on the leg's cells, its empty 订单号 twice (the editor opens), change nothing
+                    For Each field In {"JOB_NO", "JOB_NO", "TRANS_DATE", "VIN"}
+                        ClickCell(Ui.Ctl(fm, "grdData"), field)
+                    Next
+                    Assert.Equal(DataRowState.Unchanged, grid.GetDataRow(grid.FocusedRowHandle).RowState)
                     Ui.Click(fm, "CButton2")
                     ui.Done()
                     Assert.Equal({"已添加指令"}, ui.Messages)
@@ -154,10 +170,11 @@ Public Class RevenueTests
     End Sub
 
     ''' <summary>Legs added in frmFenTrans on two carriers (written on the legs' trips) list them; in 车辆收入表(指令)
-    ''' 生成下游结算发票 refuses the two legs together and saves one leg's invoice with its carrier as 结算单位.</summary>
+    ''' 生成下游结算发票 refuses the two legs together and saves one leg's invoice with its carrier as 结算单位, as 查看分段's
+    ''' 下游结算 does for its segments.</summary>
     <Fact>
     Public Sub LegCarriersReachTheListAndTheCarrierInvoice()
-        Dim car = UIProxy.GetPKID(), pol = "上海RV" & car, leg = "南京RV" & car
+        Dim car = UIProxy.GetPKID(), pol = "上海RV" & car, leg = "南京RV" & car, fenPol = "分段RV" & car, cars = {UIProxy.GetPKID(), UIProxy.GetPKID()}
         Using main = TestHost.NewMain()
             UIProxy.ExeSql("INSERT INTO IFM_PRE_LIST (CAR_ID, VIN, POL, DEL, BRAND, CAR_MODEL, CUSTOMER, CREATE_DATE) VALUES (@p0, @p1, @p2, '北京RV', '品牌RV', '车型RV', '测试客户RV', SYSDATE)", car, "LRVSEG" & car, pol)
             UIProxy.ExeSql("INSERT INTO S_ACCOUNTS (ACCOUNTS_ID, ACCOUNTS_CODE, ACCOUNTS_CNAME, ACCOUNTS_SNAME, VEHICLE) VALUES (@p0, 'RVX', 'X运输公司RV', '承运商XRV', 1)", car)
@@ -197,11 +214,55 @@ Public Class RevenueTests
                     End Using
                 Next
                 Assert.Equal({"RVX", "X运输公司RV", "X运输公司RV"}, TestHost.Db("SELECT CUSTOMER_CODE, CUSTOMER_NAME, TITLE FROM ACC_AP_INVOICE WHERE AP_INVOICE_ID IN (SELECT AP_ID FROM IFM_PRE_LIST WHERE PARENT_ID = @p0)", car).Single().ItemArray)
+
+                ' 车辆收入表 → 查看分段 (frmFen) on two cars: downstream segments on X for both and on Y for one; 下游结算
+                ' refuses X's with Y's and settles X's two on one invoice with X as 结算单位
+                For Each c In cars
+                    UIProxy.ExeSql("INSERT INTO IFM_PRE_LIST (CAR_ID, VIN_ID, VIN, POL, DEL, BRAND, CAR_MODEL, CUSTOMER, CREATE_DATE) VALUES (@p0, @p1, @p2, @p3, '北京RV', '品牌RV', '车型RV', '测试客户RV', SYSDATE)", c, c, "LRVFEN" & c, fenPol)
+                Next
+                Dim ar = TestHost.OpenMenu(main, "车辆收入表")
+                Search(ar, "装车地", fenPol, "btnRefresh")
+                Ui.View(ar, "grdTrans").SelectAll()
+                Dim messages As New List(Of String)
+                Using ui As New Ui
+                    ui.On("frmFen", Sub(f)
+                                        Dim carList = Ui.View(f, "grd1"), segments = Ui.View(f, "grd2")
+                                        Ui.Ctl(f, "edtPol").Text = fenPol
+                                        Ui.Ctl(f, "edtDel").Text = "北京RV"
+                                        Ui.Ctl(f, "edtUnitRateAp").Text = "100"
+                                        For Each g In {"承运商XRV", "承运商YRV"}
+                                            If g = "承运商YRV" Then carList.ClearSelection() : carList.SelectRow(0) Else carList.SelectAll()
+                                            Ui.Ctl(f, "edtgroupName").Text = g
+                                            Ui.Click(f, "btnNew")
+                                        Next
+                                        For Each both In {True, False}
+                                            segments.ClearSelection()
+                                            For i = 0 To segments.RowCount - 1
+                                                If both OrElse segments.GetDataRow(i)("GROUP_NAME").ToString() = "承运商XRV" Then segments.SelectRow(i)
+                                            Next
+                                            TestHost.Answering(Sub(d)
+                                                                   Dim text = d.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                                                                   If text Is Nothing Then Ui.Click(d, "CCloseButton1") : Return
+                                                                   messages.Add(CStr(text.GetValue(d)))
+                                                                   d.DialogResult = If(both, DialogResult.OK, DialogResult.Yes)
+                                                               End Sub, Sub() Ui.Click(f, "CButton4"))
+                                        Next
+                                        f.Close()
+                                    End Sub)
+                    Ui.Click(ar, "btnFen")
+                    ui.Done()
+                End Using
+                Assert.StartsWith("承运人不相同", messages(0))
+                Assert.Equal({"RVX", "X运输公司RV", "X运输公司RV", 2L}, TestHost.Db("SELECT CUSTOMER_CODE, CUSTOMER_NAME, TITLE, COUNT(*) AS N FROM ACC_AP_INVOICE I, IFM_PRE_LIST L WHERE I.AP_INVOICE_ID = L.AP_ID AND L.PARENT_ID IN (@p0, @p1) GROUP BY CUSTOMER_CODE, CUSTOMER_NAME, TITLE", cars(0), cars(1)).Single().ItemArray)
             Finally
                 UIProxy.ExeSql("UPDATE GM_CONFIG SET CONFIG_VALUE = 'OFF' WHERE CONFIG_TYPE = 'FEN_ORDER'")
                 UIProxy.ExeSql("DELETE FROM ACC_AP_INVOICE WHERE AP_INVOICE_ID IN (SELECT AP_ID FROM IFM_PRE_LIST WHERE PARENT_ID = @p0)", car)
                 UIProxy.ExeSql("DELETE FROM IFM_JOB_TRANS WHERE TRANS_ID IN (SELECT TRANS_ID FROM IFM_PRE_LIST WHERE PARENT_ID = @p0)", car)
                 UIProxy.ExeSql("DELETE FROM IFM_PRE_LIST WHERE CAR_ID = @p0 OR PARENT_ID = @p0", car)
+                For Each c In cars
+                    UIProxy.ExeSql("DELETE FROM ACC_AP_INVOICE WHERE AP_INVOICE_ID IN (SELECT AP_ID FROM IFM_PRE_LIST WHERE PARENT_ID = @p0)", c)
+                    UIProxy.ExeSql("DELETE FROM IFM_PRE_LIST WHERE CAR_ID = @p0 OR PARENT_ID = @p0", c)
+                Next
                 UIProxy.ExeSql("DELETE FROM S_ACCOUNTS WHERE ACCOUNTS_ID = @p0", car)
             End Try
         End Using

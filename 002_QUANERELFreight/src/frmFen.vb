@@ -102,6 +102,7 @@ Public Class frmFen
             nr("TO_CITY") = edtDel.Text.Trim()
 
             nr("PRE_GROUP_NAME") = edtgroupName.Text.Trim()
+            nr("GROUP_NAME") = edtgroupName.Text.Trim()
             nr("PRE_DRIVER") = edtDriver.Text.Trim()
             ' A rate of 0 or non-numeric text is stored as DBNull.
             nr("UNIT_RATE_AP") = IIf(Val(edtUnitRateAp.Text) = 0, DBNull.Value, Val(edtUnitRateAp.EditValue))

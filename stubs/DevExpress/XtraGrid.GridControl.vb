@@ -516,7 +516,9 @@ Namespace DevExpress.XtraGrid
         End Sub
 
         Private Function WriteCell(h As Integer, col As GridColumn, v As Object) As Boolean
-            If Object.Equals(view.GetRowCellValue(h, col), v) Then Return True
+            Dim old = view.GetRowCellValue(h, col)
+            ' an editor left as it opened on a null cell holds an empty text: no new value
+            If Object.Equals(old, v) OrElse (IsDBNull(old) AndAlso Object.Equals(v, "")) Then Return True
             Try
                 view.SetRowCellValue(h, col, v)
                 Return True
