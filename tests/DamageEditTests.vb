@@ -203,8 +203,7 @@ Public Class DamageEditTests
                                Dim dlg = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) Not before.Contains(x) AndAlso x.Visible)
                                If dlg Is Nothing Then Return
                                t.Stop()
-                               Dim msg = dlg.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                               seen = If(msg Is Nothing, dlg.Text, CStr(msg.GetValue(dlg)))
+                               seen = If(Ui.MessageText(dlg), dlg.Text)
                                answer(dlg)
                            End Sub
         t.Start()

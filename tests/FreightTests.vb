@@ -169,9 +169,9 @@ Friend NotInheritable Class Ui
         Next
         Dim top As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Visible AndAlso f.Modal)
         If top Is Nothing Then Return
-        Dim msg = top.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+        Dim msg = MessageText(top)
         Dim i As Integer = steps.FindIndex(Function(s) s.Key = top.GetType().Name)
-        If msg IsNot Nothing Then Messages.Add(CStr(msg.GetValue(top)))
+        If msg IsNot Nothing Then Messages.Add(msg)
         If i < 0 Then
             If msg Is Nothing Then errors.Add("unexpected " & top.GetType().Name & " " & top.Text)
             top.DialogResult = DialogResult.OK
@@ -211,13 +211,18 @@ Friend NotInheritable Class Ui
         Dim boxes As New List(Of String)
         field("fileNameComboBox").Text = path
         TestHost.Answering(Sub(box)
-                               Dim text = box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                               boxes.Add(If(text Is Nothing, box.Text, CStr(text.GetValue(box))))
+                               boxes.Add(If(MessageText(box), box.Text))
                                box.DialogResult = DialogResult.Cancel
                                box.Hide()
                            End Sub, Sub() DirectCast(field("openSaveButton"), Button).PerformClick())
         If boxes.Count > 0 Then Throw New InvalidOperationException("the file dialog said: " & String.Join(" / ", boxes))
     End Sub
+
+    ''' <summary>A message box's text (Mono's MessageBoxForm), or Nothing for any other form.</summary>
+    Public Shared Function MessageText(ByVal f As Form) As String
+        Dim field = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+        Return If(field Is Nothing, Nothing, If(CStr(field.GetValue(f)), ""))
+    End Function
 
     Public Shared Function MenuRow(ByVal className As String) As DataRow
         Return UIProxy.GetDataSetBySql("SELECT * FROM S_PRIVILEGE WHERE CLASS_NAME=@p0", className).Tables(0).Rows(0)

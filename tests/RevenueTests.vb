@@ -241,9 +241,9 @@ Public Class RevenueTests
                                                 If both OrElse segments.GetDataRow(i)("GROUP_NAME").ToString() = "承运商XRV" Then segments.SelectRow(i)
                                             Next
                                             TestHost.Answering(Sub(d)
-                                                                   Dim text = d.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                                                                   Dim text = Ui.MessageText(d)
                                                                    If text Is Nothing Then Ui.Click(d, "CCloseButton1") : Return
-                                                                   messages.Add(CStr(text.GetValue(d)))
+                                                                   messages.Add(text)
                                                                    d.DialogResult = If(both, DialogResult.OK, DialogResult.Yes)
                                                                End Sub, Sub() Ui.Click(f, "CButton4"))
                                         Next
@@ -256,11 +256,9 @@ Public Class RevenueTests
                 Assert.Equal({"RVX", "X运输公司RV", "X运输公司RV", 2L}, TestHost.Db("SELECT CUSTOMER_CODE, CUSTOMER_NAME, TITLE, COUNT(*) AS N FROM ACC_AP_INVOICE I, IFM_PRE_LIST L WHERE I.AP_INVOICE_ID = L.AP_ID AND L.PARENT_ID IN (@p0, @p1) GROUP BY CUSTOMER_CODE, CUSTOMER_NAME, TITLE", cars(0), cars(1)).Single().ItemArray)
             Finally
                 UIProxy.ExeSql("UPDATE GM_CONFIG SET CONFIG_VALUE = 'OFF' WHERE CONFIG_TYPE = 'FEN_ORDER'")
-                UIProxy.ExeSql("DELETE FROM ACC_AP_INVOICE WHERE AP_INVOICE_ID IN (SELECT AP_ID FROM IFM_PRE_LIST WHERE PARENT_ID = @p0)", car)
-                UIProxy.ExeSql("DELETE FROM IFM_JOB_TRANS WHERE TRANS_ID IN (SELECT TRANS_ID FROM IFM_PRE_LIST WHERE PARENT_ID = @p0)", car)
-                UIProxy.ExeSql("DELETE FROM IFM_PRE_LIST WHERE CAR_ID = @p0 OR PARENT_ID = @p0", car)
-                For Each c In cars
+                For Each c In cars.Append(car)
                     UIProxy.ExeSql("DELETE FROM ACC_AP_INVOICE WHERE AP_INVOICE_ID IN (SELECT AP_ID FROM IFM_PRE_LIST WHERE PARENT_ID = @p0)", c)
+                    UIProxy.ExeSql("DELETE FROM IFM_JOB_TRANS WHERE TRANS_ID IN (SELECT TRANS_ID FROM IFM_PRE_LIST WHERE PARENT_ID = @p0)", c)
                     UIProxy.ExeSql("DELETE FROM IFM_PRE_LIST WHERE CAR_ID = @p0 OR PARENT_ID = @p0", c)
                 Next
                 UIProxy.ExeSql("DELETE FROM S_ACCOUNTS WHERE ACCOUNTS_ID = @p0", car)
