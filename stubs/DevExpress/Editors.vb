@@ -110,7 +110,7 @@ Namespace DevExpress.XtraEditors
             End Set
         End Property
 
-        Private Shared Function IsNull(v As Object) As Boolean
+        Protected Shared Function IsNull(v As Object) As Boolean
             Return v Is Nothing OrElse TypeOf v Is DBNull
         End Function
 
@@ -270,6 +270,7 @@ Namespace DevExpress.XtraEditors
     Public Class TextEdit
         Inherits BaseEdit
         Protected Friend ReadOnly MaskBox As TextBox
+        Private ReadOnly promptLabel As New Label With {.Anchor = AnchorStyles.Top Or AnchorStyles.Bottom Or AnchorStyles.Left Or AnchorStyles.Right, .ForeColor = SystemColors.GrayText, .Visible = False}
         Private syncing As Boolean
         Private focusedBack As Color = Color.Empty
 
@@ -281,6 +282,12 @@ Namespace DevExpress.XtraEditors
             AddHandler MaskBox.KeyPress, AddressOf MaskBoxKeyPress
             AddHandler MaskBox.Enter, AddressOf MaskBoxEnter
             AddHandler MaskBox.Leave, AddressOf MaskBoxLeave
+            AddHandler MaskBox.GotFocus, Sub() UpdatePrompt()
+            AddHandler MaskBox.LostFocus, Sub() UpdatePrompt()
+            MaskBox.Controls.Add(promptLabel)
+            promptLabel.SetBounds(1, 1, MaskBox.ClientSize.Width - 2, MaskBox.ClientSize.Height - 2) ' inside the text box's border
+            HookInner(promptLabel)
+            AddHandler promptLabel.MouseDown, Sub() MaskBox.Focus()
             OnPropertiesChanged()
         End Sub
 
@@ -349,6 +356,16 @@ Namespace DevExpress.XtraEditors
             Finally
                 syncing = False
             End Try
+            UpdatePrompt()
+        End Sub
+
+        ''' <summary>Shows Properties.NullValuePrompt greyed out over an empty, unfocused, editable editor outside a grid.</summary>
+        Private Sub UpdatePrompt()
+            Dim p = Properties, v = EditValue
+            promptLabel.Text = p.NullValuePrompt
+            promptLabel.BackColor = MaskBox.BackColor
+            promptLabel.Visible = p.NullValuePrompt <> "" AndAlso Not p.ReadOnly AndAlso Not MaskBox.Focused AndAlso MaskBox.Text = "" AndAlso
+                Not TypeOf Parent Is DataGridView AndAlso (IsNull(v) OrElse (p.NullValuePromptShowForEmptyValue AndAlso "".Equals(v)))
         End Sub
 
         Private Sub MaskBoxTextChanged(sender As Object, e As EventArgs)
