@@ -54,7 +54,7 @@ Public Class CButtonEditSelectAccounts
 
     Protected Sub Me_ButtonClick(ByVal sender As Object, ByVal e As ButtonPressedEventArgs) Handles MyBase.ButtonClick
         If Me.IsDesignMode Then Exit Sub
-        Dim f As New frmSelectAccounts
+        Using f As New frmSelectAccounts
         f.Limit = LimitStr
         If f.ShowDialog = System.Windows.Forms.DialogResult.Yes Then
             MyBase.Text = f.AccountsCode
@@ -66,10 +66,11 @@ Public Class CButtonEditSelectAccounts
                 End If
             Next
         End If
+        End Using
 
     End Sub
 
-    Private Sub Me_EditValueChanging(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.EditValueChanging
+    Private Sub Me_EditValueChanging(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.EditValueChanged
         '获取该客户的中文名
         If Me.IsDesignMode Then Exit Sub
         Dim strName As String
