@@ -70,7 +70,7 @@ Public Class CLookupEditContact
     Private Sub MapControlEditValueChanged(sender As System.Object, e As System.EventArgs)
         Me.Properties.Columns.Clear()
         '载入数据集
-        Dim ds As DataSet = UIProxy.ExecuteQuery("CommonBiz", "GetDataBySql", "SELECT NAME AS 联系人,TEL AS 固定电话,MOBILE AS 移动电话,EMAIL AS 电子邮件,ADDRESS AS 地址 FROM S_ACCOUNTS_CONTACT WHERE ACCOUNTS_ID=(SELECT ACCOUNTS_ID FROM S_ACCOUNTS WHERE ACCOUNTS_CODE='" & CType(sender, LookUpEdit).EditValue.ToString.Replace("'", "''") & "')")
+        Dim ds As DataSet = UIProxy.ExecuteQuery("CommonBiz", "GetDataBySql", "SELECT NAME AS 联系人,TEL AS 固定电话,MOBILE AS 移动电话,EMAIL AS 电子邮件,ADDRESS AS 地址 FROM S_ACCOUNTS_CONTACT WHERE ACCOUNTS_ID=(SELECT ACCOUNTS_ID FROM S_ACCOUNTS WHERE ACCOUNTS_CODE='" & System.Convert.ToString(CType(sender, LookUpEdit).EditValue).Replace("'", "''") & "')")
         For Each col As DataColumn In ds.Tables(0).Columns
             Dim col_lookup As New LookUpColumnInfo(col.ColumnName, col.ColumnName)
             Me.Properties.Columns.Add(col_lookup)
