@@ -203,13 +203,14 @@ Public Class CommonHelper
         If sheetTable.Rows.Count = 1 Then
             sheetName = sheetTable.Rows(0)(0).ToString
         Else
-            Dim shelectForm As New frmExcelTable
+            Using shelectForm As New frmExcelTable
             shelectForm.ExcelTable = sheetTable
             If shelectForm.ShowDialog = DialogResult.OK Then
                 sheetName = shelectForm.tbName
             Else
                 Return Nothing
             End If
+            End Using
         End If
 
         ''数据获取
@@ -595,18 +596,34 @@ Public Class CommonHelper
             dvCus.RowFilter = ""
         Else
             Try
+                Dim txt As String = EscapeLikeValue(pop.Text)
                 If pop.TypeCode = "TS_CUSTOMER" OrElse pop.TypeCode = "TS_SUPPLIER" Then
-                    dvCus.RowFilter = "ACCOUNTS_CODE LIKE '%" & pop.Text & "%' or accounts_cname  LIKE '%" & pop.Text & "%'  or accounts_sname  LIKE '%" & pop.Text & "%' "
+                    dvCus.RowFilter = "ACCOUNTS_CODE LIKE '%" & txt & "%' or accounts_cname  LIKE '%" & txt & "%'  or accounts_sname  LIKE '%" & txt & "%' "
                 ElseIf pop.TypeCode = "TS_DEL" Then
-                    dvCus.RowFilter = "DEL LIKE '%" & pop.Text & "%' or CITY  LIKE '%" & pop.Text & "%'  or SHEN  LIKE '%" & pop.Text & "%' "
+                    dvCus.RowFilter = "DEL LIKE '%" & txt & "%' or CITY  LIKE '%" & txt & "%'  or SHEN  LIKE '%" & txt & "%' "
                 ElseIf pop.TypeCode = "TS_DRIVER" Then
-                    dvCus.RowFilter = "INTER_NO LIKE '%" & pop.Text & "%' or DRIVER_NAME  LIKE '%" & pop.Text & "%'  or TRUCK_NO  LIKE '%" & pop.Text & "%' "
+                    dvCus.RowFilter = "INTER_NO LIKE '%" & txt & "%' or DRIVER_NAME  LIKE '%" & txt & "%'  or TRUCK_NO  LIKE '%" & txt & "%' "
                 End If
             Catch ex As Exception
                 dvCus.RowFilter = ""
             End Try
         End If
     End Sub
+
+    Private Shared Function EscapeLikeValue(ByVal value As String) As String
+        Dim sb As New System.Text.StringBuilder(value.Length)
+        For Each ch As Char In value
+            Select Case ch
+                Case "["c, "]"c, "%"c, "*"c
+                    sb.Append("[").Append(ch).Append("]")
+                Case "'"c
+                    sb.Append("''")
+                Case Else
+                    sb.Append(ch)
+            End Select
+        Next
+        Return sb.ToString()
+    End Function
 
     Private Sub popCustomerKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         Dim pop As CPopupEdit = sender
@@ -717,7 +734,7 @@ Public Class CommonHelper
                     cc.Properties.Items.Add(row("ACCOUNTS_SNAME").ToString)
                 Next
             Case "TS_SUPPLIER2"
-                Dim ds As DataSet = UIProxy.ExecuteQuery("CommonBiz", "GetDataBySql", "SELECT CONFIG_VALUE ACCOUNTS_SNAME  FROM GM_CONFIG WHERE CONFIG_TYPE = 'MY_NAME' UNION ALL SELECT ACCOUNTS_SNAME FROM S_ACCOUNTS WHERE VEHICLE =1 "), row As DataRow
+                Dim ds As DataSet = UIProxy.ExecuteQuery("CommonBiz", "GetDataBySql", "SELECT CONFIG_VALUE ACCOUNTS_CNAME  FROM GM_CONFIG WHERE CONFIG_TYPE = 'MY_NAME' UNION ALL SELECT ACCOUNTS_CNAME FROM S_ACCOUNTS WHERE VEHICLE =1 "), row As DataRow
                 cc.Properties.Items.Clear()
                 For Each row In ds.Tables(0).Rows
                     cc.Properties.Items.Add(row("ACCOUNTS_CNAME").ToString)
