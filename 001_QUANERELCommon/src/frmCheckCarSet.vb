@@ -67,10 +67,13 @@ Public Class frmCheckCarSet
 
             Dim request As HttpWebRequest = WebRequest.CreateDefault(uri)
             request.Method = "GET"
-            Dim response As HttpWebResponse = request.GetResponse()
-            Dim s As Stream = response.GetResponseStream()
-            Dim sr As New StreamReader(s)
-            Dim content As String = sr.ReadToEnd()
+            Dim content As String
+            Using response As HttpWebResponse = request.GetResponse()
+                Dim s As Stream = response.GetResponseStream()
+                Using sr As New StreamReader(s)
+                    content = sr.ReadToEnd()
+                End Using
+            End Using
 
             Dim contentObj As JObject = JsonConvert.DeserializeObject(content)
 
@@ -291,13 +294,16 @@ Public Class frmCheckCarSet
         request.ContentType = "application/x-www-form-urlencoded"
         ' The length is the byte count, not the character count of the string.
         request.ContentLength = byteData.Length
-        Dim reqStream As Stream = request.GetRequestStream()
-        reqStream.Write(byteData, 0, byteData.Length)
+        Dim responseData As String
+        Using reqStream As Stream = request.GetRequestStream()
+            reqStream.Write(byteData, 0, byteData.Length)
+        End Using
 
-        Dim response As HttpWebResponse = request.GetResponse()
-
-        Dim responseData As String = (New StreamReader(response.GetResponseStream())).ReadToEnd()
-        reqStream.Close()
+        Using response As HttpWebResponse = request.GetResponse()
+            Using sr As New StreamReader(response.GetResponseStream())
+                responseData = sr.ReadToEnd()
+            End Using
+        End Using
 
         ' Only the exact body "ok" counts as success. Setting DialogResult closes the dialog.
         If responseData = "ok" Then
