@@ -15,7 +15,7 @@ Public Class frmExcelTable
     Private Sub frnExcelTable_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Dim dv As DataView = ExcelTable.DefaultView
         ' Hide the workbook's filter-range entry so it is never offered as a sheet.
-        dv.RowFilter = "TABLE_NAME <> '_xlnm#_FilterDatabase'"
+        dv.RowFilter = "TABLE_NAME NOT LIKE '*_xlnm#_FilterDatabase*'"
         Me.grdData.DataSource = dv
         ' With only one sheet left, pick it and confirm without waiting for a double-click.
         If dv.ToTable.Rows.Count = 1 Then
