@@ -185,12 +185,16 @@ Partial Public Class frmGridSetting
 
 
             ElseIf dr.RowState = DataRowState.Modified Then
-                If dr("FIELD_CODE").ToString <> dr("FIELD_CODE", DataRowVersion.Original) Then
+                If dr("FIELD_CODE").ToString <> dr("FIELD_CODE", DataRowVersion.Original).ToString Then
                     TMS.GUI.LogixConnector.UIProxy.ExeSql("alter table " & dr("FIELD_TABLE").ToString & " rename column " & dr("FIELD_CODE", DataRowVersion.Original).ToString & " to " & dr("FIELD_CODE").ToString)
                 End If
 
                 If dr("FIELD_TYPE").ToString <> dr("FIELD_TYPE", DataRowVersion.Original).ToString OrElse dr("FIELD_LENGTH").ToString <> dr("FIELD_LENGTH", DataRowVersion.Original).ToString Then
-                    TMS.GUI.LogixConnector.UIProxy.ExeSql("alter table " & dr("FIELD_TABLE").ToString & " modify " & dr("FIELD_CODE").ToString & " " & dr("FIELD_TYPE").ToString & "(" & dr("FIELD_LENGTH").ToString & ")")
+                    If dr("FIELD_TYPE").ToString.ToUpper = "DATE" Then
+                        TMS.GUI.LogixConnector.UIProxy.ExeSql("alter table " & dr("FIELD_TABLE").ToString & " modify " & dr("FIELD_CODE").ToString & " " & dr("FIELD_TYPE").ToString)
+                    Else
+                        TMS.GUI.LogixConnector.UIProxy.ExeSql("alter table " & dr("FIELD_TABLE").ToString & " modify " & dr("FIELD_CODE").ToString & " " & dr("FIELD_TYPE").ToString & "(" & dr("FIELD_LENGTH").ToString & ")")
+                    End If
 
                 End If
 
@@ -232,12 +236,24 @@ Partial Public Class frmGridSetting
         ds5.Tables(0).Rows.Add(dr)
     End Sub
 
+    Private Function IsPlainName(ByVal s As String) As Boolean
+        Return System.Text.RegularExpressions.Regex.IsMatch(s, "^[\w$]+$")
+    End Function
+
     Private Sub CSaveButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CSaveButton4.Click
+        For Each dr As DataRow In ds5.Tables(0).Rows
+            If dr.RowState = DataRowState.Added AndAlso Not IsPlainName(dr("TABLE_NAME").ToString) Then
+                MessageBox.Show("表名无效: " & dr("TABLE_NAME").ToString)
+                Exit Sub
+            End If
+        Next
         For Each dr As DataRow In ds5.Tables(0).Rows
             If dr.RowState = DataRowState.Deleted Then
 
                 Dim s As String = CStr(dr("TABLE_NAME", DataRowVersion.Original))
-                TMS.GUI.LogixConnector.UIProxy.ExeSql("drop table ZD_" + s)
+                If IsPlainName(s) Then
+                    TMS.GUI.LogixConnector.UIProxy.ExeSql("drop table ZD_" + s)
+                End If
             ElseIf dr.RowState = DataRowState.Modified Then
                 dr.RejectChanges()
             ElseIf dr.RowState = DataRowState.Added Then
@@ -294,15 +310,15 @@ Partial Public Class frmGridSetting
             Dim strBuff As StringBuilder = New StringBuilder()
             Dim Applicant_Name As String = CommonHelper.GetGmConfig(GmConfig.客户名称)
 
-            strBuff.AppendFormat("CREATE_BY={0}", Applicant_Name)
+            strBuff.AppendFormat("CREATE_BY={0}", HttpUtility.UrlEncode(Applicant_Name))
             strBuff.Append("&")
-            strBuff.AppendFormat("PLAN_NAME={0}", edtTableName.Text)
+            strBuff.AppendFormat("PLAN_NAME={0}", HttpUtility.UrlEncode(edtTableName.Text))
             strBuff.Append("&")
-            strBuff.AppendFormat("PLAN_TYPE={0}", "自定义表")
+            strBuff.AppendFormat("PLAN_TYPE={0}", HttpUtility.UrlEncode("自定义表"))
             strBuff.Append("&")
-            strBuff.AppendFormat("PLAN_INFO={0}", block)
+            strBuff.AppendFormat("PLAN_INFO={0}", HttpUtility.UrlEncode(block))
             strBuff.Append("&")
-            strBuff.AppendFormat("MY_NAME={0}", valueForm.edtValue.Text)
+            strBuff.AppendFormat("MY_NAME={0}", HttpUtility.UrlEncode(valueForm.edtValue.Text))
 
             Dim strParameters As String = strBuff.ToString()
 
@@ -313,22 +329,33 @@ Partial Public Class frmGridSetting
 
             request.ContentLength = buffer.Length()
             Dim requestStream As Stream = request.GetRequestStream()
-
-            requestStream.Write(buffer, 0, buffer.Length)
+            Try
+                requestStream.Write(buffer, 0, buffer.Length)
+            Finally
+                requestStream.Close()
+            End Try
 
             Dim response As Net.HttpWebResponse = request.GetResponse()
 
             Dim jsonSerializer As Script.Serialization.JavaScriptSerializer = New Script.Serialization.JavaScriptSerializer()
-            Dim retString As String = New StreamReader(response.GetResponseStream()).ReadToEnd()
-
-            requestStream.Close()
+            Dim retString As String = ""
+            Try
+                Using reader As New StreamReader(response.GetResponseStream())
+                    retString = reader.ReadToEnd()
+                End Using
+            Finally
+                response.Close()
+            End Try
 
             Dim json As Dictionary(Of String, Object) = jsonSerializer.DeserializeObject(retString)
 
-            If json("status").ToString = "ok" Then
+            If json IsNot Nothing AndAlso json.ContainsKey("status") AndAlso Convert.ToString(json("status")) = "ok" Then
                 Me.AlertControl1.Show(Me, "", "已上传")
+            Else
+                MessageBox.Show("上传失败")
             End If
         End If
+        valueForm.Dispose()
     End Sub
 
 
