@@ -33,13 +33,15 @@ Partial Public Class frmGridSetting
                 ' while it is parsed.
                 doc.XmlResolver = Nothing
                 doc.LoadXml(curJO("PLAN_INFO").ToString())
-                ' ReadXml with ReadSchema reads from a file, so the plan is written to plan.xml in
-                ' the working directory. If loading fails, the delete below is skipped and the
-                ' file remains.
-                doc.Save("plan.xml")
-                ds2.ReadXml("plan.xml", XmlReadMode.ReadSchema)
-
-                IO.File.Delete("plan.xml")
+                ' ReadXml with ReadSchema reads from a file, so the plan is written to a temporary
+                ' file, deleted even when loading fails.
+                Dim planFile As String = IO.Path.GetTempFileName()
+                Try
+                    doc.Save(planFile)
+                    ds2.ReadXml(planFile, XmlReadMode.ReadSchema)
+                Finally
+                    IO.File.Delete(planFile)
+                End Try
                 For Each dr As DataRow In ds2.Tables("GRID_NEW_FIELD").Rows
                     Dim row As DataRow = ds4.Tables("GRID_NEW_FIELD").NewRow()
                     ' Each copy gets a new key and the currently selected table. Every other
@@ -59,6 +61,7 @@ Partial Public Class frmGridSetting
                 MessageBox.Show(ex.Message)
             End Try
         End If
+        planForm.Dispose()
     End Sub
 
     Private Sub CSearchButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CSearchButton6.Click
@@ -89,10 +92,13 @@ Partial Public Class frmGridSetting
         Dim mUrl As New System.Uri(VendorUrl("https://www.tms-service.example/tms/server/client/api.php?fun=getChargeTypeList&cgid=" + cgid))
         Dim m_request As HttpWebRequest = HttpWebRequest.CreateDefault(mUrl)
         m_request.Method = "GET"
-        Dim m_response As HttpWebResponse = DirectCast(m_request.GetResponse(), HttpWebResponse)
-        Dim s As System.IO.Stream = m_response.GetResponseStream()
-        Dim m_streamReader As New System.IO.StreamReader(s)
-        Dim json As String = m_streamReader.ReadToEnd()
+        Dim json As String
+        Using m_response As HttpWebResponse = DirectCast(m_request.GetResponse(), HttpWebResponse)
+            Dim s As System.IO.Stream = m_response.GetResponseStream()
+            Using m_streamReader As New System.IO.StreamReader(s)
+                json = m_streamReader.ReadToEnd()
+            End Using
+        End Using
         Dim jsonO As JObject = JsonConvert.DeserializeObject(json)
         ' Any status other than "ok" leaves the grid unchanged without a message.
         If jsonO.GetValue("status").ToString() = "ok" Then
@@ -112,12 +118,16 @@ Partial Public Class frmGridSetting
         request.Method = "POST"
         request.ContentType = "application/x-www-form-urlencoded"
         request.ContentLength = postData.Length
-        Dim requestStream As IO.Stream = request.GetRequestStream()
-        requestStream.Write(postData, 0, postData.Length)
+        Using requestStream As IO.Stream = request.GetRequestStream()
+            requestStream.Write(postData, 0, postData.Length)
+        End Using
 
-        Dim response As HttpWebResponse = CType(request.GetResponse(), HttpWebResponse)
-        Dim responseString As String = New IO.StreamReader(response.GetResponseStream()).ReadToEnd()
-        requestStream.Close()
+        Dim responseString As String
+        Using response As HttpWebResponse = CType(request.GetResponse(), HttpWebResponse)
+            Using responseReader As New IO.StreamReader(response.GetResponseStream())
+                responseString = responseReader.ReadToEnd()
+            End Using
+        End Using
         Dim jsonO As JObject = JsonConvert.DeserializeObject(responseString)
         If jsonO.GetValue("status").ToString() = "ok" Then
             AlertControl1.Show(Me, "", "OK")
@@ -344,15 +354,15 @@ Partial Public Class frmGridSetting
         Dim ap As String = " round((nvl(t.BX_AMOUNT_ALL, 0) +nvl(t.OIL_CHARGE,0) + nvl(t.ETC_AMOUNT, 0) - nvl(t.DAMAGE,0) " + apfieldt2 + "   ),0)  AP_ALL,"
 
         Dim arfieldt2 As String = arfieldt
-        Dim arAll As String = " round((t.AR" + arfieldt2 + "),0) AR_ALL,"
+        Dim arAll As String = " round((nvl(t.AR,0)" + arfieldt2 + "),0) AR_ALL,"
 
         ' PROFIT is rounded revenue minus rounded cost, and it is null for any trip without a
         ' positive ETC_AMOUNT. This expression must repeat the AR_ALL and AP_ALL terms, because
         ' the outer select cannot refer to its own aliases.
-        Dim profit As String = "CASE WHEN nvl(t.ETC_AMOUNT,0)>0 then round((t.AR" + arfieldt2 + "),0) - round((nvl(t.BX_AMOUNT_ALL, 0) + nvl(t.OIL_CHARGE,0) + nvl(t.ETC_AMOUNT, 0) - nvl(t.DAMAGE, 0) " + apfieldt2 + "   ),0) else null end PROFIT,"
+        Dim profit As String = "CASE WHEN nvl(t.ETC_AMOUNT,0)>0 then round((nvl(t.AR,0)" + arfieldt2 + "),0) - round((nvl(t.BX_AMOUNT_ALL, 0) + nvl(t.OIL_CHARGE,0) + nvl(t.ETC_AMOUNT, 0) - nvl(t.DAMAGE, 0) " + apfieldt2 + "   ),0) else null end PROFIT,"
         ' PFT_RATE is rounded profit divided by rounded revenue, to 2 places, again only when
         ' ETC_AMOUNT is positive. Example: revenue 10000 and cost 7500 give 2500 / 10000 = 0.25.
-        Dim pftRate As String = "CASE WHEN nvl(t.ETC_AMOUNT,0)>0  then round((round((t.AR" + arfieldt2 + "),0) - round((nvl(t.BX_AMOUNT_ALL, 0) + nvl(t.OIL_CHARGE,0)  + nvl(t.ETC_AMOUNT, 0)- nvl(t.DAMAGE, 0)  " + apfieldt2 + "   ),0))/round((t.AR" + arfieldt2 + "),0),2) ELSE NULL END PFT_RATE "
+        Dim pftRate As String = "CASE WHEN nvl(t.ETC_AMOUNT,0)>0  then round((round((nvl(t.AR,0)" + arfieldt2 + "),0) - round((nvl(t.BX_AMOUNT_ALL, 0) + nvl(t.OIL_CHARGE,0)  + nvl(t.ETC_AMOUNT, 0)- nvl(t.DAMAGE, 0)  " + apfieldt2 + "   ),0))/nullif(round((nvl(t.AR,0)" + arfieldt2 + "),0),0),2) ELSE NULL END PFT_RATE "
 
         Dim sqlAll As String = "select t.*," + ap + arAll + profit + pftRate + " FROM (" + sql + " ) t"
         edtInitSql.Text = sqlAll
