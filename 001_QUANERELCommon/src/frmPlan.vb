@@ -27,10 +27,13 @@ Public Class frmPlan
 
         '获取接口返回值
 
-        Dim theResponse As System.Net.HttpWebResponse = CType(theRequest.GetResponse, System.Net.HttpWebResponse)
-        Dim readStream As System.IO.Stream = theResponse.GetResponseStream
-        Dim readStreamReader As New System.IO.StreamReader(readStream)
-        Dim strResult As String = readStreamReader.ReadToEnd
+        Dim strResult As String
+        Using theResponse As System.Net.HttpWebResponse = CType(theRequest.GetResponse, System.Net.HttpWebResponse)
+            Dim readStream As System.IO.Stream = theResponse.GetResponseStream
+            Using readStreamReader As New System.IO.StreamReader(readStream)
+                strResult = readStreamReader.ReadToEnd
+            End Using
+        End Using
 
         Dim JParas As JObject = JsonConvert.DeserializeObject(strResult)
         ' Grid columns bind by FieldName to keys of each list item, such as PLAN_NAME and MY_NAME.
