@@ -90,7 +90,7 @@ Public Class frmReportSelect
                     ' Cutting at the last underscore drops the timestamp. Every cached file whose
                     ' name contains that prefix is deleted. This must run before SaveLayout, or
                     ' the new copy would be deleted too.
-                    If fs.Name.Contains(rptLayout.Substring(0, rptLayout.LastIndexOf("_"))) Then
+                    If fs.Name.Length = rptLayout.Length AndAlso fs.Name.StartsWith(rptLayout.Substring(0, rptLayout.LastIndexOf("_") + 1), StringComparison.OrdinalIgnoreCase) Then
                         fs.Delete()
                     End If
                 Next
@@ -133,6 +133,8 @@ Public Class frmReportSelect
                         rep.ExportToXls(saveFile.FileName)
                     Case "TXT"
                         rep.ExportToText(saveFile.FileName)
+                    Case Else
+                        Exit Sub
                 End Select
                 MessageBox.Show("已保存", "提示", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
