@@ -97,15 +97,20 @@ Public Class frmSelectDriver
         Dim myHttpWebRequest As HttpWebRequest = _
             CType(WebRequest.CreateDefault(myUri), HttpWebRequest)
         myHttpWebRequest.Method = "GET"
-        Dim myHttpWebResponse As HttpWebResponse =
-            CType(myHttpWebRequest.GetResponse, HttpWebResponse)
-
-        Dim myStream As Stream = myHttpWebResponse.GetResponseStream
-        Dim mySR As New StreamReader(myStream)
-
-
         Dim myData As String
-        myData = mySR.ReadToEnd()
+        Try
+            Using myHttpWebResponse As HttpWebResponse =
+                CType(myHttpWebRequest.GetResponse, HttpWebResponse)
+
+                Dim myStream As Stream = myHttpWebResponse.GetResponseStream
+                Using mySR As New StreamReader(myStream)
+                    myData = mySR.ReadToEnd()
+                End Using
+            End Using
+        Catch ex As WebException
+            MessageBox.Show(ex.Message)
+            Exit Sub
+        End Try
         ' The response must be a JSON object with a waixieList array whose elements are objects.
         Dim myJson As Newtonsoft.Json.Linq.JObject = Newtonsoft.Json.JsonConvert.DeserializeObject(myData)
         Dim waixieArr As Newtonsoft.Json.Linq.JArray = myJson.GetValue("waixieList")
