@@ -105,6 +105,7 @@ Public Class ucCheckCar
         po.appWaixieId = row("APP_WAIXIE_ID").ToString
         po.groupId = groupId
         po.ShowDialog()
+        po.Dispose()
     End Sub
 
 End Class
