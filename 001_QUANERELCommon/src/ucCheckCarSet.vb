@@ -44,6 +44,8 @@ Public Class ucCheckCarSet
         Dim stream As System.IO.Stream = response.GetResponseStream()
         Dim reader As System.IO.StreamReader = New StreamReader(stream)
         Dim html As String = reader.ReadToEnd()
+        reader.Close()
+        response.Close()
 
         Dim obj As JObject = DirectCast(JsonConvert.DeserializeObject(html), JObject)
         ' The reply must be an object whose "list" is an array of objects.
@@ -85,6 +87,7 @@ Public Class ucCheckCarSet
             searchData()
             Me.ShowNormalMsg("保存成功")
         End If
+        frm.Dispose()
     End Sub
 
     Private Sub grdList_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles grdList.DoubleClick
@@ -98,6 +101,7 @@ Public Class ucCheckCarSet
             searchData()
             Me.ShowNormalMsg("保存成功")
         End If
+        frm.Dispose()
     End Sub
 
     Private Sub CDeleteButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CDeleteButton1.Click
@@ -113,6 +117,8 @@ Public Class ucCheckCarSet
             Dim stream As System.IO.Stream = response.GetResponseStream()
             Dim reader As System.IO.StreamReader = New StreamReader(stream)
             Dim html As String = reader.ReadToEnd()
+            reader.Close()
+            response.Close()
             ' Only the exact reply "ok" reloads the list.
             If html = "ok" Then
                 searchData()
