@@ -59,6 +59,7 @@ Public Class ucExpenseSetting
             ' Only the charge fields of the focused type are shown.
             detailView.RowFilter = "EXPENSE_ID = '" & drowMst("EXPENSE_ID").ToString & "'"
             grdCol.DataSource = detailView
+            RemoveHandler ds.Tables("GRID_EXPENSE_CHARGE").ColumnChanged, AddressOf ColumnChanged
             AddHandler ds.Tables("GRID_EXPENSE_CHARGE").ColumnChanged, AddressOf ColumnChanged
         Else
             grdCol.DataSource = Nothing
@@ -93,8 +94,10 @@ Public Class ucExpenseSetting
 
     Private Sub CSaveButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CSaveButton1.Click
         If ds Is Nothing Then Return
-        ' Side records are written from RowState before AcceptChanges, which would reset every row
-        ' to Unchanged.
+        ' Only a successful update clears RowState, so a failed save leaves the rows pending. Side
+        ' records are written only after it, so a retry does not insert them again, and from RowState
+        ' before AcceptChanges, which would reset every row to Unchanged.
+        If Not TMS.GUI.LogixConnector.UIProxy.UpdateDataSet(ds) Then Return
         For Each drow As DataRow In ds.Tables(0).Rows
             If drow.RowState = DataRowState.Deleted Then
                 ' Deleted rows can only be read through their Original version. Privilege ids are
@@ -124,11 +127,8 @@ Public Class ucExpenseSetting
             End If
         Next
 
-        If TMS.GUI.LogixConnector.UIProxy.UpdateDataSet(ds) Then
-            ' Only a successful update clears RowState, so a failed save leaves the rows pending.
-            ds.AcceptChanges()
-            ShowNormalMsg("保存成功")
-        End If
+        ds.AcceptChanges()
+        ShowNormalMsg("保存成功")
     End Sub
 
     Private Sub GridView1_FocusedRowChanged(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles GridView1.FocusedRowChanged
