@@ -220,35 +220,41 @@ Public Class ucGridSetting
             Dim xtw As New Xml.XmlTextWriter(New IO.StringWriter(sb))
             ds.WriteXml(xtw, XmlWriteMode.WriteSchema)
             Dim s As String = sb.ToString()
-            s = s.Replace("+", "%2B")
-            s = s.Replace("&", "%26")
+            s = Net.WebUtility.UrlEncode(s)
             Dim postData As New System.Text.StringBuilder()
             Dim clientName As String = CommonHelper.GetGmConfig(GmConfig.客户名称)
-            postData.AppendFormat("CREATE_BY={0}", clientName)
+            postData.AppendFormat("CREATE_BY={0}", Net.WebUtility.UrlEncode(clientName))
             postData.Append("&")
-            postData.AppendFormat("PLAN_NAME={0}", edtType.Text)
+            postData.AppendFormat("PLAN_NAME={0}", Net.WebUtility.UrlEncode(edtType.Text))
             postData.Append("&")
-            postData.AppendFormat("PLAN_TYPE={0}", "表格")
+            postData.AppendFormat("PLAN_TYPE={0}", Net.WebUtility.UrlEncode("表格"))
             postData.Append("&")
             postData.AppendFormat("PLAN_INFO={0}", s)
             postData.Append("&")
-            postData.AppendFormat("MY_NAME={0}", f.edtValue.Text)
+            postData.AppendFormat("MY_NAME={0}", Net.WebUtility.UrlEncode(f.edtValue.Text))
             Dim bsPostData = System.Text.Encoding.UTF8.GetBytes(postData.ToString())
             myHttpWebRequest.Method = "POST"
             myHttpWebRequest.ContentType = "application/x-www-form-urlencoded"
             myHttpWebRequest.ContentLength = bsPostData.Length
-            Dim myRequestStream As IO.Stream = myHttpWebRequest.GetRequestStream()
-            myRequestStream.Write(bsPostData, 0, bsPostData.Length)
-            Dim myHttpWebResponse As Net.HttpWebResponse = CType(myHttpWebRequest.GetResponse(), Net.HttpWebResponse)
+            Using myRequestStream As IO.Stream = myHttpWebRequest.GetRequestStream()
+                myRequestStream.Write(bsPostData, 0, bsPostData.Length)
+            End Using
             Dim Json As New System.Web.Script.Serialization.JavaScriptSerializer()
-            Dim result As String = CStr(New IO.StreamReader(myHttpWebResponse.GetResponseStream).ReadToEnd())
-            myRequestStream.Close()
+            Dim result As String
+            Using myHttpWebResponse As Net.HttpWebResponse = CType(myHttpWebRequest.GetResponse(), Net.HttpWebResponse)
+                Using reader As New IO.StreamReader(myHttpWebResponse.GetResponseStream)
+                    result = CStr(reader.ReadToEnd())
+                End Using
+            End Using
             Dim dznRes As Dictionary(Of String, Object) = Json.DeserializeObject(result)
-            If dznRes("status").ToString = "ok" Then
+            If dznRes IsNot Nothing AndAlso dznRes.ContainsKey("status") AndAlso Convert.ToString(dznRes("status")) = "ok" Then
                 ShowAlertMsg("已上传")
+            Else
+                ShowErrorMsg("上传失败")
             End If
 
         End If
+        f.Dispose()
 
     End Sub
 
@@ -268,9 +274,13 @@ Public Class ucGridSetting
                 Dim xmlDoc As New Xml.XmlDocument
                 xmlDoc.XmlResolver = Nothing
                 xmlDoc.LoadXml(jObj("PLAN_INFO").ToString)
-                xmlDoc.Save("plan.xml")
-                ds.ReadXml("plan.xml", XmlReadMode.ReadSchema)
-                IO.File.Delete("plan.xml")
+                Dim planFile As String = IO.Path.GetTempFileName()
+                Try
+                    xmlDoc.Save(planFile)
+                    ds.ReadXml(planFile, XmlReadMode.ReadSchema)
+                Finally
+                    IO.File.Delete(planFile)
+                End Try
 
                 For i = Me.ds.Tables("GRID_CAR").Rows.Count - 1 To 0 Step -1
                     Me.ds.Tables("GRID_CAR").Rows(i).Delete()
@@ -315,6 +325,7 @@ Public Class ucGridSetting
                 ShowErrorMsg(ex.Message)
             End Try
         End If
+        f.Dispose()
 
     End Sub
 
