@@ -47,28 +47,33 @@ Public Class ucModualSetting
             Exit Sub
         End If
         Dim str As String()
+        Dim sqls As New List(Of String)
         For Each dr As DataRow In ds.Tables(0).Rows
             If dr.RowState = DataRowState.Deleted Then
                 ' A deleted row throws on its current values, so the keys are read from the
                 ' original version. Menu privilege ids are "80" plus PRIVILEGE_ID, and review ids
                 ' add "01": "12" gives 8012 and 801201.
-                UIProxy.ExeSql("delete s_privilege where privilege_id = '80" & SqlText(CStr(dr("PRIVILEGE_ID", DataRowVersion.Original).ToString)) & "'")
-                UIProxy.ExeSql("delete s_privilege where privilege_id = '80" & SqlText(CStr(dr("PRIVILEGE_ID", DataRowVersion.Original).ToString)) & "01'")
-                UIProxy.ExeSql("delete GRID_BIZ_TYPE where INTER_ID = '" & SqlText(CStr(dr("MODUAL_ID", DataRowVersion.Original).ToString)) & "'")
+                sqls.Add("delete s_privilege where privilege_id = '80" & SqlText(CStr(dr("PRIVILEGE_ID", DataRowVersion.Original).ToString)) & "'")
+                sqls.Add("delete s_privilege where privilege_id = '80" & SqlText(CStr(dr("PRIVILEGE_ID", DataRowVersion.Original).ToString)) & "01'")
+                sqls.Add("delete GRID_BIZ_TYPE where INTER_ID = '" & SqlText(CStr(dr("MODUAL_ID", DataRowVersion.Original).ToString)) & "'")
             ElseIf dr.RowState = DataRowState.Added Then
                 str = {"insert into s_privilege values('80", SqlText(CStr(dr("PRIVILEGE_ID").ToString)), "','", SqlText(CStr(dr("MODUAL_NAME").ToString)), "','", SqlText(CStr(dr("PARENT_ID").ToString)), "','QUANEREL.Common','ucMyModual',null,null)"}
-                UIProxy.ExeSql(String.Concat(str))
+                sqls.Add(String.Concat(str))
                 ' The review privilege takes the menu privilege as its parent, so both ids must be
                 ' built from the same PRIVILEGE_ID.
                 str = {"insert into s_privilege values('80", SqlText(CStr(dr("PRIVILEGE_ID").ToString)), "01','", SqlText(CStr(dr("MODUAL_NAME").ToString)), "-审核','80", SqlText(CStr(dr("PRIVILEGE_ID").ToString)), "',null,null,null,null)"}
-                UIProxy.ExeSql(String.Concat(str))
+                sqls.Add(String.Concat(str))
                 '字段
                 str = {"insert into GRID_BIZ_TYPE values(", SqlText(dr("MODUAL_ID").ToString), ",'", SqlText(CStr(dr("MODUAL_NAME").ToString)), "',null,null,null,null,null,null,null)"}
-                UIProxy.ExeSql(String.Concat(str))
+                sqls.Add(String.Concat(str))
             End If
         Next
-        ' Row states drive the SQL above, so changes are accepted only after the update succeeds.
+        ' Row states drive the SQL above, so changes are accepted only after the update succeeds;
+        ' the SQL runs only then too, so a failed save writes no menu or grid rows.
         If UIProxy.UpdateDataSet(ds) Then
+            For Each sql As String In sqls
+                UIProxy.ExeSql(sql)
+            Next
             ds.AcceptChanges()
             ShowNormalMsg("保存成功")
         End If
@@ -94,7 +99,7 @@ Public Class ucModualSetting
         End If
         If dr.RowState = DataRowState.Added Then
             GridView1.OptionsBehavior.Editable = True
-        ElseIf dr.RowState = DataRowState.Modified Then
+        ElseIf dr.RowState = DataRowState.Modified OrElse dr.RowState = DataRowState.Unchanged Then
             ' Saving writes the privilege and grid rows only for added rows, so later edits to
             ' these three columns would never reach them.
             If GridView1.FocusedColumn.Caption = "模块名称" OrElse _
