@@ -35,6 +35,7 @@ Public Class ucMyExpense
         f.expenseTypeID = expenseTypeID
         f.expenseTypeName = expenseTypeName
         f.ShowDialog()
+        f.Dispose()
     End Sub
 
     Private Sub grdList_DoubleClick(sender As Object, e As System.EventArgs) Handles grdList.DoubleClick
@@ -45,5 +46,6 @@ Public Class ucMyExpense
         f.expenseTypeName = expenseTypeName
         f.expID = row("EXP_ID").ToString
         f.ShowDialog()
+        f.Dispose()
     End Sub
 End Class
