@@ -144,7 +144,7 @@ Public Class ucMyModual
             ' list, e.g. "a01/a02". Refused rows are alerted and skipped one by one. The rest are
             ' still marked deleted and only persist on Save.
             If b_own AndAlso MyRow("CREATE_BY_CODE").ToString <> "" Then
-                If dr(MyRow("CREATE_BY_CODE").ToString) = UserInfo.userName Then
+                If dr(MyRow("CREATE_BY_CODE").ToString).ToString = UserInfo.userName Then
                     dr.Delete()
                     Continue For
                 Else
