@@ -47,7 +47,9 @@ Public Class ucMyReport
             Dim frm As New frmReportDetail
             frm.grdData.DataSource = dt
             frm.ShowDialog()
+            frm.Dispose()
         Catch ex As Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message)
 
         End Try
     End Sub
