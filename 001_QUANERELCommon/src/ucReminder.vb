@@ -77,29 +77,33 @@ Public Class ucReminder
             End If
         Next
 
+        Dim sqls As New List(Of String)
         For Each dr As DataRow In ds.Tables(0).Rows
             If dr.RowState = DataRowState.Deleted Then
                 ' Deleted rows only expose their Original version. The permission key is parentId
                 ' plus PRIVILEGE_ID, so "0252" and "01" give "025201".
-                UIProxy.ExeSql("delete from s_privilege where privilege_id = '" & SqlText(parentId & dr("PRIVILEGE_ID", DataRowVersion.Original).ToString) & "'")
+                sqls.Add("delete from s_privilege where privilege_id = '" & SqlText(parentId & dr("PRIVILEGE_ID", DataRowVersion.Original).ToString) & "'")
             ElseIf dr.RowState = DataRowState.Added Then
 
-                UIProxy.ExeSql("insert into s_privilege values('" & SqlText(parentId & dr("PRIVILEGE_ID").ToString) & _
+                sqls.Add("insert into s_privilege values('" & SqlText(parentId & dr("PRIVILEGE_ID").ToString) & _
                                "','" & SqlText(dr("TITLE").ToString) & "','" & SqlText(parentId) & "','" & SqlText(dr("DLL_NAME").ToString) & "','" & SqlText(dr("CLASS_NAME").ToString) & "',null,null)")
             ElseIf dr.RowState = DataRowState.Modified Then
                 ' Removing the entry under the original key first means a changed PRIVILEGE_ID
                 ' moves the entry instead of leaving the old one behind.
-                UIProxy.ExeSql("delete from s_privilege where privilege_id = '" & SqlText(parentId & dr("PRIVILEGE_ID", DataRowVersion.Original).ToString) & "'")
+                sqls.Add("delete from s_privilege where privilege_id = '" & SqlText(parentId & dr("PRIVILEGE_ID", DataRowVersion.Original).ToString) & "'")
 
-                UIProxy.ExeSql("insert into s_privilege values('" & SqlText(parentId & dr("PRIVILEGE_ID").ToString) & _
+                sqls.Add("insert into s_privilege values('" & SqlText(parentId & dr("PRIVILEGE_ID").ToString) & _
                                "','" & SqlText(dr("TITLE").ToString) & "','" & SqlText(parentId) & "','" & SqlText(dr("DLL_NAME").ToString) & "','" & SqlText(dr("CLASS_NAME").ToString) & "',null,null)")
 
             End If
         Next
 
-        ' AcceptChanges runs only on success. After a failure the row states remain, and the next
-        ' save repeats the s_privilege statements.
+        ' AcceptChanges runs only on success. The s_privilege statements run only then too, so a
+        ' failed save leaves the row states for the next save and writes nothing twice.
         If UIProxy.UpdateDataSet(ds) Then
+            For Each sql As String In sqls
+                UIProxy.ExeSql(sql)
+            Next
             ds.AcceptChanges()
             ShowNormalMsg("保存成功")
         End If
@@ -113,10 +117,11 @@ Public Class ucReminder
         sql = sql.Replace("[userName]", SqlText(If(TMS.Model.UserInfo.userName, String.Empty)))
         Dim value As String = ""
         Try
-            ' A failing query shows an empty result.
+            ' A failing query shows its error instead of a result.
             value = UIProxy.GetSingleValBySQL(sql)
         Catch ex As Exception
-
+            ShowAlertMsg(ex.Message)
+            Return
         End Try
 
         MessageBox.Show(sql & vbNewLine & "测试结果：" & value)
