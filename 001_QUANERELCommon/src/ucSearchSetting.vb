@@ -30,10 +30,13 @@ Public Class ucSearchSetting
         Dim Uri As Uri = New Uri(VendorUrl("https://www.tms-server.example/tms/server/client/api.php?fun=GetSearchTypeList"))
         Dim myReq As HttpWebRequest = CType(HttpWebRequest.CreateDefault(Uri), HttpWebRequest)
         myReq.Method = "GET"
-        Dim HttpWResp As HttpWebResponse = CType(myReq.GetResponse(), HttpWebResponse)
-        Dim myStream As Stream = HttpWResp.GetResponseStream()
-        Dim sr As StreamReader = New StreamReader(myStream)
-        Dim Result As String = sr.ReadToEnd()
+        Dim Result As String
+        Using HttpWResp As HttpWebResponse = CType(myReq.GetResponse(), HttpWebResponse)
+            Dim myStream As Stream = HttpWResp.GetResponseStream()
+            Using sr As StreamReader = New StreamReader(myStream)
+                Result = sr.ReadToEnd()
+            End Using
+        End Using
 
         ' The response must be a JSON object with a "list" array of objects carrying
         ' SEARCH_BIZ_CODE, or the casts throw.
