@@ -44,7 +44,8 @@ Public Class ucStatics
         Try
             val = TMS.GUI.LogixConnector.UIProxy.GetSingleValBySQL(sql)
         Catch ex As Exception
-
+            MessageBox.Show(sql + vbCrLf + ex.Message)
+            Exit Sub
         End Try
         MessageBox.Show(sql + vbCrLf + "测试结果：" + val)
     End Sub
