@@ -132,6 +132,7 @@ Public Class TmsHelper
 
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
 
         End Try
@@ -196,7 +197,7 @@ Public Class TmsHelper
                                         rowList("CAR_MODEL") = dr("CAR_MODEL")
                                         rowList("B_CONFIRM") = -1
 
-                                        rowList("ORDER_DATE") = frm1.edtOrderDate.EditValue
+                                        rowList("ORDER_DATE") = IIf(frm1.edtOrderDate.EditValue Is Nothing, DBNull.Value, frm1.edtOrderDate.EditValue)
                                         rowList("MANUAL_CREATE_DATE") = UIProxy.GetAppServerDateTime()
                                         rowList("CREATE_BY") = UserInfo.userName
                                         dsTmp.Tables("IFM_PRE_LIST").Rows.Add(rowList)
@@ -219,6 +220,7 @@ Public Class TmsHelper
                 frm.Show()
                 frm.BindData(frm.iRow)
             Catch ex As Exception
+                MessageBox.Show(ex.Message)
             Finally
                 ' Runs in Finally, so the wait dialog also closes when building fails.
                 w.Close()
