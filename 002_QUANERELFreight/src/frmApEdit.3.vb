@@ -192,8 +192,8 @@ Partial Public Class frmApEdit
             Dim fileName As String = System.IO.Path.GetFileName(path)
 
             Dim fileID As String = UIProxy.GetPKID()
-            Dim n As String = fileName.Substring(0, fileName.LastIndexOf("."))
-            Dim suffix As String = fileName.Substring(fileName.LastIndexOf(".") + 1)
+            Dim n As String = If(fileName.LastIndexOf(".") < 0, fileName, fileName.Substring(0, fileName.LastIndexOf(".")))
+            Dim suffix As String = If(fileName.LastIndexOf(".") < 0, "", fileName.Substring(fileName.LastIndexOf(".") + 1))
 
             If UIProxy.UploadFile(path, "\Attachment\" + fileID + "." + suffix) Then
                 If UIProxy.ExecuteNonQuerySQL("CommonBiz", "ExeSql", "insert into ifm_car_attachment values('" + fileID + "','" + id.Replace("'", "''") + "','" + n.Replace("'", "''") + "','" + suffix.Replace("'", "''") + "')") Then
@@ -252,6 +252,7 @@ Partial Public Class frmApEdit
         Dim count As Integer = 0
         Dim flag As Integer = 0
         Dim rows As DataRow() = CommonHelper.GetMultiSelectedDataRow(grdList1)
+        If rows Is Nothing Then Exit Sub
 
         For Each row As DataRow In rows
             whereId += "," + row("CAR_ID").ToString
@@ -286,7 +287,7 @@ Partial Public Class frmApEdit
         Dim ofd As New SaveFileDialog
         ofd.FileName = ds.Tables("ACC_AP_INVOICE").Rows(0)("AP_INVOICE_NO").ToString
 
-        ofd.Filter = "Excel文件(*.xlsx)|*.xlsx|Excel文件(*.xls)|*.xls"
+        ofd.Filter = "Excel文件(*.xlsx)|*.xlsx"
         If ofd.ShowDialog = Windows.Forms.DialogResult.OK Then
 
             Dim fileName As String = ofd.FileName
@@ -352,7 +353,7 @@ Partial Public Class frmApEdit
             sheet.Cells(4, 1).PutValue(ds.Tables("ACC_AP_INVOICE").Rows(0)("AP_INVOICE_NO").ToString)
 
             sheet.Cells(4, 3).PutValue("结算日期")
-            sheet.Cells(4, 4).PutValue(IIf(ds.Tables("ACC_AP_INVOICE").Rows(0)("INVOICE_DATE").ToString <> "", Convert.ToDateTime(ds.Tables("ACC_AP_INVOICE").Rows(0)("INVOICE_DATE")).ToString("yyyy-MM-dd"), ""))
+            sheet.Cells(4, 4).PutValue(If(ds.Tables("ACC_AP_INVOICE").Rows(0)("INVOICE_DATE").ToString <> "", Convert.ToDateTime(ds.Tables("ACC_AP_INVOICE").Rows(0)("INVOICE_DATE")).ToString("yyyy-MM-dd"), ""))
 
             For i As Integer = 1 To 4
                 For j As Integer = 0 To 8
@@ -484,6 +485,7 @@ Partial Public Class frmApEdit
         Dim count As Integer = 0
         Dim flag As Integer = 0
         Dim rows As DataRow() = CommonHelper.GetMultiSelectedDataRow(grd2)
+        If rows Is Nothing Then Exit Sub
 
         For Each row As DataRow In rows
             whereId += "," + row("CAR_ID").ToString
