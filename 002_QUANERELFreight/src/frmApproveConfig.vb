@@ -25,9 +25,14 @@ Public Class frmApproveConfig
 
     Private Sub CSaveButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CSaveButton1.Click
         Dim dr As DataRow
+        ' Copied before the update so the row states survive it.
+        Dim changes As DataSet = ds.Copy()
+        If Not UIProxy.UpdateDataSet(ds) Then
+            Return
+        End If
         ' Deleted rows are still in Rows here, and only their Original values can be read.
-        For Each dr In ds.Tables(0).Rows
-            If dr.RowState = DataRowState.Added Then
+        For Each dr In changes.Tables(0).Rows
+            If dr.RowState = DataRowState.Added AndAlso dr("PRIVILEGE_ID").ToString <> "" Then
                 ' A PRIVILEGE_ID of 12 gives privilege key '032012'.
                 UIProxy.ExeSql("insert into s_privilege values('0320" & dr("PRIVILEGE_ID").ToString.Replace("'", "''") & "','司机费用结算-" & dr("STATUS_NAME").ToString.Replace("'", "''") & "','0320',null,null,null,null)")
             ElseIf dr.RowState = DataRowState.Modified Then
@@ -47,10 +52,8 @@ Public Class frmApproveConfig
             End If
         Next
         ' AcceptChanges only after a successful update, so failed rows stay pending.
-        If UIProxy.UpdateDataSet(ds) Then
-            ds.AcceptChanges()
-            MessageBox.Show("已保存")
-        End If
+        ds.AcceptChanges()
+        MessageBox.Show("已保存")
     End Sub
 
     Private Sub CDeleteButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CDeleteButton1.Click
