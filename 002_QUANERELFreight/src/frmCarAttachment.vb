@@ -130,10 +130,11 @@ Public Class frmCarAttachment
             Exit Sub
         End Try
 
+        Try
         For Each fileInfo As FileInfo In Files
             Dim pkid As String = UIProxy.GetPKID()
-            Dim fileName As String = fileInfo.Name.Substring(0, fileInfo.Name.LastIndexOf("."))
-            Dim postFix As String = fileInfo.Extension.Substring(1)
+            Dim fileName As String = Path.GetFileNameWithoutExtension(fileInfo.Name)
+            Dim postFix As String = fileInfo.Extension.TrimStart("."c)
             ' The server file is named from the new key plus the extension, such as "<pkid>.pdf".
             ' Open and delete rebuild this path from ATTACHMENT_ID and POSTFIX, so the naming must
             ' stay in step with them.
@@ -156,7 +157,11 @@ Public Class frmCarAttachment
             GetAttachment()
         End If
 
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        Finally
         Timer1.Start()
+        End Try
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
