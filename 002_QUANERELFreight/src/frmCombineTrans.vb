@@ -48,6 +48,10 @@ Public Class frmCombineTrans
     ''' looked-up note passes the deletion check and the current note passes the merge check.
     ''' </summary>
     Private Sub CButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CButton1.Click
+        If transID = "" OrElse transID = currTransID Then
+            MessageBox.Show("请先查找另一张派车单", "提示")
+            Return
+        End If
         If MessageBox.Show("系统将把派车单号[" & edtTransNo.Text & "]内的信息合并到[" & edtCurrNo.Text & "]中，[" & edtTransNo.Text & "]将被删除，是否继续？", "提示", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
             Dim reason As String = BizHelper.CanDeleteTrans(transID)
             If reason <> "" Then
