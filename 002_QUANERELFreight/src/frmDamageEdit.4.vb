@@ -27,12 +27,12 @@ Partial Public Class frmDamageEdit
             Return
         End If
 
-        Dim scale = Val(dr("HUI_AMOUNT").ToString)
+        Dim scale = CDec(Val(dr("HUI_AMOUNT").ToString))
 
         ' The balance check runs before the toggle, so clearing a K6 signature also needs the
         ' equation to hold. Example: HUI_AMOUNT 1000 passes only when BAOXIAN 600 + SELL 300 +
         ' DIANFU 100. Val reads blank or non-numeric text as 0.
-        If sender.tag.ToString = "K6" AndAlso scale <> (Val(dr("BAOXIAN_AMOUNT").ToString) + Val(dr("SELL_AMOUNT").ToString) + Val(dr("DIANFU_AMOUNT").ToString)) Then
+        If sender.tag.ToString = "K6" AndAlso scale <> (CDec(Val(dr("BAOXIAN_AMOUNT").ToString)) + CDec(Val(dr("SELL_AMOUNT").ToString)) + CDec(Val(dr("DIANFU_AMOUNT").ToString))) Then
             MessageBox.Show("回销金额和财务回销数据不匹配。" & vbCrLf & _
                               "请检查等式是否成立：回销金额 = 保险回销 + 卖出金额 +外协扣款")
             Return
