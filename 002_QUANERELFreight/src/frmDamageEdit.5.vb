@@ -135,9 +135,11 @@ Partial Public Class frmDamageEdit
                 MessageBox.Show("本次考核金额大于0，如是罚款扣款请填负数，请核实")
             End If
             dr("JS_STATUS") = "已申请"
-            ' The whole dataset is passed, not only this row.
-            If UIProxy.UpdateDataSet(dsJS) Then
-                dsJS.AcceptChanges()
+            ' Only this row is passed; other pending edits wait for the save button.
+            Dim dsApply As DataSet = dsJS.Clone()
+            dsApply.Tables(0).ImportRow(dr)
+            If UIProxy.UpdateDataSet(dsApply) Then
+                dr.AcceptChanges()
                 AlertControl1.Show(Me, "", "申请成功")
             Else
                 MessageBox.Show("保存失败，请检查字段录入是否超长")
@@ -170,8 +172,10 @@ Partial Public Class frmDamageEdit
             dr("JS_STATUS") = "已审核"
             dr("APPROVE_BY") = UserInfo.userName
             dr("APPROVE_DATE") = UIProxy.GetAppServerDateTime
-            If UIProxy.UpdateDataSet(dsJS) Then
-                dsJS.AcceptChanges()
+            Dim dsApply As DataSet = dsJS.Clone()
+            dsApply.Tables(0).ImportRow(dr)
+            If UIProxy.UpdateDataSet(dsApply) Then
+                dr.AcceptChanges()
                 AlertControl1.Show(Me, "", "审核成功")
             Else
                 MessageBox.Show("审核失败，请刷新后重试")
@@ -189,8 +193,10 @@ Partial Public Class frmDamageEdit
             ' Approver fields are cleared; the row stays in grdJS and is shown red.
             dr("APPROVE_BY") = DBNull.Value
             dr("APPROVE_DATE") = DBNull.Value
-            If UIProxy.UpdateDataSet(dsJS) Then
-                dsJS.AcceptChanges()
+            Dim dsApply As DataSet = dsJS.Clone()
+            dsApply.Tables(0).ImportRow(dr)
+            If UIProxy.UpdateDataSet(dsApply) Then
+                dr.AcceptChanges()
                 AlertControl1.Show(Me, "", "已退回")
             Else
                 MessageBox.Show("退回失败，请刷新后重试")
@@ -215,8 +221,10 @@ Partial Public Class frmDamageEdit
                 dr("JS_STATUS") = "已退回"
                 dr("APPROVE_BY") = DBNull.Value
                 dr("APPROVE_DATE") = DBNull.Value
-                If UIProxy.UpdateDataSet(dsJS) Then
-                    dsJS.AcceptChanges()
+                Dim dsApply As DataSet = dsJS.Clone()
+                dsApply.Tables(0).ImportRow(dr)
+                If UIProxy.UpdateDataSet(dsApply) Then
+                    dr.AcceptChanges()
                     AlertControl1.Show(Me, "", "已退回")
                 Else
                     MessageBox.Show("退回失败，请检查字段录入是否超长")
