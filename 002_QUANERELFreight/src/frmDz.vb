@@ -168,6 +168,10 @@ Public Class frmDz
     Private Sub CButton3_Click(sender As Object, e As EventArgs) Handles CButton3.Click
         If MessageBox.Show("即将根据开票金额生成结算单（仅针对本次正常对账的商品车数据），是否继续？", "提示", MessageBoxButtons.YesNo) = DialogResult.Yes Then
             Dim dtTax As DataTable = getTaxRows()
+            If dtTax Is Nothing OrElse dtTax.Rows.Count = 0 Then
+                AlertControl1.Show(Me, "", "没有可生成结算发票的数据。")
+                Exit Sub
+            End If
             Dim pre As String = checkCustomerOne(dtTax)
             If pre <> "" Then
                 AlertControl1.Show(Me, "", pre)
@@ -176,6 +180,7 @@ Public Class frmDz
             Dim f As New frmTaxEdit
             f.rows = dtTax.Select
             f.ShowDialog()
+            f.Dispose()
         End If
     End Sub
     Private Sub chkAll_CheckedChanged(sender As Object, e As EventArgs) Handles chkAll.CheckedChanged
