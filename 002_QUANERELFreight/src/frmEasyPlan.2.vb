@@ -20,8 +20,12 @@ Partial Public Class frmEasyPlan
     Private Sub CSaveButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         If ds Is Nothing Then Return
         If ds.HasChanges Then
-            ds.Tables(0).Rows(0)("UPDATE_BY") = UserInfo.userName
-            ds.Tables(0).Rows(0)("UPDATE_DATE") = UIProxy.GetAppServerDateTime
+            For Each row As DataRow In ds.Tables(0).Rows
+                If row.RowState = DataRowState.Modified Then
+                    row("UPDATE_BY") = UserInfo.userName
+                    row("UPDATE_DATE") = UIProxy.GetAppServerDateTime
+                End If
+            Next
 
             ' Changes are accepted only after a successful update, so a failed save leaves them
             ' pending and can be retried.
@@ -118,20 +122,25 @@ Partial Public Class frmEasyPlan
             req.Method = "POST"
             req.ContentLength = 0
             Dim hwrs As HttpWebResponse = CType(req.GetResponse(), HttpWebResponse)
-            Dim strm As Stream = hwrs.GetResponseStream()
-            Dim read As StreamReader = New StreamReader(strm)
-            Dim hstring As String = read.ReadToEnd()
-            Dim json As New Web.Script.Serialization.JavaScriptSerializer
+            Dim strm As Stream = Nothing
             ' This local ds hides the form's DataSet, which is why the loop below writes through
             ' Me.ds.
-            Dim ds As Dictionary(Of String, Object) = json.DeserializeObject(hstring)
-
-            strm.Close()
+            Dim ds As Dictionary(Of String, Object) = Nothing
+            Try
+                strm = hwrs.GetResponseStream()
+                Dim read As StreamReader = New StreamReader(strm)
+                Dim hstring As String = read.ReadToEnd()
+                Dim json As New Web.Script.Serialization.JavaScriptSerializer
+                ds = json.DeserializeObject(hstring)
+            Finally
+                If strm IsNot Nothing Then strm.Close()
+                hwrs.Close()
+            End Try
 
             ' Any code other than "1" leaves the rows without a position.
             If ds("code").ToString.ToUpper = "1" Then
                 Dim data = CType(ds("data"), Object())
-                If data.Length < 1 Then Return
+                If data.Length < 1 Then Exit Try
 
                 For Each d In data
                     If Me.ds.Tables(0).Select("TRUCK_NO='" & d("carno").ToString & "'").Length > 0 Then
@@ -167,6 +176,7 @@ Partial Public Class frmEasyPlan
                     r("ADDRESS") = r("ADDRESS").ToString & vbCrLf & "今日已分配计划：" & t("DEL").ToString
                 End If
             Next
+            ds.AcceptChanges()
 
         Catch ex As Exception
 
