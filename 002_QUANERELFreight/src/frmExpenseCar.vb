@@ -46,7 +46,7 @@ Public Class frmExpenseCar
         btnADD.Enabled = canEdit
         btnDel.Enabled = canEdit
         btnSave.Enabled = canEdit
-        btnApprove.Enabled = canEdit
+        btnApprove.Enabled = canEdit AndAlso TMS.Model.UserInfo.HasPrivilege("022501")
         btnPrint.Enabled = canEdit
         SetEditable()
 
@@ -73,6 +73,10 @@ Public Class frmExpenseCar
                 MessageBox.Show("该派车单已在其他报销单中有过报销!")
                 Return
             End If
+            If Not UIProxy.UpdateDataSet(ds) Then
+                Return
+            End If
+            ds.AcceptChanges()
             Dim form As New frmChargeAP()
             form.ExpenseID = ExpenseID
             form.transID = frm.transID
