@@ -27,6 +27,11 @@ Public Class frmFenTrans
 
     Private Sub CAddButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CAddButton1.Click
         '插入全程指令表记录
+        ' Adding reloads the grid, so pending edits must be saved first.
+        If ds.HasChanges Then
+            MessageBox.Show("数据已修改，请先保存")
+            Exit Sub
+        End If
         Dim f As New frmCreateFen
         If f.ShowDialog() = Windows.Forms.DialogResult.OK Then
             '新增一笔分段记录
