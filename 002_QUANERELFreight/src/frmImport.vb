@@ -114,7 +114,9 @@ Public Class frmImport
             btnOk.Enabled = False
 
             SearchChongfuData()
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "错误", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return
         Finally
             waitForm.Close()
             waitForm.Dispose()
@@ -157,7 +159,14 @@ Public Class frmImport
     Private Sub btnDelAll_Click(sender As System.Object, e As System.EventArgs) Handles btnDelAll.Click
         If MessageBox.Show("检测出的重复导入过的车架号全部删除吗？", "提示", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
             Dim dr As DataRow
+            Dim kept As New List(Of String)
             For Each dr In dt.Select("DMG_DESC IS NOT NULL or CUS_CMD_NO is not null")
+                ' A row repeated only within the batch keeps its first occurrence.
+                Dim key As String = dr("VIN").ToString() + "|" + dr("WORK_NO").ToString()
+                If dr("DMG_DESC") Is DBNull.Value AndAlso Not kept.Contains(key) Then
+                    kept.Add(key)
+                    Continue For
+                End If
                 dv.Table.Select("CAR_ID='" + dr("CAR_ID").ToString() + "'")(0).Delete()
             Next
             dt.Rows.Clear()
