@@ -104,12 +104,15 @@ Public Class frmImportSan
 
     Private Sub CButton6_Click(sender As Object, e As EventArgs) Handles btnScan.Click
         Dim wd As New DevExpress.Utils.WaitDialogForm("检测重复项中...", "请稍后")
+        Dim bDone As Boolean = False
         Try
             btnScan.Enabled = False
             btnOk.Enabled = False
 
             SearchChongfuData()
+            bDone = True
         Catch ex As Exception
+            MessageBox.Show("检测重复项失败：" & ex.Message, "错误", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             wd.Close()
             wd.Dispose()
@@ -117,7 +120,7 @@ Public Class frmImportSan
             btnOk.Enabled = True
 
         End Try
-        BindChongfuData()
+        If bDone Then BindChongfuData()
     End Sub
 
     Private Sub btnBao1_Click(sender As Object, e As EventArgs) Handles btnBao1.Click
@@ -147,7 +150,15 @@ Public Class frmImportSan
 
     Private Sub btnDelAll_Click(sender As Object, e As EventArgs) Handles btnDelAll.Click
         If MessageBox.Show("检测出的重复导入过的车架号全部删除吗？", "提示", MessageBoxButtons.YesNo) <> DialogResult.Yes Then Exit Sub
+        Dim kept As New System.Collections.Generic.List(Of String)
         For Each dr As DataRow In dt.Select("DMG_DESC IS NOT NULL or CUS_CMD_NO is not null")
+            If dr.IsNull("DMG_DESC") Then
+                Dim key As String = dr("VIN").ToString() & vbTab & dr("WORK_NO").ToString()
+                If Not kept.Contains(key) Then
+                    kept.Add(key)
+                    Continue For
+                End If
+            End If
             dv.Table.Select("CAR_ID='" & dr("CAR_ID").ToString() & "'")(0).Delete()
         Next
         dt.Rows.Clear()
