@@ -104,8 +104,7 @@ Public Class frmJS
 
         End If
 
-        ' Grids are recalculated and saved twice. The alert shows once the first update succeeds,
-        ' whatever the second returns.
+        ' Grids are recalculated and saved twice. The alert shows only when both updates succeed.
         grd1.DoCalcAllRowsNoDlg()
         grdBX.DoCalcAllRowsNoDlg()
         grd3.DoCalcAllRowsNoDlg()
@@ -121,7 +120,10 @@ Public Class frmJS
             grd4.DoCalcAllRowsNoDlg()
             grd5.DoCalcAllRowsNoDlg()
             grdList.DoCalcAllRowsNoDlg()
-            TMS.GUI.LogixConnector.UIProxy.UpdateDataSet(ds)
+            If Not TMS.GUI.LogixConnector.UIProxy.UpdateDataSet(ds) Then
+                MessageBox.Show("保存失败，请重新保存。")
+                Exit Sub
+            End If
             ds.AcceptChanges()
 
             AlertControl1.Show(Me, "", "保存成功")
@@ -246,9 +248,11 @@ Public Class frmJS
     End Sub
 
     ''' <summary>
-    ''' Only the grid views change; the header editors stay editable.
+    ''' The grid views and the detail add/delete buttons change; the header editors stay editable.
     ''' </summary>
     Private Sub SetCanEdit(ByVal canEdit As Boolean)
+        btnAdd.Enabled = canEdit
+        btnDelInfo.Enabled = canEdit
         GridView1.OptionsBehavior.Editable = canEdit
         GridView2.OptionsBehavior.Editable = canEdit
         GridView3.OptionsBehavior.Editable = canEdit
