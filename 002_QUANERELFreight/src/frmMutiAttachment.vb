@@ -95,17 +95,21 @@ Public Class frmMutiAttachment
                 Directory.CreateDirectory(backupDir)
             End If
             Dim wait As New DevExpress.Utils.WaitDialogForm("0" & "/" & dt.Rows.Count.ToString, "请稍后")
+            Dim errors As String = ""
             Try
                 Dim i As Integer = 0
                 For Each dr As DataRow In dt.Rows
                     i = i + 1
                     wait.Caption = i.ToString & "/" & dt.Rows.Count.ToString
+                    If dr("CAR_ID").ToString = "" Then
+                        Continue For
+                    End If
+                    Try
                     Dim pkid As String = UIProxy.GetPKID
-                    ' The name must contain a dot: Substring(0, -1) throws otherwise, and the
-                    ' empty Catch then ends the loop for all remaining rows. "a.v2.pdf" gives
-                    ' "a.v2" and "pdf".
-                    Dim filename As String = Path.GetFileName(dr("FILENAME").ToString).Substring(0, Path.GetFileName(dr("FILENAME").ToString).LastIndexOf("."))
-                    Dim format As String = dr("FILENAME").ToString.Substring(dr("FILENAME").ToString.LastIndexOf(".") + 1)
+                    ' "a.v2.pdf" gives "a.v2" and "pdf"; a name without a dot is kept whole with
+                    ' an empty format.
+                    Dim filename As String = If(Path.GetFileName(dr("FILENAME").ToString).LastIndexOf(".") >= 0, Path.GetFileName(dr("FILENAME").ToString).Substring(0, Path.GetFileName(dr("FILENAME").ToString).LastIndexOf(".")), Path.GetFileName(dr("FILENAME").ToString))
+                    Dim format As String = If(dr("FILENAME").ToString.LastIndexOf(".") >= 0, dr("FILENAME").ToString.Substring(dr("FILENAME").ToString.LastIndexOf(".") + 1), "")
                     ' The server copy is named by the new key plus extension; the original name
                     ' survives only in the inserted record.
                     If UIProxy.UploadFile(dr("FULLPATH").ToString, "\Attachment\" & pkid & "." & format) Then
@@ -127,7 +131,7 @@ Public Class frmMutiAttachment
 
                         ' 检查文件是否已存在
                         If File.Exists(destPath) Then
-                            Continue For
+                            destPath = Path.Combine(backupDir, pkid & "_" & originalFileName)
                         End If
 
                         ' 检查源文件是否存在
@@ -136,13 +140,19 @@ Public Class frmMutiAttachment
                         End If
 
                     End If
-
+                    Catch rowEx As Exception
+                        errors &= dr("FILENAME").ToString & ": " & rowEx.Message & vbCrLf
+                    End Try
                 Next
             Catch ex As Exception
+                MessageBox.Show("上传文件时出错: " & ex.Message, "错误")
             Finally
                 wait.Close()
                 wait.Dispose()
             End Try
+            If errors <> "" Then
+                MessageBox.Show("以下文件上传失败:" & vbCrLf & errors, "错误")
+            End If
             ' The rescan replaces the table, so matches made by 开始匹配 must be repeated before the
             ' next upload.
             dt = GetFilesDataTableRecursive(selectedPath)
