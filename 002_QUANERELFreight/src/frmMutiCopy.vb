@@ -9,8 +9,8 @@ Public Class frmMutiCopy
             Exit Sub
         End If
         ' Trim drops trailing line breaks before splitting on CR, so "A CRLF B CRLF" counts 2; an
-        ' empty memo still splits into one entry.
-        If Val(edtCarNum.Text) <> edtVin.Text.Trim.Split(Chr(13)).Length Then
+        ' empty memo counts 0.
+        If Val(edtCarNum.Text) <> If(edtVin.Text.Trim.Length = 0, 0, edtVin.Text.Trim.Split(Chr(13)).Length) Then
             MessageBox.Show("新增台数和车架号台数不一致，请检查")
             Exit Sub
 
@@ -29,6 +29,6 @@ Public Class frmMutiCopy
 
     Private Sub edtVin_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles edtVin.EditValueChanged
 
-        lblAll.Text = "共" & edtVin.Text.Trim.Split(Chr(13)).Length.ToString & "台"
+        lblAll.Text = "共" & If(edtVin.Text.Trim.Length = 0, 0, edtVin.Text.Trim.Split(Chr(13)).Length).ToString & "台"
     End Sub
 End Class
