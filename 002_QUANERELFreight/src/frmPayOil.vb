@@ -73,9 +73,9 @@ Public Class frmPayOil
         ' locks the form.
         If UIProxy.UpdateDataSet(ds) Then
             ds.AcceptChanges()
-            SendWeiXinOne(transID)
             AlertControl1.Show(Me, "", "保存成功")
             LoadData()
+            SendWeiXinOne(transID)
         Else
             MessageBox.Show("保存失败")
         End If
@@ -148,16 +148,18 @@ Public Class frmPayOil
             Dim request4 As HttpWebRequest = HttpWebRequest.CreateDefault(uri4)
             request4.Method = "GET"
 
-            Dim response4 As HttpWebResponse = request4.GetResponse
-            Dim stream4 As Stream = response4.GetResponseStream
-            Dim sr4 As StreamReader = New StreamReader(stream4)
-            Dim html4 As String = sr4.ReadToEnd
-            Dim jo4 As JObject = JsonConvert.DeserializeObject(html4)
-            Dim ojValue4 As JToken = jo4.GetValue("driver")
-            ' An empty driver value means the service no longer recognises the binding.
-            If ojValue4.ToString() = "" Then
-                Return "司机绑定信息失效，请核实司机小程序绑定情况"
-            End If
+            Using response4 As HttpWebResponse = request4.GetResponse
+                Dim stream4 As Stream = response4.GetResponseStream
+                Using sr4 As StreamReader = New StreamReader(stream4)
+                    Dim html4 As String = sr4.ReadToEnd
+                    Dim jo4 As JObject = JsonConvert.DeserializeObject(html4)
+                    Dim ojValue4 As JToken = jo4.GetValue("driver")
+                    ' An empty driver value means the service no longer recognises the binding.
+                    If ojValue4.ToString() = "" Then
+                        Return "司机绑定信息失效，请核实司机小程序绑定情况"
+                    End If
+                End Using
+            End Using
         End If
 
         Dim sqlTrans As String
@@ -175,7 +177,11 @@ Public Class frmPayOil
 
         sqlTrans = UIProxy.GetSingleValBySQL("SELECT INTER_SQL FROM GRID_APP WHERE INTER_TYPE='APP_VIN'")
         sqlTrans = sqlTrans.Replace("{transID}", safeTransID)
-        dt = UIProxy.ExecuteQuery("CommonBiz", "GetDataBySql", sqlTrans).Tables(0)
+        Dim dsVin As DataSet = UIProxy.ExecuteQuery("CommonBiz", "GetDataBySql", sqlTrans)
+        If dsVin Is Nothing Then
+            Return "小程序数据发送没有配置"
+        End If
+        dt = dsVin.Tables(0)
         dt.TableName = "IFM_PRE_LIST"
         ' B_DEL flags vehicles the service should drop.
         If Not dt.Columns.Contains("B_DEL") Then
@@ -218,14 +224,18 @@ Public Class frmPayOil
         ' The body is the raw JSON text, not form-encoded fields.
         Request.ContentType = "application/x-www-form-urlencoded"
         Request.ContentLength = b1.Length
-        Dim reqstream = Request.GetRequestStream()
-        reqstream.Write(b1, 0, b1.Length)
+        Using reqstream = Request.GetRequestStream()
+            reqstream.Write(b1, 0, b1.Length)
+            reqstream.Close()
+        End Using
 
-        Dim ResponseRS As System.Net.HttpWebResponse = Request.GetResponse
-        Dim responseStream = ResponseRS.GetResponseStream
-        Dim sr = New System.IO.StreamReader(responseStream)
-        Dim html = sr.ReadToEnd
-        reqstream.Close()
+        Dim html As String
+        Using ResponseRS As System.Net.HttpWebResponse = Request.GetResponse
+            Dim responseStream = ResponseRS.GetResponseStream
+            Using sr = New System.IO.StreamReader(responseStream)
+                html = sr.ReadToEnd
+            End Using
+        End Using
         ' Square brackets are stripped from the reply before it is returned.
         Return html.Replace("[", "").Replace("]", "")
     End Function
@@ -238,10 +248,13 @@ Public Class frmPayOil
         Dim request3 As HttpWebRequest = HttpWebRequest.CreateDefault(uri3)
         request3.Method = "GET"
 
-        Dim response3 As HttpWebResponse = request3.GetResponse
-        Dim stream3 As Stream = response3.GetResponseStream
-        Dim sr3 As System.IO.StreamReader = New System.IO.StreamReader(stream3)
-        Dim html3 As String = sr3.ReadToEnd
+        Dim html3 As String
+        Using response3 As HttpWebResponse = request3.GetResponse
+            Dim stream3 As Stream = response3.GetResponseStream
+            Using sr3 As System.IO.StreamReader = New System.IO.StreamReader(stream3)
+                html3 = sr3.ReadToEnd
+            End Using
+        End Using
         Dim obj As Object = JsonConvert.DeserializeObject(html3)
         Dim jo As JObject = obj
         Dim ojValue As JValue = jo.GetValue("status")
