@@ -81,6 +81,8 @@ Public Class frmPeiban
         Dim sm As Stream = resp.GetResponseStream()
         Dim sr As StreamReader = New StreamReader(sm)
         Dim html As String = sr.ReadToEnd()
+        sr.Close()
+        resp.Close()
 
         ' The reply must be a JSON object with a driverList array. Val turns a non-numeric ID into
         ' 0.
@@ -158,6 +160,7 @@ Public Class frmPeiban
 
     Private Sub CButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CButton3.Click
         Dim sel() As DataRow = QUANEREL.Common.CommonHelper.GetMultiSelectedDataRow(grdList)
+        If sel Is Nothing Then Return
         For Each r As DataRow In sel
             ' Rows from other plans were merged in only to show the error, so they are dropped.
             ' Rows of this plan get TRANS_ID cleared so the save writes the removal.
