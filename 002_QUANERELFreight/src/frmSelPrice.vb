@@ -18,7 +18,7 @@ Public Class frmSelPrice
             If Me.edtPrice.Text.Contains("," & ctl.Tag) Then
                 Me.edtPrice.Text = Me.edtPrice.Text.Replace("," & ctl.Tag, "")
             Else
-                Me.edtPrice.Text = Me.edtPrice.Text.Replace(ctl.Tag, "")
+                Me.edtPrice.Text = Me.edtPrice.Text.Replace(ctl.Tag, "").TrimStart(","c)
             End If
         End If
     End Sub
