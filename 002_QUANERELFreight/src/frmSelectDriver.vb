@@ -91,11 +91,15 @@ Public Class frmSelectDriver
 
         Dim httpReq As HttpWebRequest = DirectCast(WebRequest.CreateDefault(URI), HttpWebRequest)
         httpReq.Method = "GET"
-        Dim httpRes As HttpWebResponse = DirectCast(httpReq.GetResponse(), HttpWebResponse)
+        Dim src As String
+        Using httpRes As HttpWebResponse = DirectCast(httpReq.GetResponse(), HttpWebResponse)
 
-        Dim resStream As Stream = httpRes.GetResponseStream()
-        Dim streamReaderObj As New StreamReader(resStream)
-        Dim src As String = streamReaderObj.ReadToEnd()
+            Using resStream As Stream = httpRes.GetResponseStream()
+                Using streamReaderObj As New StreamReader(resStream)
+                    src = streamReaderObj.ReadToEnd()
+                End Using
+            End Using
+        End Using
 
         Dim jsonObj As JObject = JsonConvert.DeserializeObject(src)
         Dim jsonArr As JArray = jsonObj.GetValue("waixieList")
