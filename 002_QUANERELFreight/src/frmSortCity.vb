@@ -33,14 +33,17 @@ Public Class frmSortCity
 
     ''' <summary>
     ''' All three updates are chained with AndAlso, so a False from one skips the later ones.
-    ''' AcceptChanges runs only when all three return True; otherwise every row keeps its pending
-    ''' state.
+    ''' Each dataset's AcceptChanges runs as soon as its own update returns True; tables not saved
+    ''' keep their pending state.
     ''' </summary>
     Private Sub CSaveButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CSaveButton1.Click
-        If TMS.GUI.LogixConnector.UIProxy.UpdateDataSet(ds) AndAlso TMS.GUI.LogixConnector.UIProxy.UpdateDataSet(ds2) AndAlso TMS.GUI.LogixConnector.UIProxy.UpdateDataSet(ds3) Then
-            ds.AcceptChanges()
-            ds2.AcceptChanges()
-            ds3.AcceptChanges()
+        Dim bOK As Boolean = TMS.GUI.LogixConnector.UIProxy.UpdateDataSet(ds)
+        If bOK Then ds.AcceptChanges()
+        bOK = bOK AndAlso TMS.GUI.LogixConnector.UIProxy.UpdateDataSet(ds2)
+        If bOK Then ds2.AcceptChanges()
+        bOK = bOK AndAlso TMS.GUI.LogixConnector.UIProxy.UpdateDataSet(ds3)
+        If bOK Then ds3.AcceptChanges()
+        If bOK Then
             MessageBox.Show("保存成功")
         Else
             MessageBox.Show("保存失败，请检查")
