@@ -29,6 +29,7 @@ Public Class frmTaxAdd2
     End Sub
 
     Private Sub CConfirmButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CConfirmButton1.Click
+        If ds Is Nothing Then Exit Sub
         ds.AcceptChanges()
         Dim nrows() As DataRow = QUANEREL.Common.CommonHelper.GetMultiSelectedDataRow(grdList1)
         If Not nrows Is Nothing Then
