@@ -149,6 +149,7 @@ Partial Public Class frmTaxEdit
         Dim tempcounter As Integer = 0
         Dim _idx As Integer = 0
         Dim drs As DataRow() = QUANEREL.Common.CommonHelper.GetMultiSelectedDataRow(grdList1)
+        If drs Is Nothing Then Return
         For Each dr As DataRow In drs
             tempstr += ",'" & dr("CAR_ID").ToString.Replace("'", "''") & "'"
             tempcounter += 1
@@ -287,8 +288,8 @@ Partial Public Class frmTaxEdit
             fpath = dlg.FileName
             fname = IO.Path.GetFileName(fpath)
             newid = TMS.GUI.LogixConnector.UIProxy.GetPKID()
-            f1name = fname.Substring(0, fname.LastIndexOf("."))
-            ftype = fname.Substring(fname.LastIndexOf(".") + 1)
+            f1name = If(fname.LastIndexOf(".") >= 0, fname.Substring(0, fname.LastIndexOf(".")), fname)
+            ftype = If(fname.LastIndexOf(".") >= 0, fname.Substring(fname.LastIndexOf(".") + 1), "")
 
             If TMS.GUI.LogixConnector.UIProxy.UploadFile(fpath, "\Attachment\" & newid & "." & ftype) Then
                 If TMS.GUI.LogixConnector.UIProxy.ExecuteNonQuerySQL("CommonBiz", "ExeSql", "insert into ifm_car_attachment values('" & newid.Replace("'", "''") & "','" & _itemid.Replace("'", "''") & "','" & f1name.Replace("'", "''") & "','" & ftype.Replace("'", "''") & "')") Then
@@ -333,7 +334,7 @@ Partial Public Class frmTaxEdit
         Dim thisid As String = ds.Tables("ACC_TAX_INVOICE").Rows(0).Item("TAX_INVOICE_ID").ToString
         Dim idLiteral As String = "'" & thisid.Replace("'", "''") & "'"
 
-        TMS.GUI.LogixConnector.UIProxy.ExeSql("update acc_tax_invoice set clear_amount = (select sum(clear_amount) from acc_clear_history where tax_invoice_id = acc_tax_invoice.tax_invoice_id), no_clear_amount = amount - (select sum(clear_amount) from acc_clear_history where tax_invoice_id = acc_tax_invoice.tax_invoice_id)  where acc_tax_invoice.tax_invoice_id  = " & idLiteral)
+        TMS.GUI.LogixConnector.UIProxy.ExeSql("update acc_tax_invoice set clear_amount = (select nvl(sum(clear_amount),0) from acc_clear_history where tax_invoice_id = acc_tax_invoice.tax_invoice_id), no_clear_amount = amount - (select nvl(sum(clear_amount),0) from acc_clear_history where tax_invoice_id = acc_tax_invoice.tax_invoice_id)  where acc_tax_invoice.tax_invoice_id  = " & idLiteral)
         TMS.GUI.LogixConnector.UIProxy.ExeSql("update acc_tax_invoice  set clear_status = '全部核销' where NO_CLEAR_AMOUNT =0 and acc_tax_invoice.tax_invoice_id  = " & idLiteral)
         TMS.GUI.LogixConnector.UIProxy.ExeSql("update acc_tax_invoice  set clear_status = '未核销' where nvl(NO_CLEAR_AMOUNT,0) >0 and acc_tax_invoice.tax_invoice_id  = " & idLiteral)
     End Sub
@@ -383,6 +384,7 @@ Partial Public Class frmTaxEdit
         Dim tempcounter As Integer = 0
         Dim _idx As Integer = 0
         Dim drs As DataRow() = QUANEREL.Common.CommonHelper.GetMultiSelectedDataRow(grdDaoku)
+        If drs Is Nothing Then Return
         For Each dr As DataRow In drs
             tempstr += ",'" & dr("CAR_ID").ToString.Replace("'", "''") & "'"
             tempcounter += 1
