@@ -157,6 +157,7 @@ Partial Public Class frmTransEdit
             End If
             For Each row As DataRow In ds.Tables("IFM_PRE_LIST").Rows
                 ' One vehicle ordered before lastDate is enough to lock the whole trip.
+                If row("ORDER_DATE", DataRowVersion.Original).ToString() = "" Then Continue For
                 Dim prelistStartDate As Date = row("ORDER_DATE", DataRowVersion.Original)
                 If prelistStartDate < lastDate Then
                     timeEditable = False
