@@ -143,6 +143,7 @@ Partial Public Class frmTransEdit
                 End If
             End If
 
+            If dr.RowState = DataRowState.Deleted Then Continue For
             '遍历目的地
             Dim drsHui As DataRow()
 
@@ -182,15 +183,15 @@ Partial Public Class frmTransEdit
                 Dim iOrig = ""
                 Dim iNew = ""
                 Try
-                    If dtDriver.Select("NAME='" & drTrans("DRIVER", DataRowVersion.Original).ToString() & "' AND TRUCK_NO='" & drTrans("TRUCK_NO", DataRowVersion.Original).ToString() & "'").Length > 0 Then
-                        iOrig = dtDriver.Select("NAME='" & drTrans("DRIVER", DataRowVersion.Original).ToString() & "' AND TRUCK_NO='" & drTrans("TRUCK_NO", DataRowVersion.Original).ToString() & "'")(0)("ID")
+                    If dtDriver.Select("NAME='" & drTrans("DRIVER", DataRowVersion.Original).ToString().Replace("'", "''") & "' AND TRUCK_NO='" & drTrans("TRUCK_NO", DataRowVersion.Original).ToString().Replace("'", "''") & "'").Length > 0 Then
+                        iOrig = dtDriver.Select("NAME='" & drTrans("DRIVER", DataRowVersion.Original).ToString().Replace("'", "''") & "' AND TRUCK_NO='" & drTrans("TRUCK_NO", DataRowVersion.Original).ToString().Replace("'", "''") & "'")(0)("ID")
                     End If
                 Catch ex As Exception
 
                 End Try
                 Try
-                    If dtDriver.Select("NAME='" & drTrans("DRIVER").ToString() & "' AND TRUCK_NO='" & drTrans("TRUCK_NO").ToString() & "'").Length > 0 Then
-                        iNew = dtDriver.Select("NAME='" & drTrans("DRIVER").ToString() & "' AND TRUCK_NO='" & drTrans("TRUCK_NO").ToString() & "'")(0)("ID")
+                    If dtDriver.Select("NAME='" & drTrans("DRIVER").ToString().Replace("'", "''") & "' AND TRUCK_NO='" & drTrans("TRUCK_NO").ToString().Replace("'", "''") & "'").Length > 0 Then
+                        iNew = dtDriver.Select("NAME='" & drTrans("DRIVER").ToString().Replace("'", "''") & "' AND TRUCK_NO='" & drTrans("TRUCK_NO").ToString().Replace("'", "''") & "'")(0)("ID")
 
                     End If
                 Catch ex As Exception
