@@ -53,8 +53,8 @@ Partial Public Class frmTransEdit
             ' Looks up the previous driver before the job fields are overwritten. driverId stays
             ' empty when no group driver matches both name and truck.
             Dim oldDriver As DataTable = getGroupDriver()
-            If oldDriver.Select("NAME='" + drCurrent("DRIVER").ToString + "' AND TRUCK_NO='" + drCurrent("TRUCK_NO").ToString + "'").Length > 0 Then
-                driverId = oldDriver.Select("NAME='" + drCurrent("DRIVER").ToString + "' AND TRUCK_NO='" + drCurrent("TRUCK_NO").ToString + "'")(0)("ID")
+            If oldDriver.Select("NAME='" + Replace(drCurrent("DRIVER").ToString, "'", "''") + "' AND TRUCK_NO='" + Replace(drCurrent("TRUCK_NO").ToString, "'", "''") + "'").Length > 0 Then
+                driverId = oldDriver.Select("NAME='" + Replace(drCurrent("DRIVER").ToString, "'", "''") + "' AND TRUCK_NO='" + Replace(drCurrent("TRUCK_NO").ToString, "'", "''") + "'")(0)("ID")
             End If
 
             drCurrent("DRIVER") = dlg.drDriver("DRIVER_NAME").ToString
