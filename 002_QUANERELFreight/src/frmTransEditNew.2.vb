@@ -45,7 +45,13 @@ Partial Public Class frmTransEditNew
         Dim MyWebStream As System.IO.Stream = MyWebResponse.GetResponseStream()
         Dim MyWebStreamReader As New System.IO.StreamReader(MyWebStream)
         'Read the contents of the Web page.
-        Dim MyWebPageContents As String = MyWebStreamReader.ReadToEnd()
+        Dim MyWebPageContents As String
+        Try
+            MyWebPageContents = MyWebStreamReader.ReadToEnd()
+        Finally
+            MyWebStreamReader.Close()
+            MyWebResponse.Close()
+        End Try
 
         Dim objs As Newtonsoft.Json.Linq.JObject = Newtonsoft.Json.JsonConvert.DeserializeObject(MyWebPageContents)
 
@@ -166,7 +172,7 @@ Partial Public Class frmTransEditNew
             RefreshAppStatus()
             RefreshEditable()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
 
         End Try
@@ -186,7 +192,10 @@ Partial Public Class frmTransEditNew
                 blnEdit = False
             End If
             For Each dr As DataRow In ds.Tables("IFM_PRE_LIST").Select("TRANS_ID='" & drData.Item("TRANS_ID").ToString & "'")
-                Dim dtOrder As Date = CDate(dr.Item("ORDER_DATE", DataRowVersion.Original))
+                Dim ver As DataRowVersion = If(dr.RowState = DataRowState.Added, DataRowVersion.Current, DataRowVersion.Original)
+                ' A blank order date is left unchecked, as the save does.
+                If dr.Item("ORDER_DATE", ver).ToString() = "" Then Continue For
+                Dim dtOrder As Date = CDate(dr.Item("ORDER_DATE", ver))
                 If dtOrder < Me.lastDate Then
                     blnEdit = False
                     Exit For
