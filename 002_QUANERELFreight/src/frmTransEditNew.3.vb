@@ -187,27 +187,31 @@ Partial Public Class frmTransEditNew
         If UIProxy.UpdateDataSet(ds) Then
             ' dsDel is saved only after the main save succeeds.
             If dsDel IsNot Nothing Then
-                UIProxy.UpdateDataSet(dsDel)
-                dsDel.AcceptChanges()
+                If UIProxy.UpdateDataSet(dsDel) Then
+                    dsDel.AcceptChanges()
+                Else
+                    MessageBox.Show("删除的数据保存失败，请重新保存。")
+                End If
 
             End If
             ' The original and current row versions are read here, so this must stay before
             ' ds.AcceptChanges. An Added row has no original version; that lookup throws, the
             ' Catch absorbs it and oldID stays blank.
+            Try
             Dim dt As DataTable = getGroupDriver()
             For Each r As DataRow In ds.Tables("IFM_JOB_TRANS").Rows
                 Dim oldID As String = ""
                 Dim newID As String = ""
                 Try
-                    If dt.Select("NAME='" & r.Item("DRIVER", DataRowVersion.Original).ToString() & "' AND TRUCK_NO='" & r.Item("TRUCK_NO", DataRowVersion.Original).ToString() & "'").Length > 0 Then
-                        oldID = dt.Select("NAME='" & r.Item("DRIVER", DataRowVersion.Original).ToString() & "' AND TRUCK_NO='" & r.Item("TRUCK_NO", DataRowVersion.Original).ToString() & "'")(0).Item("ID")
+                    If dt.Select("NAME='" & r.Item("DRIVER", DataRowVersion.Original).ToString().Replace("'", "''") & "' AND TRUCK_NO='" & r.Item("TRUCK_NO", DataRowVersion.Original).ToString().Replace("'", "''") & "'").Length > 0 Then
+                        oldID = dt.Select("NAME='" & r.Item("DRIVER", DataRowVersion.Original).ToString().Replace("'", "''") & "' AND TRUCK_NO='" & r.Item("TRUCK_NO", DataRowVersion.Original).ToString().Replace("'", "''") & "'")(0).Item("ID")
                     End If
                 Catch ex As Exception
 
                 End Try
                 Try
-                    If dt.Select("NAME='" & r.Item("DRIVER").ToString() & "' AND TRUCK_NO='" & r.Item("TRUCK_NO").ToString() & "'").Length > 0 Then
-                        newID = dt.Select("NAME='" & r.Item("DRIVER").ToString() & "' AND TRUCK_NO='" & r.Item("TRUCK_NO").ToString() & "'")(0).Item("ID")
+                    If dt.Select("NAME='" & r.Item("DRIVER").ToString().Replace("'", "''") & "' AND TRUCK_NO='" & r.Item("TRUCK_NO").ToString().Replace("'", "''") & "'").Length > 0 Then
+                        newID = dt.Select("NAME='" & r.Item("DRIVER").ToString().Replace("'", "''") & "' AND TRUCK_NO='" & r.Item("TRUCK_NO").ToString().Replace("'", "''") & "'")(0).Item("ID")
                     End If
                 Catch ex As Exception
 
@@ -220,6 +224,9 @@ Partial Public Class frmTransEditNew
                 End If
 
             Next
+            Catch ex As Exception
+                MessageBox.Show("司机信息同步失败，请稍后重试。")
+            End Try
             AlertControl1.Show(Me, "", "保存成功")
             ' AcceptChanges runs only after the driver report, because it discards the original
             ' versions that report compares.
@@ -305,10 +312,14 @@ Partial Public Class frmTransEditNew
 
         Dim request As HttpWebRequest = WebRequest.CreateDefault(uri)
         request.Method = "GET"
-        Dim response As HttpWebResponse = request.GetResponse()
-        Dim stream As Stream = response.GetResponseStream()
-        Dim readstream As New StreamReader(stream)
-        Dim json As String = readstream.ReadToEnd()
+        Dim json As String
+        Using response As HttpWebResponse = request.GetResponse()
+            Using stream As Stream = response.GetResponseStream()
+                Using readstream As New StreamReader(stream)
+                    json = readstream.ReadToEnd()
+                End Using
+            End Using
+        End Using
         Dim jsonObject As JObject = JsonConvert.DeserializeObject(json)
         Dim dataObject As JArray = DirectCast(jsonObject.GetValue("driverList"), JArray)
         Dim dt As New DataTable
