@@ -51,8 +51,8 @@ Partial Public Class frmTransEditNew
         ' Reads the current driver's ID before the row is overwritten below. It stays empty if
         ' that driver and truck pair is not in the group list.
         Dim dtSuppliers As DataTable = getGroupDriver()
-        If dtSuppliers.Select("NAME='" & dr("DRIVER").ToString & "' AND TRUCK_NO='" & dr("TRUCK_NO").ToString & "'").Length > 0 Then
-            newDriverID = dtSuppliers.Select("NAME='" & dr("DRIVER").ToString & "' AND TRUCK_NO='" & dr("TRUCK_NO").ToString & "'")(0)("ID")
+        If dtSuppliers.Select("NAME='" & Replace(dr("DRIVER").ToString, "'", "''") & "' AND TRUCK_NO='" & Replace(dr("TRUCK_NO").ToString, "'", "''") & "'").Length > 0 Then
+            newDriverID = dtSuppliers.Select("NAME='" & Replace(dr("DRIVER").ToString, "'", "''") & "' AND TRUCK_NO='" & Replace(dr("TRUCK_NO").ToString, "'", "''") & "'")(0)("ID")
         End If
 
         dr("DRIVER") = frm.drDriver("DRIVER_NAME").ToString
