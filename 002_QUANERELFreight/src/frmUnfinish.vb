@@ -203,17 +203,20 @@ Public Class frmUnfinish
             request.ContentType = "application/x-www-form-urlencoded"
             ' Must equal the number of bytes written below, or the request is rejected.
             request.ContentLength = byteArray.Length
-            Dim dataStream As Stream = request.GetRequestStream()
-            dataStream.Write(byteArray, 0, byteArray.Length)
+            Dim strResult As String
+            Using dataStream As Stream = request.GetRequestStream()
+                dataStream.Write(byteArray, 0, byteArray.Length)
+            End Using
 
 
-            Dim response As HttpWebResponse = request.GetResponse()
+            Using response As HttpWebResponse = request.GetResponse()
 
 
-            Dim reader As New StreamReader(response.GetResponseStream())
-            Dim strResult As String = reader.ReadToEnd()
+                Using reader As New StreamReader(response.GetResponseStream())
+                    strResult = reader.ReadToEnd()
+                End Using
+            End Using
 
-            dataStream.Close()
             If strResult = "ok" Then
                 Dim car_ids As String = ""
                 For Each drt As DataRow In dt.Rows
