@@ -1,11 +1,16 @@
 Public Class frmWaixie
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         Dim rnd As New System.Security.Cryptography.RNGCryptoServiceProvider
-        Dim bytes(3) As Byte
-        rnd.GetBytes(bytes)
-        ' Gives a key from 100 to 9998, which fits edtPwd's 6-character limit. For example, 20000
-        ' Mod 9899 = 202, so the key is 302.
-        Me.edtPwd.Text = CStr(100UI + (BitConverter.ToUInt32(bytes, 0) Mod 9899UI))
+        Dim chars As String = "0123456789ABCDEFGHIJKLMNOPQRSTUVWXYZabcdefghijklmnopqrstuvwxyz"
+        Dim bytes(0) As Byte
+        Dim key As New System.Text.StringBuilder
+        ' Gives a 6-character key of letters and digits, which fits edtPwd's 6-character limit.
+        ' Bytes of 248 or more are skipped so that each character is equally likely.
+        Do While key.Length < 6
+            rnd.GetBytes(bytes)
+            If bytes(0) < 248 Then key.Append(chars(bytes(0) Mod 62))
+        Loop
+        Me.edtPwd.Text = key.ToString()
     End Sub
 
     Private Sub CSaveButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CSaveButton1.Click
