@@ -151,7 +151,7 @@ Public Class frmZi
             ' value.
             edtGroupName.EditValue = IIf(dr_row("ORDER_TYPE").ToString = "1", dr_row("SUPPLIER_NAME").ToString, groupName)
             edtTruckModel.EditValue = dr_row("TRUCK_MODEL").ToString
-            app_user_id = dr_row("APP_USER_ID")
+            app_user_id = If(Val(dr_row("APP_USER_ID").ToString) > 0, dr_row("APP_USER_ID").ToString, "")
         Else
             edtDriver.EditValue = ""
             edtTruck.EditValue = ""
