@@ -79,7 +79,7 @@ Public Class ucARManager
         grdTrans.DataSource = ds.Tables(0)
         Me.grvTrans.ExpandAllGroups()
 
-        grvTrans.FocusedRowHandle = lastVinId
+        grvTrans.FocusedRowHandle = grvTrans.GetRowHandle(lastVinId)
         grvTrans.TopRowIndex = lastTopRow
     End Sub
 
@@ -132,8 +132,8 @@ Public Class ucARManager
             Dim filePath As String = op.FileName
             Dim fileName As String = Path.GetFileName(filePath)
             Dim pkId As String = UIProxy.GetPKID()
-            Dim attName As String = fileName.Substring(0, fileName.LastIndexOf("."))
-            Dim attType As String = fileName.Substring(fileName.LastIndexOf(".") + 1)
+            Dim attName As String = Path.GetFileNameWithoutExtension(fileName)
+            Dim attType As String = Path.GetExtension(fileName).TrimStart("."c)
 
             If (UIProxy.UploadFile(filePath, "\Attachment\" & pkId & "." & attType)) Then
                 If (UIProxy.ExecuteNonQuerySQL("CommonBiz", "ExeSql", "insert into ifm_car_attachment values('" & pkId & "','" & ID & "','" & attName.Replace("'", "''") & "','" & attType.Replace("'", "''") & "')")) Then
@@ -163,7 +163,7 @@ Public Class ucARManager
     End Sub
 
     Private Sub BarButtonItem2_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem2.ItemClick
-        If ds.HasChanges Then
+        If ds IsNot Nothing AndAlso ds.HasChanges Then
             ShowAlertMsg("数据有改变，请先保存，或者重新检索一下")
             Exit Sub
         End If
@@ -196,12 +196,14 @@ Public Class ucARManager
     End Sub
 
     Private Sub BarButtonItem3_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem3.ItemClick
+        If ds Is Nothing Then Exit Sub
         For Each dr As DataRow In ds.Tables(0).Rows
             dr.Item("COMPARE_FREIGHT") = DBNull.Value
         Next
     End Sub
 
     Private Sub BarButtonItem4_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem4.ItemClick
+        If ds Is Nothing Then Exit Sub
         For Each dr As DataRow In ds.Tables(0).Rows
             dr.Item("COMPARE_FREIGHT_AP") = DBNull.Value
         Next
@@ -246,6 +248,7 @@ Public Class ucARManager
                 End Using
                 ShowNormalMsg("已下载 客户对账模板")
             Catch ex As Exception
+                ShowErrorMsg(ex.Message)
             End Try
         End If
     End Sub
@@ -331,7 +334,7 @@ Public Class ucARManager
                 reVin = "车架号不唯一（存在" & backds.Tables(0).Rows.Count.ToString & "台）"
                 reError = "车架号不唯一（存在" & backds.Tables(0).Rows.Count.ToString & "台）"
                 writeImpRow(dr, Nothing, reVin, resTax, reError)
-            ElseIf backds.Tables(0).Rows.Count = 0 AndAlso workNoStr.Trim <> "" Then
+            ElseIf backds.Tables(0).Rows.Count = 0 Then
 
                 Dim backds2 As DataSet = CommonHelper.GetDataBySql("select * from ifm_pre_list where parent_id is null and tax_id is null  " & vinStr & cusStr, "t")
                 If backds2.Tables(0).Rows.Count = 0 Then
@@ -423,6 +426,7 @@ Public Class ucARManager
                 End Using
                 ShowNormalMsg("已下载 承运商对账模板")
             Catch ex As Exception
+                ShowErrorMsg(ex.Message)
             End Try
         End If
     End Sub
@@ -441,6 +445,7 @@ Public Class ucARManager
                 End Using
                 ShowNormalMsg("已下载 运费导入模板")
             Catch ex As Exception
+                ShowErrorMsg(ex.Message)
             End Try
         End If
     End Sub
@@ -601,7 +606,7 @@ Public Class ucARManager
         Return ""
     End Function
     Private Sub CButton1_Click_1(sender As Object, e As EventArgs) Handles btnAccAr.Click
-        If ds.HasChanges Then
+        If ds IsNot Nothing AndAlso ds.HasChanges Then
             ShowAlertMsg("数据有改变，请先保存，或者重新检索一下")
             Exit Sub
         End If
@@ -657,7 +662,7 @@ Public Class ucARManager
                             ds.Tables(0).Select("CAR_ID='" & (dr.Item("CAR_ID").ToString.Trim) & "' AND TAX_ID IS NULL")(0).Item("UNIT_RATE") = Val(dr.Item("运费收入").ToString)
 
                             Dim txtdr As DataRow = ds.Tables(0).Select("CAR_ID='" & (dr.Item("CAR_ID").ToString.Trim) & "' AND TAX_ID IS NULL")(0)
-                            If ds.Tables("IFM_PRE_LIST").Columns.Contains("TRANS_DATE") AndAlso txtdr.Item("TRANS_DATE") >= czDate AndAlso txtdr.Item("ESTIMATE_VALUE").ToString = "" Then
+                            If ds.Tables("IFM_PRE_LIST").Columns.Contains("TRANS_DATE") AndAlso Not IsDBNull(txtdr.Item("TRANS_DATE")) AndAlso txtdr.Item("TRANS_DATE") >= czDate AndAlso txtdr.Item("ESTIMATE_VALUE").ToString = "" Then
                                 txtdr.Item("ESTIMATE_VALUE") = Val(dr.Item("运费收入").ToString)
                             End If
 
@@ -670,7 +675,7 @@ Public Class ucARManager
                         If ds.Tables(0).Select("CAR_ID='" & (dr.Item("CAR_ID").ToString.Trim) & "' AND AP_ID IS NULL").Length > 0 AndAlso Val(dr.Item("供应商运费").ToString) <> 0 AndAlso Double.TryParse(dr.Item("供应商运费").ToString, tsValue) Then
                             ds.Tables(0).Select("CAR_ID='" & (dr.Item("CAR_ID").ToString.Trim) & "' AND AP_ID IS NULL")(0).Item("UNIT_RATE_AP") = Val(dr.Item("供应商运费").ToString)
                             Dim txtdr As DataRow = ds.Tables(0).Select("CAR_ID='" & (dr.Item("CAR_ID").ToString.Trim) & "' AND AP_ID IS NULL")(0)
-                            If ds.Tables("IFM_PRE_LIST").Columns.Contains("TRANS_DATE") AndAlso txtdr.Item("TRANS_DATE") >= czDate AndAlso txtdr.Item("ESTIMATE_VALUE2").ToString = "" Then
+                            If ds.Tables("IFM_PRE_LIST").Columns.Contains("TRANS_DATE") AndAlso Not IsDBNull(txtdr.Item("TRANS_DATE")) AndAlso txtdr.Item("TRANS_DATE") >= czDate AndAlso txtdr.Item("ESTIMATE_VALUE2").ToString = "" Then
                                 txtdr.Item("ESTIMATE_VALUE2") = Val(dr.Item("供应商运费").ToString)
                             End If
                             num2 = num2 + 1
@@ -682,7 +687,7 @@ Public Class ucARManager
             Next
 
         Catch ex As Exception
-
+            ShowErrorMsg(ex.Message)
         Finally
             ShowAlertMsg(num2.ToString & "条数据已导入(已加入结算的不会导入)")
             ShowWaitDialog3.Close()
@@ -695,7 +700,7 @@ Public Class ucARManager
     Private Sub CButton3_Click(sender As Object, e As EventArgs) Handles btnAccAp.Click
 
 
-        If ds.HasChanges Then
+        If ds IsNot Nothing AndAlso ds.HasChanges Then
             ShowAlertMsg("数据有改变，请先保存，或者重新检索一下")
             Exit Sub
         End If
@@ -736,7 +741,7 @@ Public Class ucARManager
 
                     Else
                         dr.Item("UNIT_RATE") = dlg.edtValue.EditValue
-                        If ds.Tables("IFM_PRE_LIST").Columns.Contains("TRANS_DATE") AndAlso dr.Item("TRANS_DATE") >= czDate AndAlso dr.Item("ESTIMATE_VALUE").ToString = "" Then
+                        If ds.Tables("IFM_PRE_LIST").Columns.Contains("TRANS_DATE") AndAlso Not IsDBNull(dr.Item("TRANS_DATE")) AndAlso dr.Item("TRANS_DATE") >= czDate AndAlso dr.Item("ESTIMATE_VALUE").ToString = "" Then
                             dr.Item("ESTIMATE_VALUE") = dlg.edtValue.EditValue
                         End If
 
@@ -755,7 +760,7 @@ Public Class ucARManager
 
 
     Private Sub CButton4_Click(sender As Object, e As EventArgs) Handles btnImpBC.Click
-
+        If ds Is Nothing Then Exit Sub
         Dim dlg As New frmImpBy
         If dlg.ShowDialog = System.Windows.Forms.DialogResult.OK Then
             Dim dt As DataTable = CommonHelper.GetExcelDataTable("1=1")
@@ -767,6 +772,7 @@ Public Class ucARManager
                     Exit Sub
                 End If
                 Dim i As Integer = 0
+                Dim errNum As Integer = 0
                 For Each dr As DataRow In ds.Tables("IFM_PRE_LIST").Rows
                     If dr.RowState <> DataRowState.Deleted Then
                         If dr.Item("CAR_ID").ToString = "" Then Continue For
@@ -783,17 +789,18 @@ Public Class ucARManager
                                         Continue For
                                     ElseIf gridColumn.FieldName = "UNIT_RATE_AP" And Not dr.Item("AP_ID").ToString = "" Then
                                         Continue For
-                                    ElseIf ds.Tables("IFM_PRE_LIST").Columns.Contains("TRANS_DATE") AndAlso dr.Item("TRANS_DATE") < czDate Then
+                                    ElseIf ds.Tables("IFM_PRE_LIST").Columns.Contains("TRANS_DATE") AndAlso Not IsDBNull(dr.Item("TRANS_DATE")) AndAlso dr.Item("TRANS_DATE") < czDate Then
                                         If (gridColumn.FieldName = "PRICE_HS" OrElse gridColumn.FieldName = "PRICE_BHS" OrElse gridColumn.FieldName = "ESTIMATE_VALUE" OrElse gridColumn.FieldName = "ESTIMATE_VALUE2") Then
                                             Continue For
                                         End If
                                     End If
 
                                     If selRow(0).Item(gridColumn.Caption).ToString <> "" AndAlso dr.Item(gridColumn.FieldName).ToString <> selRow(0).Item(gridColumn.Caption).ToString Then
-                                        i = i + 1
                                         dr.Item(gridColumn.FieldName) = selRow(0).Item(gridColumn.Caption)
+                                        i = i + 1
                                     End If
                                 Catch ex As Exception
+                                    errNum = errNum + 1
                                 End Try
                             End If
 
@@ -801,7 +808,7 @@ Public Class ucARManager
                         Next
                     End If
                 Next
-                MessageBox.Show("本次导入更新了 " & i.ToString & " 个数据字段(已结算和预估产值锁定的信息不可更新，请确认后点击保存")
+                MessageBox.Show("本次导入更新了 " & i.ToString & " 个数据字段(已结算和预估产值锁定的信息不可更新，请确认后点击保存" & If(errNum > 0, "；" & errNum.ToString & " 个字段值无法写入", ""))
 
             ElseIf dlg.edtVin.Checked Then
                 If Not dt.Columns.Contains("车架号") Then
@@ -809,6 +816,7 @@ Public Class ucARManager
                     Exit Sub
                 End If
                 Dim i As Integer = 0
+                Dim errNum As Integer = 0
                 For Each dr As DataRow In ds.Tables("IFM_PRE_LIST").Rows
                     If dr.RowState <> DataRowState.Deleted Then
                         If dr.Item("VIN").ToString = "" Then Continue For
@@ -825,16 +833,17 @@ Public Class ucARManager
                                         Continue For
                                     ElseIf gridColumn.FieldName = "UNIT_RATE_AP" And Not dr.Item("AP_ID").ToString = "" Then
                                         Continue For
-                                    ElseIf ds.Tables("IFM_PRE_LIST").Columns.Contains("TRANS_DATE") AndAlso dr.Item("TRANS_DATE") < czDate Then
+                                    ElseIf ds.Tables("IFM_PRE_LIST").Columns.Contains("TRANS_DATE") AndAlso Not IsDBNull(dr.Item("TRANS_DATE")) AndAlso dr.Item("TRANS_DATE") < czDate Then
                                         If (gridColumn.FieldName = "PRICE_HS" OrElse gridColumn.FieldName = "PRICE_BHS" OrElse gridColumn.FieldName = "ESTIMATE_VALUE" OrElse gridColumn.FieldName = "ESTIMATE_VALUE2") Then
                                             Continue For
                                         End If
                                     End If
                                     If selRow(0).Item(gridColumn.Caption).ToString <> "" AndAlso dr.Item(gridColumn.FieldName).ToString <> selRow(0).Item(gridColumn.Caption).ToString Then
-                                        i = i + 1
                                         dr.Item(gridColumn.FieldName) = selRow(0).Item(gridColumn.Caption)
+                                        i = i + 1
                                     End If
                                 Catch ex As Exception
+                                    errNum = errNum + 1
                                 End Try
                             End If
 
@@ -842,13 +851,14 @@ Public Class ucARManager
                         Next
                     End If
                 Next
-                MessageBox.Show("本次导入更新了 " & i.ToString & " 个数据字段(已结算和预估产值锁定的信息不可更新)，请确认后点击保存")
+                MessageBox.Show("本次导入更新了 " & i.ToString & " 个数据字段(已结算和预估产值锁定的信息不可更新)，请确认后点击保存" & If(errNum > 0, "；" & errNum.ToString & " 个字段值无法写入", ""))
             ElseIf dlg.edtWorkNo.Checked Then
                 If Not dt.Columns.Contains("客户运单号") Then
                     ShowAlertMsg("没有找到【客户运单号】列，不能执行更新")
                     Exit Sub
                 End If
                 Dim i As Integer = 0
+                Dim errNum As Integer = 0
                 For Each dr As DataRow In ds.Tables("IFM_PRE_LIST").Rows
                     If dr.RowState <> DataRowState.Deleted Then
                         If dr.Item("WORK_NO").ToString = "" Then Continue For
@@ -865,16 +875,17 @@ Public Class ucARManager
                                         Continue For
                                     ElseIf gridColumn.FieldName = "UNIT_RATE_AP" And Not dr.Item("AP_ID").ToString = "" Then
                                         Continue For
-                                    ElseIf ds.Tables("IFM_PRE_LIST").Columns.Contains("TRANS_DATE") AndAlso dr.Item("TRANS_DATE") < czDate Then
+                                    ElseIf ds.Tables("IFM_PRE_LIST").Columns.Contains("TRANS_DATE") AndAlso Not IsDBNull(dr.Item("TRANS_DATE")) AndAlso dr.Item("TRANS_DATE") < czDate Then
                                         If (gridColumn.FieldName = "PRICE_HS" OrElse gridColumn.FieldName = "PRICE_BHS" OrElse gridColumn.FieldName = "ESTIMATE_VALUE" OrElse gridColumn.FieldName = "ESTIMATE_VALUE2") Then
                                             Continue For
                                         End If
                                     End If
                                     If selRow(0).Item(gridColumn.Caption).ToString <> "" AndAlso dr.Item(gridColumn.FieldName).ToString <> selRow(0).Item(gridColumn.Caption).ToString Then
-                                        i = i + 1
                                         dr.Item(gridColumn.FieldName) = selRow(0).Item(gridColumn.Caption)
+                                        i = i + 1
                                     End If
                                 Catch ex As Exception
+                                    errNum = errNum + 1
                                 End Try
                             End If
 
@@ -882,7 +893,7 @@ Public Class ucARManager
                         Next
                     End If
                 Next
-                MessageBox.Show("本次导入更新了 " & i.ToString & " 个数据字段(已结算和预估产值锁定的信息不可更新)，请确认后点击保存")
+                MessageBox.Show("本次导入更新了 " & i.ToString & " 个数据字段(已结算和预估产值锁定的信息不可更新)，请确认后点击保存" & If(errNum > 0, "；" & errNum.ToString & " 个字段值无法写入", ""))
             ElseIf dlg.edtVinWorkNo.Checked Then
                 If Not dt.Columns.Contains("客户运单号") Then
                     ShowAlertMsg("没有找到【客户运单号】列，不能执行更新")
@@ -894,6 +905,7 @@ Public Class ucARManager
                     Exit Sub
                 End If
                 Dim i As Integer = 0
+                Dim errNum As Integer = 0
                 For Each dr As DataRow In ds.Tables("IFM_PRE_LIST").Rows
                     If dr.RowState <> DataRowState.Deleted Then
                         If dr.Item("WORK_NO").ToString = "" AndAlso dr.Item("VIN").ToString = "" Then Continue For
@@ -921,16 +933,17 @@ Public Class ucARManager
                                         Continue For
                                     ElseIf gridColumn.FieldName = "UNIT_RATE_AP" And Not dr.Item("AP_ID").ToString = "" Then
                                         Continue For
-                                    ElseIf ds.Tables("IFM_PRE_LIST").Columns.Contains("TRANS_DATE") AndAlso dr.Item("TRANS_DATE") < czDate Then
+                                    ElseIf ds.Tables("IFM_PRE_LIST").Columns.Contains("TRANS_DATE") AndAlso Not IsDBNull(dr.Item("TRANS_DATE")) AndAlso dr.Item("TRANS_DATE") < czDate Then
                                         If (gridColumn.FieldName = "PRICE_HS" OrElse gridColumn.FieldName = "PRICE_BHS" OrElse gridColumn.FieldName = "ESTIMATE_VALUE" OrElse gridColumn.FieldName = "ESTIMATE_VALUE2") Then
                                             Continue For
                                         End If
                                     End If
                                     If selRow(0).Item(gridColumn.Caption).ToString <> "" AndAlso dr.Item(gridColumn.FieldName).ToString <> selRow(0).Item(gridColumn.Caption).ToString Then
-                                        i = i + 1
                                         dr.Item(gridColumn.FieldName) = selRow(0).Item(gridColumn.Caption)
+                                        i = i + 1
                                     End If
                                 Catch ex As Exception
+                                    errNum = errNum + 1
                                 End Try
                             End If
 
@@ -938,7 +951,7 @@ Public Class ucARManager
                         Next
                     End If
                 Next
-                MessageBox.Show("本次导入更新了 " & i.ToString & " 个数据字段(已结算和预估产值锁定的信息不可更新)，请确认后点击保存")
+                MessageBox.Show("本次导入更新了 " & i.ToString & " 个数据字段(已结算和预估产值锁定的信息不可更新)，请确认后点击保存" & If(errNum > 0, "；" & errNum.ToString & " 个字段值无法写入", ""))
 
             End If
 
@@ -960,7 +973,7 @@ Public Class ucARManager
                         dr.Item("UNIT_RATE_AP") = DBNull.Value
                     Else
                         dr.Item("UNIT_RATE_AP") = dlg.edtValue.EditValue
-                        If ds.Tables("IFM_PRE_LIST").Columns.Contains("TRANS_DATE") AndAlso dr.Item("TRANS_DATE") >= czDate AndAlso dr.Item("ESTIMATE_VALUE2").ToString = "" Then
+                        If ds.Tables("IFM_PRE_LIST").Columns.Contains("TRANS_DATE") AndAlso Not IsDBNull(dr.Item("TRANS_DATE")) AndAlso dr.Item("TRANS_DATE") >= czDate AndAlso dr.Item("ESTIMATE_VALUE2").ToString = "" Then
                             dr.Item("ESTIMATE_VALUE2") = dlg.edtValue.EditValue
                         End If
                     End If
@@ -976,6 +989,7 @@ Public Class ucARManager
 
 
     Private Sub BarButtonItem14_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem14.ItemClick
+        If ds Is Nothing Then Exit Sub
         If MessageBox.Show("将当前界面的所有散车运费写入运费收入项？(已有运费或已结算的将不会被覆盖)", "提示", MessageBoxButtons.YesNoCancel) = Windows.Forms.DialogResult.Yes Then
             For Each dr As DataRow In ds.Tables("IFM_PRE_LIST").Rows
                 If dr.RowState <> DataRowState.Deleted Then
