@@ -31,6 +31,7 @@ Partial Public Class ucARManager2
 
     Dim b_fen As String = CommonHelper.GetGmConfig(GmConfig.启用分段指令)
     Private Sub BarButtonItem4_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem4.ItemClick
+        If ds Is Nothing Then Exit Sub
         For Each dr As DataRow In ds.Tables(0).Rows
             dr("COMPARE_FREIGHT_AP") = DBNull.Value
         Next
@@ -78,6 +79,7 @@ Partial Public Class ucARManager2
                 End Using
                 ShowNormalMsg("已下载 客户对账模板")
             Catch ex As Exception
+                ShowAlertMsg(ex.Message)
             End Try
         End If
     End Sub
@@ -125,6 +127,7 @@ Partial Public Class ucARManager2
                 End Using
                 ShowNormalMsg("已下载 承运商对账模板")
             Catch ex As Exception
+                ShowAlertMsg(ex.Message)
             End Try
         End If
     End Sub
@@ -145,6 +148,7 @@ Partial Public Class ucARManager2
                 End Using
                 ShowNormalMsg("已下载 运费导入模板")
             Catch ex As Exception
+                ShowAlertMsg(ex.Message)
             End Try
         End If
     End Sub
@@ -228,7 +232,7 @@ Partial Public Class ucARManager2
     End Function
 
     Private Sub CButton1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAccAr.Click
-        If ds.HasChanges Then
+        If ds IsNot Nothing AndAlso ds.HasChanges Then
             ShowAlertMsg("数据有改变，请先保存，或者重新检索一下")
             Exit Sub
         End If
@@ -299,6 +303,7 @@ Partial Public Class ucARManager2
                 End If
             Next
         Catch ex As Exception
+            ShowAlertMsg(ex.Message)
         Finally
             ShowAlertMsg(counter.ToString & "条数据已导入(已加入结算的不会导入)")
             prg.Close()
@@ -310,7 +315,7 @@ Partial Public Class ucARManager2
 
 
     Private Sub CButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAccAp.Click
-        If ds.HasChanges Then
+        If ds IsNot Nothing AndAlso ds.HasChanges Then
             ShowAlertMsg("数据有改变，请先保存，或者重新检索一下")
             Exit Sub
         End If
@@ -375,6 +380,7 @@ Partial Public Class ucARManager2
     End Sub
 
     Private Sub CButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImpBC.Click
+        If ds Is Nothing Then Exit Sub
         MessageBox.Show("系统将通过【CAR_ID】列 更新其余字段信息（已结算的运费不会被更新）")
         Dim dt As DataTable = CommonHelper.GetExcelDataTable("1=1")
         If dt Is Nothing Then
@@ -411,8 +417,8 @@ Partial Public Class ucARManager2
 
                             If dr(0)(col.Caption).ToString <> "" Then
                                 If R(col.FieldName).ToString <> dr(0)(col.Caption).ToString Then
-                                    counter += 1
                                     R(col.FieldName) = dr(0)(col.Caption)
+                                    counter += 1
                                 End If
                             End If
                         Catch ex As Exception
@@ -456,6 +462,7 @@ Partial Public Class ucARManager2
     End Sub
 
     Private Sub BarButtonItem9_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem9.ItemClick
+        If ds Is Nothing Then Exit Sub
         If MessageBox.Show("将当前界面的所有散车运费写入运费收入项？(已有运费或已结算的将不会被覆盖)", "提示", MessageBoxButtons.YesNoCancel) <> Windows.Forms.DialogResult.Yes Then
             Exit Sub
         End If
