@@ -106,6 +106,7 @@ Partial Public Class ucARManager2
         Dim form As New frmCarAttachment2
         form.ItemId = pkid
         form.ShowDialog()
+        form.Dispose()
     End Sub
 
     Private Sub miAuto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miAuto.Click
@@ -122,6 +123,7 @@ Partial Public Class ucARManager2
         form.VIN = vin
         form.ItemId = pkid
         form.ShowDialog()
+        form.Dispose()
     End Sub
 
     Private Sub miMenul_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miMenul.Click
@@ -167,6 +169,7 @@ Partial Public Class ucARManager2
             End If
 
         End If
+        openfile.Dispose()
 
     End Sub
 
@@ -189,7 +192,7 @@ Partial Public Class ucARManager2
 
         ' Marking saves the whole ds, so unsaved edits would otherwise be written along with the
         ' mark.
-        If ds.HasChanges Then
+        If ds IsNot Nothing AndAlso ds.HasChanges Then
             ShowAlertMsg("数据有改变，请先保存，或者重新检索一下")
             Exit Sub
         End If
@@ -227,15 +230,17 @@ Partial Public Class ucARManager2
                         ShowErrorMsg("操作失败，请刷新后重试")
                     End If
                 End If
+                form2.Dispose()
             End If
         End If
     End Sub
 
     Private Sub BarButtonItem3_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem3.ItemClick
+        If ds Is Nothing Then Exit Sub
         ' Only the in-memory rows are cleared. The change stays pending until the save button is
         ' used.
         For Each row As DataRow In ds.Tables(0).Rows
-            row.Item("COMPARE_FREIGHT") = DBNull.Value
+            If row.RowState <> DataRowState.Deleted Then row.Item("COMPARE_FREIGHT") = DBNull.Value
         Next
     End Sub
 
