@@ -28,14 +28,21 @@ Public Class ucApTax
             AddHandler bk.BkWorkerInvoke, AddressOf BindData
             CSearchButton1.Enabled = False
             bk.Start()
+        Catch
+            CSearchButton1.Enabled = True
+            Throw
         Finally
             bk = Nothing
-            CSearchButton1.Enabled = True
         End Try
     End Sub
 
     Private Sub LoadData()
-        ds = CommonHelper.getGridData(grdList.SQL, GetSlimit(), "ACC_AP_INVOICE")
+        Try
+            ds = CommonHelper.getGridData(grdList.SQL, GetSlimit(), "ACC_AP_INVOICE")
+        Catch
+            Me.BeginInvoke(New MethodInvoker(Sub() CSearchButton1.Enabled = True))
+            Throw
+        End Try
     End Sub
 
     Private Sub BindData()
