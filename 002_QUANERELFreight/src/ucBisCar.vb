@@ -21,9 +21,10 @@ Public Class ucBisCar
     End Sub
 
     Private Sub CAddButton1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CAddButton1.Click
-        Dim frmNew As New frmNewBis
-        frmNew.NewData()
-        frmNew.ShowDialog()
+        Using frmNew As New frmNewBis
+            frmNew.NewData()
+            frmNew.ShowDialog()
+        End Using
 
     End Sub
  
@@ -67,9 +68,10 @@ Public Class ucBisCar
         If dr Is Nothing Then Return
         Dim VIN_ID As String = dr("VIN_ID").ToString
 
-        Dim frm As New frmNewBis
-        frm.EditData(VIN_ID)
-        frm.ShowDialog()
+        Using frm As New frmNewBis
+            frm.EditData(VIN_ID)
+            frm.ShowDialog()
+        End Using
     End Sub
     Private Sub ucWaixie_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         InitSearchPanel("业务下单", FlowLayoutPanel1)
