@@ -18,6 +18,7 @@ Public Class ucCarFreight
     ''' Set in GenUnitRate before RunData starts. RunData reads it for every matched row.
     ''' </summary>
     Private selPrice As String
+    Private runError As Exception
     Public currContractID As String = ""
     Private dt As DataTable
     ''' <summary>
@@ -272,7 +273,7 @@ Public Class ucCarFreight
                     ' Select(sql)(0) takes the first rule in table order when several match.
                     dv_ci.RowFilter = sql
 
-                    sql = "DEL_LEVEL='完全匹配' AND (DEL='" & f_del & "' or DEL = '" & r_del_ci & "') "
+                    sql = "DEL_LEVEL='完全匹配' AND (DEL='" & f_del.Replace("'", "''") & "' or DEL = '" & r_del_ci.Replace("'", "''") & "') "
                     If dv_ci.ToTable.Select(sql).Length > 0 Then
                         r("F_POL") = f_pol
                         ' At the exact destination level the address and city are both recorded,
@@ -393,7 +394,7 @@ Public Class ucCarFreight
 
                     dv_ci.RowFilter = sql
 
-                    sql = "DEL_LEVEL='完全匹配' AND (DEL='" & f_del & "' or DEL='" & r_del_ci & "') "
+                    sql = "DEL_LEVEL='完全匹配' AND (DEL='" & f_del.Replace("'", "''") & "' or DEL='" & r_del_ci.Replace("'", "''") & "') "
                     If dv_ci.ToTable.Select(sql).Length > 0 Then
                         r("F_POL") = r_pol_cy_s
                         r("F_DEL") = f_del & "/" & r_del_ci
@@ -504,7 +505,7 @@ Public Class ucCarFreight
                     sql = " RULE_ID IN (" & s_r_pol_sh & ")"
                     dv_ci.RowFilter = sql
 
-                    sql = "DEL_LEVEL='完全匹配' AND (DEL='" & f_del & "' or  DEL='" & r_del_ci & "') "
+                    sql = "DEL_LEVEL='完全匹配' AND (DEL='" & f_del.Replace("'", "''") & "' or  DEL='" & r_del_ci.Replace("'", "''") & "') "
                     If dv_ci.ToTable.Select(sql).Length > 0 Then
                         r("F_POL") = r_pol_sh
                         r("F_DEL") = f_del & "/" & r_del_ci
@@ -615,7 +616,7 @@ Public Class ucCarFreight
                     sql = " RULE_ID IN (" & s_r_pol_sf & ")"
                     dv_ci.RowFilter = sql
 
-                    sql = "DEL_LEVEL='完全匹配' AND (DEL='" & f_del & "' or DEL='" & r_del_ci & "' ) "
+                    sql = "DEL_LEVEL='完全匹配' AND (DEL='" & f_del.Replace("'", "''") & "' or DEL='" & r_del_ci.Replace("'", "''") & "' ) "
                     If dv_ci.ToTable.Select(sql).Length > 0 Then
                         r("F_POL") = r_pol_sf
                         r("F_DEL") = f_del & "/" & r_del_ci
@@ -719,6 +720,7 @@ Public Class ucCarFreight
             Next
 
         Catch ex As Exception
+            runError = ex
         Finally
 
             waitDialog.Close()
@@ -748,6 +750,7 @@ Public Class ucCarFreight
             ' Clears the previous run's result before frmRes is shown again. frmRes is a single
             ' instance reused on every run.
             frmRes.grdData.DataSource = Nothing
+            runError = Nothing
             Using bkWorker As New BkWorkerNoDlg(Me)
 
                 ' RunData fills dt; BindData then shows it in frmRes.
@@ -758,6 +761,10 @@ Public Class ucCarFreight
             ' Only OK on the result form writes the rates back. Otherwise dt is dropped and ds
             ' stays untouched.
             If frmRes.ShowDialog = Windows.Forms.DialogResult.OK Then
+                If runError IsNot Nothing Then
+                    ShowAlertMsg("运价匹配出错，结果未写入：" & runError.Message)
+                    Exit Sub
+                End If
 
                 Dim pre_r As DataRow
                 Dim r As DataRow
