@@ -33,6 +33,7 @@ Public Class ucCarFreightAp
     ''' run so old results are not shown.
     ''' </summary>
     Private frmRes As New frmUnitRateResultAp
+    Private runError As Exception
     Private Sub ucCarFreight_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         CommonHelper.InitSearchPanel("供应商运费结算", FlowLayoutPanel1)
         CommonHelper.InitComboBoxEdit(Me)
@@ -122,7 +123,7 @@ Public Class ucCarFreightAp
                 Else
                     ' Without forced matching, a route is skipped when the contract names a
                     ' supplier that differs from the route's GROUP_NAME.
-                    If m_supplier <> "" OrElse m_supplier = "全部" Then
+                    If m_supplier <> "" AndAlso m_supplier <> "全部" Then
                         If m_supplier <> dRow("GROUP_NAME").ToString Then
                             Continue For
                         End If
@@ -233,7 +234,7 @@ Public Class ucCarFreightAp
                     m_rowfilter = " RULE_ID IN (" & pol_rowfilter & ")"
                     dv_rule.RowFilter = m_rowfilter
                     ' An exact delivery rule matches either the DEL address or the TO_CITY value.
-                    m_rowfindstr = "DEL_LEVEL='完全匹配' AND (DEL='" & s_del & "' or  DEL='" & t_city & "')"
+                    m_rowfindstr = "DEL_LEVEL='完全匹配' AND (DEL='" & s_del.Replace("'", "''") & "' or  DEL='" & t_city.Replace("'", "''") & "')"
 
                     ' When several rules qualify, the first row returned is taken.
                     If dv_rule.ToTable.Select(m_rowfindstr).Length > 0 Then
@@ -286,7 +287,7 @@ Public Class ucCarFreightAp
                     pol_district_rowfilter = pol_district_rowfilter.Remove(0, 1)
                     m_rowfilter = " RULE_ID IN (" & pol_district_rowfilter & ")"
                     dv_rule.RowFilter = m_rowfilter
-                    m_rowfindstr = "DEL_LEVEL='完全匹配' AND (DEL='" & s_del & "' or  DEL='" & t_city & "')"
+                    m_rowfindstr = "DEL_LEVEL='完全匹配' AND (DEL='" & s_del.Replace("'", "''") & "' or  DEL='" & t_city.Replace("'", "''") & "')"
 
                     If dv_rule.ToTable.Select(m_rowfindstr).Length > 0 Then
                         dRow("F_POL") = f_district
@@ -332,7 +333,7 @@ Public Class ucCarFreightAp
                     pol_city_rowfilter = pol_city_rowfilter.Remove(0, 1)
                     m_rowfilter = " RULE_ID IN (" & pol_city_rowfilter & ")"
                     dv_rule.RowFilter = m_rowfilter
-                    m_rowfindstr = "DEL_LEVEL='完全匹配' AND (DEL='" & s_del & "' or DEL='" & t_city & "') "
+                    m_rowfindstr = "DEL_LEVEL='完全匹配' AND (DEL='" & s_del.Replace("'", "''") & "' or DEL='" & t_city.Replace("'", "''") & "') "
 
                     If dv_rule.ToTable.Select(m_rowfindstr).Length > 0 Then
                         dRow("F_POL") = f_city2
@@ -380,7 +381,7 @@ Public Class ucCarFreightAp
                     pol_province_rowfilter = pol_province_rowfilter.Remove(0, 1)
                     m_rowfilter = " RULE_ID IN (" & pol_province_rowfilter & ")"
                     dv_rule.RowFilter = m_rowfilter
-                    m_rowfindstr = "DEL_LEVEL='完全匹配' AND (DEL='" & s_del & "' or DEL='" & t_city & "') "
+                    m_rowfindstr = "DEL_LEVEL='完全匹配' AND (DEL='" & s_del.Replace("'", "''") & "' or DEL='" & t_city.Replace("'", "''") & "') "
 
                     If dv_rule.ToTable.Select(m_rowfindstr).Length > 0 Then
                         dRow("F_POL") = f_province
@@ -419,7 +420,7 @@ Public Class ucCarFreightAp
                 End If
             Next
         Catch ex As Exception
-
+            runError = ex
         Finally
             fm.Close()
             fm.Dispose()
@@ -441,6 +442,7 @@ Public Class ucCarFreightAp
         If MessageBox.Show("即将开始智能匹配运价，现有运价可能被覆盖，是否继续？", "提示", MessageBoxButtons.YesNo) = DialogResult.Yes Then
             ' Clears the previous run's results before RunData rebuilds dt.
             frmRes.grdData.DataSource = Nothing
+            runError = Nothing
             Dim bk As New TMS.GUI.Control.BkWorker(Me)
             With bk
                 Try
@@ -456,15 +458,20 @@ Public Class ucCarFreightAp
                 End Try
             End With
             If frmRes.ShowDialog() = DialogResult.OK Then
+                If runError IsNot Nothing Then
+                    ShowAlertMsg("运价匹配出错，结果未写入：" & runError.Message)
+                    Exit Sub
+                End If
                 For Each dr1 As DataRow In dt.Rows
                     ' Unmatched rows hold DBNull, which turns into "" and then Val gives 0. They
                     ' are skipped, so shipments on those routes keep their current rates.
                     If Val(dr1("UNIT_RATE_AP").ToString) > 0 OrElse Val(dr1("ESTIMATE_VALUE2").ToString) > 0 Then
 
-                        ' Every shipment whose seven route columns equal the result row receives
-                        ' the rate. GROUP_NAME is not part of this comparison.
+                        ' Every shipment whose eight route columns equal the result row receives
+                        ' the rate. GROUP_NAME is part of this comparison.
                         For Each dr2 As DataRow In ds.Tables("IFM_PRE_LIST").Rows
                             If dr2("CUSTOMER").ToString = dr1("CUSTOMER").ToString AndAlso dr2("BRAND").ToString = dr1("BRAND").ToString AndAlso dr2("CAR_MODEL").ToString = dr1("CAR_MODEL").ToString AndAlso dr2("POL").ToString = dr1("POL").ToString _
+                                AndAlso dr2("GROUP_NAME").ToString = dr1("GROUP_NAME").ToString _
                                 AndAlso dr2("FROM_CITY").ToString = dr1("FROM_CITY").ToString _
                                 AndAlso dr2("TO_CITY").ToString = dr1("TO_CITY").ToString AndAlso dr2("DEL").ToString = dr1("DEL").ToString Then
                                 dr2("UNIT_RATE_AP") = dr1("UNIT_RATE_AP")
