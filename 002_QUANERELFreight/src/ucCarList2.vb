@@ -81,6 +81,7 @@ Public Class ucCarList2
 
     Private Sub CButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CButton1.Click
         '补充信息导入
+        If ds Is Nothing Then Return
         Dim dt As DataTable = CommonHelper.GetExcelDataTable("1=1")
         If dt Is Nothing Then Return
         If Not dt.Columns.Contains("车架号") Then
@@ -111,8 +112,8 @@ Public Class ucCarList2
                             ' are never written.
                             If slctdr(0)(col.Caption).ToString <> "" Then
                                 If col.OptionsColumn.AllowEdit = True Then
-                                    i = i + 1
                                     dr(col.FieldName) = slctdr(0)(col.Caption)
+                                    i = i + 1
                                 End If
                             End If
                         Catch ex As Exception
@@ -146,6 +147,7 @@ Public Class ucCarList2
 
     Private Sub CButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CButton2.Click
         '批量计算运价
+        If ds Is Nothing Then Exit Sub
         Dim frm = New frmSelectOrAll()
         If frm.ShowDialog = Windows.Forms.DialogResult.OK Then
             Dim dt As DataTable = UIProxy.GetDataSet("ACC_SHORT_PRICE", " AND 1=1 ").Tables(0)
