@@ -6,6 +6,7 @@ Public Class ucCarList2Price
         ' Loads with a condition that matches no rows, so the table and its schema exist and Add
         ' or Import work before any search.
         ds = QUANEREL.Common.CommonHelper.getGridData(grdTrans.SQL, " AND 1=0 ", "ACC_SHORT_PRICE")
+        grdTrans.DataSource = ds.Tables(0)
     End Sub
 
     '刷新数据
