@@ -20,7 +20,7 @@ Partial Public Class ucCarManager
             sb = sb & vbCrLf & dr("VIN").ToString()
         Next
         If sb.Length > 0 Then
-            sb = sb.Remove(0, 1)
+            sb = sb.Remove(0, vbCrLf.Length)
         End If
 
         Dim sb2 As String = ""
@@ -28,7 +28,7 @@ Partial Public Class ucCarManager
             sb2 = sb2 & vbCrLf & dr("WORK_NO").ToString()
         Next
         If sb2.Length > 0 Then
-            sb2 = sb2.Remove(0, 1)
+            sb2 = sb2.Remove(0, vbCrLf.Length)
         End If
         Dim f As New frmHuiDan(Date.Now, sb, sb2)
         If f.ShowDialog() = Windows.Forms.DialogResult.OK Then
@@ -37,6 +37,7 @@ Partial Public Class ucCarManager
             ' A single wait dialog is reused. Its caption shows progress as current/total, e.g.
             ' 3/10.
             Dim frm As New DevExpress.Utils.WaitDialogForm("系统正在努力加载,请稍候...", "提示")
+            Try
             For Each dr As DataRow In drv
                 frm.Caption = "系统正在写入,请稍候..." & i.ToString() & "/" & drv.Length.ToString
                 frm.Show()
@@ -126,7 +127,9 @@ Partial Public Class ucCarManager
             If msg <> "" Then
                 System.Windows.Forms.MessageBox.Show(msg & "同步回单状态失败", "提示", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Information)
             End If
-            frm.Hide()
+            Finally
+                frm.Close()
+            End Try
         End If
     End Sub
 
@@ -265,8 +268,8 @@ Partial Public Class ucCarManager
             For Each tFileName As String In ofd.FileNames
                 ' The name stops at the last dot and the suffix follows it, e.g. report.v2.pdf
                 ' gives the name report.v2 and the suffix pdf.
-                Dim attName As String = IO.Path.GetFileName(tFileName).Substring(0, IO.Path.GetFileName(tFileName).LastIndexOf("."))
-                Dim suf As String = tFileName.Substring(tFileName.LastIndexOf(".") + 1)
+                Dim attName As String = IO.Path.GetFileNameWithoutExtension(tFileName)
+                Dim suf As String = IO.Path.GetExtension(tFileName).TrimStart("."c)
                 ' Each selected vehicle gets its own key and its own uploaded copy; the success
                 ' count is per file, not per vehicle.
                 Dim uploaded As Boolean = True
