@@ -37,6 +37,8 @@ Partial Public Class ucCarManager
 
 		Next
 
+		If trans_ids = "" Then Exit Sub
+
 		Dim sql As String = "select distinct truck_no as TRUCK_NO from ifm_job_trans where trans_id in (" & trans_ids & ")"
 
 		'获取车牌号码
@@ -64,6 +66,8 @@ Partial Public Class ucCarManager
 		Dim myStreamReader As StreamReader = New StreamReader(responseStream)
 
 		Dim reply As String = myStreamReader.ReadToEnd
+		myStreamReader.Close()
+		rsp.Close()
 
 		' The reply must be a JSON array of objects carrying TRUCK_NO and ADDRESS.
 		Dim json As JArray = JsonConvert.DeserializeObject(reply)
