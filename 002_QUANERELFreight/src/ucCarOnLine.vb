@@ -95,7 +95,7 @@ Public Class ucCarOnLine
                 tvLeft.Nodes.Add(dr.Item("SUPPLIER_NAME").ToString, dr.Item("SUPPLIER_NAME").ToString)
                 supplierArray.Add(dr.Item("SUPPLIER_NAME").ToString)
 
-                For Each dr2 As DataRow In dt.Select("SUPPLIER_NAME='" & dr.Item("SUPPLIER_NAME").ToString & "'")
+                For Each dr2 As DataRow In dt.Select("SUPPLIER_NAME='" & dr.Item("SUPPLIER_NAME").ToString.Replace("'", "''") & "'")
                     tvLeft.Nodes(dr2.Item("SUPPLIER_NAME").ToString).Nodes.Add(dr2.Item("INTER_ID").ToString, dr2.Item("DRIVER_NAME").ToString & " - " & dr2.Item("TRUCK_NO").ToString)
                 Next
             End If
@@ -111,18 +111,18 @@ Public Class ucCarOnLine
         ' combining with it.
         If e.Node.Level = 0 Then
             Dim supplier_name As String = e.Node.Text.Trim
-            dv.RowFilter = "GROUP_NAME='" & supplier_name & "'"
+            dv.RowFilter = "GROUP_NAME='" & supplier_name.Replace("'", "''") & "'"
         Else
             ' Child node text is "driver - truck number", so the part before the first hyphen is
             ' the driver.
             Dim driver As String = e.Node.Text.Split("-"c)(0).Trim
-            dv.RowFilter = "DRIVER='" & driver & "'"
+            dv.RowFilter = "DRIVER='" & driver.Replace("'", "''") & "'"
         End If
     End Sub
 
     Private Sub btnWh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWh.Click
         Dim drlist() As DataRow = GetMultiSelectedDataRow(grdCar)
-        If drlist.Length = 0 Then
+        If drlist Is Nothing OrElse drlist.Length = 0 Then
             Exit Sub
         End If
 
@@ -144,7 +144,7 @@ Public Class ucCarOnLine
 
     Private Sub btnGo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGo.Click
         Dim drlist() As DataRow = GetMultiSelectedDataRow(grdCar)
-        If drlist.Length = 0 Then
+        If drlist Is Nothing OrElse drlist.Length = 0 Then
             Exit Sub
         End If
 
@@ -164,7 +164,7 @@ Public Class ucCarOnLine
 
     Private Sub btnArrive_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnArrive.Click
         Dim drlist() As DataRow = GetMultiSelectedDataRow(grdCar)
-        If drlist.Length = 0 Then
+        If drlist Is Nothing OrElse drlist.Length = 0 Then
             Exit Sub
         End If
 
@@ -235,9 +235,10 @@ Public Class ucCarOnLine
         row.Item("ONLINE_DATE") = GetAppServerDateTime()
         row.Item("ONLINE_STATUS") = "在途"
         row.Item("VIN") = dr.Item("VIN")
-        ' The sequence number is the count of current rows for this car plus one. For example, 2
-        ' existing rows give 3.
-        row.Item("SEQ_NO") = ds.Tables("IFM_CAR_ONLINE").Select("CAR_ID='" & dr.Item("CAR_ID").ToString & "'").Length + 1
+        ' The sequence number is the highest current sequence for this car plus one. For example,
+        ' existing rows 1 and 3 give 4.
+        Dim maxSeq As Object = ds.Tables("IFM_CAR_ONLINE").Compute("MAX(SEQ_NO)", "CAR_ID='" & dr.Item("CAR_ID").ToString.Replace("'", "''") & "'")
+        row.Item("SEQ_NO") = If(IsDBNull(maxSeq), 0, CInt(maxSeq)) + 1
         row.Item("CREATE_BY") = UserInfo.userName
         row.Item("CREATE_DATE") = GetAppServerDateTime()
 
