@@ -63,6 +63,8 @@ Partial Public Class ucContractDetail
         Dim ReceiveStream As System.IO.Stream = Response.GetResponseStream
         Dim StreamReader As System.IO.StreamReader = New System.IO.StreamReader(ReceiveStream)
         Dim responsetStr As String = StreamReader.ReadToEnd
+        StreamReader.Close()
+        Response.Close()
 
         Dim jsonobject As Newtonsoft.Json.Linq.JObject = JsonConvert.DeserializeObject(responsetStr)
         ' Any status other than "0" returns before the combo is cleared, so the previous district
@@ -159,7 +161,7 @@ Partial Public Class ucContractDetail
     ''' </summary>
     Private Sub CButton8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         For Each dr As DataRow In ds.Tables("S_CONTRACT_RULE").Rows
-            If dr("B_SEL").ToString() = "1" Then
+            If dr.RowState <> DataRowState.Deleted AndAlso dr("B_SEL").ToString() = "1" Then
                 dr("POL_LEVEL") = "手工匹配"
             End If
         Next
@@ -170,7 +172,7 @@ Partial Public Class ucContractDetail
     ''' </summary>
     Private Sub CButton10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles edt3.Click
         For Each dr As DataRow In ds.Tables("S_CONTRACT_RULE").Rows
-            If dr("B_SEL").ToString() = "1" Then
+            If dr.RowState <> DataRowState.Deleted AndAlso dr("B_SEL").ToString() = "1" Then
                 dr("POL_LEVEL") = ""
                 dr("POL_PROVINCE") = ""
                 dr("POL_CITY") = ""
@@ -181,7 +183,7 @@ Partial Public Class ucContractDetail
 
     Private Sub CButton12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         For Each dr As DataRow In ds.Tables("S_CONTRACT_RULE").Rows
-            If dr("B_SEL").ToString() = "1" Then
+            If dr.RowState <> DataRowState.Deleted AndAlso dr("B_SEL").ToString() = "1" Then
                 dr("DEL_LEVEL") = "手工匹配"
             End If
         Next
@@ -189,7 +191,7 @@ Partial Public Class ucContractDetail
 
     Private Sub CButton11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles edt6.Click
         For Each dr As DataRow In ds.Tables("S_CONTRACT_RULE").Rows
-            If dr("B_SEL").ToString() = "1" Then
+            If dr.RowState <> DataRowState.Deleted AndAlso dr("B_SEL").ToString() = "1" Then
                 dr("DEL_LEVEL") = ""
                 dr("DEL_PROVINCE") = ""
                 dr("DEL_CITY") = ""
@@ -232,8 +234,8 @@ Partial Public Class ucContractDetail
 
                 ' The name is split at the last dot, so "a.b.pdf" is stored as NAME "a.b" and
                 ' POSTFIX "pdf".
-                Dim shortAttName As String = attName.Substring(0, attName.LastIndexOf("."))
-                postFix = attName.Substring(attName.LastIndexOf(".") + 1)
+                Dim shortAttName As String = System.IO.Path.GetFileNameWithoutExtension(attName)
+                postFix = System.IO.Path.GetExtension(attName).TrimStart("."c)
 
                 ' The server file is named by the new key plus the extension, so the original name
                 ' survives only in the NAME column.
@@ -282,6 +284,7 @@ Partial Public Class ucContractDetail
 
 
         Dim attID As String = dr("ATTACHMENT_ID")
+        Dim oldPostFix As String = dr("POSTFIX").ToString()
         Dim dlg As New OpenFileDialog
 
         If dlg.ShowDialog() = DialogResult.OK Then
@@ -297,6 +300,10 @@ Partial Public Class ucContractDetail
                 If UIProxy.ExecuteNonQuerySQL("CommonBiz", "ExeSql", New Object() { _
                     "update IFM_TRUCK_DRIVER_ATTACHMENT set postfix='" & Replace(postFix, "'", "''") & "'" _
                     & " where attachment_id='" & Replace(attID, "'", "''") & "'"}) Then
+
+                    If Not String.Equals(oldPostFix, postFix, StringComparison.OrdinalIgnoreCase) Then
+                        UIProxy.DeleteServerFile("\Attachment\" & attID & "." & oldPostFix)
+                    End If
 
                     ' Drop the cached local copy under this name, because a failed download on
                     ' double-click falls back to opening whatever copy is already in Temp.
@@ -398,6 +405,7 @@ Partial Public Class ucContractDetail
         End If
 
         Dim dr As DataRow
+        Dim importError As Boolean = False
 
         For Each drExcel As DataRow In dt.Rows
             dr = ds.Tables("S_CONTRACT_RULE").NewRow()
@@ -413,7 +421,7 @@ Partial Public Class ucContractDetail
 
                     End If
                 Catch ex As Exception
-
+                    importError = True
                 End Try
 
             Next
@@ -422,7 +430,11 @@ Partial Public Class ucContractDetail
 
         Next
 
-        ShowNormalMsg("导入完成")
+        If importError Then
+            ShowAlertMsg("部分数据无法导入，请检查模板数据")
+        Else
+            ShowNormalMsg("导入完成")
+        End If
         gvNew.BestFitColumns()
 
     End Sub
