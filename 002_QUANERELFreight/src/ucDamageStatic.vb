@@ -101,7 +101,7 @@ Public Class ucDamageStatic
         ' compensation divided by it. For example, 12000 / 4000 = 3.00.
         Dim tatalNum As Decimal = Val(UIProxy.GetSingleValBySQL("SELECT COUNT(*) from ifm_pre_list,ifm_job_trans  where ifm_pre_list.trans_id= ifm_job_trans.trans_id(+) " & slimitTrans))
         sql += " select apply_by A1,COUNT(*) A2,SUM(HUIKUAN_ALL) A3, "
-        sql += "    " & tatalNum & " A4,ROUND(SUM(HUIKUAN_ALL)/" & tatalNum & ",2) A5 from ifm_damage WHERE 1=1   " & slimist
+        sql += "    " & tatalNum & " A4,CASE WHEN " & tatalNum & ">0 THEN ROUND(SUM(HUIKUAN_ALL)/" & tatalNum & ",2) ELSE NULL END A5 from ifm_damage WHERE 1=1   " & slimist
         sql += "      GROUP BY apply_by                                                 "
 
         dtData = UIProxy.ExecuteQuery("CommonBiz", "GetDataBySql", sql).Tables(0)
