@@ -96,6 +96,8 @@ Public Class ucExpenseApplyNew
             Dim objReader As StreamReader = New StreamReader(responseStream)
             Dim result As String = objReader.ReadToEnd()
             objStream.Close()
+            objReader.Close()
+            objResponse.Close()
 
             Dim json As JObject = JsonConvert.DeserializeObject(result)
             If json Is Nothing Then
@@ -276,6 +278,7 @@ Public Class ucExpenseApplyNew
         newexpense.approveItems = approveItems
         newexpense.gridRow = row
         newexpense.ShowDialog()
+        newexpense.Dispose()
     End Sub
 
     Private Sub GridView1_RowCellStyle(sender As Object, e As RowCellStyleEventArgs) Handles grvData.RowCellStyle
@@ -358,6 +361,8 @@ Public Class ucExpenseApplyNew
         Dim responseStream As Stream = objResponse.GetResponseStream()
         Dim objReader As StreamReader = New StreamReader(responseStream)
         Dim result As String = objReader.ReadToEnd()
+        objReader.Close()
+        objResponse.Close()
 
         Dim json As JObject = JsonConvert.DeserializeObject(result)
         Dim cStatus As JValue = json.GetValue("status")
@@ -450,8 +455,6 @@ Public Class ucExpenseApplyNew
     End Sub
 
     Function SynData(ByVal rowTrans As DataRow) As Boolean
-        '删除原有的费用
-        UIProxy.ExeSql("DELETE ACC_CHARGE WHERE B_EXPENSE=1 and TRANS_ID = " + rowTrans("TRANS_ID").ToString)
         Dim ds As DataSet = UIProxy.GetDataSet("ACC_CHARGE", " AND 1=0")
 
         Dim requestUri As Uri = New Uri(VendorUrl("https://api.example/tms/server/client/api.php?fun=getTransAndCharges&group_id=" & MyGroupID & "&tms_trans_id=" & rowTrans("TRANS_ID").ToString))
@@ -461,6 +464,8 @@ Public Class ucExpenseApplyNew
         Dim responseStream As Stream = objResponse.GetResponseStream()
         Dim objReader As StreamReader = New StreamReader(responseStream)
         Dim result As String = objReader.ReadToEnd()
+        objReader.Close()
+        objResponse.Close()
 
         Dim json As JObject = JsonConvert.DeserializeObject(result)
         Dim arr As JArray = CType(json.GetValue("charges"), JArray)
@@ -487,6 +492,8 @@ Public Class ucExpenseApplyNew
             ds.Tables(0).Rows.Add(row)
         Next
 
+        '删除原有的费用
+        UIProxy.ExeSql("DELETE ACC_CHARGE WHERE B_EXPENSE=1 and TRANS_ID = " + rowTrans("TRANS_ID").ToString)
         If UIProxy.UpdateDataSet(ds) Then
             Return True
         Else
