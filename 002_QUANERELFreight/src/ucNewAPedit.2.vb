@@ -141,14 +141,19 @@ Partial Public Class ucNewAPedit
         ' This sends the whole DataSet, so any pending route or supplier edits are saved here too,
         ' without the CheckData duplicate test. APPROVE_BY gets the user name and server time
         ' joined with no separator.
+        Dim oldStatus As Object = ds.Tables("S_AP_PROJECT").Rows(0)("APPROVE_STATUS")
+        Dim oldApproveBy As Object = ds.Tables("S_AP_PROJECT").Rows(0)("APPROVE_BY")
         ds.Tables("S_AP_PROJECT").Rows(0)("APPROVE_STATUS") = "已审核"
         ds.Tables("S_AP_PROJECT").Rows(0)("APPROVE_BY") = UserInfo.userName & UIProxy.GetAppServerDateTime
         If UIProxy.UpdateDataSet(ds) Then
-            ' AcceptChanges runs only after a successful update. If the update fails, the new
-            ' status stays in memory and the SetEditable call below already reflects it.
+            ' AcceptChanges runs only after a successful update. If the update fails, the previous
+            ' status is restored before the SetEditable call below.
             ds.AcceptChanges()
             ShowAlertMsg("已审核")
-
+        Else
+            ds.Tables("S_AP_PROJECT").Rows(0)("APPROVE_STATUS") = oldStatus
+            ds.Tables("S_AP_PROJECT").Rows(0)("APPROVE_BY") = oldApproveBy
+            ShowErrorMsg("审核失败，请检查字段长度和网络情况")
         End If
         SetEditable()
     End Sub
@@ -171,11 +176,17 @@ Partial Public Class ucNewAPedit
     End Sub
     Private Sub CButton7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUncheck.Click
         ' Clearing the status to "" is what SetEditable treats as editable again.
+        Dim oldStatus As Object = ds.Tables("S_AP_PROJECT").Rows(0)("APPROVE_STATUS")
+        Dim oldApproveBy As Object = ds.Tables("S_AP_PROJECT").Rows(0)("APPROVE_BY")
         ds.Tables("S_AP_PROJECT").Rows(0)("APPROVE_STATUS") = ""
         ds.Tables("S_AP_PROJECT").Rows(0)("APPROVE_BY") = ""
         If UIProxy.UpdateDataSet(ds) Then
             ds.AcceptChanges()
             ShowAlertMsg("已取消审核")
+        Else
+            ds.Tables("S_AP_PROJECT").Rows(0)("APPROVE_STATUS") = oldStatus
+            ds.Tables("S_AP_PROJECT").Rows(0)("APPROVE_BY") = oldApproveBy
+            ShowErrorMsg("取消审核失败，请检查字段长度和网络情况")
         End If
         SetEditable()
 
@@ -209,27 +220,32 @@ Partial Public Class ucNewAPedit
         End If
 
         Dim dr As DataRow
+        Dim importError As Boolean = False
         For Each row As DataRow In dt.Rows
             dr = ds.Tables("S_AP_PROJECT_DETAIL").NewRow
             dr("PROJECT_ID") = projectID
             dr("INTER_ID") = UIProxy.GetPKID
             ' Excel headers are matched to grid column captions, not field names. A caption
             ' missing from the sheet leaves that field unset. A value that cannot be assigned is
-            ' dropped, and the row is still added.
+            ' dropped, the row is still added, and the import ends with a warning.
             For Each col As GridColumn In grvData.Columns
                 Try
                     If row.Table.Columns.Contains(col.Caption) Then
                         dr(col.FieldName) = row(col.Caption)
                     End If
                 Catch ex As Exception
-
+                    importError = True
                 End Try
 
             Next
             ds.Tables("S_AP_PROJECT_DETAIL").Rows.Add(dr)
 
         Next
-        ShowNormalMsg("导入完成")
+        If importError Then
+            ShowAlertMsg("部分数据无法导入，请检查模板数据")
+        Else
+            ShowNormalMsg("导入完成")
+        End If
 
     End Sub
     Private Sub CButton11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btndelset1.Click
