@@ -63,7 +63,7 @@ Partial Public Class ucNewAPedit
                                 rowI("FREIGHT_DEL2") = row("F_DEL")
                                 rowI("CONTRACT_ID2") = row("CONTRACT_ID2")
                                 '按日期 卡日期不空 且小于传站日退出
-                                If dsCar.Tables("IFM_PRE_LIST").Columns.Contains("TRANS_DATE") AndAlso rowI("TRANS_DATE") < czDate Then
+                                If dsCar.Tables("IFM_PRE_LIST").Columns.Contains("TRANS_DATE") AndAlso Not IsDBNull(rowI("TRANS_DATE")) AndAlso rowI("TRANS_DATE") < czDate Then
                                     Continue For
                                 End If
 
@@ -230,7 +230,7 @@ Partial Public Class ucNewAPedit
             Next
 
         Catch ex As Exception
-
+            Throw New Exception("匹配出错：" & ex.Message, ex)
         Finally
             dlgWait.Close()
             dlgWait.Dispose()
