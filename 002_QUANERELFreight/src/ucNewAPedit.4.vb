@@ -66,7 +66,7 @@ Partial Public Class ucNewAPedit
                             ' the unit rate above. Continue For skips both the price and the
                             ' estimate copies for them.
                             If dsCar.Tables("IFM_PRE_LIST").Columns.Contains("TRANS_DATE") Then
-                                If CDate(drCar("TRANS_DATE")) < czDate Then
+                                If Not IsDBNull(drCar("TRANS_DATE")) AndAlso CDate(drCar("TRANS_DATE")) < czDate Then
                                     Continue For
                                 Else
                                     If Val(dr("PRICE_HS").ToString) > 0 Then
@@ -294,7 +294,7 @@ Partial Public Class ucNewAPedit
 
             Next
         Catch ex As Exception
-            Exit Sub
+            Throw New Exception("匹配出错：" & ex.Message, ex)
         Finally
             wd.Close()
             wd.Dispose()
