@@ -49,5 +49,6 @@ Public Class ucOilPay
         row("QZ_OIL") = tc.ds.Tables("IFM_JOB_TRANS").Rows(0)("QZ_OIL")
         row("YK_PAY") = tc.ds.Tables("IFM_JOB_TRANS").Rows(0)("YK_PAY")
         row("YK_PAY_DATE") = tc.ds.Tables("IFM_JOB_TRANS").Rows(0)("YK_PAY_DATE")
+        tc.Dispose()
     End Sub
 End Class
