@@ -49,6 +49,7 @@ Public Class ucOrderReq
             Return
         End If
         b_imp = False
+        Dim impErr As String = ""
         Dim row As DataRow
         Dim rowImp As DataRow
         Dim col As DevExpress.XtraGrid.Columns.GridColumn
@@ -71,6 +72,7 @@ Public Class ucOrderReq
                             row(col.FieldName) = rowImp(col.Caption)
                         End If
                     Catch ex As Exception
+                        If impErr = "" Then impErr = col.Caption + ": " + ex.Message
 
                     End Try
                 Next
@@ -90,7 +92,7 @@ Public Class ucOrderReq
                                     rssql(col.FieldName) = rowImp(col.Caption)
                                 End If
                             Catch ex As Exception
-
+                                If impErr = "" Then impErr = col.Caption + ": " + ex.Message
                             End Try
                         Next
                         rssql("CREATE_DATE") = Date.Today
@@ -113,6 +115,7 @@ Public Class ucOrderReq
         ' The success message appears only when b_imp was set in this run, since it is reset
         ' above.
         Me.SaveSuccess()
+        If impErr <> "" Then Me.ShowErrorMsg(impErr)
     End Sub
     Public Sub SaveSuccess()
         If b_imp Then
@@ -166,9 +169,15 @@ Public Class ucOrderReq
             dr.Delete()
             ' The local delete is saved only after the remote delete returns "ok".
             If BizHelper.DeleteReq(id) = "ok" Then
-                UIProxy.UpdateDataSet(ds)
-                ds.AcceptChanges()
-                Me.ShowNormalMsg("已删除")
+                If UIProxy.UpdateDataSet(ds) Then
+                    ds.AcceptChanges()
+                    Me.ShowNormalMsg("已删除")
+                Else
+                    Me.ShowAlertMsg("保存失败,请刷新后重试")
+                End If
+            Else
+                dr.RejectChanges()
+                Me.ShowAlertMsg("删除失败")
             End If
         End If
     End Sub
