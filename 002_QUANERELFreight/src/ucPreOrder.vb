@@ -114,8 +114,18 @@ Partial Public Class ucPreOrder
         '匹配
         Dim rowCar2 As DataRow
         Dim count As Integer = 0
-		' Batch rows are also checked against the lock date. Returning here leaves values already
-		' copied into earlier rows as pending changes in ds.
+        Dim countErr As Integer = 0
+		' Batch rows are also checked against the lock date before any value is copied, so no
+		' row is left partly imported.
+		For Each rowCar2 In dr
+            If rowCar2("ORDER_DATE").ToString() <> "" Then
+                Dim d As Date = CDate(rowCar2("ORDER_DATE"))
+                If d < lastDate Then
+                    MessageBox.Show("系统数据车架号 " & rowCar2("VIN").ToString() & " 的客户下单日期(" & d & ")在业务锁定期(" & lastDate & ")前，不可修改")
+                    Return
+                End If
+            End If
+        Next
 		For Each rowCar2 In dr
             If rowCar2("ORDER_DATE").ToString() <> "" Then
                 Dim d As Date = CDate(rowCar2("ORDER_DATE"))
@@ -133,7 +143,8 @@ Partial Public Class ucPreOrder
                 End If
                 Dim rowImp() As DataRow = Nothing
 
-                rowImp = dtCar.Select(vinCaption2_zdy & "='" & rowCar2("VIN").ToString & "' and " & vinCaption2_zdy & " is not null ")
+                Dim vinCol As String = "[" & vinCaption2_zdy.Replace("\", "\\").Replace("]", "\]") & "]"
+                rowImp = dtCar.Select(vinCol & "='" & rowCar2("VIN").ToString.Replace("'", "''") & "' and " & vinCol & " is not null ")
 
 
                 '开始替换
@@ -150,10 +161,11 @@ Partial Public Class ucPreOrder
                             If rowImp(0)(col.Caption).ToString <> "" Then
                                 ' This counts fields, not vehicles: 3 matched vehicles with 4
                                 ' filled columns each gives 12.
-                                count = count + 1
                                 rowCar2(col.FieldName) = rowImp(0)(col.Caption)
+                                count = count + 1
                             End If
                         Catch ex As Exception
+                            countErr = countErr + 1
 
                         End Try
                     End If
@@ -163,7 +175,9 @@ Partial Public Class ucPreOrder
 
 		Next
         '保存数据
-        If MessageBox.Show("本次导入更新了 " & count.ToString & " 个数据字段，是否保存？", "提示", MessageBoxButtons.YesNo) <> DialogResult.Yes Then
+        Dim errText As String = ""
+        If countErr > 0 Then errText = countErr.ToString & " 个数据字段导入失败，"
+        If MessageBox.Show("本次导入更新了 " & count.ToString & " 个数据字段，" & errText & "是否保存？", "提示", MessageBoxButtons.YesNo) <> DialogResult.Yes Then
             Return
         End If
 		' The log runs before AcceptChanges, while ds still holds the row changes.
@@ -327,13 +341,16 @@ Partial Public Class ucPreOrder
             Return
         End If
 		Dim rowList As DataRow = CommonHelper.GetSelectDataRow(Me.grdList)
+        If rowList Is Nothing Then
+            Return
+        End If
         '新增一行
         Dim newRow As DataRow = ds.Tables("IFM_PRE_LIST").NewRow()
 		newRow("CAR_ID") = UIProxy.GetPKID()
 		newRow("PRE_ID") = rowHead("PRE_ID")
 		newRow("VIN_ID") = newRow("CAR_ID")
 		For Each col As GridColumn In gvList.Columns
-            If col.FieldName <> "VIN" Then
+            If col.FieldName <> "VIN" AndAlso col.FieldName <> "CAR_ID" AndAlso col.FieldName <> "VIN_ID" AndAlso col.FieldName <> "PRE_ID" AndAlso col.FieldName <> "TRANS_ID" AndAlso col.FieldName <> "TAX_ID" AndAlso col.FieldName <> "AP_ID" Then
                 newRow(col.FieldName) = rowList(col.FieldName)
             End If
 			
@@ -443,7 +460,10 @@ Partial Public Class ucPreOrder
             row("PRE_ID") = Val(frm.edtValue.Text.Trim)
 
         Next
-        UIProxy.UpdateDataSet(ds)
+        If Not UIProxy.UpdateDataSet(ds) Then
+            ShowAlertMsg("保存失败，请检查网络情况，并重试")
+            Return
+        End If
 
         ds.AcceptChanges()
         ShowAlertMsg("已完成转移")
@@ -509,7 +529,7 @@ Partial Public Class ucPreOrder
         For Each row As DataRow In rows
             ' Only rows the current user created, or any row for an admin data user, return to the
             ' current user. Other selected rows are left unchanged.
-            If row("CREATE_BY") = UserInfo.userName OrElse UserInfo.isAdminDataUser Then
+            If row("CREATE_BY").ToString = UserInfo.userName OrElse UserInfo.isAdminDataUser Then
                 row("TRANS_BY") = UserInfo.userName
                 row("TRANS_BY_DATE") = UIProxy.GetAppServerDateTime()
             End If
