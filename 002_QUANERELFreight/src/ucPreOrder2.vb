@@ -117,6 +117,21 @@ Public Class ucPreOrder2
         End If
         Return value.Replace("'", "''")
     End Function
+    ''' <summary>
+    ''' Text of a plan date, cut to the day when justDate is set, as the grouping copy holds it.
+    ''' </summary>
+    Private Shared Function PlanDateText(value As Object, justDate As Boolean) As String
+        If Not justDate OrElse value.ToString() = "" Then
+            Return value.ToString()
+        End If
+        Try
+            Dim d As DateTime = Convert.ToDateTime(value)
+            Dim dayOnly As Object = New Date(d.Year, d.Month, d.Day)
+            Return dayOnly.ToString()
+        Catch ex As Exception
+            Return value.ToString()
+        End Try
+    End Function
     Private Sub ShowDetail()
         Dim drSelect As DataRow = GetSelectDataRow(grdHead)
         If drSelect Is Nothing Then
@@ -244,7 +259,7 @@ Public Class ucPreOrder2
                     If list.Contains(row("客户名称").ToString()) Then
                         Continue For
                     End If
-                    If s_accounts.Select("ACCOUNTS_SNAME='" + row("客户名称").ToString() + "'").Length = 0 Then
+                    If s_accounts.Select("ACCOUNTS_SNAME='" + SqlText(row("客户名称").ToString()) + "'").Length = 0 Then
                         System.Windows.Forms.MessageBox.Show("第 " + indexx.ToString() + " 行的 客户名称 [" + row("客户名称").ToString() + "]不在系统维护项（客户简称）中，请仔细检查后重新导入")
                         Exit Sub
                     Else
@@ -303,7 +318,13 @@ Public Class ucPreOrder2
                                 End If
                             End If
                         Catch ex As Exception
-
+                            ' Takes back the batch and the cars added so far, so the failed import
+                            ' leaves nothing pending for the next save.
+                            For Each drAdded As DataRow In ds.Tables("ACC_SHORT_ORDER").Select("PRE_ID='" & pre_id & "'")
+                                drAdded.RejectChanges()
+                            Next
+                            drTrans.RejectChanges()
+                            Throw
                         End Try
                     Next
 
@@ -344,13 +365,15 @@ Public Class ucPreOrder2
         ' The copied rows become Unchanged, so after the merge only the TRANS_ID values set below
         ' count as changes in dsTrans.
         dt.AcceptChanges()
+        Dim dtPlan As DataTable = dt
         ' There must be at least one car with a truck or driver and no plan yet.
         If dt.Select("(PRE_TRUCK_NO IS NOT NULL or PRE_DRIVER is not null ) AND TRANS_ID IS NULL").Length > 0 Then
             Dim gmID As String = GetGmConfig(GmConfig.canChoosePol)
             ' With canChoosePol not ON, plan dates are cut to the day. Cars planned for 08:00 and
             ' 15:00 on the same day then fall into one plan.
             If gmID.ToUpper <> "ON" Then
-                For Each dr As DataRow In dt.Rows
+                dtPlan = dt.Copy()
+                For Each dr As DataRow In dtPlan.Rows
                     If dr.RowState = DataRowState.Deleted Then
                         Continue For
                     End If
@@ -368,16 +391,16 @@ Public Class ucPreOrder2
             End If
 
             ' Cars that already belong to a plan are left out.
-            dt.DefaultView.RowFilter = " TRANS_ID IS NULL"
+            dtPlan.DefaultView.RowFilter = " TRANS_ID IS NULL"
             Dim dtTrans As DataTable
             If b_one Then
                 ' Keeps every column, including the CAR_ID that is needed below to link the single
                 ' car.
-                dtTrans = dt.DefaultView.ToTable()
+                dtTrans = dtPlan.DefaultView.ToTable()
             Else
                 ' Gives one row per distinct truck, driver, carrier and plan date. Each row
                 ' becomes one plan.
-                dtTrans = dt.DefaultView.ToTable(True, "PRE_TRUCK_NO", "PRE_DRIVER", "PRE_GROUP_NAME", "PLAN_DATE")
+                dtTrans = dtPlan.DefaultView.ToTable(True, "PRE_TRUCK_NO", "PRE_DRIVER", "PRE_GROUP_NAME", "PLAN_DATE")
             End If
 
 
@@ -450,16 +473,16 @@ Public Class ucPreOrder2
                     dsTrans.Tables("ACC_SHORT_ORDER").Select("CAR_ID='" + dr!CAR_ID.ToString() + "'")(0)("TRANS_ID") = drTrans("TRANS_ID")
                     drTrans("REMARK") = IIf(dr!PRE_DATE.ToString().Trim() = "", "", "提车时间：" & dr!PRE_DATE.ToString().Trim())
                 Else
-                    ' A car joins this plan if its driver, truck and plan date text match and its
-                    ' carrier is the same or blank. Cars already assigned are skipped, so each car
-                    ' goes to the first matching plan.
+                    ' A car joins this plan if its driver, truck, carrier and plan date match.
+                    ' Cars already assigned are skipped, so each car goes to the first matching
+                    ' plan.
                     For Each drCar As DataRow In dsTrans.Tables("ACC_SHORT_ORDER").Rows
                         If Not drCar!TRANS_ID.ToString = "" Then
                             Continue For
                         End If
                         If drCar("PRE_DRIVER").ToString() = dr("PRE_DRIVER").ToString() AndAlso drCar("PRE_TRUCK_NO").ToString() = dr("PRE_TRUCK_NO").ToString() Then
-                            If drCar("PRE_GROUP_NAME").ToString = dr("PRE_GROUP_NAME").ToString OrElse drCar("PRE_GROUP_NAME").ToString() = "" Then
-                                If drCar("PLAN_DATE").ToString() = dr("PLAN_DATE").ToString() Then
+                            If drCar("PRE_GROUP_NAME").ToString = dr("PRE_GROUP_NAME").ToString Then
+                                If PlanDateText(drCar("PLAN_DATE"), gmID.ToUpper <> "ON") = dr("PLAN_DATE").ToString() Then
                                     drCar("TRANS_ID") = transID
 
                                     ' POL and DEL collect the distinct non-empty values, joined by
@@ -504,8 +527,8 @@ Public Class ucPreOrder2
                 End If
                 ' Removing first keeps a single handler attached, however many plans the loop
                 ' creates.
-                RemoveHandler frmEdit.VisibleChanged, AddressOf newFrmClose
-                AddHandler frmEdit.VisibleChanged, AddressOf newFrmClose
+                RemoveHandler frmEdit.VisibleChanged, AddressOf frmEdit_VisibleChanged
+                AddHandler frmEdit.VisibleChanged, AddressOf frmEdit_VisibleChanged
             Next
 
         Else
@@ -517,6 +540,9 @@ Public Class ucPreOrder2
     ''' </summary>
     Public Sub newFrmClose()
         RefreshData()
+    End Sub
+    Private Sub frmEdit_VisibleChanged(sender As Object, e As EventArgs)
+        newFrmClose()
     End Sub
     Public Sub SaveSuccess()
         If b_imp = True Then
@@ -613,7 +639,7 @@ Public Class ucPreOrder2
             End If
             ' With checkBrandOn set to ON, the customer must exist as a customer short name.
             If brandon = "ON" Then
-                If s_accounts.Select("ACCOUNTS_SNAME='" + drCar("CUSTOMER").ToString() + "'").Length = 0 Then
+                If s_accounts.Select("ACCOUNTS_SNAME='" + SqlText(drCar("CUSTOMER").ToString()) + "'").Length = 0 Then
                     System.Windows.Forms.MessageBox.Show("客户名称[" + drCar("CUSTOMER").ToString() + "]不在系统维护项（客户简称）中，请仔细检查后重新录入")
                     Exit Sub
                 End If
@@ -775,6 +801,7 @@ Public Class ucPreOrder2
             Return
         End If
         Dim iRow As Integer = 0
+        Dim iErr As Integer = 0
 
 
         Dim sampleColumns As String = ""
@@ -808,11 +835,11 @@ Public Class ucPreOrder2
                             If Not rowxls(0)(col.Caption).ToString() = "" AndAlso Not rowxls(0)(col.Caption).ToString() = drCar(col.FieldName).ToString() Then
                                 ' Counts changed fields, not rows. Two fields changed on one car
                                 ' count as 2.
-                                iRow = iRow + 1
                                 drCar(col.FieldName) = rowxls(0)(col.Caption)
+                                iRow = iRow + 1
                             End If
                         Catch ex As Exception
-
+                            iErr = iErr + 1
                         End Try
 
                     End If
@@ -821,7 +848,9 @@ Public Class ucPreOrder2
 
         Next
         ' If the user answers No, the updated values stay in ds unsaved.
-        If System.Windows.Forms.MessageBox.Show("本次导入更新了 " + iRow.ToString() + " 个数据字段，是否保存？", "提示", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
+        Dim errText As String = ""
+        If iErr > 0 Then errText = iErr.ToString() + " 个数据字段导入失败，"
+        If System.Windows.Forms.MessageBox.Show("本次导入更新了 " + iRow.ToString() + " 个数据字段，" + errText + "是否保存？", "提示", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
 
             SaveChargeLog(ds, "订单导入短驳-补充信息导入")
             If UIProxy.UpdateDataSet(ds) Then
@@ -885,7 +914,8 @@ Public Class ucPreOrder2
 
     End Sub
     ''' <summary>
-    ''' Copies every grid column of the selected car except VIN into a new car in the focused batch.
+    ''' Copies every grid column of the selected car except VIN and the car, batch, plan and
+    ''' settlement ids into a new car in the focused batch.
     ''' Fields that are not grid columns are not copied.
     ''' </summary>
     Private Sub CButton5_Click(sender As System.Object, e As System.EventArgs) Handles CButton5.Click
@@ -901,7 +931,7 @@ Public Class ucPreOrder2
         dr("CAR_ID") = UIProxy.GetPKID()
         dr("PRE_ID") = drHead("PRE_ID")
         For Each col As GridColumn In gvList.Columns
-            If col.FieldName = "VIN" Then
+            If col.FieldName = "VIN" OrElse col.FieldName = "CAR_ID" OrElse col.FieldName = "PRE_ID" OrElse col.FieldName = "TRANS_ID" OrElse col.FieldName = "TAX_ID" OrElse col.FieldName = "AP_ID" Then
                 Continue For
             End If
             dr(col.FieldName) = drSelect(col.FieldName)
@@ -954,10 +984,13 @@ Public Class ucPreOrder2
                     ' The batch number is stored as a number, taken from the typed text.
                     dr("PRE_ID") = Val(frmVal.edtValue.Text.Trim())
                 Next
+                If UIProxy.UpdateDataSet(ds) Then
+                    ds.AcceptChanges()
+                    ShowAlertMsg("已完成转移")
+                Else
+                    ShowAlertMsg("转移失败，请检查网络，并重试")
+                End If
             End If
-            UIProxy.UpdateDataSet(ds)
-            ds.AcceptChanges()
-            ShowAlertMsg("已完成转移")
 
         End If
     End Sub
