@@ -27,10 +27,10 @@ Partial Public Class ucSan
                 Exit Sub
             End If
 
-            If edtCustomer.dtData.Select("accounts_sname='" & e.Row("CUSTOMER").ToString & "'").Length = 0 Then
+            If edtCustomer.dtData.Select("accounts_sname='" & e.Row("CUSTOMER").ToString.Replace("'", "''") & "'").Length = 0 Then
                 Exit Sub
             End If
-            Dim dr As DataRow = edtCustomer.dtData.Select("accounts_sname='" & e.Row("CUSTOMER").ToString & "'")(0)
+            Dim dr As DataRow = edtCustomer.dtData.Select("accounts_sname='" & e.Row("CUSTOMER").ToString.Replace("'", "''") & "'")(0)
 
             e.Row("SK_TYPE") = dr("SK_TYPE")
             e.Row("KP_RATE") = dr("TAX_RATE")
@@ -50,8 +50,8 @@ Partial Public Class ucSan
             Try
                 ' If dtDel is not loaded or has no match, the error is swallowed and FROM_CITY
                 ' keeps its old value.
-                If dtDel.Select("DEL = '" & e.Row("POL").ToString & "'").Length > 0 Then
-                    Dim sCty As String = dtDel.Select("DEL = '" & e.Row("POL").ToString & "'")(0)("CITY").ToString
+                If dtDel.Select("DEL = '" & e.Row("POL").ToString.Replace("'", "''") & "'").Length > 0 Then
+                    Dim sCty As String = dtDel.Select("DEL = '" & e.Row("POL").ToString.Replace("'", "''") & "'")(0)("CITY").ToString
                     e.Row("FROM_CITY") = sCty
                 End If
             Catch ex As Exception
@@ -61,8 +61,8 @@ Partial Public Class ucSan
 
             Try
                 ' Same lookup as POL. A failure leaves TO_CITY unchanged.
-                If dtDel.Select("DEL = '" & e.Row("DEL").ToString & "'").Length > 0 Then
-                    Dim sCty As String = dtDel.Select("DEL = '" & e.Row("DEL").ToString & "'")(0)("CITY").ToString
+                If dtDel.Select("DEL = '" & e.Row("DEL").ToString.Replace("'", "''") & "'").Length > 0 Then
+                    Dim sCty As String = dtDel.Select("DEL = '" & e.Row("DEL").ToString.Replace("'", "''") & "'")(0)("CITY").ToString
                     e.Row("TO_CITY") = sCty
                 End If
             Catch ex As Exception
@@ -163,7 +163,8 @@ Partial Public Class ucSan
         ' Segments in ds2 are saved whatever the result of the order update above.
         If UIProxy.UpdateDataSet(ds2) Then
             ds2.AcceptChanges()
-
+        Else
+            MessageBox.Show("请注意，分段数据保存失败！")
         End If
 
     End Sub
@@ -557,6 +558,7 @@ Partial Public Class ucSan
 
         '找到Excel表中含有 车架号的 
         Dim intCount_chg As Integer = 0
+        Dim intCount_err As Integer = 0
 
         Dim dr As DataRow
         Dim drTmp As DataRow()
@@ -566,7 +568,8 @@ Partial Public Class ucSan
             If dr.RowState <> DataRowState.Deleted Then
                 If dr("VIN").ToString = "" Then Continue For
 
-                drTmp = dtTmp.Select(sCaption & "='" & dr("VIN").ToString & "' and " & sCaption & " is not null ")
+                Dim vinCol As String = "[" & sCaption.Replace("\", "\\").Replace("]", "\]") & "]"
+                drTmp = dtTmp.Select(vinCol & "='" & dr("VIN").ToString.Replace("'", "''") & "' and " & vinCol & " is not null ")
 
                 ' Only the first matching Excel row is used.
                 If drTmp.Length = 0 Then Continue For
@@ -596,12 +599,13 @@ Partial Public Class ucSan
                             ' Blank cells are skipped, so an import never clears a field.
                             If drTmp(0)(dc_grid.Caption).ToString <> "" Then    '【20130810】去掉空导入的情况  
                                 If dr(dc_grid.FieldName).ToString <> drTmp(0)(dc_grid.Caption).ToString Then
-                                    intCount_chg = intCount_chg + 1
                                     dr(dc_grid.FieldName) = drTmp(0)(dc_grid.Caption)
+                                    intCount_chg = intCount_chg + 1
                                 End If
                             End If
 
                         Catch ex As Exception
+                            intCount_err = intCount_err + 1
                         End Try
                     End If
 
@@ -610,7 +614,11 @@ Partial Public Class ucSan
 
         Next
 
-        MessageBox.Show("本次导入更新了 " & intCount_chg.ToString & " 个数据字段，请确认后点击 [保存] ")
+        If intCount_err > 0 Then
+            MessageBox.Show("本次导入更新了 " & intCount_chg.ToString & " 个数据字段，" & intCount_err.ToString & " 个数据字段导入失败，请确认后点击 [保存] ")
+        Else
+            MessageBox.Show("本次导入更新了 " & intCount_chg.ToString & " 个数据字段，请确认后点击 [保存] ")
+        End If
 
 
     End Sub
