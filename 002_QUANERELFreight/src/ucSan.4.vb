@@ -126,9 +126,12 @@ Partial Public Class ucSan
             If UIProxy.UpdateDataSet(ds.GetChanges) Then
                 SaveLog()
                 ds.AcceptChanges()
-                UIProxy.UpdateDataSet(ds2)
-                ds2.AcceptChanges()
-                ShowAlert("保存成功")
+                If UIProxy.UpdateDataSet(ds2) Then
+                    ds2.AcceptChanges()
+                    ShowAlert("保存成功")
+                Else
+                    MessageBox.Show("请注意，分段数据保存失败！")
+                End If
             Else
                 Dim dsErr As System.Data.DataSet = ds.Copy
                 ' The loop runs backwards because rows are removed while it walks. Only Added rows
@@ -270,8 +273,10 @@ Partial Public Class ucSan
         ' The SQL text is stored in grid_biz_type, and [CAR_ID] is replaced as plain text before
         ' it runs.
         sqlTpl = UIProxy.GetSingleValBySQL("SELECT BIZ_SQL FROM grid_biz_type WHERE BIZ_TYPE ='散车复制剪贴板'")
+        If String.IsNullOrEmpty(sqlTpl) Then Exit Sub
         sqlTpl = sqlTpl.Replace("[CAR_ID]", drCur("CAR_ID").ToString())
         Dim val As String = UIProxy.GetSingleValBySQL(sqlTpl)
+        If String.IsNullOrEmpty(val) Then Exit Sub
         ' Clipboard.SetText throws when the query returns Nothing or an empty string.
         Clipboard.SetText(val)
         AlertControl1.Show(ParentForm, "提示", "已复制到剪贴板")
