@@ -50,6 +50,7 @@ Public Class ucTransLine
             EXC_TYPE = myRow("EXC_TYPE").ToString
             edtDel1.Text = myRow("DEL").ToString
             edtAmount.Text = myRow("UNIT_RATE_AP").ToString
+            edtTransBY.EditValue = myRow("TRANS_BY")
             ' DBNull also becomes an empty string, so a leg with no TRANS_ID gets no delete icon.
             If myRow("TRANS_ID").ToString = "" Then
                 btnDel.Visible = False
