@@ -95,9 +95,9 @@ Public Class ucTransList
 
                         If rRow(col.FieldName).ToString <> rs(0)(col.Caption).ToString Then
                             '将字段更新到dataset中
-                            rowCount = rowCount + 1
-
                             rRow(col.FieldName) = rs(0)(col.Caption)
+
+                            rowCount = rowCount + 1
                         End If
                     End If
                 Catch ex As Exception
