@@ -20,10 +20,11 @@ Public Class ucWaixie
     End Sub
 
     Private Sub CAddButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CAddButton1.Click
-        Dim frmWaixie As New frmWaixie
-        If frmWaixie.ShowDialog = Windows.Forms.DialogResult.OK Then
-            RefreshData()
-        End If
+        Using frmWaixie As New frmWaixie
+            If frmWaixie.ShowDialog = Windows.Forms.DialogResult.OK Then
+                RefreshData()
+            End If
+        End Using
 
     End Sub
 
@@ -65,6 +66,7 @@ Public Class ucWaixie
         ' unchecked.
         frm.chkDisable.EditValue = dr("B_DISABLE").ToString
         frm.ShowDialog()
+        frm.Dispose()
         ' Refreshes however the dialog closes, unlike adding, which refreshes only on OK.
         RefreshData()
     End Sub
