@@ -96,6 +96,7 @@ Public Class ucZhen
     ''' </summary>
     Private Sub SaveLog()
         Dim upDS As DataSet = ds2.GetChanges
+        If upDS Is Nothing Then Exit Sub
         For Each dr As DataRow In upDS.Tables(0).Rows
             ' Added rows have no Original version and Deleted rows have no Current version, so
             ' reading both versions of them would throw. Only modified rows are logged, one entry
@@ -338,6 +339,7 @@ Public Class ucZhen
         '统计客户分组
         If chkDate.Checked Then
             Dim groupItems = From row In ds2.Tables(0)
+                            Where row.RowState <> DataRowState.Deleted
                             Group By customer = row.Field(Of String)("CUSTOMER"), createDate = row.Field(Of DateTime)("CREATE_DATE").ToString("yyyy/MM/dd  HH:mm:ss"), createBy = row.Field(Of String)("CREATE_BY") Into Group
                             Select New With {.CUSTOMER = customer, .CREATE_DATE = createDate, .CREATE_BY = createBy, .COUNT = Group.Count()}
             ' The batch table is rebuilt from scratch on every refresh. Rows added by AddGroup
@@ -442,7 +444,7 @@ Public Class ucZhen
                 ' The batch stores its time as text, so it is reparsed and formatted to the second
                 ' to match CREATE_DATE inside the #...# date literal.
                 vd = a.ToString("yyyy/MM/dd HH:mm:ss")
-                sksf.RowFilter = "CUSTOMER= '" & cs & "'  AND CREATE_BY = '" & tm & "' AND CREATE_DATE = #" & vd & "#"
+                sksf.RowFilter = "CUSTOMER= '" & cs.Replace("'", "''") & "'  AND CREATE_BY = '" & tm.Replace("'", "''") & "' AND CREATE_DATE = #" & vd & "#"
                 grdList.DataSource = sksf
             End If
 
@@ -468,7 +470,7 @@ Public Class ucZhen
             Else
                 Dim sksf As DataView = ds2.Tables(0).DefaultView
                 ' Without date grouping a batch is identified by customer and creator only.
-                sksf.RowFilter = "CUSTOMER= '" & cs1 & "'  AND CREATE_BY = '" & tm1 & "'"
+                sksf.RowFilter = "CUSTOMER= '" & cs1.Replace("'", "''") & "'  AND CREATE_BY = '" & tm1.Replace("'", "''") & "'"
                 grdList.DataSource = sksf
             End If
 
@@ -545,7 +547,8 @@ Public Class ucZhen
             If row("VIN").ToString = "" Then
                 Continue For
             End If
-            rows = dtexcel.Select(vinCaption & "='" & row("VIN").ToString & "' and " & vinCaption & " is not null ")
+            Dim vinCol As String = "[" & vinCaption.Replace("\", "\\").Replace("]", "\]") & "]"
+            rows = dtexcel.Select(vinCol & "='" & row("VIN").ToString.Replace("'", "''") & "' and " & vinCol & " is not null ")
             If rows.Length = 0 Then
                 Continue For
             End If
@@ -564,8 +567,8 @@ Public Class ucZhen
                         ' fields whose text actually changed.
                         If rows(0)(col.Caption).ToString <> "" Then
                             If row(col.FieldName).ToString <> rows(0)(col.Caption).ToString Then
-                                cnt += 1
                                 row(col.FieldName) = rows(0)(col.Caption)
+                                cnt += 1
                             End If
                         End If
                     Catch ex As Exception
