@@ -11,7 +11,8 @@ Public Class OrdersTests
         Return screen.Controls.Find(page, True).Single().Controls(0)
     End Function
 
-    ''' <summary>整板 新增 twice under 按创建日期分组: one batch of today, chosen, shows both new rows; 保存 stores the one filled in.</summary>
+    ''' <summary>整板 新增 twice under 按创建日期分组: one batch of today, chosen, shows both new rows; 保存 stores the one filled in,
+    ''' and 保存 again with nothing pending says so again.</summary>
     <Fact>
     Public Sub ZhenNewRowShowsUnderTodaysBatchAndSaves()
         Dim vin = "LORZ" & UIProxy.GetPKID()
@@ -26,8 +27,10 @@ Public Class OrdersTests
                 list.GetDataRow(0)("VIN") = vin
                 list.GetDataRow(1).Delete()
                 Ui.Click(uc, "btnSave")
+                ' 保存 again with nothing pending
+                Ui.Click(uc, "btnSave")
                 ui.Done()
-                Assert.Equal("保存成功", ui.Messages.Last())
+                Assert.Equal({"保存成功", "保存成功"}, ui.Messages)
             End Using
             Assert.Equal("0", UIProxy.GetSingleValBySQL("SELECT B_SAN FROM IFM_PRE_LIST WHERE VIN='" & vin & "'"))
         Finally
