@@ -54,17 +54,20 @@ Public Class ExcelTests
         UIProxy.ExeSql("INSERT INTO ACC_AP_INVOICE (AP_INVOICE_ID, AP_INVOICE_NO, TAX_NAME, CUSTOMER_NAME, AMOUNT, AMOUNT_ORI, INVOICE_DATE) VALUES (" & id & ", 'APX" & id & "', '运费', '测试承运商X', 300, 300, '2024-03-05')")
         UIProxy.ExeSql("INSERT INTO IFM_PRE_LIST (CAR_ID, VIN, AP_ID, UNIT_RATE_AP) VALUES (" & carId & ", 'LAPX" & carId & "', " & id & ", 300)")
         Dim path = Temp("APX" & id & ".xlsx")
+        Dim export = Sub()
+                         Using f As New QUANEREL.Freight.frmApEdit
+                             f.taxID = id
+                             f.Show()
+                             Application.DoEvents()
+                             Using ui As New Ui
+                                 ui.On("DialogForm", Sub(d) Ui.PickFile(d, path))
+                                 Ui.Click(f, "CButton2")
+                                 ui.Done()
+                             End Using
+                         End Using
+                     End Sub
         Try
-            Using f As New QUANEREL.Freight.frmApEdit
-                f.taxID = id
-                f.Show()
-                Application.DoEvents()
-                Using ui As New Ui
-                    ui.On("DialogForm", Sub(d) Ui.PickFile(d, path))
-                    Ui.Click(f, "CButton2")
-                    ui.Done()
-                End Using
-            End Using
+            export()
             Using fs As New FileStream(path, FileMode.Open)
                 Dim sh = New NPOI.XSSF.UserModel.XSSFWorkbook(fs).GetSheetAt(0)
                 Assert.Equal("承运商运费结算单", sh.GetRow(0).GetCell(0).StringCellValue)
@@ -77,6 +80,13 @@ Public Class ExcelTests
                 Assert.Equal("总台数", sh.GetRow(7).GetCell(0).StringCellValue)
                 Assert.Equal(1.0, sh.GetRow(7).GetCell(1).NumericCellValue)
                 Assert.Equal(300.0, sh.GetRow(8).GetCell(1).NumericCellValue)
+            End Using
+            ' a statement without a 结算日期 exports with that cell empty
+            UIProxy.ExeSql("UPDATE ACC_AP_INVOICE SET INVOICE_DATE=NULL WHERE AP_INVOICE_ID=" & id)
+            File.Delete(path)
+            export()
+            Using fs As New FileStream(path, FileMode.Open)
+                Assert.Equal("", New NPOI.XSSF.UserModel.XSSFWorkbook(fs).GetSheetAt(0).GetRow(4).GetCell(4).StringCellValue)
             End Using
         Finally
             UIProxy.ExeSql("DELETE FROM IFM_PRE_LIST WHERE CAR_ID=" & carId)
