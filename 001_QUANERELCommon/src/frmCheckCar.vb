@@ -26,6 +26,8 @@ Public Class frmCheckCar
             Dim ReceviceStream As Stream = pResp.GetResponseStream()
             Dim sr As New StreamReader(ReceviceStream)
             Dim str As String = sr.ReadToEnd()
+            sr.Close()
+            pResp.Close()
 
             '根据在线返回的json数据  反序列化成列表结构
             Dim ja As JArray = JsonConvert.DeserializeObject(str)
