@@ -148,6 +148,7 @@ Public Class frmMyExpense
         Dim cnt As Integer = 0
         Dim ic As Integer = 0
         Dim drs As DataRow() = CommonHelper.GetMultiSelectedDataRow(grdData)
+        If drs Is Nothing Then Exit Sub
         If drExp("DETAIL_MODEL") = "派生" Then
             For i As Integer = drs.Length - 1 To 0 Step -1
                 drs(i).Delete()
