@@ -244,7 +244,10 @@ Partial Public Class frmNewBis
 
             ds_new.Tables("IFM_PRE_LIST").Rows.Add(dr)
 
-            UIProxy.UpdateDataSet(ds_new)
+            If Not UIProxy.UpdateDataSet(ds_new) Then
+                MessageBox.Show("保存失败，请检查网络情况，并重试")
+                Exit Sub
+            End If
             ds_new.AcceptChanges()
             AlertControl1.Show(Me, "", "已创建分段指令")
             XtraTabControl1.SelectedTabPage = XtraTabPage2
