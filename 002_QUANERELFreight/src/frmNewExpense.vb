@@ -38,6 +38,8 @@ Public Class frmNewExpense
         Dim srd As New System.IO.StreamReader(rpStream)
 
         Dim strResult As String = srd.ReadToEnd()
+        srd.Close()
+        wbRp.Close()
         Dim result As JObject = JsonConvert.DeserializeObject(strResult)
         If result.GetValue("status").ToString = "ok" Then
             Dim chargeTypes As JArray = result.GetValue("chargeType")
@@ -105,6 +107,8 @@ Public Class frmNewExpense
         Dim srd As New System.IO.StreamReader(rpStream)
 
         Dim strResult As String = srd.ReadToEnd()
+        srd.Close()
+        wbRp.Close()
         Dim result As JObject = JsonConvert.DeserializeObject(strResult)
         Me.trans = result.GetValue("trans")
         Me.charges = result.GetValue("charges")
@@ -351,6 +355,8 @@ Public Class frmNewExpense
             Dim srd As New System.IO.StreamReader(rpStream)
 
             Dim strResult As String = srd.ReadToEnd()
+            srd.Close()
+            wbRp.Close()
             Dim result As JObject = JsonConvert.DeserializeObject(strResult)
             Dim trans As JObject = result.GetValue("trans")
             Dim status As String = ""
@@ -385,6 +391,8 @@ Public Class frmNewExpense
         Dim srd As New System.IO.StreamReader(rpStream)
 
         Dim strResult As String = srd.ReadToEnd()
+        srd.Close()
+        wbRp.Close()
         Dim result As JObject = JsonConvert.DeserializeObject(strResult)
 
         Dim status As JValue = result.GetValue("status")
@@ -475,7 +483,6 @@ Public Class frmNewExpense
             Exit Sub
         End If
 
-        TMS.GUI.LogixConnector.UIProxy.ExeSql("DELETE ACC_CHARGE WHERE B_EXPENSE=1 and TRANS_ID = " & TransID)
         Dim tb As DataSet = TMS.GUI.LogixConnector.UIProxy.GetDataSet("ACC_CHARGE", " AND 1=0")
         Dim tran As DataRow = TMS.GUI.LogixConnector.UIProxy.GetDataSet("IFM_JOB_TRANS", " AND TRANS_ID = " & TransID).Tables(0).Rows(0)
         For Each co As JObject In charges
@@ -516,8 +523,10 @@ Public Class frmNewExpense
             MessageBox.Show("手工录入的费用即将被提报费用覆盖")
             TMS.GUI.LogixConnector.UIProxy.ExeSql("DELETE ACC_CHARGE WHERE B_EXPENSE=2 and TRANS_ID = " & TransID)
         End If
-        TMS.GUI.LogixConnector.UIProxy.UpdateDataSet(tb)
-        ds.AcceptChanges()
+        TMS.GUI.LogixConnector.UIProxy.ExeSql("DELETE ACC_CHARGE WHERE B_EXPENSE=1 and TRANS_ID = " & TransID)
+        If TMS.GUI.LogixConnector.UIProxy.UpdateDataSet(tb) Then
+            ds.AcceptChanges()
+        End If
 
     End Sub
 
@@ -556,6 +565,7 @@ Public Class frmNewExpense
         Dim str As String = New System.IO.StreamReader(response.GetResponseStream).ReadToEnd
 
         postStream.Close()
+        response.Close()
 
         '完成后重新抓取费用
         GetData()
@@ -593,6 +603,7 @@ Public Class frmNewExpense
         Dim str As String = New System.IO.StreamReader(response.GetResponseStream).ReadToEnd
 
         postStream.Close()
+        response.Close()
 
         '完成后重新抓取费用
         GetData()
