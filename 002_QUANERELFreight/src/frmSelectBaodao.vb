@@ -55,6 +55,8 @@ Public Class frmSelectBaodao
         responseStream = response.GetResponseStream()
         reader = New StreamReader(responseStream)
         respHTML = reader.ReadToEnd()
+        reader.Close()
+        response.Close()
 
         Dim jsonObj As JObject = JsonConvert.DeserializeObject(respHTML)
         Dim datas As JArray = jsonObj.GetValue("list")
@@ -89,6 +91,8 @@ Public Class frmSelectBaodao
         responseStream = response.GetResponseStream()
         reader = New StreamReader(responseStream)
         respHTML = reader.ReadToEnd()
+        reader.Close()
+        response.Close()
 
         Dim jsonObj As JObject = JsonConvert.DeserializeObject(respHTML)
         Dim datas As JArray = jsonObj.GetValue("list")
@@ -222,6 +226,8 @@ Public Class frmSelectBaodao
         Dim reader As StreamReader = New StreamReader(response.GetResponseStream())
         Dim responseFromServer As String = reader.ReadToEnd()
         dataStream.Close()
+        reader.Close()
+        response.Close()
 
 
         ' Reloads so the grid shows the server's new order and EDIT_ID is cleared.
