@@ -34,14 +34,15 @@ Public Class frmSortCity2
     End Sub
 
     Private Sub CSaveButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CSaveButton1.Click
-        ' AndAlso stops at the first set that fails to save, so the later sets are not sent. No
-        ' AcceptChanges runs, and every grid keeps its pending edits.
-        If LogixConnector.UIProxy.UpdateDataSet(ds) AndAlso LogixConnector.UIProxy.UpdateDataSet(ds2) AndAlso LogixConnector.UIProxy.UpdateDataSet(ds3) Then
-            ' This runs only after all three saves succeed. It marks rows unchanged and drops
-            ' deleted ones.
-            ds.AcceptChanges()
-            ds2.AcceptChanges()
-            ds3.AcceptChanges()
+        ' AndAlso stops at the first set that fails to save, so the later sets are not sent. Each
+        ' set is accepted as soon as its own save succeeds; sets not saved keep their pending edits.
+        Dim bOK As Boolean = LogixConnector.UIProxy.UpdateDataSet(ds)
+        If bOK Then ds.AcceptChanges()
+        bOK = bOK AndAlso LogixConnector.UIProxy.UpdateDataSet(ds2)
+        If bOK Then ds2.AcceptChanges()
+        bOK = bOK AndAlso LogixConnector.UIProxy.UpdateDataSet(ds3)
+        If bOK Then ds3.AcceptChanges()
+        If bOK Then
             System.Windows.Forms.MessageBox.Show("保存成功")
         Else
             System.Windows.Forms.MessageBox.Show("保存失败，请检查")
