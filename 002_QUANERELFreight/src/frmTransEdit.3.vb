@@ -370,8 +370,8 @@ Partial Public Class frmTransEdit
                     Dim dtDriver As DataTable = getGroupDriver()
                     ' groupID stays empty when no group driver matches both the driver name and
                     ' the truck number.
-                    If dtDriver.Select("NAME='" & r("DRIVER").ToString() & "' AND TRUCK_NO='" & r("TRUCK_NO").ToString() & "'").Length > 0 Then
-                        groupID = dtDriver.Select("NAME='" & r("DRIVER").ToString() & "' AND TRUCK_NO='" & r("TRUCK_NO").ToString() & "'")(0)("ID")
+                    If dtDriver.Select("NAME='" & r("DRIVER").ToString().Replace("'", "''") & "' AND TRUCK_NO='" & r("TRUCK_NO").ToString().Replace("'", "''") & "'").Length > 0 Then
+                        groupID = dtDriver.Select("NAME='" & r("DRIVER").ToString().Replace("'", "''") & "' AND TRUCK_NO='" & r("TRUCK_NO").ToString().Replace("'", "''") & "'")(0)("ID")
                     End If
                     BizHelper.InOutBaodao("", groupID, r("TRANS_ID").ToString())
 
@@ -429,8 +429,8 @@ Partial Public Class frmTransEdit
             Else
                 Dim groupID = ""
                 Dim dtDriver As DataTable = getGroupDriver()
-                If dtDriver.Select("NAME='" & r("DRIVER").ToString() & "' AND TRUCK_NO='" & r("TRUCK_NO").ToString() & "'").Length > 0 Then
-                    groupID = dtDriver.Select("NAME='" & r("DRIVER").ToString() & "' AND TRUCK_NO='" & r("TRUCK_NO").ToString() & "'")(0)("ID")
+                If dtDriver.Select("NAME='" & r("DRIVER").ToString().Replace("'", "''") & "' AND TRUCK_NO='" & r("TRUCK_NO").ToString().Replace("'", "''") & "'").Length > 0 Then
+                    groupID = dtDriver.Select("NAME='" & r("DRIVER").ToString().Replace("'", "''") & "' AND TRUCK_NO='" & r("TRUCK_NO").ToString().Replace("'", "''") & "'")(0)("ID")
                 End If
                 BizHelper.InOutBaodao("", groupID, r("TRANS_ID").ToString())
 
