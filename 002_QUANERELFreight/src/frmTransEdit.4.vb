@@ -264,8 +264,8 @@ Partial Public Class frmTransEdit
                 Dim dt As DataTable = getGroupDriver()
                 ' This reads the app user of the current driver and truck before they are
                 ' overwritten below. InOutBaodao compares it with the new user.
-                If dt.Select("NAME='" & row("DRIVER").ToString & "' AND TRUCK_NO='" & row("TRUCK_NO").ToString & "'").Length > 0 Then
-                    appUserId = dt.Select("NAME='" & row("DRIVER").ToString & "' AND TRUCK_NO='" & row("TRUCK_NO").ToString & "'")(0)("ID")
+                If dt.Select("NAME='" & row("DRIVER").ToString.Replace("'", "''") & "' AND TRUCK_NO='" & row("TRUCK_NO").ToString.Replace("'", "''") & "'").Length > 0 Then
+                    appUserId = dt.Select("NAME='" & row("DRIVER").ToString.Replace("'", "''") & "' AND TRUCK_NO='" & row("TRUCK_NO").ToString.Replace("'", "''") & "'")(0)("ID")
                 End If
                 row("DRIVER") = form.selDriverName
                 row("TRUCK_NO") = form.selTruckNo
