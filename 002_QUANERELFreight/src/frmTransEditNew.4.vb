@@ -30,8 +30,8 @@ Partial Public Class frmTransEditNew
             Dim dtCurWaixie As DataTable
             If f.selDriverType = QUANEREL.Common.selDriverType.自营车队 Then
                 dtCurWaixie = getGroupDriver()
-                If dtCurWaixie.Select("NAME='" & r("DRIVER").ToString & "' AND TRUCK_NO='" & r("TRUCK_NO").ToString & "'").Length > 0 Then
-                    strAppUserIdOfdirver = dtCurWaixie.Select("NAME='" & r("DRIVER").ToString & "' AND TRUCK_NO='" & r("TRUCK_NO").ToString & "'")(0)("ID")
+                If dtCurWaixie.Select("NAME='" & r("DRIVER").ToString.Replace("'", "''") & "' AND TRUCK_NO='" & r("TRUCK_NO").ToString.Replace("'", "''") & "'").Length > 0 Then
+                    strAppUserIdOfdirver = dtCurWaixie.Select("NAME='" & r("DRIVER").ToString.Replace("'", "''") & "' AND TRUCK_NO='" & r("TRUCK_NO").ToString.Replace("'", "''") & "'")(0)("ID")
                 End If
                 r("DRIVER") = f.selDriverName
                 r("TRUCK_NO") = f.selTruckNo
@@ -104,8 +104,8 @@ Partial Public Class frmTransEditNew
         If r("APP_WAIXIE_ID").ToString = "" AndAlso r("GROUP_NAME").ToString <> groupName Then
             '将未发送的信息发给外协
             Dim dt As DataTable = BizHelper.GetWaixieList(MyGroupID)
-            If dt.Select("GROUP_NAME='" & r("GROUP_NAME").ToString & "'").Length > 0 Then
-                Dim dr As DataRow = dt.Select("GROUP_NAME='" & r("GROUP_NAME").ToString & "'")(0)
+            If dt.Select("GROUP_NAME='" & r("GROUP_NAME").ToString.Replace("'", "''") & "'").Length > 0 Then
+                Dim dr As DataRow = dt.Select("GROUP_NAME='" & r("GROUP_NAME").ToString.Replace("'", "''") & "'")(0)
                 r("APP_WAIXIE_ID") = dr("WAIXIE_ID")
                 UIProxy.ExeSql("UPDATE IFM_JOB_TRANS SET  APP_WAIXIE_ID=" & r("APP_WAIXIE_ID").ToString & " where trans_id =" & r("TRANS_ID").ToString)
                 r.AcceptChanges()
@@ -131,8 +131,8 @@ Partial Public Class frmTransEditNew
         ElseIf r("APP_USER_ID").ToString = "" AndAlso r("GROUP_NAME").ToString = groupName Then
             '把未发送的推送微信
             Dim dtCurWaixie As DataTable = getGroupDriver()
-            If dtCurWaixie.Select("NAME='" & r("DRIVER").ToString & "' AND TRUCK_NO='" & r("TRUCK_NO").ToString & "'").Length > 0 Then
-                r("APP_USER_ID") = dtCurWaixie.Select("NAME='" & r("DRIVER").ToString & "' AND TRUCK_NO='" & r("TRUCK_NO").ToString & "'")(0)("ID")
+            If dtCurWaixie.Select("NAME='" & r("DRIVER").ToString.Replace("'", "''") & "' AND TRUCK_NO='" & r("TRUCK_NO").ToString.Replace("'", "''") & "'").Length > 0 Then
+                r("APP_USER_ID") = dtCurWaixie.Select("NAME='" & r("DRIVER").ToString.Replace("'", "''") & "' AND TRUCK_NO='" & r("TRUCK_NO").ToString.Replace("'", "''") & "'")(0)("ID")
                 r("B_APP") = 1
                 r("B_WAIXIE") = DBNull.Value
 
