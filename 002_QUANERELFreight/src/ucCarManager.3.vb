@@ -175,11 +175,11 @@ Partial Public Class ucCarManager
 
         If e.Node.Level = 0 Then
             Dim customer As String = e.Node.Text.Trim
-            dv.RowFilter = "CUSTOMER='" & customer & "'"
+            dv.RowFilter = "CUSTOMER='" & customer.Replace("'", "''") & "'"
         Else
             Dim brand As String = e.Node.Text.Trim
             Dim customer As String = e.Node.Parent.Text
-            dv.RowFilter = "BRAND='" & brand & "' and CUSTOMER = '" & customer & "'"
+            dv.RowFilter = "BRAND='" & brand.Replace("'", "''") & "' and CUSTOMER = '" & customer.Replace("'", "''") & "'"
         End If
 
     End Sub
@@ -370,6 +370,8 @@ Partial Public Class ucCarManager
             Dim sr As Stream = response.GetResponseStream()
             Dim reader As StreamReader = New StreamReader(sr)
             Dim returnStr As String = reader.ReadToEnd()
+            reader.Close()
+            response.Close()
             Return returnStr
         Else
             Dim gmName As String = GetGmConfig(GmConfig.TMS_OPERATE)
@@ -381,6 +383,8 @@ Partial Public Class ucCarManager
             Dim sr As Stream = response.GetResponseStream()
             Dim reader As StreamReader = New StreamReader(sr)
             Dim returnStr As String = reader.ReadToEnd()
+            reader.Close()
+            response.Close()
             Return returnStr
         End If
     End Function
