@@ -118,7 +118,11 @@ Partial Public Class ucContractDetailAp
         End If
 
         '先保存数据
-        If UIProxy.UpdateDataSet(ds) AndAlso UIProxy.UpdateDataSet(dsAtt) Then
+        Dim bOK As Boolean = UIProxy.UpdateDataSet(ds)
+        If bOK Then ds.AcceptChanges()
+        bOK = bOK AndAlso UIProxy.UpdateDataSet(dsAtt)
+        If bOK Then dsAtt.AcceptChanges()
+        If bOK Then
             '给合同重新赋值品牌
             Dim sql As String = "SELECT replace(WM_CONCAT(DISTINCT BRAND),',','/') BRAND FROM S_CONTRACT_RULE WHERE CONTRACT_ID = @p0"
             Dim strBrand As String = UIProxy.GetDataSetBySql(sql, Me.ID).Tables(0).Rows(0)(0).ToString
@@ -156,6 +160,7 @@ Partial Public Class ucContractDetailAp
             End Select
         End If
 
+        Dim importError As Boolean = False
         For Each rowSource As DataRow In dt.Rows
             Dim rowTarget As DataRow = ds.Tables("S_CONTRACT_RULE").NewRow
             rowTarget("CONTRACT_ID") = Me.ID
@@ -165,12 +170,17 @@ Partial Public Class ucContractDetailAp
                     ' Excel headers are matched to the grid column captions.
                     If rowSource.Table.Columns.Contains(col.Caption) Then rowTarget(col.FieldName) = rowSource(col.Caption)
                 Catch ex As Exception
+                    importError = True
                 End Try
             Next
             ds.Tables("S_CONTRACT_RULE").Rows.Add(rowTarget)
         Next
 
-        ShowNormalMsg("导入完成")
+        If importError Then
+            ShowAlertMsg("部分数据无法导入，请检查模板数据")
+        Else
+            ShowNormalMsg("导入完成")
+        End If
         Me.gvRule.BestFitColumns()
     End Sub
 
@@ -190,9 +200,12 @@ Partial Public Class ucContractDetailAp
         If ds.HasChanges Then ShowAlertMsg("数据有改动，请先保存") : Exit Sub
         If ds.Tables("S_CONTRACT").Rows(0).Item("STATUS").ToString = "未审核" Then
             ds.Tables("S_CONTRACT").Rows(0).Item("STATUS") = "已审核"
-            UIProxy.UpdateDataSet(ds)
-            ds.AcceptChanges()
-            ShowNormalMsg("已审核并保存")
+            If UIProxy.UpdateDataSet(ds) Then
+                ds.AcceptChanges()
+                ShowNormalMsg("已审核并保存")
+            Else
+                ds.RejectChanges()
+            End If
             refreshControlStatus()
         End If
     End Sub
@@ -201,9 +214,12 @@ Partial Public Class ucContractDetailAp
         If ds.HasChanges Then ShowAlertMsg("数据有改动，请先保存") : Exit Sub
         If ds.Tables("S_CONTRACT").Rows(0).Item("STATUS").ToString = "已审核" Then
             ds.Tables("S_CONTRACT").Rows(0).Item("STATUS") = "未审核"
-            UIProxy.UpdateDataSet(ds)
-            ds.AcceptChanges()
-            ShowNormalMsg("已取消审核")
+            If UIProxy.UpdateDataSet(ds) Then
+                ds.AcceptChanges()
+                ShowNormalMsg("已取消审核")
+            Else
+                ds.RejectChanges()
+            End If
             refreshControlStatus()
         End If
     End Sub
@@ -252,18 +268,21 @@ Partial Public Class ucContractDetailAp
 
     Private Sub CButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles edt1.Click
         For Each dr As DataRow In ds.Tables("S_CONTRACT_RULE").Rows
+            If dr.RowState = DataRowState.Deleted Then Continue For
             If dr("B_SEL").ToString = "1" Then dr("POL_LEVEL") = "完全匹配"
         Next
     End Sub
 
     Private Sub CButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles edt5.Click
         For Each dr As DataRow In ds.Tables("S_CONTRACT_RULE").Rows
+            If dr.RowState = DataRowState.Deleted Then Continue For
             If dr("B_SEL").ToString = "1" Then dr("DEL_LEVEL") = "完全匹配"
         Next
     End Sub
 
     Private Sub CButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles edt2.Click
         For Each dr As DataRow In ds.Tables("S_CONTRACT_RULE").Rows
+            If dr.RowState = DataRowState.Deleted Then Continue For
             If dr("B_SEL").ToString = "1" Then
                 Dim g As geo = BizHelper.getGeoResult(dr("POL").ToString, Me)
                 dr("POL_LEVEL") = g.level
@@ -277,6 +296,7 @@ Partial Public Class ucContractDetailAp
 
     Private Sub CButton7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles edt6.Click
         For Each dr As DataRow In ds.Tables("S_CONTRACT_RULE").Rows
+            If dr.RowState = DataRowState.Deleted Then Continue For
             If dr("B_SEL").ToString = "1" Then
                 Dim g As geo = BizHelper.getGeoResult(dr("DEL").ToString, Me)
                 dr("DEL_LEVEL") = g.level
