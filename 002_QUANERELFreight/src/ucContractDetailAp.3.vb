@@ -72,13 +72,13 @@ Partial Public Class ucContractDetailAp
 
     Private Sub CButton8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles edt3.Click
         For Each dr As DataRow In ds.Tables("S_CONTRACT_RULE").Rows
-            If dr("B_SEL").ToString() = "1" Then dr("POL_LEVEL") = "手工匹配"
+            If dr.RowState <> DataRowState.Deleted AndAlso dr("B_SEL").ToString() = "1" Then dr("POL_LEVEL") = "手工匹配"
         Next
     End Sub
 
     Private Sub CButton10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles edt4.Click
         For Each dr As DataRow In ds.Tables("S_CONTRACT_RULE").Rows
-            If dr("B_SEL").ToString() = "1" Then
+            If dr.RowState <> DataRowState.Deleted AndAlso dr("B_SEL").ToString() = "1" Then
                 dr("POL_LEVEL") = ""
                 dr("POL_PROVINCE") = ""
                 dr("POL_CITY") = ""
@@ -89,13 +89,13 @@ Partial Public Class ucContractDetailAp
 
     Private Sub CButton12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CButton12.Click
         For Each dr As DataRow In ds.Tables("S_CONTRACT_RULE").Rows
-            If dr("B_SEL").ToString() = "1" Then dr("DEL_LEVEL") = "手工匹配"
+            If dr.RowState <> DataRowState.Deleted AndAlso dr("B_SEL").ToString() = "1" Then dr("DEL_LEVEL") = "手工匹配"
         Next
     End Sub
 
     Private Sub CButton11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles edt7.Click
         For Each dr As DataRow In ds.Tables("S_CONTRACT_RULE").Rows
-            If dr("B_SEL").ToString() = "1" Then
+            If dr.RowState <> DataRowState.Deleted AndAlso dr("B_SEL").ToString() = "1" Then
                 dr("DEL_LEVEL") = ""
                 dr("DEL_PROVINCE") = ""
                 dr("DEL_CITY") = ""
@@ -120,8 +120,8 @@ Partial Public Class ucContractDetailAp
             Dim attName As String = System.IO.Path.GetFileName(fname)
             Dim attID As String = UIProxy.GetPKID()
             ' "a.b.pdf" is stored as NAME "a.b" and POSTFIX "pdf"; the server file is the key plus the extension.
-            Dim shortAttName As String = attName.Substring(0, attName.LastIndexOf("."))
-            Dim postFix As String = attName.Substring(attName.LastIndexOf(".") + 1)
+            Dim shortAttName As String = System.IO.Path.GetFileNameWithoutExtension(attName)
+            Dim postFix As String = System.IO.Path.GetExtension(attName).TrimStart("."c)
             If Not (UIProxy.UploadFile(fname, "\Attachment\" & attID & "." & postFix) AndAlso
                     UIProxy.ExeSql("insert into IFM_TRUCK_DRIVER_ATTACHMENT (ATTACHMENT_ID,ITEM_ID,NAME,POSTFIX) values(@p0,@p1,@p2,@p3)",
                                    attID, ID, shortAttName, postFix)) Then re = False
@@ -138,6 +138,7 @@ Partial Public Class ucContractDetailAp
         Dim dr As DataRow = GetSelectDataRow(CType(CGridControl1, DevExpress.XtraGrid.GridControl))
         If dr Is Nothing Then Return
         Dim attID As String = dr("ATTACHMENT_ID").ToString()
+        Dim oldPostFix As String = dr("POSTFIX").ToString()
         Dim dlg As New OpenFileDialog
         If dlg.ShowDialog() <> DialogResult.OK Then Return
         Dim attName As String = System.IO.Path.GetFileName(dlg.FileName)
@@ -145,6 +146,7 @@ Partial Public Class ucContractDetailAp
         ' The replacement keeps the ATTACHMENT_ID; only the stored extension changes.
         If UIProxy.UploadFile(dlg.FileName, "\Attachment\" & attID & "." & postFix) AndAlso
            UIProxy.ExeSql("update IFM_TRUCK_DRIVER_ATTACHMENT set postfix=@p0 where attachment_id=@p1", postFix, attID) Then
+            If Not String.Equals(oldPostFix, postFix, StringComparison.OrdinalIgnoreCase) Then UIProxy.DeleteServerFile("\Attachment\" & attID & "." & oldPostFix)
             ' Drop the cached local copy, which a failed download on double-click would otherwise open.
             Dim tempFile As String = Application.StartupPath & "\Temp\" & attID & "." & postFix
             If IO.File.Exists(tempFile) Then IO.File.Delete(tempFile)
@@ -203,6 +205,7 @@ Partial Public Class ucContractDetailAp
                     Return
             End Select
         End If
+        Dim importError As Boolean = False
         For Each drExcel As DataRow In dt.Rows
             Dim dr As DataRow = ds.Tables("S_CONTRACT_RULE").NewRow()
             dr("CONTRACT_ID") = Me.ID
@@ -212,11 +215,16 @@ Partial Public Class ucContractDetailAp
                     ' Excel headers are matched to the captions, which RefreshName takes from NAME1..5.
                     If drExcel.Table.Columns.Contains(col.Caption) Then dr(col.FieldName) = drExcel(col.Caption)
                 Catch ex As Exception
+                    importError = True
                 End Try
             Next
             ds.Tables("S_CONTRACT_RULE").Rows.Add(dr)
         Next
-        ShowNormalMsg("导入完成")
+        If importError Then
+            ShowAlertMsg("部分数据无法导入，请检查模板数据")
+        Else
+            ShowNormalMsg("导入完成")
+        End If
         gvNew.BestFitColumns()
     End Sub
 
