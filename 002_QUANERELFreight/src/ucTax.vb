@@ -37,7 +37,12 @@ Public Class ucTax
     End Sub
 
     Private Sub LoadData()
-        ds = CommonHelper.getGridData(grdList.SQL, GetSlimit(), "ACC_TAX_INVOICE")
+        Try
+            ds = CommonHelper.getGridData(grdList.SQL, GetSlimit(), "ACC_TAX_INVOICE")
+        Catch
+            Me.BeginInvoke(New MethodInvoker(Sub() CSearchButton1.Enabled = True))
+            Throw
+        End Try
     End Sub
 
     Private Sub BindData()
