@@ -171,7 +171,7 @@ Public Class RevenueTests
 
     ''' <summary>Legs added in frmFenTrans on two carriers (written on the legs' trips) list them; in 车辆收入表(指令)
     ''' 生成下游结算发票 refuses the two legs together and saves one leg's invoice with its carrier as 结算单位, as 查看分段's
-    ''' 下游结算 does for its segments.</summary>
+    ''' 下游结算 does for its segments; 录入运费收入 writes the rate on those cars, not yet dispatched.</summary>
     <Fact>
     Public Sub LegCarriersReachTheListAndTheCarrierInvoice()
         Dim car = UIProxy.GetPKID(), pol = "上海RV" & car, leg = "南京RV" & car, fenPol = "分段RV" & car, cars = {UIProxy.GetPKID(), UIProxy.GetPKID()}
@@ -253,6 +253,17 @@ Public Class RevenueTests
                     ui.Done()
                 End Using
                 Assert.StartsWith("承运人不相同", messages(0))
+                ' 录入运费收入 on the cars, not yet dispatched
+                Ui.View(ar, "grdTrans").SelectAll()
+                Using ui As New Ui
+                    ui.On("frmValue", Sub(f)
+                                          DirectCast(Ui.Ctl(f, "edtValue"), BaseEdit).EditValue = "520"
+                                          Ui.Click(f, "CConfirmButton1")
+                                      End Sub)
+                    Ui.Click(ar, "btnEdtAr")
+                    ui.Done()
+                    Assert.StartsWith("已写入2条记录", ui.Messages.Single())
+                End Using
                 Assert.Equal({"RVX", "X运输公司RV", "X运输公司RV", 2L}, TestHost.Db("SELECT CUSTOMER_CODE, CUSTOMER_NAME, TITLE, COUNT(*) AS N FROM ACC_AP_INVOICE I, IFM_PRE_LIST L WHERE I.AP_INVOICE_ID = L.AP_ID AND L.PARENT_ID IN (@p0, @p1) GROUP BY CUSTOMER_CODE, CUSTOMER_NAME, TITLE", cars(0), cars(1)).Single().ItemArray)
             Finally
                 UIProxy.ExeSql("UPDATE GM_CONFIG SET CONFIG_VALUE = 'OFF' WHERE CONFIG_TYPE = 'FEN_ORDER'")
