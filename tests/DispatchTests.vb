@@ -123,7 +123,7 @@ Public Class DispatchTests
         Assert.StartsWith(JobNo & Today.ToString("yyyyMMdd"), no)
     End Sub
 
-    ''' <summary>Item 2: a sheet of 空指令 (frmTransEdit) and one of 短驳单指令 (frmZi → frmTransEditNew), on the same day
+    ''' <summary>Item 2: a sheet of 空指令 (frmTransEdit) and one of 短驳单指令 (frmZi → frmTransEditNew, a listed driver picked), on the same day
     ''' and neither with a listed truck, get numbers of one format: they differ.</summary>
     <Fact>
     Public Sub SheetsOfOneDayGetDifferentNumbers()
@@ -142,6 +142,8 @@ Public Class DispatchTests
                                                     TransEditTests.SetEdit(f, "edtCustomer", Customer)
                                                     TransEditTests.SetEdit(f, "edtNum", "1")
                                                     TransEditTests.Click(f, "btnAddCar")
+                                                    ' the listed driver, not bound to the app, then another truck
+                                                    TransEditTests.SetEdit(f, "edtSelDriver", "-3600")
                                                     TransEditTests.SetEdit(f, "edtTruck", other)
                                                     TransEditTests.SetEdit(f, "edtGroupName", Carrier)
                                                     TransEditTests.SetEdit(f, "edtMuti", "1")
