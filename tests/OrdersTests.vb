@@ -120,8 +120,8 @@ Public Class OrdersTests
         End Try
     End Sub
 
-    ''' <summary>配板指令: 删除整个配板 of a plan of two 散车 orders and a row without VIN deletes only that row; both orders
-    ''' stay, unlinked from the trip, and the trip is gone.</summary>
+    ''' <summary>配板指令: 移除 with no row selected removes nothing; 删除整个配板 of a plan of two 散车 orders and a row without
+    ''' VIN deletes only that row; both orders stay, unlinked from the trip, and the trip is gone.</summary>
     <Fact>
     Public Sub DeletingALoadPlanKeepsItsOrdersUnlinked()
         Dim trip = UIProxy.GetPKID(), cars = {UIProxy.GetPKID(), UIProxy.GetPKID(), UIProxy.GetPKID()}
@@ -137,6 +137,10 @@ Public Class OrdersTests
                 list.FocusedRowHandle = Enumerable.Range(0, list.RowCount).First(Function(i) list.GetDataRow(i)("TRANS_ID").ToString() = trip)
                 Ui.Raise(Ui.Ctl(uc, "grdList"), "OnDoubleClick")
                 Dim plan = Application.OpenForms.OfType(Of frmPeiban)().Single()
+                Assert.Equal(3, Ui.View(plan, "grdList").RowCount)
+                ' 移除 with no row selected removes nothing
+                Ui.View(plan, "grdList").ClearSelection()
+                Ui.Click(plan, "CButton3")
                 Assert.Equal(3, Ui.View(plan, "grdList").RowCount)
                 ui.On("MessageBoxForm", Sub(m) m.DialogResult = DialogResult.Yes)
                 Ui.Click(plan, "CButton4")
