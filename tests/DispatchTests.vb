@@ -6,7 +6,7 @@ Imports TMS.GUI.LogixConnector
 Imports Xunit
 
 ''' <summary>
-''' Dispatch (issue 23), from the program's start: the sheet (frmTransEdit) and the load plans (frmTransEditNew) opened
+''' Dispatch, from the program's start: the sheet (frmTransEdit) and the load plans (frmTransEditNew) opened
 ''' through 快捷派单 (TmsHelper.quickNewTrans, the main window's button), 派车单台账 and 在途管理 from the menu; each result
 ''' is read back from the database or the screen.
 ''' </summary>
@@ -100,7 +100,7 @@ Public Class DispatchTests
     End Function
 #End Region
 
-    ''' <summary>Item 1: 选择承运人 → 其他外协车辆 puts a truck of the driver list on a new sheet (空指令); it saves with the
+    ''' <summary>选择承运人 → 其他外协车辆 puts a truck of the driver list on a new sheet (空指令); it saves with the
     ''' number made from the driver's JOB_NO.</summary>
     <Fact>
     Public Sub ASheetWithATruckOfTheDriverListSaves()
@@ -123,7 +123,7 @@ Public Class DispatchTests
         Assert.StartsWith(JobNo & Today.ToString("yyyyMMdd"), no)
     End Sub
 
-    ''' <summary>Item 2: a sheet of 空指令 (frmTransEdit) and one of 短驳单指令 (frmZi → frmTransEditNew, a listed driver picked), on the same day
+    ''' <summary>A sheet of 空指令 (frmTransEdit) and one of 短驳单指令 (frmZi → frmTransEditNew, a listed driver picked), on the same day
     ''' and neither with a listed truck, get numbers of one format: they differ.</summary>
     <Fact>
     Public Sub SheetsOfOneDayGetDifferentNumbers()
@@ -159,7 +159,7 @@ Public Class DispatchTests
         Assert.NotEqual(noEdit, noZi)
     End Sub
 
-    ''' <summary>Item 3 (and the 短驳批量 save of item 1): 短驳批量 makes two plans for the listed truck, which save with
+    ''' <summary>短驳批量 makes two plans for the listed truck, which save with
     ''' the driver's JOB_NO; 合并 then 保存 keeps one trip with both cars; 整板转运 then 保存 adds its onward trip.</summary>
     <Fact>
     Public Sub MergedPlansAndAWholeLoadTransferSave()
@@ -205,7 +205,7 @@ Public Class DispatchTests
         Assert.Equal(2, TestHost.Db("SELECT CAR_ID FROM IFM_PRE_LIST WHERE TRANS_ID = @p0 AND POL = '南京'", onward(0)("TRANS_ID")).Length)
     End Sub
 
-    ''' <summary>Item 5: a double click on a sheet of 派车单台账 opens it; 下一张 shows the next listed sheet.</summary>
+    ''' <summary>A double click on a sheet of 派车单台账 opens it; 下一张 shows the next listed sheet.</summary>
     <Fact>
     Public Sub ADoubleClickedSheetOpensAndNextShowsTheNextListed()
         For i As Integer = 1 To 2
@@ -227,7 +227,7 @@ Public Class DispatchTests
         f.Hide()
     End Sub
 
-    ''' <summary>Item 6: a carrier node of 在途管理 lists the cars on that carrier's sheets; the grid shows each column once,
+    ''' <summary>A carrier node of 在途管理 lists the cars on that carrier's sheets; the grid shows each column once,
     ''' with captions, and 实际装车日期.</summary>
     <Fact>
     Public Sub ACarrierNodeOfCarsOnTheWayListsItsCars()
@@ -250,7 +250,7 @@ Public Class DispatchTests
         Assert.Contains(shown, Function(c) c.FieldName = "ACT_LOAD_DATE")
     End Sub
 
-    ''' <summary>Item 7: 从里程表刷新线路里程 fills a cleared leg's km from S_METERS.</summary>
+    ''' <summary>从里程表刷新线路里程 fills a cleared leg's km from S_METERS.</summary>
     <Fact>
     Public Sub RefreshingFromTheMileageTableFillsAClearedLeg()
         UIProxy.ExeSql("DELETE FROM S_METERS WHERE INTER_ID = -3600")
@@ -264,7 +264,7 @@ Public Class DispatchTests
         Assert.Equal("321", TestHost.Db("SELECT METERS FROM IFM_TRANS_LINE WHERE TRANS_ID = @p0", id).Single()(0).ToString())
     End Sub
 
-    ''' <summary>Item 8: 自动录入前段空放 adds the empty leg from where the truck's previous trip ended (its TRANS_DATE
+    ''' <summary>自动录入前段空放 adds the empty leg from where the truck's previous trip ended (its TRANS_DATE
     ''' goes to the database as the users' culture prints it).</summary>
     <Fact>
     Public Sub AutoEmptyLegComesFromTheTrucksPreviousTrip()

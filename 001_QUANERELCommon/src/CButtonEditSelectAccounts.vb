@@ -70,7 +70,7 @@ Public Class CButtonEditSelectAccounts
 
     End Sub
 
-    Private Sub Me_EditValueChanging(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.EditValueChanged
+    Private Sub Me_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.EditValueChanged
         '获取该客户的中文名
         If Me.IsDesignMode Then Exit Sub
         Dim strName As String
