@@ -1,6 +1,6 @@
 -- QUANEREL database schema for MariaDB 10.11, sql_mode=ORACLE,EMPTY_STRING_IS_NULL,
 -- lower_case_table_names=1, utf8mb4. Loaded once by db/start.sh into a new database.
--- Tables and columns are those the code of 001_QUANERELCommon and 002_QUANERELFreight reads and
+-- Tables and columns are those the code of QUANEREL.Common and QUANEREL.Freight reads and
 -- writes. Key columns the code fills from UIProxy.GetPKID are primary keys; tables without such a
 -- key get INTER_ID filled from the sequence PK_ID when an insert leaves it out.
 -- Whole numbers are NUMBER(n) (DECIMAL), amounts/rates/meters DOUBLE, dates DATE (= DATETIME in
