@@ -243,7 +243,7 @@ Public Class ucGridSetting
             Dim result As String
             Using myHttpWebResponse As Net.HttpWebResponse = CType(myHttpWebRequest.GetResponse(), Net.HttpWebResponse)
                 Using reader As New IO.StreamReader(myHttpWebResponse.GetResponseStream)
-                    result = CStr(reader.ReadToEnd())
+                    result = reader.ReadToEnd()
                 End Using
             End Using
             Dim dznRes As Dictionary(Of String, Object) = Json.DeserializeObject(result)

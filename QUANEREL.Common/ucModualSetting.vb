@@ -53,18 +53,18 @@ Public Class ucModualSetting
                 ' A deleted row throws on its current values, so the keys are read from the
                 ' original version. Menu privilege ids are "80" plus PRIVILEGE_ID, and review ids
                 ' add "01": "12" gives 8012 and 801201.
-                sqls.Add("delete s_privilege where privilege_id = '80" & SqlText(CStr(dr("PRIVILEGE_ID", DataRowVersion.Original).ToString)) & "'")
-                sqls.Add("delete s_privilege where privilege_id = '80" & SqlText(CStr(dr("PRIVILEGE_ID", DataRowVersion.Original).ToString)) & "01'")
-                sqls.Add("delete GRID_BIZ_TYPE where INTER_ID = '" & SqlText(CStr(dr("MODUAL_ID", DataRowVersion.Original).ToString)) & "'")
+                sqls.Add("delete s_privilege where privilege_id = '80" & SqlText(dr("PRIVILEGE_ID", DataRowVersion.Original).ToString) & "'")
+                sqls.Add("delete s_privilege where privilege_id = '80" & SqlText(dr("PRIVILEGE_ID", DataRowVersion.Original).ToString) & "01'")
+                sqls.Add("delete GRID_BIZ_TYPE where INTER_ID = '" & SqlText(dr("MODUAL_ID", DataRowVersion.Original).ToString) & "'")
             ElseIf dr.RowState = DataRowState.Added Then
-                str = {"insert into s_privilege values('80", SqlText(CStr(dr("PRIVILEGE_ID").ToString)), "','", SqlText(CStr(dr("MODUAL_NAME").ToString)), "','", SqlText(CStr(dr("PARENT_ID").ToString)), "','QUANEREL.Common','ucMyModual',null,null)"}
+                str = {"insert into s_privilege values('80", SqlText(dr("PRIVILEGE_ID").ToString), "','", SqlText(dr("MODUAL_NAME").ToString), "','", SqlText(dr("PARENT_ID").ToString), "','QUANEREL.Common','ucMyModual',null,null)"}
                 sqls.Add(String.Concat(str))
                 ' The review privilege takes the menu privilege as its parent, so both ids must be
                 ' built from the same PRIVILEGE_ID.
-                str = {"insert into s_privilege values('80", SqlText(CStr(dr("PRIVILEGE_ID").ToString)), "01','", SqlText(CStr(dr("MODUAL_NAME").ToString)), "-审核','80", SqlText(CStr(dr("PRIVILEGE_ID").ToString)), "',null,null,null,null)"}
+                str = {"insert into s_privilege values('80", SqlText(dr("PRIVILEGE_ID").ToString), "01','", SqlText(dr("MODUAL_NAME").ToString), "-审核','80", SqlText(dr("PRIVILEGE_ID").ToString), "',null,null,null,null)"}
                 sqls.Add(String.Concat(str))
                 '字段
-                str = {"insert into GRID_BIZ_TYPE values(", SqlText(dr("MODUAL_ID").ToString), ",'", SqlText(CStr(dr("MODUAL_NAME").ToString)), "',null,null,null,null,null,null,null)"}
+                str = {"insert into GRID_BIZ_TYPE values(", SqlText(dr("MODUAL_ID").ToString), ",'", SqlText(dr("MODUAL_NAME").ToString), "',null,null,null,null,null,null,null)"}
                 sqls.Add(String.Concat(str))
             End If
         Next

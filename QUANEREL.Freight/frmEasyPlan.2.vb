@@ -123,23 +123,21 @@ Partial Public Class frmEasyPlan
             req.ContentLength = 0
             Dim hwrs As HttpWebResponse = CType(req.GetResponse(), HttpWebResponse)
             Dim strm As Stream = Nothing
-            ' This local ds hides the form's DataSet, which is why the loop below writes through
-            ' Me.ds.
-            Dim ds As Dictionary(Of String, Object) = Nothing
+            Dim reply As Dictionary(Of String, Object) = Nothing
             Try
                 strm = hwrs.GetResponseStream()
                 Dim read As StreamReader = New StreamReader(strm)
                 Dim hstring As String = read.ReadToEnd()
                 Dim json As New Web.Script.Serialization.JavaScriptSerializer
-                ds = json.DeserializeObject(hstring)
+                reply = json.DeserializeObject(hstring)
             Finally
                 If strm IsNot Nothing Then strm.Close()
                 hwrs.Close()
             End Try
 
             ' Any code other than "1" leaves the rows without a position.
-            If ds("code").ToString.ToUpper = "1" Then
-                Dim data = CType(ds("data"), Object())
+            If reply("code").ToString.ToUpper = "1" Then
+                Dim data = CType(reply("data"), Object())
                 If data.Length < 1 Then Exit Try
 
                 For Each d In data
@@ -161,8 +159,7 @@ Partial Public Class frmEasyPlan
         Catch ex As Exception
 
         End Try
-        ' The local dictionary named ds is scoped to the first Try, so ds here is the form's truck
-        ' table. A separate Try means a failed GPS call still lets today's plans be appended.
+        ' A separate Try means a failed GPS call still lets today's plans be appended.
         Try
             ' Today is taken from the database clock (sysdate), not the client's, and the date is
             ' compared as yyyy-MM-dd text.

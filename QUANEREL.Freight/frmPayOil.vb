@@ -226,7 +226,6 @@ Public Class frmPayOil
         Request.ContentLength = b1.Length
         Using reqstream = Request.GetRequestStream()
             reqstream.Write(b1, 0, b1.Length)
-            reqstream.Close()
         End Using
 
         Dim html As String

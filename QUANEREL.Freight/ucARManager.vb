@@ -49,7 +49,7 @@ Public Class ucARManager
 
     Private Sub RefreshData()
 
-        Dim lastVinId As Integer
+        Dim lastDataSourceIndex As Integer
         Dim lastTopRow As Integer
 
         Dim iSlimit As String = GetSlimit()
@@ -57,7 +57,7 @@ Public Class ucARManager
             ShowAlertMsg("请至少选择一项查询条件")
             Exit Sub
         End If
-        lastVinId = Me.grvTrans.GetFocusedDataSourceRowIndex
+        lastDataSourceIndex = Me.grvTrans.GetFocusedDataSourceRowIndex
         lastTopRow = Me.grvTrans.TopRowIndex
         ds = CommonHelper.getGridData(grdTrans.SQL, iSlimit, "IFM_PRE_LIST")
         If ds.Tables(0).Rows.Count = 0 Then
@@ -79,7 +79,7 @@ Public Class ucARManager
         grdTrans.DataSource = ds.Tables(0)
         Me.grvTrans.ExpandAllGroups()
 
-        grvTrans.FocusedRowHandle = grvTrans.GetRowHandle(lastVinId)
+        grvTrans.FocusedRowHandle = grvTrans.GetRowHandle(lastDataSourceIndex)
         grvTrans.TopRowIndex = lastTopRow
     End Sub
 

@@ -126,8 +126,7 @@ Public Class ucPreOrder2
         End If
         Try
             Dim d As DateTime = Convert.ToDateTime(value)
-            Dim dayOnly As Object = New Date(d.Year, d.Month, d.Day)
-            Return dayOnly.ToString()
+            Return New Date(d.Year, d.Month, d.Day).ToString()
         Catch ex As Exception
             Return value.ToString()
         End Try
