@@ -55,17 +55,17 @@ Public Class CButtonEditSelectAccounts
     Protected Sub Me_ButtonClick(ByVal sender As Object, ByVal e As ButtonPressedEventArgs) Handles MyBase.ButtonClick
         If Me.IsDesignMode Then Exit Sub
         Using f As New frmSelectAccounts
-        f.Limit = LimitStr
-        If f.ShowDialog = System.Windows.Forms.DialogResult.Yes Then
-            MyBase.Text = f.AccountsCode
-            '赋值到相关联的控件
-            For Each c As Control In Me.Parent.Controls
-                If c.Name = MapControlName Then
-                    c.Text = f.AccountsCname
-                    Exit For
-                End If
-            Next
-        End If
+            f.Limit = LimitStr
+            If f.ShowDialog = System.Windows.Forms.DialogResult.Yes Then
+                MyBase.Text = f.AccountsCode
+                '赋值到相关联的控件
+                For Each c As Control In Me.Parent.Controls
+                    If c.Name = MapControlName Then
+                        c.Text = f.AccountsCname
+                        Exit For
+                    End If
+                Next
+            End If
         End Using
 
     End Sub

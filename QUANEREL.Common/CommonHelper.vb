@@ -204,12 +204,12 @@ Public Class CommonHelper
             sheetName = sheetTable.Rows(0)(0).ToString
         Else
             Using shelectForm As New frmExcelTable
-            shelectForm.ExcelTable = sheetTable
-            If shelectForm.ShowDialog = DialogResult.OK Then
-                sheetName = shelectForm.tbName
-            Else
-                Return Nothing
-            End If
+                shelectForm.ExcelTable = sheetTable
+                If shelectForm.ShowDialog = DialogResult.OK Then
+                    sheetName = shelectForm.tbName
+                Else
+                    Return Nothing
+                End If
             End Using
         End If
 

@@ -131,36 +131,36 @@ Public Class frmCarAttachment
         End Try
 
         Try
-        For Each fileInfo As FileInfo In Files
-            Dim pkid As String = UIProxy.GetPKID()
-            Dim fileName As String = Path.GetFileNameWithoutExtension(fileInfo.Name)
-            Dim postFix As String = fileInfo.Extension.TrimStart("."c)
-            ' The server file is named from the new key plus the extension, such as "<pkid>.pdf".
-            ' Open and delete rebuild this path from ATTACHMENT_ID and POSTFIX, so the naming must
-            ' stay in step with them.
-            If UIProxy.UploadFile(fileInfo.FullName, "\Attachment\" & pkid & "." & postFix) Then
-                ' This is set as soon as an upload succeeds, even if the insert afterwards fails.
-                hasNew = True
-                Dim biz As String = "CommonBiz"
-                Dim method As String = "ExeSql"
-                Dim paramValue() As Object = {"insert into ifm_car_attachment values('" & pkid.Replace("'", "''") & "','" & If(ItemId, "").Replace("'", "''") & "','" & _
-                                               fileName.Replace("'", "''") & "','" & postFix.Replace("'", "''") & "')"}
-                ' The local file moves to the backup folder only after both the upload and the
-                ' insert succeed. Otherwise it stays and is tried again on the next tick. A backup
-                ' with the same name is overwritten.
-                If UIProxy.ExecuteNonQuerySQL(biz, method, paramValue) Then fileInfo.CopyTo(Path.Combine(appBakDirectory, fileInfo.Name), True) : fileInfo.Delete()
-            End If
-        Next
+            For Each fileInfo As FileInfo In Files
+                Dim pkid As String = UIProxy.GetPKID()
+                Dim fileName As String = Path.GetFileNameWithoutExtension(fileInfo.Name)
+                Dim postFix As String = fileInfo.Extension.TrimStart("."c)
+                ' The server file is named from the new key plus the extension, such as "<pkid>.pdf".
+                ' Open and delete rebuild this path from ATTACHMENT_ID and POSTFIX, so the naming must
+                ' stay in step with them.
+                If UIProxy.UploadFile(fileInfo.FullName, "\Attachment\" & pkid & "." & postFix) Then
+                    ' This is set as soon as an upload succeeds, even if the insert afterwards fails.
+                    hasNew = True
+                    Dim biz As String = "CommonBiz"
+                    Dim method As String = "ExeSql"
+                    Dim paramValue() As Object = {"insert into ifm_car_attachment values('" & pkid.Replace("'", "''") & "','" & If(ItemId, "").Replace("'", "''") & "','" & _
+                                                   fileName.Replace("'", "''") & "','" & postFix.Replace("'", "''") & "')"}
+                    ' The local file moves to the backup folder only after both the upload and the
+                    ' insert succeed. Otherwise it stays and is tried again on the next tick. A backup
+                    ' with the same name is overwritten.
+                    If UIProxy.ExecuteNonQuerySQL(biz, method, paramValue) Then fileInfo.CopyTo(Path.Combine(appBakDirectory, fileInfo.Name), True) : fileInfo.Delete()
+                End If
+            Next
 
-        ' The grid is refreshed only when the folder held files, so an empty tick costs no query.
-        If Files.Length <> 0 Then
-            GetAttachment()
-        End If
+            ' The grid is refreshed only when the folder held files, so an empty tick costs no query.
+            If Files.Length <> 0 Then
+                GetAttachment()
+            End If
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
-        Timer1.Start()
+            Timer1.Start()
         End Try
     End Sub
 

@@ -105,41 +105,41 @@ Public Class frmMutiAttachment
                         Continue For
                     End If
                     Try
-                    Dim pkid As String = UIProxy.GetPKID
-                    ' "a.v2.pdf" gives "a.v2" and "pdf"; a name without a dot is kept whole with
-                    ' an empty format.
-                    Dim filename As String = If(Path.GetFileName(dr("FILENAME").ToString).LastIndexOf(".") >= 0, Path.GetFileName(dr("FILENAME").ToString).Substring(0, Path.GetFileName(dr("FILENAME").ToString).LastIndexOf(".")), Path.GetFileName(dr("FILENAME").ToString))
-                    Dim format As String = If(dr("FILENAME").ToString.LastIndexOf(".") >= 0, dr("FILENAME").ToString.Substring(dr("FILENAME").ToString.LastIndexOf(".") + 1), "")
-                    ' The server copy is named by the new key plus extension; the original name
-                    ' survives only in the inserted record.
-                    If UIProxy.UploadFile(dr("FULLPATH").ToString, "\Attachment\" & pkid & "." & format) Then
-                        Dim id As String = dr("CAR_ID").ToString
-                        If UIProxy.ExecuteNonQuerySQL("CommonBiz", "ExeSql", New Object() {"insert into ifm_car_attachment values('" & pkid.Replace("'", "''") & "','" & id.Replace("'", "''") & "','" & filename.Replace("'", "''") & "','" & format.Replace("'", "''") & "')"}) Then
-                            ' The count is re-read from the table rather than incremented, so it
-                            ' also includes attachments added elsewhere.
-                            dr("ATT_NUM") = UIProxy.GetSingleValBySQL("SELECT COUNT(*) FROM ifm_car_attachment WHERE ITEM_ID = '" & id.Replace("'", "''") & "'")
-                            dr.AcceptChanges()
+                        Dim pkid As String = UIProxy.GetPKID
+                        ' "a.v2.pdf" gives "a.v2" and "pdf"; a name without a dot is kept whole with
+                        ' an empty format.
+                        Dim filename As String = If(Path.GetFileName(dr("FILENAME").ToString).LastIndexOf(".") >= 0, Path.GetFileName(dr("FILENAME").ToString).Substring(0, Path.GetFileName(dr("FILENAME").ToString).LastIndexOf(".")), Path.GetFileName(dr("FILENAME").ToString))
+                        Dim format As String = If(dr("FILENAME").ToString.LastIndexOf(".") >= 0, dr("FILENAME").ToString.Substring(dr("FILENAME").ToString.LastIndexOf(".") + 1), "")
+                        ' The server copy is named by the new key plus extension; the original name
+                        ' survives only in the inserted record.
+                        If UIProxy.UploadFile(dr("FULLPATH").ToString, "\Attachment\" & pkid & "." & format) Then
+                            Dim id As String = dr("CAR_ID").ToString
+                            If UIProxy.ExecuteNonQuerySQL("CommonBiz", "ExeSql", New Object() {"insert into ifm_car_attachment values('" & pkid.Replace("'", "''") & "','" & id.Replace("'", "''") & "','" & filename.Replace("'", "''") & "','" & format.Replace("'", "''") & "')"}) Then
+                                ' The count is re-read from the table rather than incremented, so it
+                                ' also includes attachments added elsewhere.
+                                dr("ATT_NUM") = UIProxy.GetSingleValBySQL("SELECT COUNT(*) FROM ifm_car_attachment WHERE ITEM_ID = '" & id.Replace("'", "''") & "'")
+                                dr.AcceptChanges()
+                            End If
+
+                            ' 构建备份文件名
+                            '使用原始文件名（不带路径）
+                            Dim originalFileName As String = dr("FILENAME").ToString()
+
+                            ' The backup folder is flat, so a file whose name is already there gets the
+                            ' attachment id in front.
+                            Dim destPath As String = Path.Combine(backupDir, originalFileName)
+
+                            ' 检查文件是否已存在
+                            If File.Exists(destPath) Then
+                                destPath = Path.Combine(backupDir, pkid & "_" & originalFileName)
+                            End If
+
+                            ' 检查源文件是否存在
+                            If File.Exists(dr("FULLPATH").ToString) Then
+                                File.Move(dr("FULLPATH").ToString, destPath)
+                            End If
+
                         End If
-
-                        ' 构建备份文件名
-                        '使用原始文件名（不带路径）
-                        Dim originalFileName As String = dr("FILENAME").ToString()
-
-                        ' The backup folder is flat, so files with the same name from different
-                        ' subfolders land on the same target path.
-                        Dim destPath As String = Path.Combine(backupDir, originalFileName)
-
-                        ' 检查文件是否已存在
-                        If File.Exists(destPath) Then
-                            destPath = Path.Combine(backupDir, pkid & "_" & originalFileName)
-                        End If
-
-                        ' 检查源文件是否存在
-                        If File.Exists(dr("FULLPATH").ToString) Then
-                            File.Move(dr("FULLPATH").ToString, destPath)
-                        End If
-
-                    End If
                     Catch rowEx As Exception
                         errors &= dr("FILENAME").ToString & ": " & rowEx.Message & vbCrLf
                     End Try

@@ -198,32 +198,32 @@ Partial Public Class frmTransEditNew
             ' ds.AcceptChanges. An Added row has no original version; that lookup throws, the
             ' Catch absorbs it and oldID stays blank.
             Try
-            Dim dt As DataTable = getGroupDriver()
-            For Each r As DataRow In ds.Tables("IFM_JOB_TRANS").Rows
-                Dim oldID As String = ""
-                Dim newID As String = ""
-                Try
-                    If dt.Select("NAME='" & r.Item("DRIVER", DataRowVersion.Original).ToString().Replace("'", "''") & "' AND TRUCK_NO='" & r.Item("TRUCK_NO", DataRowVersion.Original).ToString().Replace("'", "''") & "'").Length > 0 Then
-                        oldID = dt.Select("NAME='" & r.Item("DRIVER", DataRowVersion.Original).ToString().Replace("'", "''") & "' AND TRUCK_NO='" & r.Item("TRUCK_NO", DataRowVersion.Original).ToString().Replace("'", "''") & "'")(0).Item("ID")
+                Dim dt As DataTable = getGroupDriver()
+                For Each r As DataRow In ds.Tables("IFM_JOB_TRANS").Rows
+                    Dim oldID As String = ""
+                    Dim newID As String = ""
+                    Try
+                        If dt.Select("NAME='" & r.Item("DRIVER", DataRowVersion.Original).ToString().Replace("'", "''") & "' AND TRUCK_NO='" & r.Item("TRUCK_NO", DataRowVersion.Original).ToString().Replace("'", "''") & "'").Length > 0 Then
+                            oldID = dt.Select("NAME='" & r.Item("DRIVER", DataRowVersion.Original).ToString().Replace("'", "''") & "' AND TRUCK_NO='" & r.Item("TRUCK_NO", DataRowVersion.Original).ToString().Replace("'", "''") & "'")(0).Item("ID")
+                        End If
+                    Catch ex As Exception
+
+                    End Try
+                    Try
+                        If dt.Select("NAME='" & r.Item("DRIVER").ToString().Replace("'", "''") & "' AND TRUCK_NO='" & r.Item("TRUCK_NO").ToString().Replace("'", "''") & "'").Length > 0 Then
+                            newID = dt.Select("NAME='" & r.Item("DRIVER").ToString().Replace("'", "''") & "' AND TRUCK_NO='" & r.Item("TRUCK_NO").ToString().Replace("'", "''") & "'")(0).Item("ID")
+                        End If
+                    Catch ex As Exception
+
+                    End Try
+                    ' The driver change is reported only for new orders, or when the matched driver ID
+                    ' differs. A blank ID means no driver and truck pair matched the list.
+                    If r.RowState = DataRowState.Added OrElse (r.RowState = DataRowState.Modified AndAlso oldID <> newID) Then
+
+                        BizHelper.InOutBaodao(newID, oldID, r.Item("TRANS_ID").ToString())
                     End If
-                Catch ex As Exception
 
-                End Try
-                Try
-                    If dt.Select("NAME='" & r.Item("DRIVER").ToString().Replace("'", "''") & "' AND TRUCK_NO='" & r.Item("TRUCK_NO").ToString().Replace("'", "''") & "'").Length > 0 Then
-                        newID = dt.Select("NAME='" & r.Item("DRIVER").ToString().Replace("'", "''") & "' AND TRUCK_NO='" & r.Item("TRUCK_NO").ToString().Replace("'", "''") & "'")(0).Item("ID")
-                    End If
-                Catch ex As Exception
-
-                End Try
-                ' The driver change is reported only for new orders, or when the matched driver ID
-                ' differs. A blank ID means no driver and truck pair matched the list.
-                If r.RowState = DataRowState.Added OrElse (r.RowState = DataRowState.Modified AndAlso oldID <> newID) Then
-
-                    BizHelper.InOutBaodao(newID, oldID, r.Item("TRANS_ID").ToString())
-                End If
-
-            Next
+                Next
             Catch ex As Exception
                 MessageBox.Show("司机信息同步失败，请稍后重试。")
             End Try

@@ -38,95 +38,95 @@ Partial Public Class ucCarManager
             ' 3/10.
             Dim frm As New DevExpress.Utils.WaitDialogForm("系统正在努力加载,请稍候...", "提示")
             Try
-            For Each dr As DataRow In drv
-                frm.Caption = "系统正在写入,请稍候..." & i.ToString() & "/" & drv.Length.ToString
-                frm.Show()
-                i = i + 1
-                Dim s As String = CommonHelper.GetGmConfig(GmConfig.UploadHuidan)
-                ' A row with no transit or arrival date on either the form or the row stops the
-                ' whole loop. Rows already processed keep their database writes.
-                If s.ToString().ToUpper = "ON" Then
-                    If f.edtStartDate.Text = "" AndAlso dr("ACT_TRANS_DATE").ToString() = "" Then
-                        System.Windows.Forms.MessageBox.Show("车架号[" & dr("VIN").ToString() & "]在途日期为空，不能更新回单状态")
-                        frm.Hide()
-                        Return
+                For Each dr As DataRow In drv
+                    frm.Caption = "系统正在写入,请稍候..." & i.ToString() & "/" & drv.Length.ToString
+                    frm.Show()
+                    i = i + 1
+                    Dim s As String = CommonHelper.GetGmConfig(GmConfig.UploadHuidan)
+                    ' A row with no transit or arrival date on either the form or the row stops the
+                    ' whole loop. Rows already processed keep their database writes.
+                    If s.ToString().ToUpper = "ON" Then
+                        If f.edtStartDate.Text = "" AndAlso dr("ACT_TRANS_DATE").ToString() = "" Then
+                            System.Windows.Forms.MessageBox.Show("车架号[" & dr("VIN").ToString() & "]在途日期为空，不能更新回单状态")
+                            frm.Hide()
+                            Return
+                        End If
+                        If f.edtFinishDate.Text = "" AndAlso dr("ACT_ARRIVE_DATE").ToString() = "" Then
+                            System.Windows.Forms.MessageBox.Show("车架号[" & dr("VIN").ToString() & "]在途日期为空，不能更新回单状态")
+                            frm.Hide()
+                            Return
+                        End If
                     End If
-                    If f.edtFinishDate.Text = "" AndAlso dr("ACT_ARRIVE_DATE").ToString() = "" Then
-                        System.Windows.Forms.MessageBox.Show("车架号[" & dr("VIN").ToString() & "]在途日期为空，不能更新回单状态")
-                        frm.Hide()
-                        Return
+                    Dim res As String = ""
+                    ' When external upload is off, res stays empty, so every row is treated as
+                    ' successful and marked finished.
+                    If b_uploadHuidan.ToUpper() = "ON" Then '是否上传外协物流，有外协的才上传
+                        res = updateFinishStatus(dr("B_WAIXIE").ToString(), dr("APP_WAIXIE_ID").ToString(), dr("TRANS_ID").ToString(), dr("CAR_ID").ToString(), 1, CStr(f.edtDateHui.EditValue))
                     End If
-                End If
-                Dim res As String = ""
-                ' When external upload is off, res stays empty, so every row is treated as
-                ' successful and marked finished.
-                If b_uploadHuidan.ToUpper() = "ON" Then '是否上传外协物流，有外协的才上传
-                    res = updateFinishStatus(dr("B_WAIXIE").ToString(), dr("APP_WAIXIE_ID").ToString(), dr("TRANS_ID").ToString(), dr("CAR_ID").ToString(), 1, CStr(f.edtDateHui.EditValue))
-                End If
-                ' A failed external upload only skips the finish flag. The express, transit,
-                ' arrival and receipt type updates below still run for that row.
-                If res <> "" Then '外协上传失败
-                    msg = msg & dr("VIN").ToString() & vbCrLf
-                Else
-                    dr("B_FINISH") = 1
-                    If dr.Table.Columns.Contains("FINISH_STATUS") Then
-                        dr("FINISH_STATUS") = "已回收"
-                    End If
-                    dr("FINISH_BY") = UserInfo.userName
-                    If f.edtDateHui.Text <> "" Then
-                        dr("FINISH_DATE") = f.edtDateHui.EditValue
-                    End If
-                    ' The database is updated directly below, so the row is marked unchanged to
-                    ' keep it out of any later save.
-                    dr.AcceptChanges()
-                    If f.edtDateHui.EditValue Is System.DBNull.Value Then
-                        UIProxy.ExeSql("UPDATE IFM_PRE_LIST SET FINISH_BY = " & SqlLiteral(UserInfo.userName) & ", B_FINISH = 1,FINISH_DATE = null WHERE CAR_ID = " & SqlLiteral(dr("CAR_ID").ToString()))
+                    ' A failed external upload only skips the finish flag. The express, transit,
+                    ' arrival and receipt type updates below still run for that row.
+                    If res <> "" Then '外协上传失败
+                        msg = msg & dr("VIN").ToString() & vbCrLf
                     Else
-                        ' Only the day goes to Oracle's to_date, so any time part of the chosen
-                        ' date is dropped.
-                        UIProxy.ExeSql("UPDATE IFM_PRE_LIST SET FINISH_BY = " & SqlLiteral(UserInfo.userName) & ", B_FINISH = 1,FINISH_DATE = to_date('" & Convert.ToDateTime(f.edtDateHui.EditValue).ToString("yyyy-MM-dd") & "','yyyy-MM-dd') WHERE CAR_ID = " & SqlLiteral(dr("CAR_ID").ToString()))
+                        dr("B_FINISH") = 1
+                        If dr.Table.Columns.Contains("FINISH_STATUS") Then
+                            dr("FINISH_STATUS") = "已回收"
+                        End If
+                        dr("FINISH_BY") = UserInfo.userName
+                        If f.edtDateHui.Text <> "" Then
+                            dr("FINISH_DATE") = f.edtDateHui.EditValue
+                        End If
+                        ' The database is updated directly below, so the row is marked unchanged to
+                        ' keep it out of any later save.
+                        dr.AcceptChanges()
+                        If f.edtDateHui.EditValue Is System.DBNull.Value Then
+                            UIProxy.ExeSql("UPDATE IFM_PRE_LIST SET FINISH_BY = " & SqlLiteral(UserInfo.userName) & ", B_FINISH = 1,FINISH_DATE = null WHERE CAR_ID = " & SqlLiteral(dr("CAR_ID").ToString()))
+                        Else
+                            ' Only the day goes to Oracle's to_date, so any time part of the chosen
+                            ' date is dropped.
+                            UIProxy.ExeSql("UPDATE IFM_PRE_LIST SET FINISH_BY = " & SqlLiteral(UserInfo.userName) & ", B_FINISH = 1,FINISH_DATE = to_date('" & Convert.ToDateTime(f.edtDateHui.EditValue).ToString("yyyy-MM-dd") & "','yyyy-MM-dd') WHERE CAR_ID = " & SqlLiteral(dr("CAR_ID").ToString()))
+                        End If
                     End If
-                End If
-                ' Express details are written only when both the number and the date are filled
-                ' in.
-                If f.edtKDNo.Text <> "" AndAlso f.edtKDDate.Text <> "" Then
-                    UIProxy.ExeSql("UPDATE IFM_PRE_LIST SET YDKD_DATE=to_date('" & f.edtKDDate.DateTime.ToString("yyyy-MM-dd") & "','yyyy-MM-dd'),NOR_NO=" & SqlLiteral(f.edtKDNo.Text.Trim()) & " WHERE CAR_ID = " & SqlLiteral(dr("CAR_ID").ToString()))
-                    dr("YDKD_DATE") = f.edtKDDate.EditValue
-                    dr("NOR_NO") = f.edtKDNo.Text.Trim()
-                    dr.AcceptChanges()
-                End If
-                If f.edtStartDate.Text <> "" Then
-                    UIProxy.ExeSql("UPDATE IFM_PRE_LIST SET ACT_TRANS_DATE=to_date('" & f.edtStartDate.DateTime.ToString("yyyy-MM-dd") & "','yyyy-MM-dd'),ACT_TRANS_BY=" & SqlLiteral(UserInfo.userName) & ",ACT_TRANS_CDATE = sysdate WHERE CAR_ID = " & SqlLiteral(dr("CAR_ID").ToString()))
-                    dr("ACT_TRANS_DATE") = f.edtStartDate.DateTime
-                    dr("ACT_TRANS_BY") = UserInfo.userName
-                    ' The grid uses the application server's clock for display, while the database
-                    ' row gets sysdate. The two values can differ.
-                    dr("ACT_TRANS_CDATE") = UIProxy.GetAppServerDateTime()
-                    dr.AcceptChanges()
-                End If
-                If f.edtFinishDate.Text <> "" Then
-                    UIProxy.ExeSql("UPDATE IFM_PRE_LIST SET ACT_ARRIVE_DATE=to_date('" & f.edtFinishDate.DateTime.ToString("yyyy-MM-dd") & "','yyyy-MM-dd'),ACT_ARRIVE_BY=" & SqlLiteral(UserInfo.userName) & ",ACT_ARRIVE_CDATE = sysdate WHERE CAR_ID = " & SqlLiteral(dr("CAR_ID").ToString()))
-                    dr("ACT_ARRIVE_DATE") = f.edtFinishDate.DateTime
-                    dr("ACT_ARRIVE_BY") = UserInfo.userName
-                    dr("ACT_ARRIVE_CDATE") = UIProxy.GetAppServerDateTime()
-                    dr.AcceptChanges()
-                End If
-                ' A checked box clears the receipt type even if text was entered. With no text and
-                ' the box unchecked, the stored type is left as it is.
-                If f.edtHuiType.Text <> "" AndAlso Not f.chkHuiTYpe.Checked Then
-                    UIProxy.ExeSql("UPDATE IFM_PRE_LIST SET HUI_TYPE=" & SqlLiteral(f.edtHuiType.Text.Trim()) & " WHERE CAR_ID = " & SqlLiteral(dr("CAR_ID").ToString()))
-                    dr("HUI_TYPE") = f.edtHuiType.Text
-                    dr.AcceptChanges()
-                ElseIf f.chkHuiTYpe.Checked Then
-                    UIProxy.ExeSql("UPDATE IFM_PRE_LIST SET HUI_TYPE=null WHERE CAR_ID = " & SqlLiteral(dr("CAR_ID").ToString()))
-                    dr("HUI_TYPE") = System.DBNull.Value
-                    dr.AcceptChanges()
-                End If
+                    ' Express details are written only when both the number and the date are filled
+                    ' in.
+                    If f.edtKDNo.Text <> "" AndAlso f.edtKDDate.Text <> "" Then
+                        UIProxy.ExeSql("UPDATE IFM_PRE_LIST SET YDKD_DATE=to_date('" & f.edtKDDate.DateTime.ToString("yyyy-MM-dd") & "','yyyy-MM-dd'),NOR_NO=" & SqlLiteral(f.edtKDNo.Text.Trim()) & " WHERE CAR_ID = " & SqlLiteral(dr("CAR_ID").ToString()))
+                        dr("YDKD_DATE") = f.edtKDDate.EditValue
+                        dr("NOR_NO") = f.edtKDNo.Text.Trim()
+                        dr.AcceptChanges()
+                    End If
+                    If f.edtStartDate.Text <> "" Then
+                        UIProxy.ExeSql("UPDATE IFM_PRE_LIST SET ACT_TRANS_DATE=to_date('" & f.edtStartDate.DateTime.ToString("yyyy-MM-dd") & "','yyyy-MM-dd'),ACT_TRANS_BY=" & SqlLiteral(UserInfo.userName) & ",ACT_TRANS_CDATE = sysdate WHERE CAR_ID = " & SqlLiteral(dr("CAR_ID").ToString()))
+                        dr("ACT_TRANS_DATE") = f.edtStartDate.DateTime
+                        dr("ACT_TRANS_BY") = UserInfo.userName
+                        ' The grid uses the application server's clock for display, while the database
+                        ' row gets sysdate. The two values can differ.
+                        dr("ACT_TRANS_CDATE") = UIProxy.GetAppServerDateTime()
+                        dr.AcceptChanges()
+                    End If
+                    If f.edtFinishDate.Text <> "" Then
+                        UIProxy.ExeSql("UPDATE IFM_PRE_LIST SET ACT_ARRIVE_DATE=to_date('" & f.edtFinishDate.DateTime.ToString("yyyy-MM-dd") & "','yyyy-MM-dd'),ACT_ARRIVE_BY=" & SqlLiteral(UserInfo.userName) & ",ACT_ARRIVE_CDATE = sysdate WHERE CAR_ID = " & SqlLiteral(dr("CAR_ID").ToString()))
+                        dr("ACT_ARRIVE_DATE") = f.edtFinishDate.DateTime
+                        dr("ACT_ARRIVE_BY") = UserInfo.userName
+                        dr("ACT_ARRIVE_CDATE") = UIProxy.GetAppServerDateTime()
+                        dr.AcceptChanges()
+                    End If
+                    ' A checked box clears the receipt type even if text was entered. With no text and
+                    ' the box unchecked, the stored type is left as it is.
+                    If f.edtHuiType.Text <> "" AndAlso Not f.chkHuiTYpe.Checked Then
+                        UIProxy.ExeSql("UPDATE IFM_PRE_LIST SET HUI_TYPE=" & SqlLiteral(f.edtHuiType.Text.Trim()) & " WHERE CAR_ID = " & SqlLiteral(dr("CAR_ID").ToString()))
+                        dr("HUI_TYPE") = f.edtHuiType.Text
+                        dr.AcceptChanges()
+                    ElseIf f.chkHuiTYpe.Checked Then
+                        UIProxy.ExeSql("UPDATE IFM_PRE_LIST SET HUI_TYPE=null WHERE CAR_ID = " & SqlLiteral(dr("CAR_ID").ToString()))
+                        dr("HUI_TYPE") = System.DBNull.Value
+                        dr.AcceptChanges()
+                    End If
 
-            Next
-            If msg <> "" Then
-                System.Windows.Forms.MessageBox.Show(msg & "同步回单状态失败", "提示", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Information)
-            End If
+                Next
+                If msg <> "" Then
+                    System.Windows.Forms.MessageBox.Show(msg & "同步回单状态失败", "提示", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Information)
+                End If
             Finally
                 frm.Close()
             End Try
