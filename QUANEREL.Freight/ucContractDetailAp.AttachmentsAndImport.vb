@@ -5,7 +5,7 @@ Imports Newtonsoft.Json
 Imports QUANEREL.Common.CommonHelper
 
 ''' <summary>
-''' The carrier contract's code, after ucContractDetail's (.3.vb): region lists of the address grid, manual match and
+''' The carrier contract's code, after ucContractDetail's (ucContractDetail.AttachmentsAndImport.vb): region lists of the address grid, manual match and
 ''' reset (edt3/CButton12 手工匹配, edt4/edt7 重新设置), attachments, the new price tab and its captions.
 ''' </summary>
 Partial Public Class ucContractDetailAp

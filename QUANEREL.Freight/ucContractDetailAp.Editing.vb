@@ -7,7 +7,7 @@ Imports QUANEREL.Common
 Imports TMS.Model
 
 ''' <summary>
-''' The carrier contract's code, after ucContractDetail's (.2.vb): a carrier contract is AR_AP = 1 and its party is
+''' The carrier contract's code, after ucContractDetail's (ucContractDetail.Editing.vb): a carrier contract is AR_AP = 1 and its party is
 ''' S_CONTRACT.SUPPLIER (edtCustomer's Tag); the match-rule buttons are laid out as the designer names them.
 ''' </summary>
 Partial Public Class ucContractDetailAp
