@@ -47,36 +47,31 @@ Public Class ucModualSetting
             Exit Sub
         End If
         Dim str As String()
-        Dim sqls As New List(Of String)
+        ' Row states drive the SQL below, so it runs only once the update succeeds, and before
+        ' AcceptChanges; a failed save writes no menu or grid rows.
+        If Not UIProxy.UpdateDataSet(ds) Then Exit Sub
         For Each dr As DataRow In ds.Tables(0).Rows
             If dr.RowState = DataRowState.Deleted Then
                 ' A deleted row throws on its current values, so the keys are read from the
                 ' original version. Menu privilege ids are "80" plus PRIVILEGE_ID, and review ids
                 ' add "01": "12" gives 8012 and 801201.
-                sqls.Add("delete s_privilege where privilege_id = '80" & SqlText(dr("PRIVILEGE_ID", DataRowVersion.Original).ToString) & "'")
-                sqls.Add("delete s_privilege where privilege_id = '80" & SqlText(dr("PRIVILEGE_ID", DataRowVersion.Original).ToString) & "01'")
-                sqls.Add("delete GRID_BIZ_TYPE where INTER_ID = '" & SqlText(dr("MODUAL_ID", DataRowVersion.Original).ToString) & "'")
+                UIProxy.ExeSql("delete s_privilege where privilege_id = '80" & SqlText(dr("PRIVILEGE_ID", DataRowVersion.Original).ToString) & "'")
+                UIProxy.ExeSql("delete s_privilege where privilege_id = '80" & SqlText(dr("PRIVILEGE_ID", DataRowVersion.Original).ToString) & "01'")
+                UIProxy.ExeSql("delete GRID_BIZ_TYPE where INTER_ID = '" & SqlText(dr("MODUAL_ID", DataRowVersion.Original).ToString) & "'")
             ElseIf dr.RowState = DataRowState.Added Then
                 str = {"insert into s_privilege values('80", SqlText(dr("PRIVILEGE_ID").ToString), "','", SqlText(dr("MODUAL_NAME").ToString), "','", SqlText(dr("PARENT_ID").ToString), "','QUANEREL.Common','ucMyModual',null,null)"}
-                sqls.Add(String.Concat(str))
+                UIProxy.ExeSql(String.Concat(str))
                 ' The review privilege takes the menu privilege as its parent, so both ids must be
                 ' built from the same PRIVILEGE_ID.
                 str = {"insert into s_privilege values('80", SqlText(dr("PRIVILEGE_ID").ToString), "01','", SqlText(dr("MODUAL_NAME").ToString), "-审核','80", SqlText(dr("PRIVILEGE_ID").ToString), "',null,null,null,null)"}
-                sqls.Add(String.Concat(str))
+                UIProxy.ExeSql(String.Concat(str))
                 '字段
                 str = {"insert into GRID_BIZ_TYPE values(", SqlText(dr("MODUAL_ID").ToString), ",'", SqlText(dr("MODUAL_NAME").ToString), "',null,null,null,null,null,null,null)"}
-                sqls.Add(String.Concat(str))
+                UIProxy.ExeSql(String.Concat(str))
             End If
         Next
-        ' Row states drive the SQL above, so changes are accepted only after the update succeeds;
-        ' the SQL runs only then too, so a failed save writes no menu or grid rows.
-        If UIProxy.UpdateDataSet(ds) Then
-            For Each sql As String In sqls
-                UIProxy.ExeSql(sql)
-            Next
-            ds.AcceptChanges()
-            ShowNormalMsg("保存成功")
-        End If
+        ds.AcceptChanges()
+        ShowNormalMsg("保存成功")
     End Sub
 
     Private Sub ucModualSetting_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load

@@ -77,36 +77,31 @@ Public Class ucReminder
             End If
         Next
 
-        Dim sqls As New List(Of String)
+        ' The s_privilege statements run only once the update succeeds, and before AcceptChanges,
+        ' so a failed save leaves the row states for the next save and writes nothing twice.
+        If Not UIProxy.UpdateDataSet(ds) Then Exit Sub
         For Each dr As DataRow In ds.Tables(0).Rows
             If dr.RowState = DataRowState.Deleted Then
                 ' Deleted rows only expose their Original version. The permission key is parentId
                 ' plus PRIVILEGE_ID, so "0252" and "01" give "025201".
-                sqls.Add("delete from s_privilege where privilege_id = '" & SqlText(parentId & dr("PRIVILEGE_ID", DataRowVersion.Original).ToString) & "'")
+                UIProxy.ExeSql("delete from s_privilege where privilege_id = '" & SqlText(parentId & dr("PRIVILEGE_ID", DataRowVersion.Original).ToString) & "'")
             ElseIf dr.RowState = DataRowState.Added Then
 
-                sqls.Add("insert into s_privilege values('" & SqlText(parentId & dr("PRIVILEGE_ID").ToString) & _
+                UIProxy.ExeSql("insert into s_privilege values('" & SqlText(parentId & dr("PRIVILEGE_ID").ToString) & _
                                "','" & SqlText(dr("TITLE").ToString) & "','" & SqlText(parentId) & "','" & SqlText(dr("DLL_NAME").ToString) & "','" & SqlText(dr("CLASS_NAME").ToString) & "',null,null)")
             ElseIf dr.RowState = DataRowState.Modified Then
                 ' Removing the entry under the original key first means a changed PRIVILEGE_ID
                 ' moves the entry instead of leaving the old one behind.
-                sqls.Add("delete from s_privilege where privilege_id = '" & SqlText(parentId & dr("PRIVILEGE_ID", DataRowVersion.Original).ToString) & "'")
+                UIProxy.ExeSql("delete from s_privilege where privilege_id = '" & SqlText(parentId & dr("PRIVILEGE_ID", DataRowVersion.Original).ToString) & "'")
 
-                sqls.Add("insert into s_privilege values('" & SqlText(parentId & dr("PRIVILEGE_ID").ToString) & _
+                UIProxy.ExeSql("insert into s_privilege values('" & SqlText(parentId & dr("PRIVILEGE_ID").ToString) & _
                                "','" & SqlText(dr("TITLE").ToString) & "','" & SqlText(parentId) & "','" & SqlText(dr("DLL_NAME").ToString) & "','" & SqlText(dr("CLASS_NAME").ToString) & "',null,null)")
 
             End If
         Next
 
-        ' AcceptChanges runs only on success. The s_privilege statements run only then too, so a
-        ' failed save leaves the row states for the next save and writes nothing twice.
-        If UIProxy.UpdateDataSet(ds) Then
-            For Each sql As String In sqls
-                UIProxy.ExeSql(sql)
-            Next
-            ds.AcceptChanges()
-            ShowNormalMsg("保存成功")
-        End If
+        ds.AcceptChanges()
+        ShowNormalMsg("保存成功")
       
     End Sub
 

@@ -29,28 +29,23 @@ Public Class ucReportSetting
             Exit Sub
         End If
         Dim dr As DataRow
-        ' Privilege statements must be built before AcceptChanges, which drops deleted rows and
-        ' resets the row states this loop reads. They run only once the dataset update succeeds.
-        Dim privilegeSqls As New System.Collections.Generic.List(Of String)
+        ' Privilege records are written only once the update succeeds, and before AcceptChanges,
+        ' which drops deleted rows and resets the row states this loop reads.
+        If Not UIProxy.UpdateDataSet(Me.ds) Then Exit Sub
         For Each dr In Me.ds.Tables(0).Rows
             If dr.RowState = DataRowState.Deleted Then
                 ' Deleted rows only expose their Original values; reading the current version
                 ' throws. The privilege key is "90" followed by the row's PRIVILEGE_ID.
-                privilegeSqls.Add("delete s_privilege where privilege_id = '90" & dr("PRIVILEGE_ID", DataRowVersion.Original).ToString().Replace("'", "''") & "'")
+                UIProxy.ExeSql("delete s_privilege where privilege_id = '90" & dr("PRIVILEGE_ID", DataRowVersion.Original).ToString().Replace("'", "''") & "'")
             ElseIf dr.RowState = DataRowState.Added Then
-                privilegeSqls.Add("insert into s_privilege values('90" & dr("PRIVILEGE_ID").ToString().Replace("'", "''") & "','" & dr("REP_NAME").ToString().Replace("'", "''") & "','07','QUANEREL.Common','ucMyReport',null,null)")
+                UIProxy.ExeSql("insert into s_privilege values('90" & dr("PRIVILEGE_ID").ToString().Replace("'", "''") & "','" & dr("REP_NAME").ToString().Replace("'", "''") & "','07','QUANEREL.Common','ucMyReport',null,null)")
             ElseIf dr.RowState = DataRowState.Modified Then
 
             End If
         Next
-        If UIProxy.UpdateDataSet(Me.ds) Then
-            For Each privilegeSql As String In privilegeSqls
-                UIProxy.ExeSql(privilegeSql)
-            Next
-            ' Clears the Added and Deleted states so the next save does not run the privilege SQL
-            ' again.
-            Me.ds.AcceptChanges()
-            ShowNormalMsg("保存成功")
-        End If
+        ' Clears the Added and Deleted states so the next save does not run the privilege SQL
+        ' again.
+        Me.ds.AcceptChanges()
+        ShowNormalMsg("保存成功")
     End Sub
 End Class

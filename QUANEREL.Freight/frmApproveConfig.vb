@@ -25,13 +25,13 @@ Public Class frmApproveConfig
 
     Private Sub CSaveButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CSaveButton1.Click
         Dim dr As DataRow
-        ' Copied before the update so the row states survive it.
-        Dim changes As DataSet = ds.Copy()
+        ' The privilege records are written only once the update succeeds, from the row states
+        ' AcceptChanges resets below.
         If Not UIProxy.UpdateDataSet(ds) Then
             Return
         End If
         ' Deleted rows are still in Rows here, and only their Original values can be read.
-        For Each dr In changes.Tables(0).Rows
+        For Each dr In ds.Tables(0).Rows
             If dr.RowState = DataRowState.Added AndAlso dr("PRIVILEGE_ID").ToString <> "" Then
                 ' A PRIVILEGE_ID of 12 gives privilege key '032012'.
                 UIProxy.ExeSql("insert into s_privilege values('0320" & dr("PRIVILEGE_ID").ToString.Replace("'", "''") & "','司机费用结算-" & dr("STATUS_NAME").ToString.Replace("'", "''") & "','0320',null,null,null,null)")
@@ -51,7 +51,6 @@ Public Class frmApproveConfig
 
             End If
         Next
-        ' AcceptChanges only after a successful update, so failed rows stay pending.
         ds.AcceptChanges()
         MessageBox.Show("已保存")
     End Sub
