@@ -192,8 +192,8 @@ Partial Public Class frmApEdit
             Dim fileName As String = System.IO.Path.GetFileName(path)
 
             Dim fileID As String = UIProxy.GetPKID()
-            Dim n As String = If(fileName.LastIndexOf(".") < 0, fileName, fileName.Substring(0, fileName.LastIndexOf(".")))
-            Dim suffix As String = If(fileName.LastIndexOf(".") < 0, "", fileName.Substring(fileName.LastIndexOf(".") + 1))
+            Dim n As String = System.IO.Path.GetFileNameWithoutExtension(fileName)
+            Dim suffix As String = System.IO.Path.GetExtension(fileName).TrimStart("."c)
 
             If UIProxy.UploadFile(path, "\Attachment\" + fileID + "." + suffix) Then
                 If UIProxy.ExecuteNonQuerySQL("CommonBiz", "ExeSql", "insert into ifm_car_attachment values('" + fileID + "','" + id.Replace("'", "''") + "','" + n.Replace("'", "''") + "','" + suffix.Replace("'", "''") + "')") Then

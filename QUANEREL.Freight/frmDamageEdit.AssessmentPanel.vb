@@ -3,6 +3,15 @@ Imports TMS.GUI.LogixConnector
 Partial Public Class frmDamageEdit
     Inherits TMS.GUI.Control.CBaseForm
 
+    ''' <summary>Saves only this row, so other pending edits wait for the save button.</summary>
+    Private Function SaveRow(ByVal dr As DataRow) As Boolean
+        Dim dsRow As DataSet = dsJS.Clone()
+        dsRow.Tables(0).ImportRow(dr)
+        If Not UIProxy.UpdateDataSet(dsRow) Then Return False
+        dr.AcceptChanges()
+        Return True
+    End Function
+
     Private Sub CButton21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CButton21.Click
 
         Dim dr As DataRow = QUANEREL.Common.CommonHelper.GetSelectDataRow(grdOther)
@@ -135,11 +144,7 @@ Partial Public Class frmDamageEdit
                 MessageBox.Show("本次考核金额大于0，如是罚款扣款请填负数，请核实")
             End If
             dr("JS_STATUS") = "已申请"
-            ' Only this row is passed; other pending edits wait for the save button.
-            Dim dsApply As DataSet = dsJS.Clone()
-            dsApply.Tables(0).ImportRow(dr)
-            If UIProxy.UpdateDataSet(dsApply) Then
-                dr.AcceptChanges()
+            If SaveRow(dr) Then
                 AlertControl1.Show(Me, "", "申请成功")
             Else
                 MessageBox.Show("保存失败，请检查字段录入是否超长")
@@ -172,10 +177,7 @@ Partial Public Class frmDamageEdit
             dr("JS_STATUS") = "已审核"
             dr("APPROVE_BY") = UserInfo.userName
             dr("APPROVE_DATE") = UIProxy.GetAppServerDateTime
-            Dim dsApply As DataSet = dsJS.Clone()
-            dsApply.Tables(0).ImportRow(dr)
-            If UIProxy.UpdateDataSet(dsApply) Then
-                dr.AcceptChanges()
+            If SaveRow(dr) Then
                 AlertControl1.Show(Me, "", "审核成功")
             Else
                 MessageBox.Show("审核失败，请刷新后重试")
@@ -193,10 +195,7 @@ Partial Public Class frmDamageEdit
             ' Approver fields are cleared; the row stays in grdJS and is shown red.
             dr("APPROVE_BY") = DBNull.Value
             dr("APPROVE_DATE") = DBNull.Value
-            Dim dsApply As DataSet = dsJS.Clone()
-            dsApply.Tables(0).ImportRow(dr)
-            If UIProxy.UpdateDataSet(dsApply) Then
-                dr.AcceptChanges()
+            If SaveRow(dr) Then
                 AlertControl1.Show(Me, "", "已退回")
             Else
                 MessageBox.Show("退回失败，请刷新后重试")
@@ -221,10 +220,7 @@ Partial Public Class frmDamageEdit
                 dr("JS_STATUS") = "已退回"
                 dr("APPROVE_BY") = DBNull.Value
                 dr("APPROVE_DATE") = DBNull.Value
-                Dim dsApply As DataSet = dsJS.Clone()
-                dsApply.Tables(0).ImportRow(dr)
-                If UIProxy.UpdateDataSet(dsApply) Then
-                    dr.AcceptChanges()
+                If SaveRow(dr) Then
                     AlertControl1.Show(Me, "", "已退回")
                 Else
                     MessageBox.Show("退回失败，请检查字段录入是否超长")

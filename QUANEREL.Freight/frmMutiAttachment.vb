@@ -108,8 +108,8 @@ Public Class frmMutiAttachment
                         Dim pkid As String = UIProxy.GetPKID
                         ' "a.v2.pdf" gives "a.v2" and "pdf"; a name without a dot is kept whole with
                         ' an empty format.
-                        Dim filename As String = If(Path.GetFileName(dr("FILENAME").ToString).LastIndexOf(".") >= 0, Path.GetFileName(dr("FILENAME").ToString).Substring(0, Path.GetFileName(dr("FILENAME").ToString).LastIndexOf(".")), Path.GetFileName(dr("FILENAME").ToString))
-                        Dim format As String = If(dr("FILENAME").ToString.LastIndexOf(".") >= 0, dr("FILENAME").ToString.Substring(dr("FILENAME").ToString.LastIndexOf(".") + 1), "")
+                        Dim filename As String = Path.GetFileNameWithoutExtension(dr("FILENAME").ToString)
+                        Dim format As String = Path.GetExtension(dr("FILENAME").ToString).TrimStart("."c)
                         ' The server copy is named by the new key plus extension; the original name
                         ' survives only in the inserted record.
                         If UIProxy.UploadFile(dr("FULLPATH").ToString, "\Attachment\" & pkid & "." & format) Then

@@ -288,8 +288,8 @@ Partial Public Class frmTaxEdit
             fpath = dlg.FileName
             fname = IO.Path.GetFileName(fpath)
             newid = TMS.GUI.LogixConnector.UIProxy.GetPKID()
-            f1name = If(fname.LastIndexOf(".") >= 0, fname.Substring(0, fname.LastIndexOf(".")), fname)
-            ftype = If(fname.LastIndexOf(".") >= 0, fname.Substring(fname.LastIndexOf(".") + 1), "")
+            f1name = IO.Path.GetFileNameWithoutExtension(fname)
+            ftype = IO.Path.GetExtension(fname).TrimStart("."c)
 
             If TMS.GUI.LogixConnector.UIProxy.UploadFile(fpath, "\Attachment\" & newid & "." & ftype) Then
                 If TMS.GUI.LogixConnector.UIProxy.ExecuteNonQuerySQL("CommonBiz", "ExeSql", "insert into ifm_car_attachment values('" & newid.Replace("'", "''") & "','" & _itemid.Replace("'", "''") & "','" & f1name.Replace("'", "''") & "','" & ftype.Replace("'", "''") & "')") Then
