@@ -279,6 +279,14 @@ Public Class CommonHelper
         End Try
     End Function
 
+    ''' <summary>Saves a DataSet and accepts its changes once saved, so a later save does not send them
+    ''' again; a failed save leaves them pending.</summary>
+    Public Shared Function SaveAndAccept(ByVal ds As DataSet) As Boolean
+        If Not UIProxy.UpdateDataSet(ds) Then Return False
+        ds.AcceptChanges()
+        Return True
+    End Function
+
     Public Shared Function GetMultiSelectedDataRow(ByVal grd As DevExpress.XtraGrid.GridControl) As DataRow()
         Try
             Dim grv As DevExpress.XtraGrid.Views.Grid.GridView = grd.MainView

@@ -37,13 +37,7 @@ Public Class frmSortCity
     ''' keep their pending state.
     ''' </summary>
     Private Sub CSaveButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CSaveButton1.Click
-        Dim bOK As Boolean = TMS.GUI.LogixConnector.UIProxy.UpdateDataSet(ds)
-        If bOK Then ds.AcceptChanges()
-        bOK = bOK AndAlso TMS.GUI.LogixConnector.UIProxy.UpdateDataSet(ds2)
-        If bOK Then ds2.AcceptChanges()
-        bOK = bOK AndAlso TMS.GUI.LogixConnector.UIProxy.UpdateDataSet(ds3)
-        If bOK Then ds3.AcceptChanges()
-        If bOK Then
+        If SaveAndAccept(ds) AndAlso SaveAndAccept(ds2) AndAlso SaveAndAccept(ds3) Then
             MessageBox.Show("保存成功")
         Else
             MessageBox.Show("保存失败，请检查")

@@ -36,13 +36,7 @@ Public Class frmSortCity2
     Private Sub CSaveButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CSaveButton1.Click
         ' AndAlso stops at the first set that fails to save, so the later sets are not sent. Each
         ' set is accepted as soon as its own save succeeds; sets not saved keep their pending edits.
-        Dim bOK As Boolean = LogixConnector.UIProxy.UpdateDataSet(ds)
-        If bOK Then ds.AcceptChanges()
-        bOK = bOK AndAlso LogixConnector.UIProxy.UpdateDataSet(ds2)
-        If bOK Then ds2.AcceptChanges()
-        bOK = bOK AndAlso LogixConnector.UIProxy.UpdateDataSet(ds3)
-        If bOK Then ds3.AcceptChanges()
-        If bOK Then
+        If SaveAndAccept(ds) AndAlso SaveAndAccept(ds2) AndAlso SaveAndAccept(ds3) Then
             System.Windows.Forms.MessageBox.Show("保存成功")
         Else
             System.Windows.Forms.MessageBox.Show("保存失败，请检查")

@@ -135,11 +135,7 @@ Partial Public Class ucContractDetail
         End If
 
         '先保存数据
-        Dim bOK As Boolean = UIProxy.UpdateDataSet(ds)
-        If bOK Then ds.AcceptChanges()
-        bOK = bOK AndAlso UIProxy.UpdateDataSet(dsAtt)
-        If bOK Then dsAtt.AcceptChanges()
-        If bOK Then
+        If SaveAndAccept(ds) AndAlso SaveAndAccept(dsAtt) Then
             '给合同重新赋值品牌
             Dim sql As String = "SELECT replace(WM_CONCAT(DISTINCT BRAND),',','/') BRAND FROM S_CONTRACT_RULE WHERE CONTRACT_ID = '" & Replace(Me.ID, "'", "''") & "'"
             ' Brands are collected only after the save, so the query sees the rules as stored.

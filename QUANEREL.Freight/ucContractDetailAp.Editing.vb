@@ -118,11 +118,7 @@ Partial Public Class ucContractDetailAp
         End If
 
         '先保存数据
-        Dim bOK As Boolean = UIProxy.UpdateDataSet(ds)
-        If bOK Then ds.AcceptChanges()
-        bOK = bOK AndAlso UIProxy.UpdateDataSet(dsAtt)
-        If bOK Then dsAtt.AcceptChanges()
-        If bOK Then
+        If SaveAndAccept(ds) AndAlso SaveAndAccept(dsAtt) Then
             '给合同重新赋值品牌
             Dim sql As String = "SELECT replace(WM_CONCAT(DISTINCT BRAND),',','/') BRAND FROM S_CONTRACT_RULE WHERE CONTRACT_ID = @p0"
             Dim strBrand As String = UIProxy.GetDataSetBySql(sql, Me.ID).Tables(0).Rows(0)(0).ToString
