@@ -614,11 +614,9 @@ Partial Public Class ucSan
 
         Next
 
-        If intCount_err > 0 Then
-            MessageBox.Show("本次导入更新了 " & intCount_chg.ToString & " 个数据字段，" & intCount_err.ToString & " 个数据字段导入失败，请确认后点击 [保存] ")
-        Else
-            MessageBox.Show("本次导入更新了 " & intCount_chg.ToString & " 个数据字段，请确认后点击 [保存] ")
-        End If
+        Dim errText As String = ""
+        If intCount_err > 0 Then errText = intCount_err.ToString & " 个数据字段导入失败，"
+        MessageBox.Show("本次导入更新了 " & intCount_chg.ToString & " 个数据字段，" & errText & "请确认后点击 [保存] ")
 
 
     End Sub
