@@ -101,7 +101,9 @@ Partial Public Class frmGridSetting
         Dim row As DataRow = GetSelectDataRow(grdData4)
         If row Is Nothing Then Exit Sub
         If MessageBox.Show("确定要删除字段" & row("FIELD_CODE").ToString & " ? ", "提示", MessageBoxButtons.YesNo) = DialogResult.Yes Then
-            TMS.GUI.LogixConnector.UIProxy.ExeSql("alter table " & row("FIELD_TABLE").ToString & " drop column " & row("FIELD_CODE").ToString & "")
+            If IsPlainName(row("FIELD_CODE").ToString) Then
+                TMS.GUI.LogixConnector.UIProxy.ExeSql("alter table " & row("FIELD_TABLE").ToString & " drop column " & row("FIELD_CODE").ToString & "")
+            End If
             TMS.GUI.LogixConnector.UIProxy.ExeSql("DELETE FROM GRID_NEW_FIELD WHERE FIELD_ID= " & row("FIELD_ID").ToString)
             row.Delete()
             row.AcceptChanges()
@@ -137,6 +139,12 @@ Partial Public Class frmGridSetting
     End Sub
 
     Private Sub btnNewConfirm_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNewConfirm.Click
+        For Each dr As DataRow In ds4.Tables(0).Rows
+            If (dr.RowState = DataRowState.Added OrElse dr.RowState = DataRowState.Modified) AndAlso Not (IsPlainName(dr("FIELD_CODE").ToString) AndAlso IsPlainName(dr("FIELD_TYPE").ToString)) Then
+                MessageBox.Show("字段无效: " & dr("FIELD_CODE").ToString & " " & dr("FIELD_TYPE").ToString)
+                Exit Sub
+            End If
+        Next
         For Each dr As DataRow In ds4.Tables(0).Rows
             If dr.RowState = DataRowState.Added Then
 

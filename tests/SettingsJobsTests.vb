@@ -73,7 +73,7 @@ Public Class SettingsJobsTests
         Assert.Equal("测试表SJ", Db("SELECT TABLE_COMMENT FROM information_schema.TABLES WHERE TABLE_SCHEMA = DATABASE() AND TABLE_NAME = @p0", "ZD_" & Table).Single()(0).ToString)
     End Sub
 
-    ''' <summary>自定义字段 新增 + 确认 on a custom table adds the column with its name as the column's comment.</summary>
+    ''' <summary>自定义字段 新增 + 确认 on a custom table adds the column with its name as the column's comment; a field code that is not a plain name is refused.</summary>
     <Fact>
     Public Sub ACustomFieldIsSavedWithItsComment()
         Assert.True(UIProxy.ExeSql("CREATE TABLE ZD_" & Table & " (INTER_ID NUMBER(12) NOT NULL)"))
@@ -84,7 +84,12 @@ Public Class SettingsJobsTests
             Dim r = Last(DirectCast(Ctl(Of CGridControl)(f, "grdData4").DataSource, DataTable))
             r("FIELD_CODE") = "SJ_NOTE" : r("FIELD_NAME") = "测试字段SJ" : r("FIELD_LENGTH") = 50
             Click(f, "btnNewConfirm")
+            Click(f, "CAddButton2")
+            r = Last(DirectCast(Ctl(Of CGridControl)(f, "grdData4").DataSource, DataTable))
+            r("FIELD_CODE") = "SJ_X VARCHAR(5), ADD SJ_Y" : r("FIELD_NAME") = "测试字段SJ" : r("FIELD_LENGTH") = 50
+            Answering(Sub(m) m.Close(), Sub() Click(f, "btnNewConfirm"))
         End Using
+        Assert.Empty(Db("SELECT * FROM information_schema.COLUMNS WHERE TABLE_SCHEMA = DATABASE() AND TABLE_NAME = @p0 AND COLUMN_NAME = 'SJ_Y'", "ZD_" & Table))
         Assert.Single(Db("SELECT * FROM GRID_NEW_FIELD WHERE FIELD_TABLE = @p0", "ZD_" & Table))
         Dim c = Db("SELECT COLUMN_TYPE, COLUMN_COMMENT FROM information_schema.COLUMNS WHERE TABLE_SCHEMA = DATABASE() AND TABLE_NAME = @p0 AND COLUMN_NAME = 'SJ_NOTE'", "ZD_" & Table).Single()
         Assert.Equal({"varchar(50)", "测试字段SJ"}, {c(0).ToString, c(1).ToString})
