@@ -175,7 +175,9 @@ Public Class ucGridSetting
     End Sub
 
     Private Sub CButton1_Click(sender As System.Object, e As System.EventArgs) Handles CButton1.Click
-        If edtPwd.Text.ToLower = "your-admin-password" Then
+        ' The password is appSettings GridSettingPassword, matched ignoring case; with none set the form stays shut.
+        Dim pwd As String = System.Configuration.ConfigurationManager.AppSettings("GridSettingPassword")
+        If Not String.IsNullOrEmpty(pwd) AndAlso edtPwd.Text.ToLower = pwd.ToLower Then
             Dim f As New frmGridSetting
             f.Show()
         End If
