@@ -209,7 +209,7 @@ Partial Class frmDianzi
         Me.CDateEdit3.Properties.VistaTimeProperties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
         Me.CDateEdit3.Size = New System.Drawing.Size(150, 23)
         Me.CDateEdit3.TabIndex = 34
-        Me.CDateEdit3.Tag = "D_VIN.DZ_APPYL_DATE"
+        Me.CDateEdit3.Tag = "D_VIN.VIN"
         '
         'Label21
         '
