@@ -815,7 +815,7 @@ Partial Class frmNewBis
         Me.CComboBoxEdit2.Properties.Items.AddRange(New Object() {"含税", "不含税"})
         Me.CComboBoxEdit2.Size = New System.Drawing.Size(87, 23)
         Me.CComboBoxEdit2.TabIndex = 26
-        Me.CComboBoxEdit2.Tag = "D_VIN.HUI_TYPE"
+        Me.CComboBoxEdit2.Tag = "D_VIN.B_HS"
         Me.CComboBoxEdit2.TypeCode = Nothing
         '
         'CComboBoxEdit1

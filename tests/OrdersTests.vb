@@ -97,6 +97,8 @@ Public Class OrdersTests
                     ui.On("frmNewBis", Sub(f)
                                            DirectCast(Ui.Ctl(f, "edtCustomer"), BaseEdit).EditValue = "测试客户OR"
                                            DirectCast(Ui.Ctl(f, "CTextEdit5"), BaseEdit).EditValue = vin
+                                           DirectCast(Ui.Ctl(f, "CComboBoxEdit4"), BaseEdit).EditValue = "纸质"
+                                           DirectCast(Ui.Ctl(f, "CComboBoxEdit2"), BaseEdit).EditValue = "含税"
                                            Ui.Click(f, "CSaveButton1")
                                            Ui.Click(f, "CCloseButton1")
                                        End Sub)
@@ -104,6 +106,7 @@ Public Class OrdersTests
                     ui.Done()
                 End Using
                 Assert.Equal("1", UIProxy.GetSingleValBySQL("SELECT COUNT(*) FROM D_VIN WHERE VIN='" & vin & "'"))
+                Assert.Equal("纸质", UIProxy.GetSingleValBySQL("SELECT HUI_TYPE FROM D_VIN WHERE VIN='" & vin & "'"))
                 Using ui As New Ui
                     Ui.Click(uc, "CSearchButton1")
                     Dim grid = Ui.View(uc, "grdData")
