@@ -302,8 +302,10 @@ Partial Public Class frmNewBis
             If dr("TRANS_ID").ToString = "" Then
                 dr.Delete()
                 ' This saves all of ds, including any unsaved edits to the order row.
-                UIProxy.UpdateDataSet(ds)
-                AlertControl1.Show(Me, "", "已删除")
+                If UIProxy.UpdateDataSet(ds) Then
+                    ds.AcceptChanges()
+                    AlertControl1.Show(Me, "", "已删除")
+                End If
             End If
         End If
     End Sub
