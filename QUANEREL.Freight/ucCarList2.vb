@@ -167,9 +167,8 @@ Public Class ucCarList2
                             str_brand = ""
                         End If
                         If dt.Select(str_where + str_lanch + str_des + str_brand).Length > 0 Then
-                            ' Takes the first row Select returns. Nothing here prefers a
-                            ' brand-specific price over a blank-brand one.
-                            Dim drow As DataRow = dt.Select(str_where + str_lanch + str_des + str_brand)(0)
+                            ' A brand-specific price sorts before a blank-brand one.
+                            Dim drow As DataRow = dt.Select(str_where + str_lanch + str_des + str_brand, If(str_brand = "", "", "BRAND DESC"))(0)
                             ' Rates change only in memory and stay pending until the user saves.
                             dr("UNIT_RATE") = drow("AR")
                             dr("UNIT_RATE_AP") = drow("AP")
@@ -200,7 +199,7 @@ Public Class ucCarList2
                             str_brand = ""
                         End If
                         If dt.Select(str_where + str_lanch + str_des + str_brand).Length > 0 Then
-                            Dim drow As DataRow = dt.Select(str_where + str_lanch + str_des + str_brand)(0)
+                            Dim drow As DataRow = dt.Select(str_where + str_lanch + str_des + str_brand, If(str_brand = "", "", "BRAND DESC"))(0)
                             dr("UNIT_RATE") = drow("AR")
                             dr("UNIT_RATE_AP") = drow("AP")
                             dr("SALARY") = drow("SALARY")

@@ -118,7 +118,20 @@ Public Class RevenueTests
                     ui.Done()
                 End Using
                 AssertOnOneInvoice(ids, 200D)
+                ' 批量计算运价: the order's own brand rate wins over the blank-brand rate of its route.
+                UIProxy.ExeSql("UPDATE ACC_SHORT_ORDER SET BRAND = '品牌RV' WHERE CAR_ID = @p0", ids(0))
+                UIProxy.ExeSql("INSERT INTO ACC_SHORT_PRICE (INTER_ID, CUSTOMER, POL, DEL, BRAND, AR) VALUES (@p0, '测试客户RV', @p1, '北京RV', NULL, 600)", ids(0), pol)
+                UIProxy.ExeSql("INSERT INTO ACC_SHORT_PRICE (INTER_ID, CUSTOMER, POL, DEL, BRAND, AR) VALUES (@p0, '测试客户RV', @p1, '北京RV', '品牌RV', 700)", ids(1), pol)
+                Search(uc, "装车地", pol, "btnRefresh")
+                Using ui As New Ui
+                    ui.On("frmSelectOrAll", Sub(f) Ui.Click(f, "Button1"))
+                    Ui.Click(uc, "CButton2")
+                    ui.Done()
+                End Using
+                Dim v = Ui.View(uc, "grdTrans")
+                Assert.Equal(700D, CDec(v.GetDataRow(RowOf(v, "CAR_ID", ids(0)))("UNIT_RATE")))
             Finally
+                UIProxy.ExeSql("DELETE FROM ACC_SHORT_PRICE WHERE POL = @p0", pol)
                 DropOrders(pol)
             End Try
         End Using
