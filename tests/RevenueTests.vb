@@ -137,6 +137,24 @@ Public Class RevenueTests
         End Using
     End Sub
 
+    ''' <summary>frmTaxInvoice lists an invoice's tax invoices with their amount and cleared amount.</summary>
+    <Fact>
+    Public Sub TaxInvoiceListShowsTheClearedAmount()
+        Dim id = UIProxy.GetPKID()
+        UIProxy.ExeSql("INSERT INTO ACC_TAX_INVOICE (TAX_INVOICE_ID, TAX_INVOICE_NO, AMOUNT, CLEAR_AMOUNT) VALUES (@p0, 'RVTI', 500, 300)", id)
+        UIProxy.ExeSql("INSERT INTO ACC_TAX_APPLY (TAX_APPLY_ID, INVOICE_ID, TAX_INVOICE_ID) VALUES (@p0, @p1, @p2)", id, id, id)
+        Try
+            Using f As New frmTaxInvoice With {.invoiceId = id}
+                f.Show()
+                Application.DoEvents()
+                Assert.Equal(300D, CDec(Ui.View(f, "grdList").GetRowCellValue(0, "CLEAR_AMOUNT")))
+            End Using
+        Finally
+            UIProxy.ExeSql("DELETE FROM ACC_TAX_APPLY WHERE TAX_APPLY_ID = @p0", id)
+            UIProxy.ExeSql("DELETE FROM ACC_TAX_INVOICE WHERE TAX_INVOICE_ID = @p0", id)
+        End Try
+    End Sub
+
     ''' <summary>Short-haul orders go on a carrier invoice: 车辆收入表-短驳 生成下游结算发票 for 选中行, and 承运商结算管理's new
     ''' invoice, saved, then 短驳订单 新增明细 (frmTaxAdd2Daoku); each invoice's AMOUNT sums the orders' UNIT_RATE_AP.</summary>
     <Fact>
