@@ -107,6 +107,7 @@ Public Class OrdersTests
                 End Using
                 Assert.Equal("1", UIProxy.GetSingleValBySQL("SELECT COUNT(*) FROM D_VIN WHERE VIN='" & vin & "'"))
                 Assert.Equal("纸质", UIProxy.GetSingleValBySQL("SELECT HUI_TYPE FROM D_VIN WHERE VIN='" & vin & "'"))
+                Assert.Equal("含税", UIProxy.GetSingleValBySQL("SELECT B_HS FROM D_VIN WHERE VIN='" & vin & "'"))
                 Using ui As New Ui
                     Ui.Click(uc, "CSearchButton1")
                     Dim grid = Ui.View(uc, "grdData")
