@@ -44,11 +44,13 @@ Public Class ExpenseTests
     Public Sub AClaimAddedWithPlusIsConfirmedAndApproved()
         Using main = TestHost.NewMain(), ui As New Ui
             Dim trip = NewTrip()
+            Dim other = NewTrip()
             Dim config = Key()
             UIProxy.ExeSql("INSERT INTO S_APPROVE_CONFIG (INTER_ID, STATUS_CODE, STATUS_NAME, B_APPROVE, BK_COLOR) VALUES (@p0, '20', '测试审批EX', 1, @p1)", config, Color.Gold.ToArgb())
             Dim uc = TestHost.OpenMenu(main, "司机报销")
             Ui.Click(uc, "btnRefresh")
             Dim v = Ui.View(uc, "grdData")
+            v.Columns("TRANS_NO").SortOrder = DevExpress.Data.ColumnSortOrder.Descending
             v.FocusedRowHandle = RowOf(v, "TRANS_ID", trip)
             ui.On("frmNewExpense", Sub(f)
                                        Ui.Click(f, "CButton2")
@@ -58,6 +60,11 @@ Public Class ExpenseTests
                                        Ui.Click(f, "CButton1")
                                        ' 审批 asks for the opinion (frmValueMuti), then tells 已审核
                                        TestHost.Answering(Sub(d) d.DialogResult = DialogResult.OK, Sub() Ui.Click(f, "btnApprove"))
+                                       ' 上一条 / 下一条 on the list sorted newest first open the trip shown above / below
+                                       Ui.Click(f, "CButton7")
+                                       Assert.Equal(other, DirectCast(f, frmNewExpense).TransID)
+                                       Ui.Click(f, "CButton8")
+                                       Assert.Equal(trip, DirectCast(f, frmNewExpense).TransID)
                                        f.Close()
                                    End Sub)
             Ui.Raise(Ui.Ctl(uc, "grdData"), "OnDoubleClick")
