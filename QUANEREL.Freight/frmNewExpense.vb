@@ -242,6 +242,7 @@ Public Class frmNewExpense
                 frm.edtValue.Text = "同意"
                 frm.Text = "审批意见"
                 If frm.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+                    currRemark = frm.edtValue.Text : currApproveBy = UserInfo.userName
                     Dim res As String = ApproveCharge(TransID, "2")
                     ds.Tables("IFM_JOB_TRANS").Rows(0)("APPROVE_STATUS") = config("STATUS_NAME").ToString
                     If TMS.GUI.LogixConnector.UIProxy.UpdateDataSet(ds) Then
@@ -280,6 +281,7 @@ Public Class frmNewExpense
                     tb.Rows.Add(row)
                     If TMS.GUI.LogixConnector.UIProxy.UpdateDataSet(tb.DataSet) Then
                         tb.AcceptChanges()
+                        currRemark = frm.edtPayType.Text & frm.edtPayAmount.Text : currApproveBy = UserInfo.userName
                         Dim res As String = ApproveCharge(TransID, "3")
                         ds.Tables("IFM_JOB_TRANS").Rows(0)("APPROVE_STATUS") = config("STATUS_NAME").ToString
                         If TMS.GUI.LogixConnector.UIProxy.UpdateDataSet(ds) Then

@@ -75,7 +75,7 @@ Public Class ExpenseTests
         Assert.Equal({"修理费", "80", "1"}, {charge(0).ToString(), CDec(charge(1)).ToString("0"), charge(2).ToString()})
         Assert.Equal("测试审批EX", UIProxy.GetSingleValBySQL("SELECT APPROVE_STATUS FROM IFM_JOB_TRANS WHERE TRANS_ID=" & trip0))
         Dim app = Vendor("getTransAndCharges", "&tms_trans_id=" & trip0)
-        Assert.Equal("2", app("trans")("CHARGE_STATUS").ToString())
+        Assert.Equal({"2", "同意", TMS.Model.UserInfo.userName}, {app("trans")("CHARGE_STATUS").ToString(), app("trans")("APPROVE_REMARK").ToString(), app("trans")("APPROVE_BY").ToString()})
         Assert.Equal("80", app("charges").Single()("AMOUNT").ToString())
     End Sub
 
