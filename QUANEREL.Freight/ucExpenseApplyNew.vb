@@ -408,7 +408,10 @@ Public Class ucExpenseApplyNew
 
             If dtConfig.Rows.Count > 0 AndAlso UserInfo.HasPrivilege("0320" & dtConfig.Rows(0)("PRIVILEGE_ID").ToString) Then
 
-                SynData(row)
+                If Not SynData(row) Then
+                    ShowAlertMsg("[" & row("TRANS_NO").ToString & "]费用同步失败")
+                    Exit Sub
+                End If
                 Dim nextConfig As DataRow = dtConfig.Rows(0)
 
                 '同意
@@ -528,7 +531,10 @@ Public Class ucExpenseApplyNew
 
             If dtConfig.Rows.Count > 0 AndAlso UserInfo.HasPrivilege("0320" & dtConfig.Rows(0)("PRIVILEGE_ID").ToString) Then
 
-                SynData(row)
+                If Not SynData(row) Then
+                    ShowAlertMsg("[" & row("TRANS_NO").ToString & "]费用同步失败")
+                    Exit Sub
+                End If
                 Dim nextConfig As DataRow = dtConfig.Rows(0)
 
                 '付款

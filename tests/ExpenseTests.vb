@@ -35,6 +35,15 @@ Public Class ExpenseTests
             ui.Done()
             Assert.Equal("已打印-" & TMS.Model.UserInfo.userName, r("B_PRINT"))
             Assert.StartsWith("已打印-" & TMS.Model.UserInfo.userName, UIProxy.GetSingleValBySQL("SELECT B_PRINT FROM IFM_JOB_TRANS WHERE TRANS_ID=" & trip))
+            ' 批量审批 of a trip whose claims the app has not got stops at the failed charge sync: the trip keeps its status
+            Dim unsent = NewTrip(False)
+            UIProxy.ExeSql("INSERT INTO S_APPROVE_CONFIG (INTER_ID, STATUS_CODE, STATUS_NAME, BK_COLOR) VALUES (@p0, '20', '测试同意EX', @p1)", Key(), Color.Gold.ToArgb())
+            Ui.Click(uc, "btnRefresh")
+            v.ClearSelection()
+            v.FocusedRowHandle = RowOf(v, "TRANS_ID", unsent)
+            v.SelectRow(v.FocusedRowHandle)
+            Ui.Click(uc, "btnApprove")
+            Assert.Equal("", UIProxy.GetSingleValBySQL("SELECT APPROVE_STATUS FROM IFM_JOB_TRANS WHERE TRANS_ID=" & unsent))
         End Using
     End Sub
 
