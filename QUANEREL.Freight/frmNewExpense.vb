@@ -743,6 +743,7 @@ Public Class frmNewExpense
             Dim tmpMI As New MenuItem : tmpMI.Text = mi.Text : AddHandler tmpMI.Click, AddressOf RevertItemApprove
             cm2.MenuItems.Add(tmpMI)
 
+            currRemark = "同意" : currApproveBy = UserInfo.userName
             ApproveCharge(TransID, "2")
 
         Else
