@@ -14,7 +14,8 @@ Public Class frmCheckCar
     ''' 窗体加载事件
     ''' </summary>
     Private Sub frmCheckCar_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' An error at any step stops building the rest; controls already added stay on the panel.
+        ' An error at any step stops building the rest and its message is shown; controls already
+        ' added stay on the panel.
         Try
 
 
@@ -71,6 +72,7 @@ Public Class frmCheckCar
                             Panel1.Controls.Add(lable123)
                             sy = sy + 20
                             Dim idx As Integer = 0
+                            Dim matched As Integer = item3("CHECK_CAR").Count(Function(c) item("CAR_NO").ToString = c("CAR_NO").ToString AndAlso item3("ID").ToString = c("CHECK_SUBITEM_ID").ToString)
                             For Each item4 As JObject In item3("CHECK_CAR")
                                 ' CHECK_CAR may hold entries for other vehicles or sub-items; only
                                 ' those matching this car's CAR_NO and this sub-item's ID are
@@ -122,13 +124,13 @@ Public Class frmCheckCar
                                         pc.Tag = imageFileUrl
                                         AddHandler pc.DoubleClick, AddressOf picClick
                                         Panel1.Controls.Add(pc)
-                                        ' This compares against the total count of CHECK_CAR
-                                        ' entries, not only the matched ones. When it hits, the
-                                        ' next label starts at the left below the picture row.
-                                        If idx + 1 = item3("CHECK_CAR").Count Then
-                                            sx = 20
-                                            sy = sy + 220
-                                        End If
+                                    End If
+                                    ' After this car's last answer to the sub-item, the next
+                                    ' label starts at the left below its row; a lone text
+                                    ' answer at the left already has the next line below it.
+                                    If idx + 1 = matched AndAlso (item4("B_TYPE").ToString <> "text" OrElse sx <> 20) Then
+                                        sx = 20
+                                        sy = sy + 220
                                     End If
                                     idx = idx + 1
                                 End If
@@ -142,7 +144,7 @@ Public Class frmCheckCar
 
             Next
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 

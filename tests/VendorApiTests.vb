@@ -77,6 +77,38 @@ Public Class VendorApiTests
         End Using
     End Sub
 
+    ''' <summary>A trip's inspection (frmCheckCar, ucCheckCar's double-click): each car's photos sit clear of the next
+    ''' car's heading; a photo that cannot be fetched is reported.</summary>
+    <Fact>
+    Public Sub ATripsInspectionShowsEachCarsPhotosAndReportsAMissingOne()
+        Dim trans = "99" & group, store = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "var", "vendorapi")
+        Dim api = Function(q As String, body As String) New Net.WebClient().UploadString(CommonHelper.VendorUrl("https://tms.example/tms/server/client/checkcar.php?fun=" & q), body)
+        Assert.Equal("ok", api("saveItem&type=new", "{""ITEM"":[{""GROUP_ID"":""" & group & """,""CHECK_ITEM"":""外观"",""SEQ_NO"":""1""}],""SUBITEM"":[{""CHECK_SUBITEM"":""前保险杠"",""SEQ_NO"":""1""}]}"))
+        Dim itemId = JObject.Parse(api("getItem&groupId=" & group, ""))("list")(0)("ID").ToString
+        Dim subId = JObject.Parse(api("getItemDetail&itemId=" & itemId, ""))("subitem")(0)("ID").ToString
+        Dim photo = IO.Path.Combine(store, "files", trans & ".png")
+        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(photo))
+        Using b As New Bitmap(4, 4) : b.Save(photo, Drawing.Imaging.ImageFormat.Png) : End Using
+        Try
+            Trip(store, "checkcar_car", trans, {"沪A1", "沪B2"}.Select(Function(c) New JObject From {{"GROUP_ID", group}, {"TRANS_ID", trans}, {"CAR_NO", c}, {"B_CAR_TRUCK", "商品车"}, {"CHECK_CAR_STATUS", "0"}}))
+            Trip(store, "checkcar_result", trans, {"沪A1", "沪B2"}.Select(Function(c) New JObject From {{"TRANS_ID", trans}, {"CAR_NO", c}, {"CHECK_SUBITEM_ID", subId}, {"B_TYPE", "image"}, {"FILE_URL", "https://cdn.example/files/" & trans & ".png"}}))
+            Using f As New frmCheckCar With {.groupId = group, .transId = trans}
+                f.Show()
+                Dim shown = Ctl(f, "Panel1").Controls.Cast(Of Control)()
+                Assert.Equal(2, shown.OfType(Of PictureEdit).Count)
+                Assert.DoesNotContain(shown.OfType(Of Label), Function(l) shown.OfType(Of PictureEdit).Any(Function(p) p.Bounds.IntersectsWith(l.Bounds)))
+            End Using
+            IO.File.Delete(photo)
+            Using f As New frmCheckCar With {.groupId = group, .transId = trans}
+                Answer("MessageBoxForm", Sub(m) m.DialogResult = DialogResult.OK, Sub() f.Show())
+            End Using
+        Finally
+            Trip(store, "checkcar_car", trans, New JObject() {}) : Trip(store, "checkcar_result", trans, New JObject() {})
+            IO.File.Delete(photo)
+            api("delItem&itemId=" & itemId, "")
+        End Try
+    End Sub
+
     <Fact>
     Public Sub AnOutsourcedFleetIsAddedEditedAndDeleted()
         Using host = Open(New ucWaixie)
@@ -135,6 +167,13 @@ Public Class VendorApiTests
         Application.DoEvents()
         Return f
     End Function
+
+    ''' <summary>Puts rows as the app's trip of that id in a collection of the vendor's store, in place of the trip's rows there.</summary>
+    Private Shared Sub Trip(store As String, name As String, trans As String, rows As IEnumerable(Of JObject))
+        Dim file = IO.Path.Combine(store, name & ".json")
+        Dim all = If(IO.File.Exists(file), JArray.Parse(IO.File.ReadAllText(file)), New JArray).Where(Function(r) r("TRANS_ID").ToString <> trans).Concat(rows)
+        IO.File.WriteAllText(file, New JArray(all).ToString())
+    End Sub
 
     Private Shared Function Ctl(f As Control, name As String) As Control
         Return f.Controls.Find(name, True).Single()
