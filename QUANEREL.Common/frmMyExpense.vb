@@ -124,6 +124,8 @@ Public Class frmMyExpense
                             nd(drExp("ID_FIELD").ToString) = expID
                             ds.Tables(drExp("ID_TABLE").ToString).Rows.Add(nd)
                         Next
+                        ' All the selected rows are copied in this one pass; later ids must not copy them again.
+                        Exit For
                     Else
                         Dim dsTemp As DataSet = CommonHelper.getGridData(grdData.SQL, " AND " & drExp("ID_TABLE").ToString & "." & drExp("KEY_ID").ToString & " IN (" & ids & ")", drExp("ID_TABLE").ToString)
                         For Each drtemp As DataRow In dsTemp.Tables(0).Rows

@@ -9,16 +9,26 @@ Public Class SettingsJobsTests
     Implements IDisposable
     Private Const Table As String = "SJTC"
 
-    ''' <summary>付款 (frmExpPay) on an approved claim writes its ACC_TRADE row and the claim's TRADE_ID; 取消付款 undoes both.</summary>
+    ''' <summary>添加明细 of a derived claim copies each of the 952 rows chosen once; 付款 (frmExpPay) on an approved claim
+    ''' writes its ACC_TRADE row and the claim's TRADE_ID; 取消付款 undoes both.</summary>
     <Fact>
     Public Sub ACustomClaimIsPaidAndUnpaid()
         NewModule()
         NewExpense()
+        Assert.True(UIProxy.ExeSql("UPDATE GRID_EXPENSE SET DETAIL_MODEL = '派生', PAI_PK_ID = 'ID', PAI_KEY_ID = 'QTY', PAI_COPY = 'VIN' WHERE EXPENSE_ID = -9601"))
+        Assert.True(UIProxy.ExeSql("INSERT INTO GRID_BIZ_TYPE (INTER_ID, BIZ_TYPE, BIZ_SQL) VALUES (-9603, '" & ExpenseName & "-添加明细', 'SELECT ZD_TCOM.* FROM ZD_TCOM WHERE EXP_ID IS NULL')"))
+        Dim src = UIProxy.GetDataSet("ZD_TCOM", " AND 1=0")
+        For i = 1 To 949 : src.Tables(0).Rows.Add(-990000 - i, "SJVIN" & i) : Next
+        Assert.True(UIProxy.UpdateDataSet(src))
         Dim id As String = "", paid As DataRow() = Nothing
         Using main = NewMain()
             Dim uc = OpenMenu(main, ExpenseName)
             Answering(Sub(f)
                           id = DirectCast(f, QUANEREL.Common.frmMyExpense).expID
+                          Answering(Sub(a)
+                                        Click(a, "CSearchButton1") : Click(a, "CButton1") : Click(a, "CConfirmButton1")
+                                    End Sub, Sub() Click(f, "btnAdd"))
+                          Assert.Equal(952, CInt(Db("SELECT COUNT(*) FROM ZD_TCOM WHERE EXP_ID = @p0", id)(0)(0)))
                           Ctl(Of BaseEdit)(f, "edtEXP_FOR").EditValue = "差旅"
                           Ctl(Of BaseEdit)(f, "edtCHANGE_AMOUNT").EditValue = "80"
                           Click(f, "btnApply")
@@ -110,7 +120,7 @@ Public Class SettingsJobsTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each q In {"DROP TABLE IF EXISTS ZD_" & Table, "DELETE FROM GRID_NEW_TABLE WHERE TABLE_NAME = '" & Table & "'", "DELETE FROM GRID_NEW_FIELD WHERE FIELD_TABLE = 'ZD_" & Table & "'",
-                       "DELETE FROM GRID_ORI WHERE REMARK = '自定义-测试字段SJ'", "DELETE FROM ACC_TRADE WHERE TRADE_TYPE = '" & ExpenseName & "'"}
+                       "DELETE FROM GRID_ORI WHERE REMARK = '自定义-测试字段SJ'", "DELETE FROM ACC_TRADE WHERE TRADE_TYPE = '" & ExpenseName & "'", "DELETE FROM GRID_BIZ_TYPE WHERE INTER_ID = -9603"}
             UIProxy.ExeSql(q)
         Next
         CleanUp()
