@@ -230,7 +230,10 @@ Public Class frmMyExpense
             If ds.Tables(0).Rows(0)("TRADE_ID").ToString = "" Then
                 PayBank()
             End If
-            If UIProxy.UpdateDataSet(ds) Then
+            ' With no trade record stored, the claim stays approved and is not saved as paid.
+            If ds.Tables(0).Rows(0)("TRADE_ID").ToString = "" Then
+                ds.Tables(0).Rows(0)("EXP_STATUS") = "已审批"
+            ElseIf UIProxy.UpdateDataSet(ds) Then
                 ds.AcceptChanges()
                 AlertControl1.Show(Me, "", "已支付")
             End If
@@ -257,8 +260,9 @@ Public Class frmMyExpense
             dtrade("TRADE_TYPE") = expenseTypeName
             dtrade("EXP_ID") = dr("EXP_ID")
             tab.Tables(0).Rows.Add(dtrade)
-            UIProxy.UpdateDataSet(tab)
-            ds.Tables(0).Rows(0)("TRADE_ID") = tradeid
+            If UIProxy.UpdateDataSet(tab) Then
+                ds.Tables(0).Rows(0)("TRADE_ID") = tradeid
+            End If
         End If
     End Sub
 
