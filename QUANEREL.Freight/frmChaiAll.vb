@@ -32,10 +32,7 @@ Public Class frmChaiAll
                 edtTruckModel.Text = selectDriver.selTruckModel
                 edtGroupName.Text = selectDriver.selGroupName
 
-                ' A blank app user id keeps the previous value rather than clearing it.
-                If selectDriver.selAppUserId <> "" Then
-                    APP_USER_ID = selectDriver.selAppUserId
-                End If
+                APP_USER_ID = selectDriver.selAppUserId
                 APP_WAIXIE_ID = ""
             ElseIf selectDriver.selDriverType = Common.selDriverType.轿行天下外协车队 Then
 
@@ -84,9 +81,7 @@ Public Class frmChaiAll
                 edtTruckModel.Text = selectDriver.selTruckModel
                 edtGroupName.Text = selectDriver.selGroupName
 
-                If selectDriver.selAppUserId <> "" Then
-                    APP_USER_ID = selectDriver.selAppUserId
-                End If
+                APP_USER_ID = selectDriver.selAppUserId
                 APP_WAIXIE_ID = ""
             ElseIf selectDriver.selDriverType = Common.selDriverType.外协车队 Then
                 '个人

@@ -29,8 +29,7 @@ Public Class frmCreateFen
                 edtdriver1.Text = f.selDriverName
                 edtTruck.Text = f.selTruckNo
                 edtGroupName.Text = f.selGroupName
-                ' An empty user id from the picker leaves any earlier APP_USER_ID in place.
-                If f.selAppUserId <> "" Then APP_USER_ID = f.selAppUserId
+                APP_USER_ID = f.selAppUserId
                 APP_WAIXIE_ID = ""
 
             ElseIf f.selDriverType = Common.selDriverType.轿行天下外协车队 Then
@@ -64,7 +63,7 @@ Public Class frmCreateFen
                 edtTruck.Text = f.selTruckNo
                 edtGroupName.Text = f.selGroupName
 
-                If f.selAppUserId <> "" Then APP_USER_ID = f.selAppUserId
+                APP_USER_ID = f.selAppUserId
                 APP_WAIXIE_ID = ""
 
             ElseIf f.selDriverType = Common.selDriverType.外协车队 Then 'TS_FLEET 应该是2 自由承运人

@@ -272,9 +272,7 @@ Partial Public Class frmTransEdit
                 row("TRUCK_SEQ") = form.selTruckSeq
                 row("TRUCK_MODEL") = form.selTruckModel
                 row("GROUP_NAME") = form.selGroupName
-                If form.selAppUserId <> "" Then
-                    row("APP_USER_ID") = form.selAppUserId
-                End If
+                row("APP_USER_ID") = IIf(form.selAppUserId = "", DBNull.Value, form.selAppUserId)
                 row("APP_WAIXIE_ID") = DBNull.Value
                 sql = "update ifm_job_trans set DRIVER='" & SqlLiteral(form.selDriverName) & "',TRUCK_NO='" & SqlLiteral(form.selTruckNo) _
                             & "',TRUCK_SEQ='" & SqlLiteral(form.selTruckSeq) & "',TRUCK_MODEL='" & SqlLiteral(form.selTruckModel) _
@@ -307,9 +305,7 @@ Partial Public Class frmTransEdit
                 row("TRUCK_SEQ") = form.selTruckSeq
                 row("TRUCK_MODEL") = form.selTruckModel
                 row("GROUP_NAME") = form.selGroupName
-                If form.selAppUserId <> "" Then
-                    row("APP_USER_ID") = form.selAppUserId
-                End If
+                row("APP_USER_ID") = IIf(form.selAppUserId = "", DBNull.Value, form.selAppUserId)
                 row("APP_WAIXIE_ID") = DBNull.Value
                 sql = "update ifm_job_trans set DRIVER='" & SqlLiteral(form.selDriverName) & "',TRUCK_NO='" & SqlLiteral(form.selTruckNo) _
                             & "',TRUCK_SEQ='" & SqlLiteral(form.selTruckSeq) & "',TRUCK_MODEL='" & SqlLiteral(form.selTruckModel) _

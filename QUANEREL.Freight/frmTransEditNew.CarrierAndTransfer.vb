@@ -38,9 +38,7 @@ Partial Public Class frmTransEditNew
                 r("TRUCK_SEQ") = f.selTruckSeq
                 r("TRUCK_MODEL") = f.selTruckModel
                 r("GROUP_NAME") = f.selGroupName
-                If f.selAppUserId <> "" Then
-                    r("APP_USER_ID") = f.selAppUserId
-                End If
+                r("APP_USER_ID") = IIf(f.selAppUserId = "", DBNull.Value, f.selAppUserId)
                 r("APP_WAIXIE_ID") = DBNull.Value
                 conStr = "update ifm_job_trans set DRIVER='" & Replace(f.selDriverName, "'", "''") & "',TRUCK_NO='" & Replace(f.selTruckNo, "'", "''") & "',TRUCK_SEQ='" & Replace(f.selTruckSeq, "'", "''") & "',TRUCK_MODEL='" & Replace(f.selTruckModel, "'", "''") & "',GROUP_NAME='" & Replace(f.selGroupName, "'", "''") & "',APP_USER_ID='" & Replace(f.selAppUserId, "'", "''") & "',APP_WAIXIE_ID=null where trans_id='" & r("TRANS_ID").ToString & "'"
             ElseIf f.selDriverType = QUANEREL.Common.selDriverType.轿行天下外协车队 Then
@@ -66,9 +64,7 @@ Partial Public Class frmTransEditNew
                 r("TRUCK_SEQ") = f.selTruckSeq
                 r("TRUCK_MODEL") = f.selTruckModel
                 r("GROUP_NAME") = f.selGroupName
-                If f.selAppUserId <> "" Then
-                    r("APP_USER_ID") = f.selAppUserId
-                End If
+                r("APP_USER_ID") = IIf(f.selAppUserId = "", DBNull.Value, f.selAppUserId)
                 r("APP_WAIXIE_ID") = DBNull.Value
                 conStr = "update ifm_job_trans set DRIVER='" & Replace(f.selDriverName, "'", "''") & "',TRUCK_NO='" & Replace(f.selTruckNo, "'", "''") & "',TRUCK_SEQ='" & Replace(f.selTruckSeq, "'", "''") & "',TRUCK_MODEL='" & Replace(f.selTruckModel, "'", "''") & "',GROUP_NAME='" & Replace(f.selGroupName, "'", "''") & "',APP_USER_ID='" & Replace(f.selAppUserId, "'", "''") & "',APP_WAIXIE_ID=null where trans_id='" & r("TRANS_ID").ToString & "'"
             ElseIf f.selDriverType = QUANEREL.Common.selDriverType.外协车队 Then
