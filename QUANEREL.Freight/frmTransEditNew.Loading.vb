@@ -202,6 +202,11 @@ Partial Public Class frmTransEditNew
                 End If
             Next
         End If
+        edtNo.Properties.ReadOnly = Not blnEdit
+        edtTRANS_DATE.Properties.ReadOnly = Not blnEdit
+        edtTihuoRemark.Properties.ReadOnly = Not blnEdit
+        edtRemark.Properties.ReadOnly = Not blnEdit
+        grvCar.OptionsBehavior.Editable = blnEdit
 
     End Sub
 
