@@ -420,8 +420,10 @@ Partial Public Class frmTransEdit
             Next
             BizHelper.DeleteWeixinJson(r("TRANS_ID").ToString())
             UIProxy.ExecuteNonQuerySQL("Trans", "DelTrans", r("TRANS_ID").ToString())
-            If Not grv Is Nothing And iRow >= 0 Then
-                grv.GetDataRow(iRow).Delete()
+            If Not grv Is Nothing Then
+                For Each rL As DataRow In CType(grv.GridControl.DataSource, DataTable).Select("TRANS_ID='" & r("TRANS_ID").ToString() & "'")
+                    rL.Delete()
+                Next
             End If
 
             If r.RowState = DataRowState.Added Then

@@ -350,6 +350,7 @@ Public Class TransEditTests
             Dim uc As Control = TestHost.OpenMenu(main, "派车单台账")
             Click(uc, "btnRefresh")
             View(uc, "grdTrans").Columns("TRANS_NO").SortOrder = DevExpress.Data.ColumnSortOrder.Descending ' as two clicks on 派车单号
+            View(uc, "grdTrans").FindFilterText = "TELIST"
             Pick(uc, "grdTrans", "TRANS_NO", "TELIST3")
             Raise(Ctl(Of Control)(uc, "grdTrans"), "OnDoubleClick", EventArgs.Empty)
             Dim f As frmTransEdit = Application.OpenForms.OfType(Of frmTransEdit)().Single(Function(x) x.Visible)
@@ -358,6 +359,7 @@ Public Class TransEditTests
             Click(f, "btnPre") ' 上一张
             Raise(Ctl(Of Control)(uc, "grdTrans"), "OnDoubleClick", EventArgs.Empty)
             Assert.Equal("TELIST3", Ctl(Of BaseEdit)(f, "edtNo").Text)
+            View(uc, "grdTrans").Columns("TRANS_NO").SortOrder = DevExpress.Data.ColumnSortOrder.Ascending ' the list sorted again while the sheet is open
             TestHost.Answering(Sub(m) m.DialogResult = DialogResult.Yes, Sub() Click(f, "btnDel")) ' 删除派车单
             Click(uc, "CSaveButton1") ' the list's 保存
             Assert.Contains("已保存", TestHost.TakeAlerts())
