@@ -105,7 +105,16 @@ Public Class DispatchTests
     <Fact>
     Public Sub ASheetWithATruckOfTheDriverListSaves()
         Dim id As String = "", no As String = ""
+        UIProxy.ExeSql("DELETE FROM IFM_TRUCK_DRIVER WHERE INTER_ID = 994402")
+        UIProxy.ExeSql("INSERT INTO IFM_TRUCK_DRIVER (INTER_ID, DRIVER_NAME, TRUCK_NO, INTER_NO, ORDER_TYPE, SUPPLIER_NAME, SEQ_NO, APP_USER_ID) VALUES (994402, 'DP绑定司机', '沪DP9944', '994402', '1', @p0, 994402, '994402')", Carrier)
         QuickNew("chkEmpty", Sub(s) s.On("frmTransEdit", Sub(f)
+                                                                 ' first a driver bound to the app, then the listed one, who is not
+                                                                 s.On("frmSelectDriver", Sub(d)
+                                                                                             TransEditTests.Ctl(Of CheckEdit)(d, "rdOther").Checked = True
+                                                                                             TransEditTests.Pick(d, "grd3", "TRUCK_NO", "沪DP9944")
+                                                                                             TransEditTests.Click(d, "CButton2")
+                                                                                         End Sub)
+                                                                 TransEditTests.Link(f, "LinkLabel19") ' 选择承运人
                                                                  s.On("frmSelectDriver", Sub(d)
                                                                                              TransEditTests.Ctl(Of CheckEdit)(d, "rdOther").Checked = True
                                                                                              TransEditTests.Pick(d, "grd3", "TRUCK_NO", Truck)
@@ -119,7 +128,8 @@ Public Class DispatchTests
                                                              End Sub))
         Dim t As DataRow = Trip(id)
         Assert.NotNull(t)
-        Assert.Equal({Truck, "3600", no}, {t("TRUCK_NO").ToString(), t("TRUCK_SEQ").ToString(), t("TRANS_NO").ToString()})
+        Assert.Equal({Truck, "3600", no, ""}, {t("TRUCK_NO").ToString(), t("TRUCK_SEQ").ToString(), t("TRANS_NO").ToString(), t("APP_USER_ID").ToString()})
+        UIProxy.ExeSql("DELETE FROM IFM_TRUCK_DRIVER WHERE INTER_ID = 994402")
         Assert.StartsWith(JobNo & Today.ToString("yyyyMMdd"), no)
     End Sub
 
@@ -173,10 +183,32 @@ Public Class DispatchTests
                                                         TransEditTests.Click(f, "CButton6")
                                                     End Sub))
         Dim plan As frmTransEditNew = Plans()
+        UIProxy.ExeSql("DELETE FROM IFM_TRUCK_DRIVER WHERE INTER_ID = 994403")
+        UIProxy.ExeSql("INSERT INTO IFM_TRUCK_DRIVER (INTER_ID, DRIVER_NAME, TRUCK_NO, INTER_NO, ORDER_TYPE, SUPPLIER_NAME, SEQ_NO, APP_USER_ID) VALUES (994403, 'DP绑定司机', '沪DP9945', '994403', '1', @p0, 994403, '994403')", Carrier)
+        Using s As New TransEditTests.Script()
+            ' 选择承运人 on the focused plan: a driver bound to the app, then the listed one, who is not
+            For Each t As String In {"沪DP9945", Truck}
+                s.On("frmSelectDriver", Sub(d)
+                                            TransEditTests.Ctl(Of CheckEdit)(d, "rdOther").Checked = True
+                                            TransEditTests.Pick(d, "grd3", "TRUCK_NO", t)
+                                            TransEditTests.Click(d, "CButton2")
+                                        End Sub)
+                TransEditTests.Link(plan, "LinkLabel19")
+            Next
+            s.Done()
+        End Using
         TransEditTests.Click(plan, "CSaveButton1")
         Dim trips() As DataRow = TestHost.Db("SELECT * FROM IFM_JOB_TRANS WHERE TRUCK_NO = @p0 ORDER BY TRANS_ID", Truck)
         Assert.Equal(2, trips.Length)
         Assert.All(trips, Sub(t) Assert.StartsWith(JobNo & Today.ToString("yyyyMMdd"), t("TRANS_NO").ToString()))
+        Assert.All(trips, Sub(t) Assert.Equal("", t("APP_USER_ID").ToString()))
+        ' A saved plan dated before the closing date is read-only; with the period open it is editable again.
+        plan.lastDate = Today.AddDays(1)
+        plan.RefreshEditable()
+        Assert.Equal({True, False}, {TransEditTests.Ctl(Of BaseEdit)(plan, "edtNo").Properties.ReadOnly, TransEditTests.View(plan, "grdCar").OptionsBehavior.Editable})
+        plan.lastDate = Date.MinValue
+        plan.RefreshEditable()
+        Assert.Equal({False, True}, {TransEditTests.Ctl(Of BaseEdit)(plan, "edtNo").Properties.ReadOnly, TransEditTests.View(plan, "grdCar").OptionsBehavior.Editable})
         Dim v As GridView = TransEditTests.View(plan, "grdTrans")
         v.SelectRow(0)
         v.SelectRow(1)
@@ -190,6 +222,14 @@ Public Class DispatchTests
         Using s As New TransEditTests.Script()
             s.On("frmChaiAll", Sub(z)
                                    TransEditTests.SetEdit(z, "edtPod", "南京")
+                                   For Each t As String In {"沪DP9945", Truck} ' 选择司机: bound to the app, then not
+                                       s.On("frmSelectDriver", Sub(d)
+                                                                   TransEditTests.Ctl(Of CheckEdit)(d, "rdOther").Checked = True
+                                                                   TransEditTests.Pick(d, "grd3", "TRUCK_NO", t)
+                                                                   TransEditTests.Click(d, "CButton2")
+                                                               End Sub)
+                                       TransEditTests.Link(z, "LinkLabel19")
+                                   Next
                                    TransEditTests.SetEdit(z, "edtGroupName", Carrier)
                                    TransEditTests.SetEdit(z, "edtTruck", Truck)
                                    TransEditTests.SetEdit(z, "edtdriver1", Driver)
@@ -201,7 +241,8 @@ Public Class DispatchTests
         TransEditTests.Click(plan, "CSaveButton1")
         Dim onward() As DataRow = TestHost.Db("SELECT * FROM IFM_JOB_TRANS WHERE PARENT_ID = @p0", id)
         Assert.Single(onward)
-        Assert.Equal("转运", onward(0)("TRANS_TYPE").ToString())
+        Assert.Equal({"转运", ""}, {onward(0)("TRANS_TYPE").ToString(), onward(0)("APP_USER_ID").ToString()})
+        UIProxy.ExeSql("DELETE FROM IFM_TRUCK_DRIVER WHERE INTER_ID = 994403")
         Assert.Equal(2, TestHost.Db("SELECT CAR_ID FROM IFM_PRE_LIST WHERE TRANS_ID = @p0 AND POL = '南京'", onward(0)("TRANS_ID")).Length)
     End Sub
 
