@@ -269,7 +269,7 @@ Partial Public Class frmTransEdit
                 End If
                 row("DRIVER") = form.selDriverName
                 row("TRUCK_NO") = form.selTruckNo
-                row("TRUCK_SEQ") = form.selTruckSeq
+                row("TRUCK_SEQ") = IIf(form.selTruckSeq = "", DBNull.Value, form.selTruckSeq)
                 row("TRUCK_MODEL") = form.selTruckModel
                 row("GROUP_NAME") = form.selGroupName
                 row("APP_USER_ID") = IIf(form.selAppUserId = "", DBNull.Value, form.selAppUserId)
@@ -302,7 +302,7 @@ Partial Public Class frmTransEdit
             ElseIf form.selDriverType = QUANEREL.Common.selDriverType.其他外协车辆 Then
                 row("DRIVER") = form.selDriverName
                 row("TRUCK_NO") = form.selTruckNo
-                row("TRUCK_SEQ") = form.selTruckSeq
+                row("TRUCK_SEQ") = IIf(form.selTruckSeq = "", DBNull.Value, form.selTruckSeq)
                 row("TRUCK_MODEL") = form.selTruckModel
                 row("GROUP_NAME") = form.selGroupName
                 row("APP_USER_ID") = IIf(form.selAppUserId = "", DBNull.Value, form.selAppUserId)

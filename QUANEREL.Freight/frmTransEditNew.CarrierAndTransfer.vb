@@ -35,7 +35,7 @@ Partial Public Class frmTransEditNew
                 End If
                 r("DRIVER") = f.selDriverName
                 r("TRUCK_NO") = f.selTruckNo
-                r("TRUCK_SEQ") = f.selTruckSeq
+                r("TRUCK_SEQ") = IIf(f.selTruckSeq = "", DBNull.Value, f.selTruckSeq)
                 r("TRUCK_MODEL") = f.selTruckModel
                 r("GROUP_NAME") = f.selGroupName
                 r("APP_USER_ID") = IIf(f.selAppUserId = "", DBNull.Value, f.selAppUserId)
@@ -61,7 +61,7 @@ Partial Public Class frmTransEditNew
             ElseIf f.selDriverType = QUANEREL.Common.selDriverType.其他外协车辆 Then
                 r("DRIVER") = f.selDriverName
                 r("TRUCK_NO") = f.selTruckNo
-                r("TRUCK_SEQ") = f.selTruckSeq
+                r("TRUCK_SEQ") = IIf(f.selTruckSeq = "", DBNull.Value, f.selTruckSeq)
                 r("TRUCK_MODEL") = f.selTruckModel
                 r("GROUP_NAME") = f.selGroupName
                 r("APP_USER_ID") = IIf(f.selAppUserId = "", DBNull.Value, f.selAppUserId)

@@ -106,7 +106,7 @@ Public Class DispatchTests
     Public Sub ASheetWithATruckOfTheDriverListSaves()
         Dim id As String = "", no As String = ""
         UIProxy.ExeSql("DELETE FROM IFM_TRUCK_DRIVER WHERE INTER_ID = 994402")
-        UIProxy.ExeSql("INSERT INTO IFM_TRUCK_DRIVER (INTER_ID, DRIVER_NAME, TRUCK_NO, INTER_NO, ORDER_TYPE, SUPPLIER_NAME, SEQ_NO, APP_USER_ID) VALUES (994402, 'DP绑定司机', '沪DP9944', '994402', '1', @p0, 994402, '994402')", Carrier)
+        UIProxy.ExeSql("INSERT INTO IFM_TRUCK_DRIVER (INTER_ID, DRIVER_NAME, TRUCK_NO, INTER_NO, ORDER_TYPE, SUPPLIER_NAME, SEQ_NO, APP_USER_ID) VALUES (994402, 'DP绑定司机', '沪DP9944', NULL, '1', @p0, 994402, '994402')", Carrier)
         QuickNew("chkEmpty", Sub(s) s.On("frmTransEdit", Sub(f)
                                                                  ' first a driver bound to the app, then the listed one, who is not
                                                                  s.On("frmSelectDriver", Sub(d)
@@ -184,7 +184,7 @@ Public Class DispatchTests
                                                     End Sub))
         Dim plan As frmTransEditNew = Plans()
         UIProxy.ExeSql("DELETE FROM IFM_TRUCK_DRIVER WHERE INTER_ID = 994403")
-        UIProxy.ExeSql("INSERT INTO IFM_TRUCK_DRIVER (INTER_ID, DRIVER_NAME, TRUCK_NO, INTER_NO, ORDER_TYPE, SUPPLIER_NAME, SEQ_NO, APP_USER_ID) VALUES (994403, 'DP绑定司机', '沪DP9945', '994403', '1', @p0, 994403, '994403')", Carrier)
+        UIProxy.ExeSql("INSERT INTO IFM_TRUCK_DRIVER (INTER_ID, DRIVER_NAME, TRUCK_NO, INTER_NO, ORDER_TYPE, SUPPLIER_NAME, SEQ_NO, APP_USER_ID) VALUES (994403, 'DP绑定司机', '沪DP9945', NULL, '1', @p0, 994403, '994403')", Carrier)
         Using s As New TransEditTests.Script()
             ' 选择承运人 on the focused plan: a driver bound to the app, then the listed one, who is not
             For Each t As String In {"沪DP9945", Truck}
