@@ -98,6 +98,18 @@ Public Class DispatchTests
         Return TestHost.Db("SELECT * FROM IFM_TRANS_LINE WHERE TRANS_ID = @p0 ORDER BY LINE_SEQ", id).
             Select(Function(r) String.Join("|", r("POL"), r("DEL"), r("KZ"))).ToArray()
     End Function
+
+    ''' <summary>选择承运人 (LinkLabel19) on form once for each truck, in order: 其他外协车辆, the truck's row of the driver list, 确定.</summary>
+    Private Shared Sub ChooseTrucks(ByVal s As TransEditTests.Script, ByVal form As Control, ByVal ParamArray trucks() As String)
+        For Each t As String In trucks
+            s.On("frmSelectDriver", Sub(d)
+                                        TransEditTests.Ctl(Of CheckEdit)(d, "rdOther").Checked = True
+                                        TransEditTests.Pick(d, "grd3", "TRUCK_NO", t)
+                                        TransEditTests.Click(d, "CButton2")
+                                    End Sub)
+            TransEditTests.Link(form, "LinkLabel19")
+        Next
+    End Sub
 #End Region
 
     ''' <summary>选择承运人 → 其他外协车辆 puts a truck of the driver list on a new sheet (空指令); it saves with the
@@ -109,18 +121,7 @@ Public Class DispatchTests
         UIProxy.ExeSql("INSERT INTO IFM_TRUCK_DRIVER (INTER_ID, DRIVER_NAME, TRUCK_NO, INTER_NO, ORDER_TYPE, SUPPLIER_NAME, SEQ_NO, APP_USER_ID) VALUES (994402, 'DP绑定司机', '沪DP9944', NULL, '1', @p0, 994402, '994402')", Carrier)
         QuickNew("chkEmpty", Sub(s) s.On("frmTransEdit", Sub(f)
                                                                  ' first a driver bound to the app, then the listed one, who is not
-                                                                 s.On("frmSelectDriver", Sub(d)
-                                                                                             TransEditTests.Ctl(Of CheckEdit)(d, "rdOther").Checked = True
-                                                                                             TransEditTests.Pick(d, "grd3", "TRUCK_NO", "沪DP9944")
-                                                                                             TransEditTests.Click(d, "CButton2")
-                                                                                         End Sub)
-                                                                 TransEditTests.Link(f, "LinkLabel19") ' 选择承运人
-                                                                 s.On("frmSelectDriver", Sub(d)
-                                                                                             TransEditTests.Ctl(Of CheckEdit)(d, "rdOther").Checked = True
-                                                                                             TransEditTests.Pick(d, "grd3", "TRUCK_NO", Truck)
-                                                                                             TransEditTests.Click(d, "CButton2")
-                                                                                         End Sub)
-                                                                 TransEditTests.Link(f, "LinkLabel19") ' 选择承运人
+                                                                 ChooseTrucks(s, f, "沪DP9944", Truck)
                                                                  TransEditTests.Click(f, "CSaveButton1")
                                                                  id = CType(f, frmTransEdit).transID
                                                                  no = TransEditTests.Ctl(Of BaseEdit)(f, "edtNo").Text
@@ -187,14 +188,7 @@ Public Class DispatchTests
         UIProxy.ExeSql("INSERT INTO IFM_TRUCK_DRIVER (INTER_ID, DRIVER_NAME, TRUCK_NO, INTER_NO, ORDER_TYPE, SUPPLIER_NAME, SEQ_NO, APP_USER_ID) VALUES (994403, 'DP绑定司机', '沪DP9945', NULL, '1', @p0, 994403, '994403')", Carrier)
         Using s As New TransEditTests.Script()
             ' 选择承运人 on the focused plan: a driver bound to the app, then the listed one, who is not
-            For Each t As String In {"沪DP9945", Truck}
-                s.On("frmSelectDriver", Sub(d)
-                                            TransEditTests.Ctl(Of CheckEdit)(d, "rdOther").Checked = True
-                                            TransEditTests.Pick(d, "grd3", "TRUCK_NO", t)
-                                            TransEditTests.Click(d, "CButton2")
-                                        End Sub)
-                TransEditTests.Link(plan, "LinkLabel19")
-            Next
+            ChooseTrucks(s, plan, "沪DP9945", Truck)
             s.Done()
         End Using
         TransEditTests.Click(plan, "CSaveButton1")
@@ -222,14 +216,7 @@ Public Class DispatchTests
         Using s As New TransEditTests.Script()
             s.On("frmChaiAll", Sub(z)
                                    TransEditTests.SetEdit(z, "edtPod", "南京")
-                                   For Each t As String In {"沪DP9945", Truck} ' 选择司机: bound to the app, then not
-                                       s.On("frmSelectDriver", Sub(d)
-                                                                   TransEditTests.Ctl(Of CheckEdit)(d, "rdOther").Checked = True
-                                                                   TransEditTests.Pick(d, "grd3", "TRUCK_NO", t)
-                                                                   TransEditTests.Click(d, "CButton2")
-                                                               End Sub)
-                                       TransEditTests.Link(z, "LinkLabel19")
-                                   Next
+                                   ChooseTrucks(s, z, "沪DP9945", Truck) ' 选择司机: bound to the app, then not
                                    TransEditTests.SetEdit(z, "edtGroupName", Carrier)
                                    TransEditTests.SetEdit(z, "edtTruck", Truck)
                                    TransEditTests.SetEdit(z, "edtdriver1", Driver)
