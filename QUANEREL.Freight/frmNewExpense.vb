@@ -790,8 +790,7 @@ Public Class frmNewExpense
 
     Private Sub CButton7_Click(sender As Object, e As EventArgs) Handles CButton7.Click
         grv.MovePrev()
-        Dim viewGMasterIndex As Integer = grv.GetDataSourceRowIndex(grv.FocusedRowHandle)
-        Dim curRow As DataRow = grv.GetDataRow(grv.GetRowHandle(viewGMasterIndex))
+        Dim curRow As DataRow = grv.GetDataRow(grv.FocusedRowHandle)
         If curRow Is Nothing Then
             Exit Sub
         End If
@@ -802,8 +801,7 @@ Public Class frmNewExpense
 
     Private Sub CButton8_Click(sender As Object, e As EventArgs) Handles CButton8.Click
         grv.MoveNext()
-        Dim viewGMasterIndex As Integer = grv.GetDataSourceRowIndex(grv.FocusedRowHandle)
-        Dim curRow As DataRow = grv.GetDataRow(grv.GetRowHandle(viewGMasterIndex))
+        Dim curRow As DataRow = grv.GetDataRow(grv.FocusedRowHandle)
         If curRow Is Nothing Then
             Exit Sub
         End If
