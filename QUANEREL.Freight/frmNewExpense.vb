@@ -165,7 +165,7 @@ Public Class frmNewExpense
             Exit Sub
         End If
         Dim jo As JObject = GridView1.GetFocusedRow
-        If jo("CHARGE_IMG").ToString <> "" Then
+        If Not jo("CHARGE_IMG") Is Nothing AndAlso jo("CHARGE_IMG").ToString <> "" Then
             OpenChargeImage(jo("CHARGE_IMG").ToString)
         Else
             MessageBox.Show("没有照片可以查看")
@@ -702,7 +702,7 @@ Public Class frmNewExpense
         End If
         Dim jo As JObject = GridView1.GetFocusedRow
 
-        If jo("CHARGE_IMG2").ToString <> "undefined" AndAlso jo("CHARGE_IMG2").ToString <> "" Then
+        If Not jo("CHARGE_IMG2") Is Nothing AndAlso jo("CHARGE_IMG2").ToString <> "undefined" AndAlso jo("CHARGE_IMG2").ToString <> "" Then
             OpenChargeImage(jo("CHARGE_IMG2").ToString)
         Else
             MessageBox.Show("没有照片可以查看")

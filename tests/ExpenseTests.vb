@@ -47,7 +47,7 @@ Public Class ExpenseTests
         End Using
     End Sub
 
-    ''' <summary>In the trip's expense (frmNewExpense), a claim added with "+" is confirmed (确认修改) and approved (审批): the app
+    ''' <summary>In the trip's expense (frmNewExpense), a claim added with "+" has no photo to show, then is confirmed (确认修改) and approved (审批): the app
     ''' keeps it, the program stores it as the trip's charge and the trip takes the approval's status.</summary>
     <Fact>
     Public Sub AClaimAddedWithPlusIsConfirmedAndApproved()
@@ -64,6 +64,16 @@ Public Class ExpenseTests
             ui.On("frmNewExpense", Sub(f)
                                        Ui.Click(f, "CButton2")
                                        Dim c = Ui.View(f, "grdData")
+                                       ' the new claim has no photos: double-clicking either picture tells so
+                                       c.FocusedRowHandle = c.RowCount - 1
+                                       For Each pic In {"edtPic", "edtPic2"}
+                                           Dim told As String = Nothing
+                                           TestHost.Answering(Sub(d)
+                                                                  told = Ui.MessageText(d)
+                                                                  d.DialogResult = DialogResult.OK
+                                                              End Sub, Sub() Ui.Raise(Ui.Ctl(f, pic), "OnDoubleClick"))
+                                           Assert.Equal("没有照片可以查看", told)
+                                       Next
                                        c.SetRowCellValue(c.RowCount - 1, "CHARGE_NAME", "修理费")
                                        c.SetRowCellValue(c.RowCount - 1, "AMOUNT", "80")
                                        Ui.Click(f, "CButton1")
